@@ -1,0 +1,55 @@
+Partial Class DataBaseSatelliteForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents LayoutControl1 As DevExpress.XtraLayout.LayoutControl
+    Friend WithEvents LayoutControlGroup1 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents ComboBoxStation As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents ModifyItem As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents AddItem As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents DeleteItem As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents CopyItem As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelStatusUpdate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CleanDB As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents NewDB As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents CopyDB As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents OpenDB As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents NumberLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelDB As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelDBStatus As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LCGStation As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents LCGLLA As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents LCGfirstrow As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents LCIComboStation As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LCGStationButton As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents LCIModify As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LCIAdd As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LCIDelete As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LCICopyStation As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EmptySpaceItem3 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents EmptySpaceItem2 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents LCGDatabase As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents LCIClean As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LCINew As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LCICopy As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LCICopy1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EmptySpaceItem1 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents LCIDBnumber As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem2 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem3 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents SemiMajorAxis As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ID As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Apogee As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Perigee As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents RightAscension As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents MeanAnomaly As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Eccentricity As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PerigeeArgument As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents RevolutionTime As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TrueAnomaly As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Inclination As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents EpochTime As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents EpochDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LCISemiMajorAxis As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LCIID As DevExpress.XtraLayout.LayoutControlItem
+End Class

@@ -1,0 +1,4 @@
+Partial Class DataStorageForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

@@ -1,0 +1,56 @@
+Partial Class InterferanceStatsDisplay
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents MarkerPanel As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LCIMarkerPnl As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LabelUnderChart As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LCILabel As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EmptySpaceItem3 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents BOXReferenceTime As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LCIBoxReferenceTime As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents Values As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LayoutControlItem5 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents CDF As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Histogram As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LayoutControlItem6 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem7 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents AbsoluteBtn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents MarginBtn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LayoutControlItem10 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem11 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents CaNIBtn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LCICaNI As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EsNoIoBtn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents CIBtn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents NoIoBtn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents IoBtn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LCIEsNoIo As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LCICI As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LCINoIo As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LCIIo As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ExportRefBW As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LayoutControlItem15 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents X1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents X2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents AutoRangeBtn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Y2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Y1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LCGPlotRange As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents LCIX1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LCIX2 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem19 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LCIY2 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LCIY3 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents BOXTimeSeriesKind As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LCIBoxTimeSeriesKind As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents TXTButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LCITxtButton As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents DisplayReferenceBW As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LCITop As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LabelControl10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ChooseLink As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LCGChooseLink As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents LCITop1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LCIReferenceBW1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EmptySpaceItem16 As DevExpress.XtraLayout.EmptySpaceItem
+End Class

@@ -1,0 +1,4 @@
+Partial Class SphericalDisplayPost
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

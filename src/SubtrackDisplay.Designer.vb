@@ -1,0 +1,1563 @@
+Partial Class SubtrackDisplay
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'NOTA: la procedura che segue è richiesta da Progettazione Windows Form
+    'Può essere modificata in Progettazione Windows Form.  
+    'Non modificarla nell'editor del codice.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim EditorButtonImageOptions7 As DevExpress.XtraEditors.Controls.EditorButtonImageOptions = New DevExpress.XtraEditors.Controls.EditorButtonImageOptions()
+        Dim SerializableAppearanceObject13 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject14 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject15 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject16 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim EditorButtonImageOptions8 As DevExpress.XtraEditors.Controls.EditorButtonImageOptions = New DevExpress.XtraEditors.Controls.EditorButtonImageOptions()
+        Dim SerializableAppearanceObject17 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject18 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject19 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject20 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim EditorButtonImageOptions9 As DevExpress.XtraEditors.Controls.EditorButtonImageOptions = New DevExpress.XtraEditors.Controls.EditorButtonImageOptions()
+        Dim SerializableAppearanceObject21 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject22 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject23 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject24 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim EditorButtonImageOptions10 As DevExpress.XtraEditors.Controls.EditorButtonImageOptions = New DevExpress.XtraEditors.Controls.EditorButtonImageOptions()
+        Dim SerializableAppearanceObject25 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject26 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject27 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject28 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim EditorButtonImageOptions11 As DevExpress.XtraEditors.Controls.EditorButtonImageOptions = New DevExpress.XtraEditors.Controls.EditorButtonImageOptions()
+        Dim SerializableAppearanceObject29 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject30 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject31 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject32 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim EditorButtonImageOptions12 As DevExpress.XtraEditors.Controls.EditorButtonImageOptions = New DevExpress.XtraEditors.Controls.EditorButtonImageOptions()
+        Dim SerializableAppearanceObject33 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject34 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject35 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject36 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim EditorButtonImageOptions13 As DevExpress.XtraEditors.Controls.EditorButtonImageOptions = New DevExpress.XtraEditors.Controls.EditorButtonImageOptions()
+        Dim SerializableAppearanceObject37 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject38 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject39 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject40 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim EditorButtonImageOptions14 As DevExpress.XtraEditors.Controls.EditorButtonImageOptions = New DevExpress.XtraEditors.Controls.EditorButtonImageOptions()
+        Dim SerializableAppearanceObject41 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject42 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject43 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject44 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim EditorButtonImageOptions15 As DevExpress.XtraEditors.Controls.EditorButtonImageOptions = New DevExpress.XtraEditors.Controls.EditorButtonImageOptions()
+        Dim SerializableAppearanceObject45 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject46 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject47 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject48 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(SubtrackDisplay))
+        Dim EditorButtonImageOptions16 As DevExpress.XtraEditors.Controls.EditorButtonImageOptions = New DevExpress.XtraEditors.Controls.EditorButtonImageOptions()
+        Dim SerializableAppearanceObject49 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject50 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject51 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject52 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Me.LayoutControl1 = New DevExpress.XtraLayout.LayoutControl()
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
+        Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
+        Me.VictimRX = New DevExpress.XtraEditors.CheckButton()
+        Me.VictimTX = New DevExpress.XtraEditors.CheckButton()
+        Me.LabelControl4 = New DevExpress.XtraEditors.LabelControl()
+        Me.ColorVTVRVisible = New DevExpress.XtraEditors.ColorPickEdit()
+        Me.LabelControl3 = New DevExpress.XtraEditors.LabelControl()
+        Me.ColorVTVRNo = New DevExpress.XtraEditors.ColorPickEdit()
+        Me.LabelControl5 = New DevExpress.XtraEditors.LabelControl()
+        Me.ColorVTVRLink = New DevExpress.XtraEditors.ColorPickEdit()
+        Me.LabelControl6 = New DevExpress.XtraEditors.LabelControl()
+        Me.ColorVTVRINTERF = New DevExpress.XtraEditors.ColorPickEdit()
+        Me.LabelControl7 = New DevExpress.XtraEditors.LabelControl()
+        Me.ColorVTVRExcess = New DevExpress.XtraEditors.ColorPickEdit()
+        Me.LabelControl8 = New DevExpress.XtraEditors.LabelControl()
+        Me.InterfTX = New DevExpress.XtraEditors.CheckButton()
+        Me.InterfRX = New DevExpress.XtraEditors.CheckButton()
+        Me.ChooseInterferer = New DevExpress.XtraEditors.ComboBoxEdit()
+        Me.LabelControl9 = New DevExpress.XtraEditors.LabelControl()
+        Me.ColorITIRNO = New DevExpress.XtraEditors.ColorPickEdit()
+        Me.ColorITIRNoTX = New DevExpress.XtraEditors.ColorPickEdit()
+        Me.LabelControl10 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl11 = New DevExpress.XtraEditors.LabelControl()
+        Me.ColorITIRTX = New DevExpress.XtraEditors.ColorPickEdit()
+        Me.CloseButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.RefreshViewBtn = New DevExpress.XtraEditors.SimpleButton()
+        Me.NextStep = New DevExpress.XtraEditors.SimpleButton()
+        Me.SingleStep = New DevExpress.XtraEditors.SimpleButton()
+        Me.LCStatus = New DevExpress.XtraEditors.LabelControl()
+        Me.HorizonBtn = New DevExpress.XtraEditors.CheckButton()
+        Me.ElevationBtn = New DevExpress.XtraEditors.CheckButton()
+        Me.Image = New DevExpress.XtraEditors.SimpleButton()
+        Me.Print = New DevExpress.XtraEditors.SimpleButton()
+        Me.ChooseGrid = New DevExpress.XtraEditors.ComboBoxEdit()
+        Me.LayoutControlGroup1 = New DevExpress.XtraLayout.LayoutControlGroup()
+        Me.LCGSettings = New DevExpress.XtraLayout.LayoutControlGroup()
+        Me.LayoutControlItem4 = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.LayoutControlItem6 = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.LayoutControlItem7 = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.LayoutControlItem11 = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.LayoutControlItem10 = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.LayoutControlItem9 = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.LayoutControlItem8 = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.LayoutControlItem13 = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.LayoutControlItem12 = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.LayoutControlItem15 = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.LayoutControlItem14 = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.LayoutControlItem17 = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.LayoutControlItem16 = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.EmptySpaceItem3 = New DevExpress.XtraLayout.EmptySpaceItem()
+        Me.LayoutControlItem18 = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.LayoutControlItem27 = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.LayoutControlItem26 = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.LCIChooseInterferer = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.LayoutControlItem21 = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.LayoutControlItem19 = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.LayoutControlItem22 = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.LayoutControlItem23 = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.LayoutControlItem25 = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.LayoutControlItem24 = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.LayoutControlItem2 = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.LayoutControlItem3 = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.LayoutControlItem5 = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.LayoutControlItem20 = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.LCGTopButtonLabel = New DevExpress.XtraLayout.LayoutControlGroup()
+        Me.LCINext = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.LCISingleStep = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.LCIStatus = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.LayoutControlItem1 = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.LayoutControlGroup3 = New DevExpress.XtraLayout.LayoutControlGroup()
+        Me.LCIPrint = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.LCIImage = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.LCIGrid = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.EmptySpaceItem2 = New DevExpress.XtraLayout.EmptySpaceItem()
+        Me.EmptySpaceItem4 = New DevExpress.XtraLayout.EmptySpaceItem()
+        Me.PrintDialog1 = New System.Windows.Forms.PrintDialog()
+        CType(Me.LayoutControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.LayoutControl1.SuspendLayout()
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ColorVTVRVisible.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ColorVTVRNo.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ColorVTVRLink.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ColorVTVRINTERF.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ColorVTVRExcess.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ChooseInterferer.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ColorITIRNO.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ColorITIRNoTX.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ColorITIRTX.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ChooseGrid.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlGroup1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LCGSettings, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem11, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem10, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem9, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem8, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem13, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem12, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem15, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem14, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem17, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem16, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.EmptySpaceItem3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem18, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem27, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem26, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LCIChooseInterferer, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem21, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem19, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem22, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem23, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem25, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem24, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem20, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LCGTopButtonLabel, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LCINext, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LCISingleStep, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LCIStatus, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlItem1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LayoutControlGroup3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LCIPrint, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LCIImage, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LCIGrid, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.EmptySpaceItem2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.EmptySpaceItem4, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'LayoutControl1
+        '
+        Me.LayoutControl1.Controls.Add(Me.PictureBox1)
+        Me.LayoutControl1.Controls.Add(Me.LabelControl1)
+        Me.LayoutControl1.Controls.Add(Me.VictimRX)
+        Me.LayoutControl1.Controls.Add(Me.VictimTX)
+        Me.LayoutControl1.Controls.Add(Me.LabelControl4)
+        Me.LayoutControl1.Controls.Add(Me.ColorVTVRVisible)
+        Me.LayoutControl1.Controls.Add(Me.LabelControl3)
+        Me.LayoutControl1.Controls.Add(Me.ColorVTVRNo)
+        Me.LayoutControl1.Controls.Add(Me.LabelControl5)
+        Me.LayoutControl1.Controls.Add(Me.ColorVTVRLink)
+        Me.LayoutControl1.Controls.Add(Me.LabelControl6)
+        Me.LayoutControl1.Controls.Add(Me.ColorVTVRINTERF)
+        Me.LayoutControl1.Controls.Add(Me.LabelControl7)
+        Me.LayoutControl1.Controls.Add(Me.ColorVTVRExcess)
+        Me.LayoutControl1.Controls.Add(Me.LabelControl8)
+        Me.LayoutControl1.Controls.Add(Me.InterfTX)
+        Me.LayoutControl1.Controls.Add(Me.InterfRX)
+        Me.LayoutControl1.Controls.Add(Me.ChooseInterferer)
+        Me.LayoutControl1.Controls.Add(Me.LabelControl9)
+        Me.LayoutControl1.Controls.Add(Me.ColorITIRNO)
+        Me.LayoutControl1.Controls.Add(Me.ColorITIRNoTX)
+        Me.LayoutControl1.Controls.Add(Me.LabelControl10)
+        Me.LayoutControl1.Controls.Add(Me.LabelControl11)
+        Me.LayoutControl1.Controls.Add(Me.ColorITIRTX)
+        Me.LayoutControl1.Controls.Add(Me.CloseButton)
+        Me.LayoutControl1.Controls.Add(Me.RefreshViewBtn)
+        Me.LayoutControl1.Controls.Add(Me.NextStep)
+        Me.LayoutControl1.Controls.Add(Me.SingleStep)
+        Me.LayoutControl1.Controls.Add(Me.LCStatus)
+        Me.LayoutControl1.Controls.Add(Me.HorizonBtn)
+        Me.LayoutControl1.Controls.Add(Me.ElevationBtn)
+        Me.LayoutControl1.Controls.Add(Me.Image)
+        Me.LayoutControl1.Controls.Add(Me.Print)
+        Me.LayoutControl1.Controls.Add(Me.ChooseGrid)
+        Me.LayoutControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.LayoutControl1.Location = New System.Drawing.Point(0, 0)
+        Me.LayoutControl1.Name = "LayoutControl1"
+        Me.LayoutControl1.Root = Me.LayoutControlGroup1
+        Me.LayoutControl1.Size = New System.Drawing.Size(987, 493)
+        Me.LayoutControl1.TabIndex = 0
+        Me.LayoutControl1.Text = "LayoutControl1"
+        '
+        'PictureBox1
+        '
+        Me.PictureBox1.BackColor = System.Drawing.SystemColors.Window
+        Me.PictureBox1.Location = New System.Drawing.Point(152, 32)
+        Me.PictureBox1.MaximumSize = New System.Drawing.Size(831, 431)
+        Me.PictureBox1.MinimumSize = New System.Drawing.Size(833, 433)
+        Me.PictureBox1.Name = "PictureBox1"
+        Me.PictureBox1.Size = New System.Drawing.Size(833, 433)
+        Me.PictureBox1.TabIndex = 24
+        Me.PictureBox1.TabStop = False
+        '
+        'LabelControl1
+        '
+        Me.LabelControl1.Appearance.BackColor = System.Drawing.Color.DarkSlateGray
+        Me.LabelControl1.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.LabelControl1.Appearance.ForeColor = System.Drawing.Color.White
+        Me.LabelControl1.Appearance.Options.UseBackColor = True
+        Me.LabelControl1.Appearance.Options.UseFont = True
+        Me.LabelControl1.Appearance.Options.UseForeColor = True
+        Me.LabelControl1.Appearance.Options.UseTextOptions = True
+        Me.LabelControl1.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.LabelControl1.Location = New System.Drawing.Point(5, 5)
+        Me.LabelControl1.MinimumSize = New System.Drawing.Size(140, 0)
+        Me.LabelControl1.Name = "LabelControl1"
+        Me.LabelControl1.Size = New System.Drawing.Size(140, 13)
+        Me.LabelControl1.StyleController = Me.LayoutControl1
+        Me.LabelControl1.TabIndex = 19
+        Me.LabelControl1.Text = "VICTIM LINK"
+        '
+        'VictimRX
+        '
+        Me.VictimRX.AllowFocus = False
+        Me.VictimRX.Appearance.BackColor = System.Drawing.Color.White
+        Me.VictimRX.Appearance.BorderColor = System.Drawing.Color.SlateGray
+        Me.VictimRX.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.VictimRX.Appearance.ForeColor = System.Drawing.Color.SlateGray
+        Me.VictimRX.Appearance.Options.UseBackColor = True
+        Me.VictimRX.Appearance.Options.UseBorderColor = True
+        Me.VictimRX.Appearance.Options.UseFont = True
+        Me.VictimRX.Appearance.Options.UseForeColor = True
+        Me.VictimRX.AppearancePressed.BackColor = System.Drawing.Color.SlateGray
+        Me.VictimRX.AppearancePressed.BorderColor = System.Drawing.Color.SlateGray
+        Me.VictimRX.AppearancePressed.ForeColor = System.Drawing.Color.White
+        Me.VictimRX.AppearancePressed.Options.UseBackColor = True
+        Me.VictimRX.AppearancePressed.Options.UseBorderColor = True
+        Me.VictimRX.AppearancePressed.Options.UseForeColor = True
+        Me.VictimRX.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.VictimRX.Location = New System.Drawing.Point(5, 22)
+        Me.VictimRX.Name = "VictimRX"
+        Me.VictimRX.ShowFocusRectangle = DevExpress.Utils.DefaultBoolean.[False]
+        Me.VictimRX.Size = New System.Drawing.Size(68, 20)
+        Me.VictimRX.StyleController = Me.LayoutControl1
+        Me.VictimRX.TabIndex = 20
+        Me.VictimRX.Text = "RX"
+        '
+        'VictimTX
+        '
+        Me.VictimTX.AllowFocus = False
+        Me.VictimTX.Appearance.BackColor = System.Drawing.Color.White
+        Me.VictimTX.Appearance.BorderColor = System.Drawing.Color.SlateGray
+        Me.VictimTX.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.VictimTX.Appearance.ForeColor = System.Drawing.Color.SlateGray
+        Me.VictimTX.Appearance.Options.UseBackColor = True
+        Me.VictimTX.Appearance.Options.UseBorderColor = True
+        Me.VictimTX.Appearance.Options.UseFont = True
+        Me.VictimTX.Appearance.Options.UseForeColor = True
+        Me.VictimTX.AppearancePressed.BackColor = System.Drawing.Color.SlateGray
+        Me.VictimTX.AppearancePressed.BorderColor = System.Drawing.Color.SlateGray
+        Me.VictimTX.AppearancePressed.ForeColor = System.Drawing.Color.White
+        Me.VictimTX.AppearancePressed.Options.UseBackColor = True
+        Me.VictimTX.AppearancePressed.Options.UseBorderColor = True
+        Me.VictimTX.AppearancePressed.Options.UseForeColor = True
+        Me.VictimTX.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.VictimTX.Location = New System.Drawing.Point(77, 22)
+        Me.VictimTX.Name = "VictimTX"
+        Me.VictimTX.ShowFocusRectangle = DevExpress.Utils.DefaultBoolean.[False]
+        Me.VictimTX.Size = New System.Drawing.Size(68, 20)
+        Me.VictimTX.StyleController = Me.LayoutControl1
+        Me.VictimTX.TabIndex = 20
+        Me.VictimTX.Text = "TX"
+        '
+        'LabelControl4
+        '
+        Me.LabelControl4.Location = New System.Drawing.Point(5, 70)
+        Me.LabelControl4.MaximumSize = New System.Drawing.Size(0, 20)
+        Me.LabelControl4.MinimumSize = New System.Drawing.Size(86, 20)
+        Me.LabelControl4.Name = "LabelControl4"
+        Me.LabelControl4.Size = New System.Drawing.Size(86, 20)
+        Me.LabelControl4.StyleController = Me.LayoutControl1
+        Me.LabelControl4.TabIndex = 22
+        Me.LabelControl4.Text = " VISIBILITY"
+        '
+        'ColorVTVRVisible
+        '
+        Me.ColorVTVRVisible.EditValue = System.Drawing.Color.Empty
+        Me.ColorVTVRVisible.Location = New System.Drawing.Point(95, 70)
+        Me.ColorVTVRVisible.MaximumSize = New System.Drawing.Size(50, 0)
+        Me.ColorVTVRVisible.MinimumSize = New System.Drawing.Size(50, 0)
+        Me.ColorVTVRVisible.Name = "ColorVTVRVisible"
+        Me.ColorVTVRVisible.Properties.AllowFocused = False
+        Me.ColorVTVRVisible.Properties.Appearance.BackColor = System.Drawing.Color.White
+        Me.ColorVTVRVisible.Properties.Appearance.BorderColor = System.Drawing.Color.SlateGray
+        Me.ColorVTVRVisible.Properties.Appearance.Options.UseBackColor = True
+        Me.ColorVTVRVisible.Properties.Appearance.Options.UseBorderColor = True
+        Me.ColorVTVRVisible.Properties.AutomaticColor = System.Drawing.Color.Black
+        Me.ColorVTVRVisible.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Simple
+        SerializableAppearanceObject13.BackColor = System.Drawing.Color.White
+        SerializableAppearanceObject13.BorderColor = System.Drawing.Color.SlateGray
+        SerializableAppearanceObject13.ForeColor = System.Drawing.Color.SlateGray
+        SerializableAppearanceObject13.Options.UseBackColor = True
+        SerializableAppearanceObject13.Options.UseBorderColor = True
+        SerializableAppearanceObject13.Options.UseForeColor = True
+        Me.ColorVTVRVisible.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph, "", -1, True, True, False, EditorButtonImageOptions7, New DevExpress.Utils.KeyShortcut(System.Windows.Forms.Keys.None), SerializableAppearanceObject13, SerializableAppearanceObject14, SerializableAppearanceObject15, SerializableAppearanceObject16, "", Nothing, Nothing, DevExpress.Utils.ToolTipAnchor.Default)})
+        Me.ColorVTVRVisible.Size = New System.Drawing.Size(50, 20)
+        Me.ColorVTVRVisible.StyleController = Me.LayoutControl1
+        Me.ColorVTVRVisible.TabIndex = 21
+        '
+        'LabelControl3
+        '
+        Me.LabelControl3.Location = New System.Drawing.Point(5, 46)
+        Me.LabelControl3.MaximumSize = New System.Drawing.Size(0, 20)
+        Me.LabelControl3.MinimumSize = New System.Drawing.Size(86, 20)
+        Me.LabelControl3.Name = "LabelControl3"
+        Me.LabelControl3.Size = New System.Drawing.Size(86, 20)
+        Me.LabelControl3.StyleController = Me.LayoutControl1
+        Me.LabelControl3.TabIndex = 22
+        Me.LabelControl3.Text = " NO VISIBILITY"
+        '
+        'ColorVTVRNo
+        '
+        Me.ColorVTVRNo.EditValue = System.Drawing.Color.Empty
+        Me.ColorVTVRNo.Location = New System.Drawing.Point(95, 46)
+        Me.ColorVTVRNo.MaximumSize = New System.Drawing.Size(50, 0)
+        Me.ColorVTVRNo.MinimumSize = New System.Drawing.Size(50, 0)
+        Me.ColorVTVRNo.Name = "ColorVTVRNo"
+        Me.ColorVTVRNo.Properties.AllowFocused = False
+        Me.ColorVTVRNo.Properties.Appearance.BackColor = System.Drawing.Color.White
+        Me.ColorVTVRNo.Properties.Appearance.BorderColor = System.Drawing.Color.SlateGray
+        Me.ColorVTVRNo.Properties.Appearance.Options.UseBackColor = True
+        Me.ColorVTVRNo.Properties.Appearance.Options.UseBorderColor = True
+        Me.ColorVTVRNo.Properties.AutomaticColor = System.Drawing.Color.Black
+        Me.ColorVTVRNo.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Simple
+        SerializableAppearanceObject17.BackColor = System.Drawing.Color.White
+        SerializableAppearanceObject17.BorderColor = System.Drawing.Color.SlateGray
+        SerializableAppearanceObject17.ForeColor = System.Drawing.Color.SlateGray
+        SerializableAppearanceObject17.Options.UseBackColor = True
+        SerializableAppearanceObject17.Options.UseBorderColor = True
+        SerializableAppearanceObject17.Options.UseForeColor = True
+        Me.ColorVTVRNo.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph, "", -1, True, True, False, EditorButtonImageOptions8, New DevExpress.Utils.KeyShortcut(System.Windows.Forms.Keys.None), SerializableAppearanceObject17, SerializableAppearanceObject18, SerializableAppearanceObject19, SerializableAppearanceObject20, "", Nothing, Nothing, DevExpress.Utils.ToolTipAnchor.Default)})
+        Me.ColorVTVRNo.Size = New System.Drawing.Size(50, 20)
+        Me.ColorVTVRNo.StyleController = Me.LayoutControl1
+        Me.ColorVTVRNo.TabIndex = 21
+        '
+        'LabelControl5
+        '
+        Me.LabelControl5.Location = New System.Drawing.Point(5, 94)
+        Me.LabelControl5.MaximumSize = New System.Drawing.Size(0, 20)
+        Me.LabelControl5.MinimumSize = New System.Drawing.Size(86, 20)
+        Me.LabelControl5.Name = "LabelControl5"
+        Me.LabelControl5.Size = New System.Drawing.Size(86, 20)
+        Me.LabelControl5.StyleController = Me.LayoutControl1
+        Me.LabelControl5.TabIndex = 22
+        Me.LabelControl5.Text = " LINK"
+        '
+        'ColorVTVRLink
+        '
+        Me.ColorVTVRLink.EditValue = System.Drawing.Color.Empty
+        Me.ColorVTVRLink.Location = New System.Drawing.Point(95, 94)
+        Me.ColorVTVRLink.MaximumSize = New System.Drawing.Size(50, 0)
+        Me.ColorVTVRLink.MinimumSize = New System.Drawing.Size(50, 0)
+        Me.ColorVTVRLink.Name = "ColorVTVRLink"
+        Me.ColorVTVRLink.Properties.AllowFocused = False
+        Me.ColorVTVRLink.Properties.Appearance.BackColor = System.Drawing.Color.White
+        Me.ColorVTVRLink.Properties.Appearance.BorderColor = System.Drawing.Color.SlateGray
+        Me.ColorVTVRLink.Properties.Appearance.Options.UseBackColor = True
+        Me.ColorVTVRLink.Properties.Appearance.Options.UseBorderColor = True
+        Me.ColorVTVRLink.Properties.AutomaticColor = System.Drawing.Color.Black
+        Me.ColorVTVRLink.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Simple
+        SerializableAppearanceObject21.BackColor = System.Drawing.Color.White
+        SerializableAppearanceObject21.BorderColor = System.Drawing.Color.SlateGray
+        SerializableAppearanceObject21.ForeColor = System.Drawing.Color.SlateGray
+        SerializableAppearanceObject21.Options.UseBackColor = True
+        SerializableAppearanceObject21.Options.UseBorderColor = True
+        SerializableAppearanceObject21.Options.UseForeColor = True
+        Me.ColorVTVRLink.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph, "", -1, True, True, False, EditorButtonImageOptions9, New DevExpress.Utils.KeyShortcut(System.Windows.Forms.Keys.None), SerializableAppearanceObject21, SerializableAppearanceObject22, SerializableAppearanceObject23, SerializableAppearanceObject24, "", Nothing, Nothing, DevExpress.Utils.ToolTipAnchor.Default)})
+        Me.ColorVTVRLink.Size = New System.Drawing.Size(50, 20)
+        Me.ColorVTVRLink.StyleController = Me.LayoutControl1
+        Me.ColorVTVRLink.TabIndex = 21
+        '
+        'LabelControl6
+        '
+        Me.LabelControl6.Location = New System.Drawing.Point(5, 118)
+        Me.LabelControl6.MaximumSize = New System.Drawing.Size(0, 20)
+        Me.LabelControl6.MinimumSize = New System.Drawing.Size(86, 20)
+        Me.LabelControl6.Name = "LabelControl6"
+        Me.LabelControl6.Size = New System.Drawing.Size(86, 20)
+        Me.LabelControl6.StyleController = Me.LayoutControl1
+        Me.LabelControl6.TabIndex = 22
+        Me.LabelControl6.Text = " INTERFERENCE"
+        '
+        'ColorVTVRINTERF
+        '
+        Me.ColorVTVRINTERF.EditValue = System.Drawing.Color.Empty
+        Me.ColorVTVRINTERF.Location = New System.Drawing.Point(95, 118)
+        Me.ColorVTVRINTERF.MaximumSize = New System.Drawing.Size(50, 0)
+        Me.ColorVTVRINTERF.MinimumSize = New System.Drawing.Size(50, 0)
+        Me.ColorVTVRINTERF.Name = "ColorVTVRINTERF"
+        Me.ColorVTVRINTERF.Properties.AllowFocused = False
+        Me.ColorVTVRINTERF.Properties.Appearance.BackColor = System.Drawing.Color.White
+        Me.ColorVTVRINTERF.Properties.Appearance.BorderColor = System.Drawing.Color.SlateGray
+        Me.ColorVTVRINTERF.Properties.Appearance.Options.UseBackColor = True
+        Me.ColorVTVRINTERF.Properties.Appearance.Options.UseBorderColor = True
+        Me.ColorVTVRINTERF.Properties.AutomaticColor = System.Drawing.Color.Black
+        Me.ColorVTVRINTERF.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Simple
+        SerializableAppearanceObject25.BackColor = System.Drawing.Color.White
+        SerializableAppearanceObject25.BorderColor = System.Drawing.Color.SlateGray
+        SerializableAppearanceObject25.ForeColor = System.Drawing.Color.SlateGray
+        SerializableAppearanceObject25.Options.UseBackColor = True
+        SerializableAppearanceObject25.Options.UseBorderColor = True
+        SerializableAppearanceObject25.Options.UseForeColor = True
+        Me.ColorVTVRINTERF.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph, "", -1, True, True, False, EditorButtonImageOptions10, New DevExpress.Utils.KeyShortcut(System.Windows.Forms.Keys.None), SerializableAppearanceObject25, SerializableAppearanceObject26, SerializableAppearanceObject27, SerializableAppearanceObject28, "", Nothing, Nothing, DevExpress.Utils.ToolTipAnchor.Default)})
+        Me.ColorVTVRINTERF.Size = New System.Drawing.Size(50, 20)
+        Me.ColorVTVRINTERF.StyleController = Me.LayoutControl1
+        Me.ColorVTVRINTERF.TabIndex = 21
+        '
+        'LabelControl7
+        '
+        Me.LabelControl7.Location = New System.Drawing.Point(5, 142)
+        Me.LabelControl7.MaximumSize = New System.Drawing.Size(0, 20)
+        Me.LabelControl7.MinimumSize = New System.Drawing.Size(86, 20)
+        Me.LabelControl7.Name = "LabelControl7"
+        Me.LabelControl7.Size = New System.Drawing.Size(86, 20)
+        Me.LabelControl7.StyleController = Me.LayoutControl1
+        Me.LabelControl7.TabIndex = 22
+        Me.LabelControl7.Text = " EXCESS"
+        '
+        'ColorVTVRExcess
+        '
+        Me.ColorVTVRExcess.EditValue = System.Drawing.Color.Empty
+        Me.ColorVTVRExcess.Location = New System.Drawing.Point(95, 142)
+        Me.ColorVTVRExcess.MaximumSize = New System.Drawing.Size(50, 0)
+        Me.ColorVTVRExcess.MinimumSize = New System.Drawing.Size(50, 0)
+        Me.ColorVTVRExcess.Name = "ColorVTVRExcess"
+        Me.ColorVTVRExcess.Properties.AllowFocused = False
+        Me.ColorVTVRExcess.Properties.Appearance.BackColor = System.Drawing.Color.White
+        Me.ColorVTVRExcess.Properties.Appearance.BorderColor = System.Drawing.Color.SlateGray
+        Me.ColorVTVRExcess.Properties.Appearance.Options.UseBackColor = True
+        Me.ColorVTVRExcess.Properties.Appearance.Options.UseBorderColor = True
+        Me.ColorVTVRExcess.Properties.AutomaticColor = System.Drawing.Color.Black
+        Me.ColorVTVRExcess.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Simple
+        SerializableAppearanceObject29.BackColor = System.Drawing.Color.White
+        SerializableAppearanceObject29.BorderColor = System.Drawing.Color.SlateGray
+        SerializableAppearanceObject29.ForeColor = System.Drawing.Color.SlateGray
+        SerializableAppearanceObject29.Options.UseBackColor = True
+        SerializableAppearanceObject29.Options.UseBorderColor = True
+        SerializableAppearanceObject29.Options.UseForeColor = True
+        Me.ColorVTVRExcess.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph, "", -1, True, True, False, EditorButtonImageOptions11, New DevExpress.Utils.KeyShortcut(System.Windows.Forms.Keys.None), SerializableAppearanceObject29, SerializableAppearanceObject30, SerializableAppearanceObject31, SerializableAppearanceObject32, "", Nothing, Nothing, DevExpress.Utils.ToolTipAnchor.Default)})
+        Me.ColorVTVRExcess.Size = New System.Drawing.Size(50, 20)
+        Me.ColorVTVRExcess.StyleController = Me.LayoutControl1
+        Me.ColorVTVRExcess.TabIndex = 21
+        '
+        'LabelControl8
+        '
+        Me.LabelControl8.Appearance.BackColor = System.Drawing.Color.DarkSlateGray
+        Me.LabelControl8.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.LabelControl8.Appearance.ForeColor = System.Drawing.Color.White
+        Me.LabelControl8.Appearance.Options.UseBackColor = True
+        Me.LabelControl8.Appearance.Options.UseFont = True
+        Me.LabelControl8.Appearance.Options.UseForeColor = True
+        Me.LabelControl8.Appearance.Options.UseTextOptions = True
+        Me.LabelControl8.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.LabelControl8.Location = New System.Drawing.Point(5, 170)
+        Me.LabelControl8.MinimumSize = New System.Drawing.Size(140, 0)
+        Me.LabelControl8.Name = "LabelControl8"
+        Me.LabelControl8.Size = New System.Drawing.Size(140, 13)
+        Me.LabelControl8.StyleController = Me.LayoutControl1
+        Me.LabelControl8.TabIndex = 19
+        Me.LabelControl8.Text = "INTERFERER LINK"
+        '
+        'InterfTX
+        '
+        Me.InterfTX.AllowFocus = False
+        Me.InterfTX.Appearance.BackColor = System.Drawing.Color.White
+        Me.InterfTX.Appearance.BorderColor = System.Drawing.Color.SlateGray
+        Me.InterfTX.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.InterfTX.Appearance.ForeColor = System.Drawing.Color.SlateGray
+        Me.InterfTX.Appearance.Options.UseBackColor = True
+        Me.InterfTX.Appearance.Options.UseBorderColor = True
+        Me.InterfTX.Appearance.Options.UseFont = True
+        Me.InterfTX.Appearance.Options.UseForeColor = True
+        Me.InterfTX.AppearancePressed.BackColor = System.Drawing.Color.SlateGray
+        Me.InterfTX.AppearancePressed.BorderColor = System.Drawing.Color.SlateGray
+        Me.InterfTX.AppearancePressed.ForeColor = System.Drawing.Color.White
+        Me.InterfTX.AppearancePressed.Options.UseBackColor = True
+        Me.InterfTX.AppearancePressed.Options.UseBorderColor = True
+        Me.InterfTX.AppearancePressed.Options.UseForeColor = True
+        Me.InterfTX.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.InterfTX.Location = New System.Drawing.Point(5, 187)
+        Me.InterfTX.Name = "InterfTX"
+        Me.InterfTX.ShowFocusRectangle = DevExpress.Utils.DefaultBoolean.[False]
+        Me.InterfTX.Size = New System.Drawing.Size(68, 20)
+        Me.InterfTX.StyleController = Me.LayoutControl1
+        Me.InterfTX.TabIndex = 20
+        Me.InterfTX.Text = "TX"
+        '
+        'InterfRX
+        '
+        Me.InterfRX.AllowFocus = False
+        Me.InterfRX.Appearance.BackColor = System.Drawing.Color.White
+        Me.InterfRX.Appearance.BorderColor = System.Drawing.Color.SlateGray
+        Me.InterfRX.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.InterfRX.Appearance.ForeColor = System.Drawing.Color.SlateGray
+        Me.InterfRX.Appearance.Options.UseBackColor = True
+        Me.InterfRX.Appearance.Options.UseBorderColor = True
+        Me.InterfRX.Appearance.Options.UseFont = True
+        Me.InterfRX.Appearance.Options.UseForeColor = True
+        Me.InterfRX.AppearancePressed.BackColor = System.Drawing.Color.SlateGray
+        Me.InterfRX.AppearancePressed.BorderColor = System.Drawing.Color.SlateGray
+        Me.InterfRX.AppearancePressed.ForeColor = System.Drawing.Color.White
+        Me.InterfRX.AppearancePressed.Options.UseBackColor = True
+        Me.InterfRX.AppearancePressed.Options.UseBorderColor = True
+        Me.InterfRX.AppearancePressed.Options.UseForeColor = True
+        Me.InterfRX.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.InterfRX.Location = New System.Drawing.Point(77, 187)
+        Me.InterfRX.Name = "InterfRX"
+        Me.InterfRX.ShowFocusRectangle = DevExpress.Utils.DefaultBoolean.[False]
+        Me.InterfRX.Size = New System.Drawing.Size(68, 20)
+        Me.InterfRX.StyleController = Me.LayoutControl1
+        Me.InterfRX.TabIndex = 20
+        Me.InterfRX.Text = "RX"
+        '
+        'ChooseInterferer
+        '
+        Me.ChooseInterferer.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ChooseInterferer.EditValue = "SHOW ALL"
+        Me.ChooseInterferer.Location = New System.Drawing.Point(5, 211)
+        Me.ChooseInterferer.Name = "ChooseInterferer"
+        Me.ChooseInterferer.Properties.AllowFocused = False
+        Me.ChooseInterferer.Properties.Appearance.BackColor = System.Drawing.Color.White
+        Me.ChooseInterferer.Properties.Appearance.BorderColor = System.Drawing.Color.SlateGray
+        Me.ChooseInterferer.Properties.Appearance.ForeColor = System.Drawing.Color.SlateGray
+        Me.ChooseInterferer.Properties.Appearance.Options.UseBackColor = True
+        Me.ChooseInterferer.Properties.Appearance.Options.UseBorderColor = True
+        Me.ChooseInterferer.Properties.Appearance.Options.UseForeColor = True
+        Me.ChooseInterferer.Properties.Appearance.Options.UseTextOptions = True
+        Me.ChooseInterferer.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.ChooseInterferer.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Simple
+        SerializableAppearanceObject33.BackColor = System.Drawing.Color.White
+        SerializableAppearanceObject33.BorderColor = System.Drawing.Color.SlateGray
+        SerializableAppearanceObject33.ForeColor = System.Drawing.Color.SlateGray
+        SerializableAppearanceObject33.Options.UseBackColor = True
+        SerializableAppearanceObject33.Options.UseBorderColor = True
+        SerializableAppearanceObject33.Options.UseForeColor = True
+        Me.ChooseInterferer.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph, "", -1, True, True, False, EditorButtonImageOptions12, New DevExpress.Utils.KeyShortcut(System.Windows.Forms.Keys.None), SerializableAppearanceObject33, SerializableAppearanceObject34, SerializableAppearanceObject35, SerializableAppearanceObject36, "", Nothing, Nothing, DevExpress.Utils.ToolTipAnchor.Default)})
+        Me.ChooseInterferer.Size = New System.Drawing.Size(140, 20)
+        Me.ChooseInterferer.StyleController = Me.LayoutControl1
+        Me.ChooseInterferer.TabIndex = 23
+        '
+        'LabelControl9
+        '
+        Me.LabelControl9.Location = New System.Drawing.Point(5, 235)
+        Me.LabelControl9.MaximumSize = New System.Drawing.Size(0, 20)
+        Me.LabelControl9.MinimumSize = New System.Drawing.Size(86, 20)
+        Me.LabelControl9.Name = "LabelControl9"
+        Me.LabelControl9.Size = New System.Drawing.Size(86, 20)
+        Me.LabelControl9.StyleController = Me.LayoutControl1
+        Me.LabelControl9.TabIndex = 22
+        Me.LabelControl9.Text = " NO VISIBILITY"
+        '
+        'ColorITIRNO
+        '
+        Me.ColorITIRNO.EditValue = System.Drawing.Color.Empty
+        Me.ColorITIRNO.Location = New System.Drawing.Point(95, 235)
+        Me.ColorITIRNO.MaximumSize = New System.Drawing.Size(50, 0)
+        Me.ColorITIRNO.MinimumSize = New System.Drawing.Size(50, 0)
+        Me.ColorITIRNO.Name = "ColorITIRNO"
+        Me.ColorITIRNO.Properties.AllowFocused = False
+        Me.ColorITIRNO.Properties.Appearance.BackColor = System.Drawing.Color.White
+        Me.ColorITIRNO.Properties.Appearance.BorderColor = System.Drawing.Color.SlateGray
+        Me.ColorITIRNO.Properties.Appearance.Options.UseBackColor = True
+        Me.ColorITIRNO.Properties.Appearance.Options.UseBorderColor = True
+        Me.ColorITIRNO.Properties.AutomaticColor = System.Drawing.Color.Black
+        Me.ColorITIRNO.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Simple
+        SerializableAppearanceObject37.BackColor = System.Drawing.Color.White
+        SerializableAppearanceObject37.BorderColor = System.Drawing.Color.SlateGray
+        SerializableAppearanceObject37.ForeColor = System.Drawing.Color.SlateGray
+        SerializableAppearanceObject37.Options.UseBackColor = True
+        SerializableAppearanceObject37.Options.UseBorderColor = True
+        SerializableAppearanceObject37.Options.UseForeColor = True
+        Me.ColorITIRNO.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph, "", -1, True, True, False, EditorButtonImageOptions13, New DevExpress.Utils.KeyShortcut(System.Windows.Forms.Keys.None), SerializableAppearanceObject37, SerializableAppearanceObject38, SerializableAppearanceObject39, SerializableAppearanceObject40, "", Nothing, Nothing, DevExpress.Utils.ToolTipAnchor.Default)})
+        Me.ColorITIRNO.Size = New System.Drawing.Size(50, 20)
+        Me.ColorITIRNO.StyleController = Me.LayoutControl1
+        Me.ColorITIRNO.TabIndex = 21
+        '
+        'ColorITIRNoTX
+        '
+        Me.ColorITIRNoTX.EditValue = System.Drawing.Color.Empty
+        Me.ColorITIRNoTX.Location = New System.Drawing.Point(95, 259)
+        Me.ColorITIRNoTX.MaximumSize = New System.Drawing.Size(50, 0)
+        Me.ColorITIRNoTX.MinimumSize = New System.Drawing.Size(50, 0)
+        Me.ColorITIRNoTX.Name = "ColorITIRNoTX"
+        Me.ColorITIRNoTX.Properties.AllowFocused = False
+        Me.ColorITIRNoTX.Properties.Appearance.BackColor = System.Drawing.Color.White
+        Me.ColorITIRNoTX.Properties.Appearance.BorderColor = System.Drawing.Color.SlateGray
+        Me.ColorITIRNoTX.Properties.Appearance.Options.UseBackColor = True
+        Me.ColorITIRNoTX.Properties.Appearance.Options.UseBorderColor = True
+        Me.ColorITIRNoTX.Properties.AutomaticColor = System.Drawing.Color.Black
+        Me.ColorITIRNoTX.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Simple
+        SerializableAppearanceObject41.BackColor = System.Drawing.Color.White
+        SerializableAppearanceObject41.BorderColor = System.Drawing.Color.SlateGray
+        SerializableAppearanceObject41.ForeColor = System.Drawing.Color.SlateGray
+        SerializableAppearanceObject41.Options.UseBackColor = True
+        SerializableAppearanceObject41.Options.UseBorderColor = True
+        SerializableAppearanceObject41.Options.UseForeColor = True
+        Me.ColorITIRNoTX.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph, "", -1, True, True, False, EditorButtonImageOptions14, New DevExpress.Utils.KeyShortcut(System.Windows.Forms.Keys.None), SerializableAppearanceObject41, SerializableAppearanceObject42, SerializableAppearanceObject43, SerializableAppearanceObject44, "", Nothing, Nothing, DevExpress.Utils.ToolTipAnchor.Default)})
+        Me.ColorITIRNoTX.Size = New System.Drawing.Size(50, 20)
+        Me.ColorITIRNoTX.StyleController = Me.LayoutControl1
+        Me.ColorITIRNoTX.TabIndex = 21
+        '
+        'LabelControl10
+        '
+        Me.LabelControl10.Location = New System.Drawing.Point(5, 259)
+        Me.LabelControl10.MaximumSize = New System.Drawing.Size(0, 20)
+        Me.LabelControl10.MinimumSize = New System.Drawing.Size(86, 20)
+        Me.LabelControl10.Name = "LabelControl10"
+        Me.LabelControl10.Size = New System.Drawing.Size(86, 20)
+        Me.LabelControl10.StyleController = Me.LayoutControl1
+        Me.LabelControl10.TabIndex = 22
+        Me.LabelControl10.Text = " VISIBILITY"
+        '
+        'LabelControl11
+        '
+        Me.LabelControl11.Location = New System.Drawing.Point(5, 283)
+        Me.LabelControl11.MaximumSize = New System.Drawing.Size(0, 20)
+        Me.LabelControl11.MinimumSize = New System.Drawing.Size(86, 20)
+        Me.LabelControl11.Name = "LabelControl11"
+        Me.LabelControl11.Size = New System.Drawing.Size(86, 20)
+        Me.LabelControl11.StyleController = Me.LayoutControl1
+        Me.LabelControl11.TabIndex = 22
+        Me.LabelControl11.Text = " TRANSMISSION"
+        '
+        'ColorITIRTX
+        '
+        Me.ColorITIRTX.EditValue = System.Drawing.Color.Empty
+        Me.ColorITIRTX.Location = New System.Drawing.Point(95, 283)
+        Me.ColorITIRTX.MaximumSize = New System.Drawing.Size(50, 0)
+        Me.ColorITIRTX.MinimumSize = New System.Drawing.Size(50, 0)
+        Me.ColorITIRTX.Name = "ColorITIRTX"
+        Me.ColorITIRTX.Properties.AllowFocused = False
+        Me.ColorITIRTX.Properties.Appearance.BackColor = System.Drawing.Color.White
+        Me.ColorITIRTX.Properties.Appearance.BorderColor = System.Drawing.Color.SlateGray
+        Me.ColorITIRTX.Properties.Appearance.Options.UseBackColor = True
+        Me.ColorITIRTX.Properties.Appearance.Options.UseBorderColor = True
+        Me.ColorITIRTX.Properties.AutomaticColor = System.Drawing.Color.Black
+        Me.ColorITIRTX.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Simple
+        SerializableAppearanceObject45.BackColor = System.Drawing.Color.White
+        SerializableAppearanceObject45.BorderColor = System.Drawing.Color.SlateGray
+        SerializableAppearanceObject45.ForeColor = System.Drawing.Color.SlateGray
+        SerializableAppearanceObject45.Options.UseBackColor = True
+        SerializableAppearanceObject45.Options.UseBorderColor = True
+        SerializableAppearanceObject45.Options.UseForeColor = True
+        Me.ColorITIRTX.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph, "", -1, True, True, False, EditorButtonImageOptions15, New DevExpress.Utils.KeyShortcut(System.Windows.Forms.Keys.None), SerializableAppearanceObject45, SerializableAppearanceObject46, SerializableAppearanceObject47, SerializableAppearanceObject48, "", Nothing, Nothing, DevExpress.Utils.ToolTipAnchor.Default)})
+        Me.ColorITIRTX.Size = New System.Drawing.Size(50, 20)
+        Me.ColorITIRTX.StyleController = Me.LayoutControl1
+        Me.ColorITIRTX.TabIndex = 21
+        '
+        'CloseButton
+        '
+        Me.CloseButton.AllowFocus = False
+        Me.CloseButton.Appearance.BackColor = System.Drawing.Color.DarkRed
+        Me.CloseButton.Appearance.BorderColor = System.Drawing.Color.Transparent
+        Me.CloseButton.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.CloseButton.Appearance.ForeColor = System.Drawing.Color.White
+        Me.CloseButton.Appearance.Options.UseBackColor = True
+        Me.CloseButton.Appearance.Options.UseBorderColor = True
+        Me.CloseButton.Appearance.Options.UseFont = True
+        Me.CloseButton.Appearance.Options.UseForeColor = True
+        Me.CloseButton.AppearanceHovered.BackColor = System.Drawing.Color.Maroon
+        Me.CloseButton.AppearanceHovered.Options.UseBackColor = True
+        Me.CloseButton.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CloseButton.ImageOptions.AllowGlyphSkinning = DevExpress.Utils.DefaultBoolean.[True]
+        Me.CloseButton.ImageOptions.Image = CType(resources.GetObject("CloseButton.ImageOptions.Image"), System.Drawing.Image)
+        Me.CloseButton.Location = New System.Drawing.Point(2, 469)
+        Me.CloseButton.Name = "CloseButton"
+        Me.CloseButton.Size = New System.Drawing.Size(983, 22)
+        Me.CloseButton.StyleController = Me.LayoutControl1
+        Me.CloseButton.TabIndex = 5
+        Me.CloseButton.Text = "CLOSE"
+        '
+        'RefreshViewBtn
+        '
+        Me.RefreshViewBtn.AllowFocus = False
+        Me.RefreshViewBtn.Appearance.BackColor = System.Drawing.Color.White
+        Me.RefreshViewBtn.Appearance.BorderColor = System.Drawing.Color.SlateGray
+        Me.RefreshViewBtn.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.RefreshViewBtn.Appearance.ForeColor = System.Drawing.Color.SlateGray
+        Me.RefreshViewBtn.Appearance.Options.UseBackColor = True
+        Me.RefreshViewBtn.Appearance.Options.UseBorderColor = True
+        Me.RefreshViewBtn.Appearance.Options.UseFont = True
+        Me.RefreshViewBtn.Appearance.Options.UseForeColor = True
+        Me.RefreshViewBtn.AppearanceDisabled.BackColor = System.Drawing.Color.SlateGray
+        Me.RefreshViewBtn.AppearanceDisabled.BorderColor = System.Drawing.Color.SlateGray
+        Me.RefreshViewBtn.AppearanceDisabled.ForeColor = System.Drawing.Color.White
+        Me.RefreshViewBtn.AppearanceDisabled.Options.UseBackColor = True
+        Me.RefreshViewBtn.AppearanceDisabled.Options.UseBorderColor = True
+        Me.RefreshViewBtn.AppearanceDisabled.Options.UseForeColor = True
+        Me.RefreshViewBtn.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.RefreshViewBtn.ImageOptions.AllowGlyphSkinning = DevExpress.Utils.DefaultBoolean.[True]
+        Me.RefreshViewBtn.ImageOptions.ImageUri.Uri = "Refresh;Size16x16;GrayScaled"
+        Me.RefreshViewBtn.Location = New System.Drawing.Point(2, 389)
+        Me.RefreshViewBtn.MaximumSize = New System.Drawing.Size(0, 40)
+        Me.RefreshViewBtn.MinimumSize = New System.Drawing.Size(0, 40)
+        Me.RefreshViewBtn.Name = "RefreshViewBtn"
+        Me.RefreshViewBtn.Size = New System.Drawing.Size(146, 40)
+        Me.RefreshViewBtn.StyleController = Me.LayoutControl1
+        Me.RefreshViewBtn.TabIndex = 17
+        Me.RefreshViewBtn.Text = "REFRESH" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "VIEW"
+        '
+        'NextStep
+        '
+        Me.NextStep.AllowFocus = False
+        Me.NextStep.Appearance.BackColor = System.Drawing.Color.DarkGreen
+        Me.NextStep.Appearance.BorderColor = System.Drawing.Color.Transparent
+        Me.NextStep.Appearance.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.NextStep.Appearance.ForeColor = System.Drawing.Color.White
+        Me.NextStep.Appearance.Options.UseBackColor = True
+        Me.NextStep.Appearance.Options.UseBorderColor = True
+        Me.NextStep.Appearance.Options.UseFont = True
+        Me.NextStep.Appearance.Options.UseForeColor = True
+        Me.NextStep.AppearanceDisabled.BackColor = System.Drawing.Color.Silver
+        Me.NextStep.AppearanceDisabled.BorderColor = System.Drawing.Color.White
+        Me.NextStep.AppearanceDisabled.ForeColor = System.Drawing.Color.Gray
+        Me.NextStep.AppearanceDisabled.Options.UseBackColor = True
+        Me.NextStep.AppearanceDisabled.Options.UseBorderColor = True
+        Me.NextStep.AppearanceDisabled.Options.UseForeColor = True
+        Me.NextStep.AppearanceHovered.BackColor = System.Drawing.Color.Green
+        Me.NextStep.AppearanceHovered.ForeColor = System.Drawing.Color.White
+        Me.NextStep.AppearanceHovered.Options.UseBackColor = True
+        Me.NextStep.AppearanceHovered.Options.UseForeColor = True
+        Me.NextStep.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.NextStep.ImageOptions.AllowGlyphSkinning = DevExpress.Utils.DefaultBoolean.[True]
+        Me.NextStep.ImageOptions.ImageToTextAlignment = DevExpress.XtraEditors.ImageAlignToText.RightCenter
+        Me.NextStep.ImageOptions.ImageUri.Uri = "Forward;Size16x16;GrayScaled"
+        Me.NextStep.ImageOptions.Location = CType(7, DevExpress.XtraEditors.ImageLocation)
+        Me.NextStep.Location = New System.Drawing.Point(152, 2)
+        Me.NextStep.MaximumSize = New System.Drawing.Size(56, 26)
+        Me.NextStep.MinimumSize = New System.Drawing.Size(56, 26)
+        Me.NextStep.Name = "NextStep"
+        Me.NextStep.Size = New System.Drawing.Size(56, 26)
+        Me.NextStep.StyleController = Me.LayoutControl1
+        Me.NextStep.TabIndex = 12
+        Me.NextStep.Text = "NEXT"
+        '
+        'SingleStep
+        '
+        Me.SingleStep.AllowFocus = False
+        Me.SingleStep.Appearance.BackColor = System.Drawing.Color.SlateGray
+        Me.SingleStep.Appearance.BorderColor = System.Drawing.Color.Transparent
+        Me.SingleStep.Appearance.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SingleStep.Appearance.ForeColor = System.Drawing.Color.White
+        Me.SingleStep.Appearance.Options.UseBackColor = True
+        Me.SingleStep.Appearance.Options.UseBorderColor = True
+        Me.SingleStep.Appearance.Options.UseFont = True
+        Me.SingleStep.Appearance.Options.UseForeColor = True
+        Me.SingleStep.AppearanceHovered.BackColor = System.Drawing.Color.SteelBlue
+        Me.SingleStep.AppearanceHovered.ForeColor = System.Drawing.Color.White
+        Me.SingleStep.AppearanceHovered.Options.UseBackColor = True
+        Me.SingleStep.AppearanceHovered.Options.UseForeColor = True
+        Me.SingleStep.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.SingleStep.ImageOptions.AllowGlyphSkinning = DevExpress.Utils.DefaultBoolean.[True]
+        Me.SingleStep.ImageOptions.Image = CType(resources.GetObject("SingleStep.ImageOptions.Image"), System.Drawing.Image)
+        Me.SingleStep.ImageOptions.Location = CType(3, DevExpress.XtraEditors.ImageLocation)
+        Me.SingleStep.Location = New System.Drawing.Point(212, 2)
+        Me.SingleStep.MaximumSize = New System.Drawing.Size(100, 26)
+        Me.SingleStep.MinimumSize = New System.Drawing.Size(100, 26)
+        Me.SingleStep.Name = "SingleStep"
+        Me.SingleStep.Size = New System.Drawing.Size(100, 26)
+        Me.SingleStep.StyleController = Me.LayoutControl1
+        Me.SingleStep.TabIndex = 12
+        Me.SingleStep.Text = "CONTINUOS"
+        '
+        'LCStatus
+        '
+        Me.LCStatus.Appearance.FontStyleDelta = System.Drawing.FontStyle.Bold
+        Me.LCStatus.Appearance.ForeColor = System.Drawing.Color.White
+        Me.LCStatus.Appearance.Options.UseFont = True
+        Me.LCStatus.Appearance.Options.UseForeColor = True
+        Me.LCStatus.Appearance.Options.UseTextOptions = True
+        Me.LCStatus.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.LCStatus.Location = New System.Drawing.Point(316, 2)
+        Me.LCStatus.MaximumSize = New System.Drawing.Size(400, 25)
+        Me.LCStatus.MinimumSize = New System.Drawing.Size(665, 25)
+        Me.LCStatus.Name = "LCStatus"
+        Me.LCStatus.Size = New System.Drawing.Size(665, 25)
+        Me.LCStatus.StyleController = Me.LayoutControl1
+        Me.LCStatus.TabIndex = 4
+        Me.LCStatus.Text = "LabelControl1"
+        '
+        'HorizonBtn
+        '
+        Me.HorizonBtn.AllowFocus = False
+        Me.HorizonBtn.Appearance.BackColor = System.Drawing.Color.White
+        Me.HorizonBtn.Appearance.BorderColor = System.Drawing.Color.SlateGray
+        Me.HorizonBtn.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.HorizonBtn.Appearance.ForeColor = System.Drawing.Color.SlateGray
+        Me.HorizonBtn.Appearance.Options.UseBackColor = True
+        Me.HorizonBtn.Appearance.Options.UseBorderColor = True
+        Me.HorizonBtn.Appearance.Options.UseFont = True
+        Me.HorizonBtn.Appearance.Options.UseForeColor = True
+        Me.HorizonBtn.AppearancePressed.BackColor = System.Drawing.Color.SlateGray
+        Me.HorizonBtn.AppearancePressed.BorderColor = System.Drawing.Color.SlateGray
+        Me.HorizonBtn.AppearancePressed.ForeColor = System.Drawing.Color.White
+        Me.HorizonBtn.AppearancePressed.Options.UseBackColor = True
+        Me.HorizonBtn.AppearancePressed.Options.UseBorderColor = True
+        Me.HorizonBtn.AppearancePressed.Options.UseForeColor = True
+        Me.HorizonBtn.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.HorizonBtn.Location = New System.Drawing.Point(2, 319)
+        Me.HorizonBtn.Name = "HorizonBtn"
+        Me.HorizonBtn.ShowFocusRectangle = DevExpress.Utils.DefaultBoolean.[False]
+        Me.HorizonBtn.Size = New System.Drawing.Size(71, 33)
+        Me.HorizonBtn.StyleController = Me.LayoutControl1
+        Me.HorizonBtn.TabIndex = 20
+        Me.HorizonBtn.Text = "Horizon " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Countour"
+        '
+        'ElevationBtn
+        '
+        Me.ElevationBtn.AllowFocus = False
+        Me.ElevationBtn.Appearance.BackColor = System.Drawing.Color.White
+        Me.ElevationBtn.Appearance.BorderColor = System.Drawing.Color.SlateGray
+        Me.ElevationBtn.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.ElevationBtn.Appearance.ForeColor = System.Drawing.Color.SlateGray
+        Me.ElevationBtn.Appearance.Options.UseBackColor = True
+        Me.ElevationBtn.Appearance.Options.UseBorderColor = True
+        Me.ElevationBtn.Appearance.Options.UseFont = True
+        Me.ElevationBtn.Appearance.Options.UseForeColor = True
+        Me.ElevationBtn.AppearancePressed.BackColor = System.Drawing.Color.SlateGray
+        Me.ElevationBtn.AppearancePressed.BorderColor = System.Drawing.Color.SlateGray
+        Me.ElevationBtn.AppearancePressed.ForeColor = System.Drawing.Color.White
+        Me.ElevationBtn.AppearancePressed.Options.UseBackColor = True
+        Me.ElevationBtn.AppearancePressed.Options.UseBorderColor = True
+        Me.ElevationBtn.AppearancePressed.Options.UseForeColor = True
+        Me.ElevationBtn.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ElevationBtn.Location = New System.Drawing.Point(77, 319)
+        Me.ElevationBtn.Name = "ElevationBtn"
+        Me.ElevationBtn.ShowFocusRectangle = DevExpress.Utils.DefaultBoolean.[False]
+        Me.ElevationBtn.Size = New System.Drawing.Size(71, 33)
+        Me.ElevationBtn.StyleController = Me.LayoutControl1
+        Me.ElevationBtn.TabIndex = 20
+        Me.ElevationBtn.Text = "Elevation" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Countour"
+        '
+        'Image
+        '
+        Me.Image.AllowFocus = False
+        Me.Image.Appearance.BackColor = System.Drawing.Color.SlateGray
+        Me.Image.Appearance.BorderColor = System.Drawing.Color.DarkSlateGray
+        Me.Image.Appearance.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Image.Appearance.ForeColor = System.Drawing.Color.White
+        Me.Image.Appearance.Options.UseBackColor = True
+        Me.Image.Appearance.Options.UseBorderColor = True
+        Me.Image.Appearance.Options.UseFont = True
+        Me.Image.Appearance.Options.UseForeColor = True
+        Me.Image.AppearanceHovered.BackColor = System.Drawing.Color.DarkSlateGray
+        Me.Image.AppearanceHovered.BorderColor = System.Drawing.Color.DarkSlateGray
+        Me.Image.AppearanceHovered.ForeColor = System.Drawing.Color.White
+        Me.Image.AppearanceHovered.Options.UseBackColor = True
+        Me.Image.AppearanceHovered.Options.UseBorderColor = True
+        Me.Image.AppearanceHovered.Options.UseForeColor = True
+        Me.Image.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Image.ImageOptions.AllowGlyphSkinning = DevExpress.Utils.DefaultBoolean.[True]
+        Me.Image.ImageOptions.Image = CType(resources.GetObject("Image.ImageOptions.Image"), System.Drawing.Image)
+        Me.Image.ImageOptions.Location = CType(2, DevExpress.XtraEditors.ImageLocation)
+        Me.Image.Location = New System.Drawing.Point(4, 436)
+        Me.Image.MaximumSize = New System.Drawing.Size(26, 26)
+        Me.Image.MinimumSize = New System.Drawing.Size(69, 26)
+        Me.Image.Name = "Image"
+        Me.Image.Size = New System.Drawing.Size(69, 26)
+        Me.Image.StyleController = Me.LayoutControl1
+        Me.Image.TabIndex = 12
+        Me.Image.ToolTip = "Click it to export the map in a .png file"
+        '
+        'Print
+        '
+        Me.Print.AllowFocus = False
+        Me.Print.Appearance.BackColor = System.Drawing.Color.SlateGray
+        Me.Print.Appearance.BorderColor = System.Drawing.Color.DarkSlateGray
+        Me.Print.Appearance.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Print.Appearance.ForeColor = System.Drawing.Color.White
+        Me.Print.Appearance.Options.UseBackColor = True
+        Me.Print.Appearance.Options.UseBorderColor = True
+        Me.Print.Appearance.Options.UseFont = True
+        Me.Print.Appearance.Options.UseForeColor = True
+        Me.Print.AppearanceHovered.BackColor = System.Drawing.Color.DarkSlateGray
+        Me.Print.AppearanceHovered.BorderColor = System.Drawing.Color.DarkSlateGray
+        Me.Print.AppearanceHovered.ForeColor = System.Drawing.Color.White
+        Me.Print.AppearanceHovered.Options.UseBackColor = True
+        Me.Print.AppearanceHovered.Options.UseBorderColor = True
+        Me.Print.AppearanceHovered.Options.UseForeColor = True
+        Me.Print.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Print.ImageOptions.AllowGlyphSkinning = DevExpress.Utils.DefaultBoolean.[True]
+        Me.Print.ImageOptions.Image = CType(resources.GetObject("Print.ImageOptions.Image"), System.Drawing.Image)
+        Me.Print.ImageOptions.Location = CType(2, DevExpress.XtraEditors.ImageLocation)
+        Me.Print.Location = New System.Drawing.Point(77, 436)
+        Me.Print.MaximumSize = New System.Drawing.Size(26, 26)
+        Me.Print.MinimumSize = New System.Drawing.Size(69, 26)
+        Me.Print.Name = "Print"
+        Me.Print.Size = New System.Drawing.Size(69, 26)
+        Me.Print.StyleController = Me.LayoutControl1
+        Me.Print.TabIndex = 12
+        Me.Print.ToolTip = "Click it to print the chart"
+        '
+        'ChooseGrid
+        '
+        Me.ChooseGrid.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ChooseGrid.EditValue = "NO GRID"
+        Me.ChooseGrid.Location = New System.Drawing.Point(2, 356)
+        Me.ChooseGrid.Name = "ChooseGrid"
+        Me.ChooseGrid.Properties.AllowFocused = False
+        Me.ChooseGrid.Properties.Appearance.BackColor = System.Drawing.Color.White
+        Me.ChooseGrid.Properties.Appearance.BorderColor = System.Drawing.Color.SlateGray
+        Me.ChooseGrid.Properties.Appearance.ForeColor = System.Drawing.Color.SlateGray
+        Me.ChooseGrid.Properties.Appearance.Options.UseBackColor = True
+        Me.ChooseGrid.Properties.Appearance.Options.UseBorderColor = True
+        Me.ChooseGrid.Properties.Appearance.Options.UseForeColor = True
+        Me.ChooseGrid.Properties.Appearance.Options.UseTextOptions = True
+        Me.ChooseGrid.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.ChooseGrid.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Simple
+        SerializableAppearanceObject49.BackColor = System.Drawing.Color.White
+        SerializableAppearanceObject49.BorderColor = System.Drawing.Color.SlateGray
+        SerializableAppearanceObject49.ForeColor = System.Drawing.Color.SlateGray
+        SerializableAppearanceObject49.Options.UseBackColor = True
+        SerializableAppearanceObject49.Options.UseBorderColor = True
+        SerializableAppearanceObject49.Options.UseForeColor = True
+        Me.ChooseGrid.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph, "", -1, True, True, False, EditorButtonImageOptions16, New DevExpress.Utils.KeyShortcut(System.Windows.Forms.Keys.None), SerializableAppearanceObject49, SerializableAppearanceObject50, SerializableAppearanceObject51, SerializableAppearanceObject52, "", Nothing, Nothing, DevExpress.Utils.ToolTipAnchor.Default)})
+        Me.ChooseGrid.Properties.Items.AddRange(New Object() {"NO GRID", "GRID 10 deg", "GRID 20 deg", "GRID 30 deg"})
+        Me.ChooseGrid.Size = New System.Drawing.Size(146, 20)
+        Me.ChooseGrid.StyleController = Me.LayoutControl1
+        Me.ChooseGrid.TabIndex = 23
+        '
+        'LayoutControlGroup1
+        '
+        Me.LayoutControlGroup1.AppearanceGroup.BackColor = System.Drawing.Color.White
+        Me.LayoutControlGroup1.AppearanceGroup.BorderColor = System.Drawing.Color.SlateGray
+        Me.LayoutControlGroup1.AppearanceGroup.Options.UseBackColor = True
+        Me.LayoutControlGroup1.AppearanceGroup.Options.UseBorderColor = True
+        Me.LayoutControlGroup1.EnableIndentsWithoutBorders = DevExpress.Utils.DefaultBoolean.[True]
+        Me.LayoutControlGroup1.GroupBordersVisible = False
+        Me.LayoutControlGroup1.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.LCGSettings, Me.LayoutControlItem2, Me.LayoutControlItem3, Me.LayoutControlItem5, Me.LayoutControlItem20, Me.LCGTopButtonLabel, Me.LayoutControlGroup3, Me.LCIGrid, Me.EmptySpaceItem2, Me.EmptySpaceItem4})
+        Me.LayoutControlGroup1.Name = "Root"
+        Me.LayoutControlGroup1.OptionsItemText.TextToControlDistance = 5
+        Me.LayoutControlGroup1.Size = New System.Drawing.Size(987, 493)
+        Me.LayoutControlGroup1.TextVisible = False
+        '
+        'LCGSettings
+        '
+        Me.LCGSettings.CustomizationFormText = "LCGSettings"
+        Me.LCGSettings.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.LayoutControlItem4, Me.LayoutControlItem6, Me.LayoutControlItem7, Me.LayoutControlItem11, Me.LayoutControlItem10, Me.LayoutControlItem9, Me.LayoutControlItem8, Me.LayoutControlItem13, Me.LayoutControlItem12, Me.LayoutControlItem15, Me.LayoutControlItem14, Me.LayoutControlItem17, Me.LayoutControlItem16, Me.EmptySpaceItem3, Me.LayoutControlItem18, Me.LayoutControlItem27, Me.LayoutControlItem26, Me.LCIChooseInterferer, Me.LayoutControlItem21, Me.LayoutControlItem19, Me.LayoutControlItem22, Me.LayoutControlItem23, Me.LayoutControlItem25, Me.LayoutControlItem24})
+        Me.LCGSettings.Location = New System.Drawing.Point(0, 0)
+        Me.LCGSettings.Name = "LCGSettings"
+        Me.LCGSettings.OptionsItemText.TextToControlDistance = 5
+        Me.LCGSettings.Size = New System.Drawing.Size(150, 308)
+        Me.LCGSettings.TextVisible = False
+        '
+        'LayoutControlItem4
+        '
+        Me.LayoutControlItem4.Control = Me.LabelControl1
+        Me.LayoutControlItem4.CustomizationFormText = "LayoutControlItem4"
+        Me.LayoutControlItem4.Location = New System.Drawing.Point(0, 0)
+        Me.LayoutControlItem4.Name = "LayoutControlItem4"
+        Me.LayoutControlItem4.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
+        Me.LayoutControlItem4.Size = New System.Drawing.Size(144, 17)
+        Me.LayoutControlItem4.TextSize = New System.Drawing.Size(0, 0)
+        Me.LayoutControlItem4.TextVisible = False
+        '
+        'LayoutControlItem6
+        '
+        Me.LayoutControlItem6.Control = Me.VictimRX
+        Me.LayoutControlItem6.CustomizationFormText = "LayoutControlItem6"
+        Me.LayoutControlItem6.Location = New System.Drawing.Point(0, 17)
+        Me.LayoutControlItem6.Name = "LayoutControlItem6"
+        Me.LayoutControlItem6.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
+        Me.LayoutControlItem6.Size = New System.Drawing.Size(72, 24)
+        Me.LayoutControlItem6.TextSize = New System.Drawing.Size(0, 0)
+        Me.LayoutControlItem6.TextVisible = False
+        '
+        'LayoutControlItem7
+        '
+        Me.LayoutControlItem7.Control = Me.VictimTX
+        Me.LayoutControlItem7.CustomizationFormText = "LayoutControlItem6"
+        Me.LayoutControlItem7.Location = New System.Drawing.Point(72, 17)
+        Me.LayoutControlItem7.Name = "LayoutControlItem7"
+        Me.LayoutControlItem7.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
+        Me.LayoutControlItem7.Size = New System.Drawing.Size(72, 24)
+        Me.LayoutControlItem7.Text = "LayoutControlItem6"
+        Me.LayoutControlItem7.TextSize = New System.Drawing.Size(0, 0)
+        Me.LayoutControlItem7.TextVisible = False
+        '
+        'LayoutControlItem11
+        '
+        Me.LayoutControlItem11.Control = Me.LabelControl4
+        Me.LayoutControlItem11.CustomizationFormText = "LayoutControlItem9"
+        Me.LayoutControlItem11.Location = New System.Drawing.Point(0, 65)
+        Me.LayoutControlItem11.Name = "LayoutControlItem11"
+        Me.LayoutControlItem11.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
+        Me.LayoutControlItem11.Size = New System.Drawing.Size(90, 24)
+        Me.LayoutControlItem11.Text = "LayoutControlItem9"
+        Me.LayoutControlItem11.TextSize = New System.Drawing.Size(0, 0)
+        Me.LayoutControlItem11.TextVisible = False
+        '
+        'LayoutControlItem10
+        '
+        Me.LayoutControlItem10.Control = Me.ColorVTVRVisible
+        Me.LayoutControlItem10.CustomizationFormText = "Not Visible"
+        Me.LayoutControlItem10.Location = New System.Drawing.Point(90, 65)
+        Me.LayoutControlItem10.MaxSize = New System.Drawing.Size(54, 0)
+        Me.LayoutControlItem10.MinSize = New System.Drawing.Size(54, 24)
+        Me.LayoutControlItem10.Name = "LayoutControlItem10"
+        Me.LayoutControlItem10.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
+        Me.LayoutControlItem10.Size = New System.Drawing.Size(54, 24)
+        Me.LayoutControlItem10.SizeConstraintsType = DevExpress.XtraLayout.SizeConstraintsType.Custom
+        Me.LayoutControlItem10.Text = "Not Visible"
+        Me.LayoutControlItem10.TextSize = New System.Drawing.Size(0, 0)
+        Me.LayoutControlItem10.TextVisible = False
+        '
+        'LayoutControlItem9
+        '
+        Me.LayoutControlItem9.Control = Me.LabelControl3
+        Me.LayoutControlItem9.CustomizationFormText = "LayoutControlItem9"
+        Me.LayoutControlItem9.Location = New System.Drawing.Point(0, 41)
+        Me.LayoutControlItem9.Name = "LayoutControlItem9"
+        Me.LayoutControlItem9.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
+        Me.LayoutControlItem9.Size = New System.Drawing.Size(90, 24)
+        Me.LayoutControlItem9.TextSize = New System.Drawing.Size(0, 0)
+        Me.LayoutControlItem9.TextVisible = False
+        '
+        'LayoutControlItem8
+        '
+        Me.LayoutControlItem8.Control = Me.ColorVTVRNo
+        Me.LayoutControlItem8.CustomizationFormText = "Not Visible"
+        Me.LayoutControlItem8.Location = New System.Drawing.Point(90, 41)
+        Me.LayoutControlItem8.MaxSize = New System.Drawing.Size(54, 0)
+        Me.LayoutControlItem8.MinSize = New System.Drawing.Size(54, 24)
+        Me.LayoutControlItem8.Name = "LayoutControlItem8"
+        Me.LayoutControlItem8.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
+        Me.LayoutControlItem8.Size = New System.Drawing.Size(54, 24)
+        Me.LayoutControlItem8.SizeConstraintsType = DevExpress.XtraLayout.SizeConstraintsType.Custom
+        Me.LayoutControlItem8.Text = "Not Visible"
+        Me.LayoutControlItem8.TextSize = New System.Drawing.Size(0, 0)
+        Me.LayoutControlItem8.TextVisible = False
+        '
+        'LayoutControlItem13
+        '
+        Me.LayoutControlItem13.Control = Me.LabelControl5
+        Me.LayoutControlItem13.CustomizationFormText = "LayoutControlItem9"
+        Me.LayoutControlItem13.Location = New System.Drawing.Point(0, 89)
+        Me.LayoutControlItem13.Name = "LayoutControlItem13"
+        Me.LayoutControlItem13.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
+        Me.LayoutControlItem13.Size = New System.Drawing.Size(90, 24)
+        Me.LayoutControlItem13.Text = "LayoutControlItem9"
+        Me.LayoutControlItem13.TextSize = New System.Drawing.Size(0, 0)
+        Me.LayoutControlItem13.TextVisible = False
+        '
+        'LayoutControlItem12
+        '
+        Me.LayoutControlItem12.Control = Me.ColorVTVRLink
+        Me.LayoutControlItem12.CustomizationFormText = "Not Visible"
+        Me.LayoutControlItem12.Location = New System.Drawing.Point(90, 89)
+        Me.LayoutControlItem12.MaxSize = New System.Drawing.Size(54, 0)
+        Me.LayoutControlItem12.MinSize = New System.Drawing.Size(54, 24)
+        Me.LayoutControlItem12.Name = "LayoutControlItem12"
+        Me.LayoutControlItem12.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
+        Me.LayoutControlItem12.Size = New System.Drawing.Size(54, 24)
+        Me.LayoutControlItem12.SizeConstraintsType = DevExpress.XtraLayout.SizeConstraintsType.Custom
+        Me.LayoutControlItem12.Text = "Not Visible"
+        Me.LayoutControlItem12.TextSize = New System.Drawing.Size(0, 0)
+        Me.LayoutControlItem12.TextVisible = False
+        '
+        'LayoutControlItem15
+        '
+        Me.LayoutControlItem15.Control = Me.LabelControl6
+        Me.LayoutControlItem15.CustomizationFormText = "LayoutControlItem9"
+        Me.LayoutControlItem15.Location = New System.Drawing.Point(0, 113)
+        Me.LayoutControlItem15.Name = "LayoutControlItem15"
+        Me.LayoutControlItem15.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
+        Me.LayoutControlItem15.Size = New System.Drawing.Size(90, 24)
+        Me.LayoutControlItem15.Text = "LayoutControlItem9"
+        Me.LayoutControlItem15.TextSize = New System.Drawing.Size(0, 0)
+        Me.LayoutControlItem15.TextVisible = False
+        '
+        'LayoutControlItem14
+        '
+        Me.LayoutControlItem14.Control = Me.ColorVTVRINTERF
+        Me.LayoutControlItem14.CustomizationFormText = "Not Visible"
+        Me.LayoutControlItem14.Location = New System.Drawing.Point(90, 113)
+        Me.LayoutControlItem14.MaxSize = New System.Drawing.Size(54, 0)
+        Me.LayoutControlItem14.MinSize = New System.Drawing.Size(54, 24)
+        Me.LayoutControlItem14.Name = "LayoutControlItem14"
+        Me.LayoutControlItem14.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
+        Me.LayoutControlItem14.Size = New System.Drawing.Size(54, 24)
+        Me.LayoutControlItem14.SizeConstraintsType = DevExpress.XtraLayout.SizeConstraintsType.Custom
+        Me.LayoutControlItem14.Text = "Not Visible"
+        Me.LayoutControlItem14.TextSize = New System.Drawing.Size(0, 0)
+        Me.LayoutControlItem14.TextVisible = False
+        '
+        'LayoutControlItem17
+        '
+        Me.LayoutControlItem17.Control = Me.LabelControl7
+        Me.LayoutControlItem17.CustomizationFormText = "LayoutControlItem9"
+        Me.LayoutControlItem17.Location = New System.Drawing.Point(0, 137)
+        Me.LayoutControlItem17.Name = "LayoutControlItem17"
+        Me.LayoutControlItem17.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
+        Me.LayoutControlItem17.Size = New System.Drawing.Size(90, 24)
+        Me.LayoutControlItem17.Text = "LayoutControlItem9"
+        Me.LayoutControlItem17.TextSize = New System.Drawing.Size(0, 0)
+        Me.LayoutControlItem17.TextVisible = False
+        '
+        'LayoutControlItem16
+        '
+        Me.LayoutControlItem16.Control = Me.ColorVTVRExcess
+        Me.LayoutControlItem16.CustomizationFormText = "Not Visible"
+        Me.LayoutControlItem16.Location = New System.Drawing.Point(90, 137)
+        Me.LayoutControlItem16.MaxSize = New System.Drawing.Size(54, 0)
+        Me.LayoutControlItem16.MinSize = New System.Drawing.Size(54, 24)
+        Me.LayoutControlItem16.Name = "LayoutControlItem16"
+        Me.LayoutControlItem16.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
+        Me.LayoutControlItem16.Size = New System.Drawing.Size(54, 24)
+        Me.LayoutControlItem16.SizeConstraintsType = DevExpress.XtraLayout.SizeConstraintsType.Custom
+        Me.LayoutControlItem16.Text = "Not Visible"
+        Me.LayoutControlItem16.TextSize = New System.Drawing.Size(0, 0)
+        Me.LayoutControlItem16.TextVisible = False
+        '
+        'EmptySpaceItem3
+        '
+        Me.EmptySpaceItem3.AllowHotTrack = False
+        Me.EmptySpaceItem3.CustomizationFormText = "EmptySpaceItem3"
+        Me.EmptySpaceItem3.Location = New System.Drawing.Point(0, 161)
+        Me.EmptySpaceItem3.MaxSize = New System.Drawing.Size(0, 4)
+        Me.EmptySpaceItem3.MinSize = New System.Drawing.Size(124, 4)
+        Me.EmptySpaceItem3.Name = "EmptySpaceItem3"
+        Me.EmptySpaceItem3.Size = New System.Drawing.Size(144, 4)
+        Me.EmptySpaceItem3.SizeConstraintsType = DevExpress.XtraLayout.SizeConstraintsType.Custom
+        Me.EmptySpaceItem3.TextSize = New System.Drawing.Size(0, 0)
+        '
+        'LayoutControlItem18
+        '
+        Me.LayoutControlItem18.Control = Me.LabelControl8
+        Me.LayoutControlItem18.CustomizationFormText = "LayoutControlItem4"
+        Me.LayoutControlItem18.Location = New System.Drawing.Point(0, 165)
+        Me.LayoutControlItem18.Name = "LayoutControlItem18"
+        Me.LayoutControlItem18.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
+        Me.LayoutControlItem18.Size = New System.Drawing.Size(144, 17)
+        Me.LayoutControlItem18.Text = "LayoutControlItem4"
+        Me.LayoutControlItem18.TextSize = New System.Drawing.Size(0, 0)
+        Me.LayoutControlItem18.TextVisible = False
+        '
+        'LayoutControlItem27
+        '
+        Me.LayoutControlItem27.Control = Me.InterfTX
+        Me.LayoutControlItem27.CustomizationFormText = "LayoutControlItem6"
+        Me.LayoutControlItem27.Location = New System.Drawing.Point(0, 182)
+        Me.LayoutControlItem27.Name = "LayoutControlItem27"
+        Me.LayoutControlItem27.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
+        Me.LayoutControlItem27.Size = New System.Drawing.Size(72, 24)
+        Me.LayoutControlItem27.Text = "LayoutControlItem6"
+        Me.LayoutControlItem27.TextSize = New System.Drawing.Size(0, 0)
+        Me.LayoutControlItem27.TextVisible = False
+        '
+        'LayoutControlItem26
+        '
+        Me.LayoutControlItem26.Control = Me.InterfRX
+        Me.LayoutControlItem26.CustomizationFormText = "LayoutControlItem6"
+        Me.LayoutControlItem26.Location = New System.Drawing.Point(72, 182)
+        Me.LayoutControlItem26.Name = "LayoutControlItem26"
+        Me.LayoutControlItem26.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
+        Me.LayoutControlItem26.Size = New System.Drawing.Size(72, 24)
+        Me.LayoutControlItem26.Text = "LayoutControlItem6"
+        Me.LayoutControlItem26.TextSize = New System.Drawing.Size(0, 0)
+        Me.LayoutControlItem26.TextVisible = False
+        '
+        'LCIChooseInterferer
+        '
+        Me.LCIChooseInterferer.Control = Me.ChooseInterferer
+        Me.LCIChooseInterferer.CustomizationFormText = "LCIChooseInterferer"
+        Me.LCIChooseInterferer.Location = New System.Drawing.Point(0, 206)
+        Me.LCIChooseInterferer.Name = "LCIChooseInterferer"
+        Me.LCIChooseInterferer.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
+        Me.LCIChooseInterferer.Size = New System.Drawing.Size(144, 24)
+        Me.LCIChooseInterferer.TextSize = New System.Drawing.Size(0, 0)
+        Me.LCIChooseInterferer.TextVisible = False
+        '
+        'LayoutControlItem21
+        '
+        Me.LayoutControlItem21.Control = Me.LabelControl9
+        Me.LayoutControlItem21.CustomizationFormText = "LayoutControlItem9"
+        Me.LayoutControlItem21.Location = New System.Drawing.Point(0, 230)
+        Me.LayoutControlItem21.Name = "LayoutControlItem21"
+        Me.LayoutControlItem21.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
+        Me.LayoutControlItem21.Size = New System.Drawing.Size(90, 24)
+        Me.LayoutControlItem21.Text = "LayoutControlItem9"
+        Me.LayoutControlItem21.TextSize = New System.Drawing.Size(0, 0)
+        Me.LayoutControlItem21.TextVisible = False
+        '
+        'LayoutControlItem19
+        '
+        Me.LayoutControlItem19.Control = Me.ColorITIRNO
+        Me.LayoutControlItem19.CustomizationFormText = "Not Visible"
+        Me.LayoutControlItem19.Location = New System.Drawing.Point(90, 230)
+        Me.LayoutControlItem19.MaxSize = New System.Drawing.Size(54, 0)
+        Me.LayoutControlItem19.MinSize = New System.Drawing.Size(54, 24)
+        Me.LayoutControlItem19.Name = "LayoutControlItem19"
+        Me.LayoutControlItem19.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
+        Me.LayoutControlItem19.Size = New System.Drawing.Size(54, 24)
+        Me.LayoutControlItem19.SizeConstraintsType = DevExpress.XtraLayout.SizeConstraintsType.Custom
+        Me.LayoutControlItem19.Text = "Not Visible"
+        Me.LayoutControlItem19.TextSize = New System.Drawing.Size(0, 0)
+        Me.LayoutControlItem19.TextVisible = False
+        '
+        'LayoutControlItem22
+        '
+        Me.LayoutControlItem22.Control = Me.ColorITIRNoTX
+        Me.LayoutControlItem22.CustomizationFormText = "Not Visible"
+        Me.LayoutControlItem22.Location = New System.Drawing.Point(90, 254)
+        Me.LayoutControlItem22.MaxSize = New System.Drawing.Size(54, 0)
+        Me.LayoutControlItem22.MinSize = New System.Drawing.Size(54, 24)
+        Me.LayoutControlItem22.Name = "LayoutControlItem22"
+        Me.LayoutControlItem22.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
+        Me.LayoutControlItem22.Size = New System.Drawing.Size(54, 24)
+        Me.LayoutControlItem22.SizeConstraintsType = DevExpress.XtraLayout.SizeConstraintsType.Custom
+        Me.LayoutControlItem22.Text = "Not Visible"
+        Me.LayoutControlItem22.TextSize = New System.Drawing.Size(0, 0)
+        Me.LayoutControlItem22.TextVisible = False
+        '
+        'LayoutControlItem23
+        '
+        Me.LayoutControlItem23.Control = Me.LabelControl10
+        Me.LayoutControlItem23.CustomizationFormText = "LayoutControlItem9"
+        Me.LayoutControlItem23.Location = New System.Drawing.Point(0, 254)
+        Me.LayoutControlItem23.Name = "LayoutControlItem23"
+        Me.LayoutControlItem23.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
+        Me.LayoutControlItem23.Size = New System.Drawing.Size(90, 24)
+        Me.LayoutControlItem23.Text = "LayoutControlItem9"
+        Me.LayoutControlItem23.TextSize = New System.Drawing.Size(0, 0)
+        Me.LayoutControlItem23.TextVisible = False
+        '
+        'LayoutControlItem25
+        '
+        Me.LayoutControlItem25.Control = Me.LabelControl11
+        Me.LayoutControlItem25.CustomizationFormText = "LayoutControlItem9"
+        Me.LayoutControlItem25.Location = New System.Drawing.Point(0, 278)
+        Me.LayoutControlItem25.Name = "LayoutControlItem25"
+        Me.LayoutControlItem25.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
+        Me.LayoutControlItem25.Size = New System.Drawing.Size(90, 24)
+        Me.LayoutControlItem25.Text = "LayoutControlItem9"
+        Me.LayoutControlItem25.TextSize = New System.Drawing.Size(0, 0)
+        Me.LayoutControlItem25.TextVisible = False
+        '
+        'LayoutControlItem24
+        '
+        Me.LayoutControlItem24.Control = Me.ColorITIRTX
+        Me.LayoutControlItem24.CustomizationFormText = "Not Visible"
+        Me.LayoutControlItem24.Location = New System.Drawing.Point(90, 278)
+        Me.LayoutControlItem24.MaxSize = New System.Drawing.Size(54, 0)
+        Me.LayoutControlItem24.MinSize = New System.Drawing.Size(54, 24)
+        Me.LayoutControlItem24.Name = "LayoutControlItem24"
+        Me.LayoutControlItem24.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
+        Me.LayoutControlItem24.Size = New System.Drawing.Size(54, 24)
+        Me.LayoutControlItem24.SizeConstraintsType = DevExpress.XtraLayout.SizeConstraintsType.Custom
+        Me.LayoutControlItem24.Text = "Not Visible"
+        Me.LayoutControlItem24.TextSize = New System.Drawing.Size(0, 0)
+        Me.LayoutControlItem24.TextVisible = False
+        '
+        'LayoutControlItem2
+        '
+        Me.LayoutControlItem2.Control = Me.CloseButton
+        Me.LayoutControlItem2.CustomizationFormText = "LayoutControlItem2"
+        Me.LayoutControlItem2.Location = New System.Drawing.Point(0, 467)
+        Me.LayoutControlItem2.Name = "LayoutControlItem2"
+        Me.LayoutControlItem2.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
+        Me.LayoutControlItem2.Size = New System.Drawing.Size(987, 26)
+        Me.LayoutControlItem2.TextSize = New System.Drawing.Size(0, 0)
+        Me.LayoutControlItem2.TextVisible = False
+        '
+        'LayoutControlItem3
+        '
+        Me.LayoutControlItem3.Control = Me.RefreshViewBtn
+        Me.LayoutControlItem3.CustomizationFormText = "LayoutControlItem3"
+        Me.LayoutControlItem3.Location = New System.Drawing.Point(0, 387)
+        Me.LayoutControlItem3.Name = "LayoutControlItem3"
+        Me.LayoutControlItem3.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
+        Me.LayoutControlItem3.Size = New System.Drawing.Size(150, 44)
+        Me.LayoutControlItem3.TextSize = New System.Drawing.Size(0, 0)
+        Me.LayoutControlItem3.TextVisible = False
+        '
+        'LayoutControlItem5
+        '
+        Me.LayoutControlItem5.Control = Me.HorizonBtn
+        Me.LayoutControlItem5.CustomizationFormText = "LayoutControlItem6"
+        Me.LayoutControlItem5.Location = New System.Drawing.Point(0, 317)
+        Me.LayoutControlItem5.Name = "LayoutControlItem5"
+        Me.LayoutControlItem5.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
+        Me.LayoutControlItem5.Size = New System.Drawing.Size(75, 37)
+        Me.LayoutControlItem5.Text = "LayoutControlItem6"
+        Me.LayoutControlItem5.TextSize = New System.Drawing.Size(0, 0)
+        Me.LayoutControlItem5.TextVisible = False
+        '
+        'LayoutControlItem20
+        '
+        Me.LayoutControlItem20.Control = Me.ElevationBtn
+        Me.LayoutControlItem20.CustomizationFormText = "LayoutControlItem6"
+        Me.LayoutControlItem20.Location = New System.Drawing.Point(75, 317)
+        Me.LayoutControlItem20.Name = "LayoutControlItem20"
+        Me.LayoutControlItem20.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
+        Me.LayoutControlItem20.Size = New System.Drawing.Size(75, 37)
+        Me.LayoutControlItem20.Text = "LayoutControlItem6"
+        Me.LayoutControlItem20.TextSize = New System.Drawing.Size(0, 0)
+        Me.LayoutControlItem20.TextVisible = False
+        '
+        'LCGTopButtonLabel
+        '
+        Me.LCGTopButtonLabel.CustomizationFormText = "LCGTopButtonLabel"
+        Me.LCGTopButtonLabel.GroupBordersVisible = False
+        Me.LCGTopButtonLabel.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.LCINext, Me.LCISingleStep, Me.LCIStatus, Me.LayoutControlItem1})
+        Me.LCGTopButtonLabel.Location = New System.Drawing.Point(150, 0)
+        Me.LCGTopButtonLabel.Name = "LCGTopButtonLabel"
+        Me.LCGTopButtonLabel.OptionsItemText.TextToControlDistance = 5
+        Me.LCGTopButtonLabel.Size = New System.Drawing.Size(837, 467)
+        '
+        'LCINext
+        '
+        Me.LCINext.Control = Me.NextStep
+        Me.LCINext.CustomizationFormText = "LayoutControlItem1"
+        Me.LCINext.Location = New System.Drawing.Point(0, 0)
+        Me.LCINext.MaxSize = New System.Drawing.Size(60, 0)
+        Me.LCINext.MinSize = New System.Drawing.Size(60, 30)
+        Me.LCINext.Name = "LCINext"
+        Me.LCINext.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
+        Me.LCINext.Size = New System.Drawing.Size(60, 30)
+        Me.LCINext.SizeConstraintsType = DevExpress.XtraLayout.SizeConstraintsType.Custom
+        Me.LCINext.Text = "LayoutControlItem1"
+        Me.LCINext.TextSize = New System.Drawing.Size(0, 0)
+        Me.LCINext.TextVisible = False
+        '
+        'LCISingleStep
+        '
+        Me.LCISingleStep.Control = Me.SingleStep
+        Me.LCISingleStep.CustomizationFormText = "LCISingleStep"
+        Me.LCISingleStep.Location = New System.Drawing.Point(60, 0)
+        Me.LCISingleStep.MaxSize = New System.Drawing.Size(104, 30)
+        Me.LCISingleStep.MinSize = New System.Drawing.Size(104, 30)
+        Me.LCISingleStep.Name = "LCISingleStep"
+        Me.LCISingleStep.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
+        Me.LCISingleStep.Size = New System.Drawing.Size(104, 30)
+        Me.LCISingleStep.SizeConstraintsType = DevExpress.XtraLayout.SizeConstraintsType.Custom
+        Me.LCISingleStep.TextSize = New System.Drawing.Size(0, 0)
+        Me.LCISingleStep.TextVisible = False
+        '
+        'LCIStatus
+        '
+        Me.LCIStatus.Control = Me.LCStatus
+        Me.LCIStatus.ControlAlignment = System.Drawing.ContentAlignment.MiddleCenter
+        Me.LCIStatus.CustomizationFormText = "Simulation Step:"
+        Me.LCIStatus.Location = New System.Drawing.Point(164, 0)
+        Me.LCIStatus.MinSize = New System.Drawing.Size(670, 29)
+        Me.LCIStatus.Name = "LCIStatus"
+        Me.LCIStatus.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
+        Me.LCIStatus.Size = New System.Drawing.Size(673, 30)
+        Me.LCIStatus.SizeConstraintsType = DevExpress.XtraLayout.SizeConstraintsType.Custom
+        Me.LCIStatus.Text = "Current Status:"
+        Me.LCIStatus.TextSize = New System.Drawing.Size(0, 0)
+        Me.LCIStatus.TextVisible = False
+        '
+        'LayoutControlItem1
+        '
+        Me.LayoutControlItem1.Control = Me.PictureBox1
+        Me.LayoutControlItem1.Location = New System.Drawing.Point(0, 30)
+        Me.LayoutControlItem1.Name = "LayoutControlItem1"
+        Me.LayoutControlItem1.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
+        Me.LayoutControlItem1.Size = New System.Drawing.Size(837, 437)
+        Me.LayoutControlItem1.TextSize = New System.Drawing.Size(0, 0)
+        Me.LayoutControlItem1.TextVisible = False
+        '
+        'LayoutControlGroup3
+        '
+        Me.LayoutControlGroup3.CustomizationFormText = "LayoutControlGroup2"
+        Me.LayoutControlGroup3.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.LCIPrint, Me.LCIImage})
+        Me.LayoutControlGroup3.Location = New System.Drawing.Point(0, 431)
+        Me.LayoutControlGroup3.Name = "LayoutControlGroup3"
+        Me.LayoutControlGroup3.OptionsItemText.TextToControlDistance = 5
+        Me.LayoutControlGroup3.Size = New System.Drawing.Size(150, 36)
+        Me.LayoutControlGroup3.Text = "LayoutControlGroup2"
+        Me.LayoutControlGroup3.TextVisible = False
+        '
+        'LCIPrint
+        '
+        Me.LCIPrint.Control = Me.Print
+        Me.LCIPrint.CustomizationFormText = "LCISingleStep"
+        Me.LCIPrint.Location = New System.Drawing.Point(72, 0)
+        Me.LCIPrint.MaxSize = New System.Drawing.Size(72, 30)
+        Me.LCIPrint.MinSize = New System.Drawing.Size(72, 30)
+        Me.LCIPrint.Name = "LCIPrint"
+        Me.LCIPrint.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 1, 2, 2)
+        Me.LCIPrint.Size = New System.Drawing.Size(72, 30)
+        Me.LCIPrint.SizeConstraintsType = DevExpress.XtraLayout.SizeConstraintsType.Custom
+        Me.LCIPrint.Text = "LCISingleStep"
+        Me.LCIPrint.TextSize = New System.Drawing.Size(0, 0)
+        Me.LCIPrint.TextVisible = False
+        '
+        'LCIImage
+        '
+        Me.LCIImage.Control = Me.Image
+        Me.LCIImage.CustomizationFormText = "LCISingleStep"
+        Me.LCIImage.Location = New System.Drawing.Point(0, 0)
+        Me.LCIImage.MaxSize = New System.Drawing.Size(72, 30)
+        Me.LCIImage.MinSize = New System.Drawing.Size(72, 30)
+        Me.LCIImage.Name = "LCIImage"
+        Me.LCIImage.Padding = New DevExpress.XtraLayout.Utils.Padding(1, 2, 2, 2)
+        Me.LCIImage.Size = New System.Drawing.Size(72, 30)
+        Me.LCIImage.SizeConstraintsType = DevExpress.XtraLayout.SizeConstraintsType.Custom
+        Me.LCIImage.Text = "LCISingleStep"
+        Me.LCIImage.TextSize = New System.Drawing.Size(0, 0)
+        Me.LCIImage.TextVisible = False
+        '
+        'LCIGrid
+        '
+        Me.LCIGrid.Control = Me.ChooseGrid
+        Me.LCIGrid.CustomizationFormText = "LCIChooseInterferer"
+        Me.LCIGrid.Location = New System.Drawing.Point(0, 354)
+        Me.LCIGrid.Name = "LCIGrid"
+        Me.LCIGrid.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
+        Me.LCIGrid.Size = New System.Drawing.Size(150, 24)
+        Me.LCIGrid.Text = "LCIChooseInterferer"
+        Me.LCIGrid.TextSize = New System.Drawing.Size(0, 0)
+        Me.LCIGrid.TextVisible = False
+        '
+        'EmptySpaceItem2
+        '
+        Me.EmptySpaceItem2.AllowHotTrack = False
+        Me.EmptySpaceItem2.Location = New System.Drawing.Point(0, 308)
+        Me.EmptySpaceItem2.MinSize = New System.Drawing.Size(110, 4)
+        Me.EmptySpaceItem2.Name = "EmptySpaceItem2"
+        Me.EmptySpaceItem2.Size = New System.Drawing.Size(150, 9)
+        Me.EmptySpaceItem2.SizeConstraintsType = DevExpress.XtraLayout.SizeConstraintsType.Custom
+        Me.EmptySpaceItem2.TextSize = New System.Drawing.Size(0, 0)
+        '
+        'EmptySpaceItem4
+        '
+        Me.EmptySpaceItem4.AllowHotTrack = False
+        Me.EmptySpaceItem4.Location = New System.Drawing.Point(0, 378)
+        Me.EmptySpaceItem4.MinSize = New System.Drawing.Size(110, 4)
+        Me.EmptySpaceItem4.Name = "EmptySpaceItem4"
+        Me.EmptySpaceItem4.Size = New System.Drawing.Size(150, 9)
+        Me.EmptySpaceItem4.SizeConstraintsType = DevExpress.XtraLayout.SizeConstraintsType.Custom
+        Me.EmptySpaceItem4.TextSize = New System.Drawing.Size(0, 0)
+        '
+        'PrintDialog1
+        '
+        Me.PrintDialog1.UseEXDialog = True
+        '
+        'SubtrackDisplay
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(987, 493)
+        Me.ControlBox = False
+        Me.Controls.Add(Me.LayoutControl1)
+        Me.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Office2003
+        Me.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.Name = "SubtrackDisplay"
+        Me.Text = "Subtrack Display"
+        CType(Me.LayoutControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.LayoutControl1.ResumeLayout(False)
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ColorVTVRVisible.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ColorVTVRNo.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ColorVTVRLink.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ColorVTVRINTERF.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ColorVTVRExcess.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ChooseInterferer.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ColorITIRNO.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ColorITIRNoTX.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ColorITIRTX.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ChooseGrid.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlGroup1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LCGSettings, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem11, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem10, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem9, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem8, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem13, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem12, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem15, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem14, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem17, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem16, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem18, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem27, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem26, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LCIChooseInterferer, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem21, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem19, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem22, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem23, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem25, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem24, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem20, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LCGTopButtonLabel, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LCINext, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LCISingleStep, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LCIStatus, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlGroup3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LCIPrint, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LCIImage, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LCIGrid, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem4, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+
+End Class
