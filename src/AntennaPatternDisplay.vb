@@ -101,7 +101,7 @@ Public Class AntennaPatternDisplay
     End Sub
     Public Sub AddAntennaPattern(ByVal AntennaObj As AntennaCls, _
                                     ByRef TableObj As DataTable, _
-                                    ByVal SeriesObj As Series, ByVal SeriesColor As Drawing.Color)
+                                    ByVal SeriesObj As Series, ByVal SeriesColor As System.Drawing.Color)
         TableObj.Columns.Add("Angle", GetType(Single))
         TableObj.Columns.Add("Gain", GetType(Single))
         Dim Angle As Double

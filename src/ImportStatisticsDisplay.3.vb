@@ -11,7 +11,6 @@ Partial Public Class ImportStatisticsDisplay
     Inherits DevExpress.XtraEditors.XtraForm
 
 #Region "Variables and constants decalaration"
-    Dim printDoc = New PrintDocument()
     Dim isInitialized As Boolean = False
     Dim MarkerFormObj As New InterferenceMarker
     Dim SeriesList As New List(Of Series)

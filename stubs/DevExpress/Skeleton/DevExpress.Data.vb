@@ -1,0 +1,5 @@
+Namespace Global.DevExpress.Data
+    Public Enum UnboundColumnType
+        [Integer]
+    End Enum
+End Namespace

@@ -1,0 +1,5 @@
+Namespace Global.DevExpress.XtraCharts.Printing
+    Public Enum PrintSizeMode
+        [Zoom]
+    End Enum
+End Namespace

@@ -1,0 +1,5 @@
+Namespace Global.DevExpress.XtraEditors.Mask
+    Public Enum MaskType
+        [None]
+    End Enum
+End Namespace
