@@ -1,0 +1,50 @@
+Imports System.Reflection
+Imports DXApplication5
+
+''' <summary>
+''' S1: the licence check at the start. The licence library accepts no key, so the start ends at the
+''' activation dialog and is refused.
+''' </summary>
+Public Class LicenceTests
+
+    Private Const Refused As String = "Your license failed to register."
+
+    Private Shared Function Call_(target As Object, name As String, ParamArray args As Object()) As Object
+        Return target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, args)
+    End Function
+
+    Private Shared Function Control_(form As Form, name As String) As Control
+        Return CType(form.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form), Control)
+    End Function
+
+    <Fact>
+    Public Sub StartShowsActivationAndRefusesTheLicence()
+        Using main As New MainForm(), timer As New System.Windows.Forms.Timer With {.Interval = 100}
+            Dim shown As String = Nothing
+            ' The activation dialog is modal: register with the key field as it comes (empty), then close.
+            AddHandler timer.Tick,
+                Sub()
+                    Dim dlg = Application.OpenForms.OfType(Of RFIATnetActivationForm)().FirstOrDefault()
+                    If dlg Is Nothing Then Return
+                    timer.Stop()
+                    Call_(dlg, "btnActivate_Click", dlg, EventArgs.Empty)
+                    shown = Control_(dlg, "TextLabel").Text
+                    Call_(dlg, "btnClose_Click", dlg, EventArgs.Empty)
+                End Sub
+            timer.Start()
+            Assert.False(CBool(Call_(main, "VerifyLicense")))
+            Assert.Equal(Refused, shown)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ActivationRefusesATypedKey()
+        Using dlg As New RFIATnetActivationForm(New QLM.LicenseValidator(), "4C4C4544-0042-3510-8052-B7C04F4B3732")
+            Control_(dlg, "InputKey").Text = "A1B2C-D3E4F-G5H6J-K7L8M"
+            Call_(dlg, "btnActivate_Click", dlg, EventArgs.Empty)
+            Assert.Equal(Refused, Control_(dlg, "TextLabel").Text)
+            Assert.True(Control_(dlg, "ButtonRegister").Enabled)
+        End Using
+    End Sub
+
+End Class
