@@ -611,9 +611,7 @@ Module DStoUIModule
                         Iform.ITMainFormObject.DynMobile.LongitudeEnd.Text = DBLParameterToString(row, "LongitudeRight")
                         Iform.ITMainFormObject.DynMobile.LatitudeStart.Text = DBLParameterToString(row, "LatitudeLower")
                         Iform.ITMainFormObject.DynMobile.LatitudeEnd.Text = DBLParameterToString(row, "LatitudeUpper")
-                        ' This column is AltitudeStation, singular, while FS and HAPS read
-                        ' AltitudeStations.
-                        Iform.ITMainFormObject.DynMobile.MeanAltitude.Text = DBLParameterToString(row, "AltitudeStation")
+                        Iform.ITMainFormObject.DynMobile.MeanAltitude.Text = DBLParameterToString(row, "AltitudeStations")
                         Iform.ITMainFormObject.DynMobile.NumberStations.Text = DBLParameterToString(row, "NumberOfStations")
                         ' Both boxes are cleared first and set only on an exact "True", so an
                         ' empty column loads as unchecked.

@@ -149,7 +149,7 @@ Partial Module LinkSetupMgmModule
                 Newrow.Item("RXFeederLoss") = DSMgmModule.STRParameterToString(OldRow, "RXFeederLoss")
                 Newrow.Item("RXMatchedFilter") = DSMgmModule.STRParameterToString(OldRow, "RXMatchedFilter")
                 If DSMgmModule.STRParameterToBOOLEAN(Newrow, "RXMatchedFilter") Then
-                    Newrow.Item("MatchedFilterType") = DSMgmModule.STRParameterToString(OldRow, "MatchedFilter")
+                    Newrow.Item("MatchedFilterType") = DSMgmModule.STRParameterToString(OldRow, "MatchedFilterType")
                 End If
 
                 If Not DSMgmModule.STRParameterToBOOLEAN(Newrow, "RXIFIC") Then
