@@ -29,7 +29,6 @@ Namespace Global.DevExpress.XtraRichEdit
             Dim textLines As String() = Lines
             Dim index As Integer = 0
             Using doc As New PrintDocument, dlg As New PrintDialog
-                doc.DocumentName = If(FindForm()?.Text, Name)
                 AddHandler doc.BeginPrint, Sub(s, e) index = 0
                 AddHandler doc.PrintPage,
                     Sub(s, e)
@@ -43,7 +42,6 @@ Namespace Global.DevExpress.XtraRichEdit
                         e.HasMorePages = index < textLines.Length
                     End Sub
                 dlg.Document = doc
-                dlg.UseEXDialog = True
                 If dlg.ShowDialog() = DialogResult.OK Then doc.Print()
             End Using
         End Sub
