@@ -101,34 +101,24 @@ Namespace Global.DevExpress.XtraMap
         Friend ReadOnly Parts As New List(Of PointF())   ' X longitude, Y latitude
         Friend IsArea As Boolean
         Friend Bounds As RectangleF
-        Private cachePath As GraphicsPath
-        Private cacheWorld As RectangleF
 
         Friend Overrides Sub Draw(g As Graphics, view As MapView, style As MapElementStyle, fill As Color)
-            If cachePath Is Nothing OrElse cacheWorld <> view.World Then
-                If cachePath IsNot Nothing Then cachePath.Dispose()
-                cachePath = New GraphicsPath(FillMode.Alternate)
+            Using path As New GraphicsPath(FillMode.Alternate), p = MapView.StrokePen(Color.Empty, 0, style)
                 For Each part In Parts
-                    Dim pts(part.Length - 1) As PointF
-                    For i = 0 To part.Length - 1
-                        pts(i) = view.ToScreen(part(i).X, part(i).Y)
-                    Next
+                    Dim pts = part.Select(Function(pt) view.ToScreen(pt.X, pt.Y)).ToArray()
                     If IsArea Then
-                        cachePath.AddPolygon(pts)
+                        path.AddPolygon(pts)
                     Else
-                        cachePath.StartFigure()
-                        cachePath.AddLines(pts)
+                        path.StartFigure()
+                        path.AddLines(pts)
                     End If
                 Next
-                cacheWorld = view.World
-            End If
-            If IsArea AndAlso fill.A > 0 Then
-                Using b As New SolidBrush(fill)
-                    g.FillPath(b, cachePath)
-                End Using
-            End If
-            Using p = MapView.StrokePen(Color.Empty, 0, style)
-                If p.Color.A > 0 Then g.DrawPath(p, cachePath)
+                If IsArea AndAlso fill.A > 0 Then
+                    Using b As New SolidBrush(fill)
+                        g.FillPath(b, path)
+                    End Using
+                End If
+                If p.Color.A > 0 Then g.DrawPath(p, path)
             End Using
         End Sub
 
