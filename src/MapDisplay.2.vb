@@ -90,15 +90,15 @@ Partial Public Class MapDisplay
         ImageCollection.ImageSize = New Size(25, 25)
         ' This is outside any Try, so a missing icon file stops initDisplay with an exception
         ' before any map layer is added.
-        Dim img As New Bitmap(MapsFolder & "\AntennaIcon2.png")
+        Dim img As New Bitmap(MapsFolder & "/AntennaIcon2.png")
         ImageCollection.Images.Add(img)
-        img = New Bitmap(MapsFolder & "\SatelliteIcon4.png")
+        img = New Bitmap(MapsFolder & "/SatelliteIcon4.png")
         ImageCollection.Images.Add(img)
-        img = New Bitmap(MapsFolder & "\SatelliteIcon3.png")
+        img = New Bitmap(MapsFolder & "/SatelliteIcon3.png")
         ImageCollection.Images.Add(img)
-        img = New Bitmap(MapsFolder & "\FSIcon.png")
+        img = New Bitmap(MapsFolder & "/FSIcon.png")
         ImageCollection.Images.Add(img)
-        img = New Bitmap(MapsFolder & "\Airship.png")
+        img = New Bitmap(MapsFolder & "/Airship.png")
         ImageCollection.Images.Add(img)
 
 
