@@ -199,7 +199,7 @@ Partial Public Class SimulationFileGeneratorForm
         Dim links As New List(Of String())
 
         If FileBrowserDialogue.ShowDialog() = DialogResult.OK Then
-            If getExtension(FileBrowserDialogue.FileName) = "xlsx" Then
+            If getExtension(FileBrowserDialogue.FileName) = ".xlsx" Then
                 file = FileBrowserDialogue.FileName
 
                 'loading the sheets from the SFCG documentation
