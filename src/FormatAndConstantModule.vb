@@ -37,7 +37,7 @@ Module FormatAndConstantModule
     Public Const MaxXMLLength As Integer = 55
 
     Public Const PrintChartTooltip As String = "Print the chart"
-    Public Const ExportImageTooltip As String = "Export the chart as a PNG image"
+    Public Const ExportImageTooltip As String = "Export the image as a PNG file"
     Public Const ExportTXTTooltip As String = "Export the chart data to a text file"
 
     Private RandomGenerator As New Random()
