@@ -338,8 +338,7 @@ Namespace Global.DevExpress.XtraCharts
         ''' <summary>Margin added on each side of the data, in axis units (log axes: in decades).</summary>
         Friend Function Margin(lo As Double, hi As Double, isX As Boolean, halfBar As Double) As Double
             If Not autoMargins Then Return margins
-            If isX Then Return halfBar
-            Return (hi - lo) * 0.05
+            Return Math.Max(If(isX, halfBar, 0), (hi - lo) * 0.05)
         End Function
     End Class
 
@@ -434,6 +433,7 @@ Namespace Global.DevExpress.XtraCharts
         End Function
 
         Friend Sub Apply(za As ZG.Axis)
+            If IsLog Then za.Type = ZG.AxisType.Log
             za.IsVisible = IsOn(Visibility, True)
             za.Title.IsVisible = IsOn(Title.Visibility, False) AndAlso Title.Text <> ""
             za.Title.Text = Title.Text
@@ -454,11 +454,12 @@ Namespace Global.DevExpress.XtraCharts
             za.MajorTic.IsOpposite = False
             za.MinorTic.IsOpposite = False
             If Not Tickmarks.MinorVisible Then za.MinorTic.IsAllTics = False
-            If IsLog Then za.Type = ZG.AxisType.Log
             Dim r = VisualLimits()
             If r(1) <= r(0) Then r(1) = r(0) + 1
             za.Scale.Min = r(0)
             za.Scale.Max = r(1)
+            za.Scale.MinAuto = False
+            za.Scale.MaxAuto = False
             Dim st = NumericScaleOptions.GridStep()
             If Not IsLog AndAlso st > 0 AndAlso (r(1) - r(0)) / st <= 100 Then
                 za.Scale.MajorStep = st
