@@ -958,6 +958,7 @@ Namespace Global.DevExpress.XtraCharts
         Private theDiagram As XYDiagram
         Private drawnPane As ZG.GraphPane
         Private dragFrom As PointF?
+        Private crossAt As PointF?
 
         Public ReadOnly Property [Series] As SeriesCollection
         Public ReadOnly Property [Titles] As New ChartTitleCollection()
@@ -1031,6 +1032,8 @@ Namespace Global.DevExpress.XtraCharts
             Dim c As New ChartControl()
             Dim map As New Dictionary(Of Object, Object) From {{Me, c}}
             CopyFields(Me, c, GetType(ChartControl), map)
+            c.drawnPane = Nothing
+            c.crossAt = Nothing
             c.Size = Size
             c.BackColor = BackColor
             Return c
@@ -1158,7 +1161,61 @@ Namespace Global.DevExpress.XtraCharts
             MyBase.OnPaint(e)
             If ClientSize.Width < 2 OrElse ClientSize.Height < 2 Then Return
             drawnPane = DrawChart(e.Graphics, ClientRectangle)
+            If crossAt.HasValue Then DrawCrosshair(e.Graphics, drawnPane, crossAt.Value)
         End Sub
+
+        ''' <summary>
+        ''' The crosshair at the pointer: argument and value lines as CrosshairOptions ask, and a box with
+        ''' GroupHeaderPattern for the argument and each shown series' nearest point by its CrosshairLabelPattern.
+        ''' </summary>
+        Private Sub DrawCrosshair(g As Graphics, p As ZG.GraphPane, at As PointF)
+            Dim x, y As Double
+            p.ReverseTransform(at, x, y)
+            Dim r = p.Chart.Rect
+            With CrosshairOptions
+                If .ShowArgumentLine Then
+                    Using pen As New Pen(If(.ArgumentLineColor.IsEmpty, Color.Gray, .ArgumentLineColor))
+                        g.DrawLine(pen, at.X, r.Top, at.X, r.Bottom)
+                    End Using
+                End If
+                If .ShowValueLine Then
+                    Using pen As New Pen(If(.ValueLineColor.IsEmpty, Color.Gray, .ValueLineColor))
+                        g.DrawLine(pen, r.Left, at.Y, r.Right, at.Y)
+                    End Using
+                End If
+            End With
+            Dim lines As New List(Of KeyValuePair(Of String, Color)) From {
+                New KeyValuePair(Of String, Color)(FillPattern(If(CrosshairOptions.GroupHeaderPattern, ""), x, y, "{A:G5}"), Color.Black)}
+            For Each c In p.CurveList
+                Dim s = TryCast(c.Tag, Series)
+                If s Is Nothing OrElse c.Points.Count = 0 Then Continue For
+                Dim best = 0
+                For i = 1 To c.Points.Count - 1
+                    If Math.Abs(c.Points(i).X - x) < Math.Abs(c.Points(best).X - x) Then best = i
+                Next
+                lines.Add(New KeyValuePair(Of String, Color)(FillPattern(s.CrosshairLabelPattern, c.Points(best).X, c.Points(best).Y, s.Name & ": {V:G5}"), c.Color))
+            Next
+            Using f As New Font("Tahoma", 8)
+                Dim h = f.GetHeight(g), w = lines.Max(Function(l) g.MeasureString(l.Key, f).Width)
+                Dim box As New RectangleF(at.X + 12, at.Y + 12, w + 8, h * lines.Count + 6)
+                If box.Right > Width Then box.X = at.X - 12 - box.Width
+                If box.Bottom > Height Then box.Y = Math.Max(0, at.Y - 12 - box.Height)
+                g.FillRectangle(Brushes.White, box)
+                g.DrawRectangle(Pens.Gray, box.X, box.Y, box.Width, box.Height)
+                For i = 0 To lines.Count - 1
+                    Using b As New SolidBrush(lines(i).Value)
+                        g.DrawString(lines(i).Key, f, b, box.X + 4, box.Y + 3 + i * h)
+                    End Using
+                Next
+            End Using
+        End Sub
+
+        ''' <summary>Puts the argument into {A:format} and the value into {V:format}.</summary>
+        Private Shared Function FillPattern(pattern As String, a As Double, v As Double, dflt As String) As String
+            If pattern = "" Then pattern = dflt
+            Return System.Text.RegularExpressions.Regex.Replace(pattern, "\{([AV])(?::([^}]*))?\}",
+                Function(m) If(m.Groups(1).Value = "A", a, v).ToString(If(m.Groups(2).Success, m.Groups(2).Value, "G5")))
+        End Function
 
         Private Function ChartImage() As Bitmap
             Dim bmp As New Bitmap(Math.Max(1, Width), Math.Max(1, Height))
@@ -1236,6 +1293,12 @@ Namespace Global.DevExpress.XtraCharts
             If e.Button = MouseButtons.Left AndAlso drawnPane IsNot Nothing AndAlso drawnPane.Chart.Rect.Contains(e.Location) Then dragFrom = e.Location
         End Sub
 
+        Protected Overrides Sub OnMouseLeave(e As EventArgs)
+            MyBase.OnMouseLeave(e)
+            crossAt = Nothing
+            Invalidate()
+        End Sub
+
         Protected Overrides Sub OnMouseUp(e As MouseEventArgs)
             MyBase.OnMouseUp(e)
             dragFrom = Nothing
@@ -1244,7 +1307,15 @@ Namespace Global.DevExpress.XtraCharts
         ''' <summary>Dragging scrolls the axes whose scrolling the diagram enables, inside their whole range.</summary>
         Protected Overrides Sub OnMouseMove(e As MouseEventArgs)
             MyBase.OnMouseMove(e)
-            If Not dragFrom.HasValue OrElse drawnPane Is Nothing Then Return
+            If Not dragFrom.HasValue Then
+                Dim hover = drawnPane IsNot Nothing AndAlso IsOn(CrosshairEnabled, True) AndAlso drawnPane.Chart.Rect.Contains(e.Location)
+                If hover OrElse crossAt.HasValue Then
+                    crossAt = If(hover, e.Location, CType(Nothing, PointF?))
+                    Invalidate()
+                End If
+                Return
+            End If
+            If drawnPane Is Nothing Then Return
             Dim x0, y0, x1, y1 As Double
             drawnPane.ReverseTransform(dragFrom.Value, x0, y0)
             drawnPane.ReverseTransform(e.Location, x1, y1)
