@@ -92,6 +92,7 @@ Namespace Global.DevExpress.XtraCharts
         [Bar]
         [Line]
         [Point]
+        [RangeBar]
     End Enum
 
     Friend Module ChartHelpers
@@ -399,16 +400,18 @@ Namespace Global.DevExpress.XtraCharts
                     Dim bar = TryCast(s.View, BarSeriesView)
                     If bar IsNot Nothing Then
                         halfBar = Math.Max(halfBar, bar.BarWidth / 2)
-                        If Not IsX Then lo = Math.Min(lo, 0) : hi = Math.Max(hi, 0)
+                        If Not IsX AndAlso Not TypeOf bar Is RangeBarSeriesView Then lo = Math.Min(lo, 0) : hi = Math.Max(hi, 0)
                     End If
                     For Each p In s.DrawPoints()
-                        Dim v = If(IsX, p(0), p(1))
-                        If IsLog Then
-                            If v <= 0 Then Continue For
-                            v = Math.Log10(v)
-                        End If
-                        lo = Math.Min(lo, v)
-                        hi = Math.Max(hi, v)
+                        For k = If(IsX, 0, 1) To If(IsX, 0, p.Length - 1)
+                            Dim v = p(k)
+                            If IsLog Then
+                                If v <= 0 Then Continue For
+                                v = Math.Log10(v)
+                            End If
+                            lo = Math.Min(lo, v)
+                            hi = Math.Max(hi, v)
+                        Next
                     Next
                 Next
             End If
@@ -614,6 +617,14 @@ Namespace Global.DevExpress.XtraCharts
         End Function
     End Class
 
+    ''' <summary>Bars from a point's first value to its second.</summary>
+    Public Class RangeBarSeriesView
+        Inherits BarSeriesView
+        Public Overrides Function ToString() As String
+            Return "RangeBar"
+        End Function
+    End Class
+
     Public Class SeriesLabelBase
         Public Property [Font] As Font = New Font("Tahoma", 8)
         Public Property [LineVisibility] As Object
@@ -728,6 +739,7 @@ Namespace Global.DevExpress.XtraCharts
             Select Case viewType
                 Case ViewType.Line : View = New LineSeriesView()
                 Case ViewType.Point : View = New PointSeriesView()
+                Case ViewType.RangeBar : View = New RangeBarSeriesView()
                 Case Else : View = New BarSeriesView()
             End Select
         End Sub
@@ -756,27 +768,31 @@ Namespace Global.DevExpress.XtraCharts
             End Get
         End Property
 
-        ''' <summary>(argument, value) pairs: from the bound table when there is one, else from Points.</summary>
+        ''' <summary>
+        ''' (argument, value) pairs, or (argument, value 1, value 2) for a range bar view: from the bound
+        ''' table when there is one, else from Points.
+        ''' </summary>
         Friend Function DrawPoints() As List(Of Double())
             Dim r As New List(Of Double())
+            Dim n = If(TypeOf View Is RangeBarSeriesView, 2, 1)
             Dim table = TryCast(DataSource, DataTable)
-            If table IsNot Nothing AndAlso ArgumentDataMember <> "" AndAlso ValueDataMembers.List.Count > 0 Then
+            If table IsNot Nothing AndAlso ArgumentDataMember <> "" AndAlso ValueDataMembers.List.Count >= n Then
                 For Each row As DataRow In table.Rows
                     If row.RowState = DataRowState.Deleted Then Continue For
-                    Dim a = row(ArgumentDataMember), v = row(ValueDataMembers.List(0))
-                    If IsDBNull(a) OrElse IsDBNull(v) Then Continue For
-                    Add(r, CDbl(a), CDbl(v))
+                    Dim cells = {row(ArgumentDataMember)}.Concat(ValueDataMembers.List.Take(n).Select(Function(m) row(m))).ToArray()
+                    If cells.Any(Function(c) IsDBNull(c)) Then Continue For
+                    Add(r, cells.Select(Function(c) CDbl(c)).ToArray())
                 Next
             Else
                 For Each p In Points.List
-                    If p.Values IsNot Nothing AndAlso p.Values.Length > 0 Then Add(r, p.NumericalArgument, p.Values(0))
+                    If p.Values IsNot Nothing AndAlso p.Values.Length >= n Then Add(r, {p.NumericalArgument}.Concat(p.Values.Take(n)).ToArray())
                 Next
             End If
             Return r
         End Function
 
-        Private Shared Sub Add(r As List(Of Double()), x As Double, y As Double)
-            If Not (Double.IsNaN(x) OrElse Double.IsInfinity(x) OrElse Double.IsNaN(y) OrElse Double.IsInfinity(y)) Then r.Add({x, y})
+        Private Shared Sub Add(r As List(Of Double()), xy As Double())
+            If Not xy.Any(Function(v) Double.IsNaN(v) OrElse Double.IsInfinity(v)) Then r.Add(xy)
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
@@ -1079,7 +1095,7 @@ Namespace Global.DevExpress.XtraCharts
                 If s.IsDrawn AndAlso paneVisible Then
                     For Each xy In s.DrawPoints()
                         If Diagram.AxisY.IsLog AndAlso xy(1) <= 0 Then Continue For
-                        pts.Add(xy(0), xy(1))
+                        If xy.Length > 2 Then pts.Add(xy(0), Math.Max(xy(1), xy(2)), Math.Min(xy(1), xy(2))) Else pts.Add(xy(0), xy(1))
                     Next
                 End If
                 Dim text = s.Name
@@ -1087,7 +1103,7 @@ Namespace Global.DevExpress.XtraCharts
                 Dim curve As ZG.CurveItem
                 If TypeOf s.View Is BarSeriesView Then
                     Dim bv = CType(s.View, BarSeriesView)
-                    Dim bi = p.AddBar(text, pts, color)
+                    Dim bi As ZG.BarItem = If(TypeOf bv Is RangeBarSeriesView, p.AddHiLowBar(text, pts, color), p.AddBar(text, pts, color))
                     bi.Bar.Fill = If(bv.FillStyle.FillMode = FillMode.Empty, New ZG.Fill(Drawing.Color.White), New ZG.Fill(color))
                     bi.Bar.Border.Color = color
                     barWidth = bv.BarWidth
