@@ -1118,6 +1118,9 @@ Namespace Global.DevExpress.XtraCharts
                         li.Line.IsAntiAlias = True
                         li.Line.Style = If(lv.LineStyle.DashStyle = DashStyle.Dash, Drawing.Drawing2D.DashStyle.Dash,
                             If(lv.LineStyle.DashStyle = DashStyle.Dot, Drawing.Drawing2D.DashStyle.Dot, Drawing.Drawing2D.DashStyle.Solid))
+                        ' Drawn as one path, so the dash pattern runs on across short segments.
+                        li.Line.IsSmooth = lv.LineStyle.DashStyle <> DashStyle.Solid
+                        li.Line.SmoothTension = 0
                         If IsOn(lv.MarkerVisibility, False) Then pv.PointMarkerOptions.Apply(li.Symbol, color)
                     Else
                         li.Line.IsVisible = False
