@@ -944,11 +944,9 @@ Namespace Global.DevExpress.XtraCharts
     Public Class CustomDrawSeriesPointEventArgs
         Inherits EventArgs
         Public ReadOnly Property [Series] As Series
-        Public ReadOnly Property SeriesPoint As SeriesPoint
         Public Property [LabelText] As String
-        Friend Sub New(series As Series, point As SeriesPoint, text As String)
+        Friend Sub New(series As Series, text As String)
             Me.Series = series
-            Me.SeriesPoint = point
             LabelText = text
         End Sub
     End Class
@@ -1153,7 +1151,7 @@ Namespace Global.DevExpress.XtraCharts
             Dim lift = 4 + If(TypeOf s.View Is PointSeriesView, CType(s.View, PointSeriesView).PointMarkerOptions.Size / 2, 0)
             For Each pt In s.Points.List
                 If pt.Values Is Nothing OrElse pt.Values.Length = 0 Then Continue For
-                Dim e As New CustomDrawSeriesPointEventArgs(s, pt, pt.Values(0).ToString())
+                Dim e As New CustomDrawSeriesPointEventArgs(s, pt.Values(0).ToString())
                 RaiseEvent CustomDrawSeriesPoint(Me, e)
                 ' Placed a few pixels above the marker.
                 Dim at = p.GeneralTransform(pt.NumericalArgument, pt.Values(0), ZG.CoordType.AxisXYScale)
