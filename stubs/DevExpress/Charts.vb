@@ -1069,7 +1069,6 @@ Namespace Global.DevExpress.XtraCharts
             If shown.Count > 0 Then
                 p.Title.Text = String.Join(vbLf, shown.Select(Function(t) t.Text))
                 SetFont(p.Title.FontSpec, shown(0).Font)
-                p.Title.FontSpec.IsBold = shown(0).Font.Bold
             End If
             Dim paneVisible = Diagram.DefaultPane.Visible
             Diagram.AxisX.Apply(p.XAxis)
