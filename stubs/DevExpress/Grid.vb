@@ -13,7 +13,7 @@ Namespace DevExpress.XtraGrid
         Inherits Control
         Implements ISupportInitialize
 
-        Friend ReadOnly Dgv As New DataGridView
+        Friend ReadOnly Dgv As DataGridView = New GridDataView(Me)
         Private _source As Object
         Private _list As IList
         Private _mainView As BaseView
@@ -39,6 +39,42 @@ Namespace DevExpress.XtraGrid
             AddHandler Dgv.DataError, Sub(s, e) e.Cancel = True
             AddHandler Dgv.Click, Sub(s, e) OnClick(e)
         End Sub
+
+        ''' <summary>
+        ''' The DataGridView moves its current cell to the first cell when its window is made or its binding context
+        ''' changes: that is not the user's, so the view's focus is put back.
+        ''' </summary>
+        Private Class GridDataView
+            Inherits DataGridView
+            Private ReadOnly _owner As GridControl
+
+            Public Sub New(owner As GridControl)
+                _owner = owner
+            End Sub
+
+            Protected Overrides Sub OnHandleCreated(e As EventArgs)
+                Quietly(Sub() MyBase.OnHandleCreated(e))
+            End Sub
+
+            Protected Overrides Sub OnBindingContextChanged(e As EventArgs)
+                Quietly(Sub() MyBase.OnBindingContextChanged(e))
+            End Sub
+
+            Private Sub Quietly(action As Action)
+                Dim v = _owner.View
+                If v Is Nothing Then
+                    action()
+                    Return
+                End If
+                v.Filling = True
+                Try
+                    action()
+                Finally
+                    v.Filling = False
+                End Try
+                v.ShowFocus()
+            End Sub
+        End Class
 
         Public Property AllowRestoreSelectionAndFocusedRow As DefaultBoolean
         Public ReadOnly Property EmbeddedNavigator As New GridNavigator
