@@ -37,6 +37,10 @@ Namespace DevExpress.XtraGrid
             AddHandler Dgv.RowPostPaint, Sub(s, e) View?.OnRowPostPaint(e)
             AddHandler Dgv.KeyDown, Sub(s, e) View?.OnKeyDown(e)
             AddHandler Dgv.DataError, Sub(s, e) e.Cancel = True
+            AddHandler Dgv.EditingControlShowing, Sub(s, e)
+                                                      RemoveHandler e.Control.KeyDown, AddressOf EditorKeyDown
+                                                      AddHandler e.Control.KeyDown, AddressOf EditorKeyDown
+                                                  End Sub
             AddHandler Dgv.Click, Sub(s, e) OnClick(e)
         End Sub
 
@@ -75,6 +79,13 @@ Namespace DevExpress.XtraGrid
                 v.ShowFocus()
             End Sub
         End Class
+
+        ''' <summary>Enter ends the edit (mono's DataGridView leaves it open).</summary>
+        Private Sub EditorKeyDown(sender As Object, e As KeyEventArgs)
+            If e.KeyCode <> Keys.Enter Then Return
+            Dgv.EndEdit()
+            e.Handled = True
+        End Sub
 
         Public Property AllowRestoreSelectionAndFocusedRow As DefaultBoolean
         Public ReadOnly Property EmbeddedNavigator As New GridNavigator
