@@ -103,9 +103,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Next
             ' The new-item row: a blank line after the rows; a value typed into it adds a row to the table.
             If OptionsView.NewItemRowPosition = NewItemRowPosition.Bottom AndAlso Behavior.Editable AndAlso Not Behavior.ReadOnly Then
-                Dim r = dgv.Rows(dgv.Rows.Add())
-                r.DefaultCellStyle.BackColor = Pick(Appearance.TopNewRow.BackColor, back)
-                r.DefaultCellStyle.ForeColor = Pick(Appearance.TopNewRow.ForeColor, fore)
+                dgv.Rows.Add()
             End If
         End Sub
 
