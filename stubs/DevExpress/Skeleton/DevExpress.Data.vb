@@ -1,5 +1,0 @@
-Namespace Global.DevExpress.Data
-    Public Enum UnboundColumnType
-        [Integer]
-    End Enum
-End Namespace

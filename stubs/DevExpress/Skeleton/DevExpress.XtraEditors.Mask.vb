@@ -1,5 +1,0 @@
-Namespace Global.DevExpress.XtraEditors.Mask
-    Public Enum MaskType
-        [None]
-    End Enum
-End Namespace

@@ -1,0 +1,40 @@
+' Stand-in for the DevExpress.XtraEditors.ViewInfo and DevExpress.XtraEditors.Drawing namespaces of the DevExpress
+' WinForms suite: the view info through which a CheckButton picks the painter of its text colour (the program's
+' CustomButton replaces it). EditorButtonPainter is declared in the ViewInfo namespace: a DevExpress.XtraEditors.Drawing
+' namespace would hide System.Drawing from the files that import DevExpress.XtraEditors and write Drawing.Color.
+Imports DevExpress.Utils.Drawing
+
+Namespace Global.DevExpress.XtraEditors.ViewInfo
+
+    Public Class EditorButtonPainter
+        Public Sub New(painter As Office2003ButtonObjectPainter)
+            Me.Painter = painter
+        End Sub
+
+        Friend ReadOnly Property Painter As Office2003ButtonObjectPainter
+    End Class
+
+    Public Class BaseStyleControlViewInfo
+        Public Sub New(owner As Control)
+            OwnerControl = owner
+        End Sub
+
+        Public ReadOnly Property OwnerControl As Control
+    End Class
+
+    Public Class CheckButtonViewInfo
+        Inherits BaseStyleControlViewInfo
+
+        Public Sub New(owner As CheckButton)
+            MyBase.New(owner)
+        End Sub
+
+        Protected Overridable Function GetButtonPainter() As EditorButtonPainter
+            Return New EditorButtonPainter(New Office2003ButtonObjectPainter())
+        End Function
+
+        Friend Function ButtonPainter() As EditorButtonPainter
+            Return GetButtonPainter()
+        End Function
+    End Class
+End Namespace
