@@ -462,8 +462,9 @@ Namespace Global.DevExpress.XtraEditors
     End Class
 
     ''' <summary>
-    ''' A Label whose Appearance sets its colours, font and text alignment. AllowHtmlString draws &lt;color&gt; tags
-    ''' in their colours. The label widens (default) or heightens (Vertical) to fit a longer text, up to MaximumSize.
+    ''' A Label whose Appearance sets its colours (transparent by default), font and text alignment. AllowHtmlString
+    ''' draws &lt;color&gt; tags in their colours. The label widens (default) or heightens (Vertical) to fit a longer
+    ''' text, up to MaximumSize.
     ''' </summary>
     Public Class LabelControl
         Inherits Label
@@ -515,7 +516,7 @@ Namespace Global.DevExpress.XtraEditors
         End Property
 
         Private Sub ApplyAppearance()
-            Appearance.ApplyTo(Me)
+            Appearance.ApplyTo(Me, Nothing, Color.Transparent)
             Dim v As VertAlignment = Appearance.GetVAlignment(VertAlignment.Center)
             Select Case Appearance.GetHAlignment(HorzAlignment.Near)
                 Case HorzAlignment.Center

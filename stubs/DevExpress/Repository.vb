@@ -52,6 +52,8 @@ End Namespace
 Namespace Global.DevExpress.XtraEditors.Mask
     Public Enum MaskType
         None = 0
+        DateTime = 1
+        Numeric = 3
     End Enum
 
     Public Class MaskProperties

@@ -2,8 +2,10 @@
 ' Windows Forms: TextEdit and MemoEdit are TextBoxes, ComboBoxEdit a ComboBox, DateEdit a DateTimePicker, PictureEdit
 ' a PictureBox, ColorPickEdit a colour swatch that opens the colour dialog. EditValue and Text stay in step and each
 ' change of the value raises EditValueChanged.
+Imports System.Text.RegularExpressions
 Imports DevExpress.Utils
 Imports DevExpress.XtraEditors.Controls
+Imports DevExpress.XtraEditors.Mask
 Imports DevExpress.XtraEditors.Repository
 
 Namespace Global.DevExpress.XtraEditors
@@ -13,8 +15,10 @@ Namespace Global.DevExpress.XtraEditors
     End Class
 
     ''' <summary>
-    ''' A text box whose EditValue follows the typed text (and whose text shows a value set in code, through
-    ''' Properties.DisplayFormat). Properties hold read-only, border and the appearances of the normal, focused,
+    ''' A text box whose EditValue follows the typed text. Under a Numeric or DateTime mask (Properties.Mask) the value
+    ''' is the number or date the text holds, shown with the mask's format (EditMask) while the box is not being
+    ''' edited; a number is edited as plain digits. A value set in code without a mask is shown through
+    ''' Properties.DisplayFormat. Properties also hold read-only, border and the appearances of the normal, focused,
     ''' read-only and disabled states.
     ''' </summary>
     Public Class TextEdit
@@ -24,6 +28,7 @@ Namespace Global.DevExpress.XtraEditors
         Private _editValue As Object
         Private _settingText, _inside As Boolean
         Private _toolTip As String
+        Private _maskShown As String = ""
 
         Public Event EditValueChanged As EventHandler
 
@@ -69,15 +74,25 @@ Namespace Global.DevExpress.XtraEditors
                 Return _editValue
             End Get
             Set(value As Object)
-                If Object.Equals(value, _editValue) Then Return
+                If TypeOf value Is String AndAlso Masked() Then value = ValueOf(CStr(value))
+                Dim changed As Boolean = Not Object.Equals(value, _editValue)
                 _editValue = value
-                _settingText = True
-                Try
-                    MyBase.Text = _properties.DisplayFormat.Format(value)
-                Finally
-                    _settingText = False
-                End Try
-                OnEditValueChanged(EventArgs.Empty)
+                ShowValue()
+                If changed Then OnEditValueChanged(EventArgs.Empty)
+            End Set
+        End Property
+
+        ''' <summary>Under a mask, a text set in code becomes the value it holds, shown in the mask's format.</summary>
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                If _properties IsNot Nothing AndAlso Masked() Then
+                    EditValue = value
+                Else
+                    MyBase.Text = value
+                End If
             End Set
         End Property
 
@@ -88,19 +103,69 @@ Namespace Global.DevExpress.XtraEditors
         Protected Overrides Sub OnTextChanged(e As EventArgs)
             MyBase.OnTextChanged(e)
             If _settingText Then Return
-            _editValue = Text
+            Dim value As Object = If(Masked(), ValueOf(Text), Text)
+            If Object.Equals(value, _editValue) Then Return
+            _editValue = value
             OnEditValueChanged(EventArgs.Empty)
         End Sub
+
+        Private Function Masked() As Boolean
+            Return _properties.Mask.EditMask <> "" AndAlso (_properties.Mask.MaskType = MaskType.Numeric OrElse _properties.Mask.MaskType = MaskType.DateTime)
+        End Function
+
+        ''' <summary>The value a text holds under the mask: its leading number, or its date; else the text itself.</summary>
+        Private Function ValueOf(text As String) As Object
+            Dim culture As Globalization.CultureInfo = Globalization.CultureInfo.CurrentCulture
+            If _properties.Mask.MaskType = MaskType.Numeric Then
+                Dim sep As String = Regex.Escape(culture.NumberFormat.NumberDecimalSeparator)
+                Dim m As Match = Regex.Match(text.Trim(), "^[-+]?(\d+(" & sep & "\d*)?|" & sep & "\d+)([eE][-+]?\d+)?")
+                Dim d As Double
+                If m.Success AndAlso Double.TryParse(m.Value, Globalization.NumberStyles.Float, culture, d) Then Return d
+            Else
+                Dim t As Date
+                If Date.TryParseExact(text.Trim(), _properties.Mask.EditMask, culture, Globalization.DateTimeStyles.None, t) OrElse
+                   Date.TryParse(text, culture, Globalization.DateTimeStyles.None, t) Then Return t
+            End If
+            Return text
+        End Function
+
+        ''' <summary>Shows the value: in the mask's format (a number being edited as plain digits), else by DisplayFormat.</summary>
+        Private Sub ShowValue()
+            Dim culture As Globalization.CultureInfo = Globalization.CultureInfo.CurrentCulture
+            Dim shown As String
+            Dim mask As String = _properties.Mask.EditMask
+            If Masked() AndAlso _properties.Mask.MaskType = MaskType.Numeric AndAlso IsNumber(_editValue) Then
+                shown = If(_inside OrElse Not _properties.Mask.UseMaskAsDisplayFormat, CDbl(_editValue).ToString(culture), CDbl(_editValue).ToString(mask, culture))
+            ElseIf Masked() AndAlso TypeOf _editValue Is Date Then
+                shown = CDate(_editValue).ToString(mask, culture)
+            Else
+                shown = _properties.DisplayFormat.Format(_editValue)
+            End If
+            If shown = MyBase.Text Then Return
+            _settingText = True
+            Try
+                MyBase.Text = shown
+                If _inside Then SelectionStart = TextLength
+            Finally
+                _settingText = False
+            End Try
+        End Sub
+
+        Private Shared Function IsNumber(value As Object) As Boolean
+            Return TypeOf value Is Double OrElse TypeOf value Is Single OrElse TypeOf value Is Decimal OrElse TypeOf value Is Integer OrElse TypeOf value Is Long OrElse TypeOf value Is Short
+        End Function
 
         Protected Overrides Sub OnEnter(e As EventArgs)
             _inside = True
             ApplyProperties()
+            If Masked() Then ShowValue()
             MyBase.OnEnter(e)
         End Sub
 
         Protected Overrides Sub OnLeave(e As EventArgs)
             _inside = False
             ApplyProperties()
+            If Masked() Then ShowValue()
             MyBase.OnLeave(e)
         End Sub
 
@@ -131,6 +196,15 @@ Namespace Global.DevExpress.XtraEditors
                 Case HorzAlignment.Far : TextAlign = HorizontalAlignment.Right
                 Case Else : TextAlign = HorizontalAlignment.Left
             End Select
+            ' A new mask reads the value from the text again and shows it in the new format.
+            Dim mask As String = _properties.Mask.MaskType & ":" & _properties.Mask.EditMask & ":" & _properties.Mask.UseMaskAsDisplayFormat
+            If mask <> _maskShown Then
+                _maskShown = mask
+                If Masked() Then
+                    _editValue = ValueOf(MyBase.Text)
+                    ShowValue()
+                End If
+            End If
         End Sub
     End Class
 

@@ -162,7 +162,8 @@ Namespace Global.DevExpress.XtraEditors
         ''' <summary>The bounds of every visible tile.</summary>
         Private Function TileBounds() As List(Of KeyValuePair(Of TileItem, Rectangle))
             Dim result As New List(Of KeyValuePair(Of TileItem, Rectangle))
-            Dim area As Rectangle = DisplayRectangle
+            Dim area As Rectangle = ClientRectangle
+            area = New Rectangle(area.Left + Padding.Left, area.Top + Padding.Top, area.Width - Padding.Horizontal, area.Height - Padding.Vertical)
             Dim s As Integer = ItemSize
             Dim x As Integer = area.Left, y As Integer = area.Top
             For Each grp As TileGroup In Groups

@@ -321,10 +321,10 @@ Namespace Global.DevExpress.Utils
 
         ''' <summary>
         ''' Sets the used back colour, fore colour and font on a control, with those of a state appearance (focused,
-        ''' disabled...) over them; what neither uses is reset to the control's default.
+        ''' disabled...) over them; what neither uses is reset to the control's default (or set to defaultBack).
         ''' </summary>
-        Friend Sub ApplyTo(c As Control, Optional over As AppearanceObject = Nothing)
-            Dim back As Color = GetBackColor(Color.Empty)
+        Friend Sub ApplyTo(c As Control, Optional over As AppearanceObject = Nothing, Optional defaultBack As Color = Nothing)
+            Dim back As Color = GetBackColor(defaultBack)
             Dim fore As Color = GetForeColor(Color.Empty)
             If over IsNot Nothing Then
                 back = over.GetBackColor(back)
