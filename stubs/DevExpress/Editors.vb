@@ -254,6 +254,11 @@ Namespace Global.DevExpress.XtraEditors
             End Set
         End Property
 
+        ''' <summary>Clicks the button from code, whether or not its form is shown, when it is enabled.</summary>
+        Public Shadows Sub PerformClick()
+            If Enabled Then OnClick(EventArgs.Empty)
+        End Sub
+
         Friend Overridable ReadOnly Property IsDown As Boolean
             Get
                 Return _pressed
@@ -571,7 +576,8 @@ Namespace Global.DevExpress.XtraEditors
                 Dim widths As New List(Of Integer)
                 Dim total As Integer = 0
                 For Each run As KeyValuePair(Of String, Color) In runs
-                    Dim w As Integer = TextRenderer.MeasureText(e.Graphics, run.Key, Font, Size.Empty, flags).Width
+                    ' Measured with a closing mark, so that trailing spaces count.
+                    Dim w As Integer = TextRenderer.MeasureText(e.Graphics, run.Key & "|", Font, Size.Empty, flags).Width - TextRenderer.MeasureText(e.Graphics, "|", Font, Size.Empty, flags).Width
                     widths.Add(w)
                     total += w
                 Next
