@@ -67,7 +67,22 @@ Namespace Global.DevExpress.XtraEditors
             End Set
         End Property
 
+        Private _image As Image
+
+        ''' <summary>An image for the window icon: the form's Icon is made from it.</summary>
         Public Property Image As Image
+            Get
+                Return _image
+            End Get
+            Set(value As Image)
+                _image = value
+                If value IsNot Nothing Then
+                    Using b As New Bitmap(value, 32, 32)
+                        _form.Icon = Icon.FromHandle(b.GetHicon())
+                    End Using
+                End If
+            End Set
+        End Property
     End Class
 
     ''' <summary>A Form whose Appearance sets its colours and font.</summary>
@@ -522,6 +537,7 @@ Namespace Global.DevExpress.XtraEditors
 
         Private Sub ApplyAppearance()
             Appearance.ApplyTo(Me, Nothing, Color.Transparent)
+            Image = If(Appearance.Options.UseImage, Appearance.Image, Nothing)
             Dim v As VertAlignment = Appearance.GetVAlignment(VertAlignment.Center)
             Select Case Appearance.GetHAlignment(HorzAlignment.Near)
                 Case HorzAlignment.Center

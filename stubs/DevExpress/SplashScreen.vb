@@ -30,7 +30,9 @@ Namespace Global.DevExpress.XtraSplashScreen
             _parent = parentForm
             _splash = DirectCast(Activator.CreateInstance(splashFormType), Form)
             _splash.Show()
-            ' The parent is still being built on this thread: paint the splash now.
+            ' The parent is still being built on this thread, before any message loop: let the splash window
+            ' appear and paint now.
+            Application.DoEvents()
             _splash.Refresh()
             AddHandler _parent.HandleCreated, AddressOf ParentReady
             AddHandler _parent.Disposed, AddressOf CloseSplash
