@@ -221,6 +221,7 @@ Namespace Global.DevExpress.XtraEditors.Repository
         Implements ISupportInitialize
 
         Private _borderStyle As BorderStyles
+        Private _initCount As Integer
 
         Friend Event Changed As EventHandler
 
@@ -257,10 +258,19 @@ Namespace Global.DevExpress.XtraEditors.Repository
             End Set
         End Property
 
+        ''' <summary>True between BeginInit and EndInit (a designer building the form): the editor raises no events.</summary>
+        Friend ReadOnly Property IsLoading As Boolean
+            Get
+                Return _initCount > 0
+            End Get
+        End Property
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            _initCount += 1
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            If _initCount > 0 Then _initCount -= 1
             OnChanged()
         End Sub
     End Class

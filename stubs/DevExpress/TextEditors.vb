@@ -97,7 +97,7 @@ Namespace Global.DevExpress.XtraEditors
         End Property
 
         Protected Overridable Sub OnEditValueChanged(e As EventArgs)
-            RaiseEvent EditValueChanged(Me, e)
+            If Not _properties.IsLoading Then RaiseEvent EditValueChanged(Me, e)
         End Sub
 
         Protected Overrides Sub OnTextChanged(e As EventArgs)
@@ -263,7 +263,7 @@ Namespace Global.DevExpress.XtraEditors
                 Finally
                     _syncing = False
                 End Try
-                RaiseEvent EditValueChanged(Me, EventArgs.Empty)
+                If Not Properties.IsLoading Then RaiseEvent EditValueChanged(Me, EventArgs.Empty)
             End Set
         End Property
 
@@ -280,12 +280,16 @@ Namespace Global.DevExpress.XtraEditors
         Private Sub SetFromUser(value As Object)
             If Object.Equals(value, _editValue) Then Return
             _editValue = value
-            RaiseEvent EditValueChanged(Me, EventArgs.Empty)
+            If Not Properties.IsLoading Then RaiseEvent EditValueChanged(Me, EventArgs.Empty)
         End Sub
 
         Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
             If Not _syncing AndAlso SelectedIndex >= 0 Then SetFromUser(MyBase.SelectedItem)
-            MyBase.OnSelectedIndexChanged(e)
+            If Not Properties.IsLoading Then MyBase.OnSelectedIndexChanged(e)
+        End Sub
+
+        Protected Overrides Sub OnSelectedValueChanged(e As EventArgs)
+            If Not Properties.IsLoading Then MyBase.OnSelectedValueChanged(e)
         End Sub
 
         Protected Overrides Sub OnTextChanged(e As EventArgs)
@@ -398,6 +402,7 @@ Namespace Global.DevExpress.XtraEditors
                 If value = _color Then Return
                 _color = value
                 Invalidate()
+                If Properties.IsLoading Then Return
                 RaiseEvent EditValueChanged(Me, EventArgs.Empty)
                 RaiseEvent ColorChanged(Me, EventArgs.Empty)
             End Set
