@@ -54,7 +54,9 @@ Namespace Global.DevExpress.XtraSplashScreen
         Private Sub CloseSplash(sender As Object, e As EventArgs)
             If _timer IsNot Nothing Then _timer.Dispose()
             _timer = Nothing
-            If _splash IsNot Nothing Then _splash.Close()
+            ' Disposed rather than closed: a Close sent while the main form shows a modal dialog (the licence
+            ' check in its Load) is not carried out.
+            If _splash IsNot Nothing Then _splash.Dispose()
             _splash = Nothing
         End Sub
     End Class
