@@ -54,8 +54,8 @@ Namespace Global.DevExpress.XtraSplashScreen
         Private Sub CloseSplash(sender As Object, e As EventArgs)
             If _timer IsNot Nothing Then _timer.Dispose()
             _timer = Nothing
-            ' Disposed rather than closed: a Close sent while the main form shows a modal dialog (the licence
-            ' check in its Load) is not carried out.
+            ' Disposed rather than closed: mono does not carry out a Close while the main form shows a modal
+            ' dialog (the licence check in its Load).
             If _splash IsNot Nothing Then _splash.Dispose()
             _splash = Nothing
         End Sub
