@@ -85,7 +85,7 @@ Namespace Global.DevExpress.XtraEditors
         End Property
     End Class
 
-    ''' <summary>A Form whose Appearance sets its colours and font.</summary>
+    ''' <summary>A Form whose Appearance sets its colours and font, laid out as designed (not scaled to the font).</summary>
     Public Class XtraForm
         Inherits Form
 
@@ -101,6 +101,18 @@ Namespace Global.DevExpress.XtraEditors
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
         Public ReadOnly Property IconOptions As FormIconOptions
         Public Property FormBorderEffect As FormBorderEffect
+
+        ' The designer's geometry is kept. Under mono the default font measures wider than the one the forms were
+        ' designed with, so AutoScaleMode.Font would widen every form, and a second time the forms hosted in the
+        ' panels of other forms, whose panels keep their size.
+        Protected Overrides Sub ScaleControl(factor As SizeF, specified As BoundsSpecified)
+        End Sub
+
+        Protected Overrides ReadOnly Property ScaleChildren As Boolean
+            Get
+                Return False
+            End Get
+        End Property
 
         ''' <summary>The caption with markup; the title bar shows its text without the tags.</summary>
         Public Property HtmlText As String
