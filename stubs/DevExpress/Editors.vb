@@ -93,7 +93,7 @@ Namespace Global.DevExpress.XtraEditors
 
         Public Sub New()
             Appearance = New AppearanceObject
-            AddHandler Appearance.Changed, Sub(s, e) Appearance.ApplyTo(Me)
+            AddHandler Appearance.Changed, Sub(s, e) Appearance.ApplyTo(Me, reset:=False)
             IconOptions = New FormIconOptions(Me)
         End Sub
 
@@ -635,7 +635,7 @@ Namespace Global.DevExpress.XtraEditors
         Public Sub New()
             Appearance = New AppearanceObject
             AddHandler Appearance.Changed, Sub(s, e)
-                                               Appearance.ApplyTo(Me)
+                                               Appearance.ApplyTo(Me, reset:=False)
                                                Invalidate()
                                            End Sub
             SetStyle(ControlStyles.ResizeRedraw, True)

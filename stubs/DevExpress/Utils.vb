@@ -321,9 +321,10 @@ Namespace Global.DevExpress.Utils
 
         ''' <summary>
         ''' Sets the used back colour, fore colour and font on a control, with those of a state appearance (focused,
-        ''' disabled...) over them; what neither uses is reset to the control's default (or set to defaultBack).
+        ''' disabled...) over them; what neither uses is reset to the control's default (or set to defaultBack),
+        ''' unless reset is False (then the control keeps what it has).
         ''' </summary>
-        Friend Sub ApplyTo(c As Control, Optional over As AppearanceObject = Nothing, Optional defaultBack As Color = Nothing)
+        Friend Sub ApplyTo(c As Control, Optional over As AppearanceObject = Nothing, Optional defaultBack As Color = Nothing, Optional reset As Boolean = True)
             Dim back As Color = GetBackColor(defaultBack)
             Dim fore As Color = GetForeColor(Color.Empty)
             If over IsNot Nothing Then
@@ -331,7 +332,7 @@ Namespace Global.DevExpress.Utils
                 fore = over.GetForeColor(fore)
             End If
             If back.IsEmpty Then
-                c.ResetBackColor()
+                If reset Then c.ResetBackColor()
             Else
                 Try
                     c.BackColor = back
@@ -339,10 +340,14 @@ Namespace Global.DevExpress.Utils
                     ' This control cannot take a transparent colour: it keeps its own.
                 End Try
             End If
-            If fore.IsEmpty Then c.ResetForeColor() Else c.ForeColor = fore
+            If Not fore.IsEmpty Then
+                c.ForeColor = fore
+            ElseIf reset Then
+                c.ResetForeColor()
+            End If
             If (Options.UseFont AndAlso _font IsNot Nothing) OrElse _fontStyleDelta <> FontStyle.Regular Then
                 c.Font = GetFont(If(c.Parent IsNot Nothing, c.Parent.Font, Control.DefaultFont))
-            Else
+            ElseIf reset Then
                 c.ResetFont()
             End If
         End Sub
