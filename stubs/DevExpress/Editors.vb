@@ -53,6 +53,7 @@ Namespace Global.DevExpress.XtraEditors
 
     Public Class FormIconOptions
         Private ReadOnly _form As Form
+        Private _image As Image
 
         Friend Sub New(form As Form)
             _form = form
@@ -67,8 +68,6 @@ Namespace Global.DevExpress.XtraEditors
             End Set
         End Property
 
-        Private _image As Image
-
         ''' <summary>An image for the window icon: the form's Icon is made from it.</summary>
         Public Property Image As Image
             Get
@@ -76,11 +75,7 @@ Namespace Global.DevExpress.XtraEditors
             End Get
             Set(value As Image)
                 _image = value
-                If value IsNot Nothing Then
-                    Using b As New Bitmap(value, 32, 32)
-                        _form.Icon = Icon.FromHandle(b.GetHicon())
-                    End Using
-                End If
+                If value IsNot Nothing Then _form.Icon = Icon.FromHandle(New Bitmap(value, 32, 32).GetHicon())
             End Set
         End Property
     End Class
@@ -164,7 +159,7 @@ Namespace Global.DevExpress.XtraEditors
         Private _alignToText As ImageAlignToText
         Private _indent As Integer = -1
 
-        Public Sub New()
+        Friend Sub New()
         End Sub
 
         Friend Sub New(owner As Control)
