@@ -783,7 +783,7 @@ Module DSMgmModule
     ''' containing E, e, d or D goes to getDBLfromTEXT. Anything else is parsed with culture_enUS,
     ''' so "2.25" gives 2.25 whatever the machine culture is.
     ''' </summary>
-    Public Function DBLParameterToDBL(ByRef row As DataRow, ByRef Name As String) As Double
+    <Extension()> Public Function DBLParameterToDBL(ByRef row As DataRow, ByRef Name As String) As Double
         DBLParameterToDBL = 0.0
         Try
             If row(Name).ToString <> "" Then
@@ -830,7 +830,7 @@ Module DSMgmModule
     ''' The field must be exactly dd/MM/yyyy. On failure a message box is shown on every call and
     ''' the default above is returned.
     ''' </summary>
-    Public Function STRParameterToEpochDate(ByRef row As DataRow, ByRef Name As String) As Date
+    <Extension()> Public Function STRParameterToEpochDate(ByRef row As DataRow, ByRef Name As String) As Date
         STRParameterToEpochDate = "01/01/2000"
         Try
             STRParameterToEpochDate = Date.ParseExact(row(Name).ToString, "dd/MM/yyyy", CultureInfo.InvariantCulture)
@@ -843,7 +843,7 @@ Module DSMgmModule
     ''' The stored text is converted to Date by the VB string conversion. On failure a message box
     ''' is shown and the default above is kept.
     ''' </summary>
-    Public Function STRParameterToEpochTime(ByRef row As DataRow, ByRef Name As String) As Date
+    <Extension()> Public Function STRParameterToEpochTime(ByRef row As DataRow, ByRef Name As String) As Date
         STRParameterToEpochTime = "00:00:00"
         Try
             STRParameterToEpochTime = CStr(row(Name))
