@@ -1331,7 +1331,7 @@ Module AuxFilePrintModule
                 ExportFile.WriteLine("Elevation Angle,Power Flux Density " & ResultsStatisticObj.PFDunitmeasure)
                 With ResultsStatisticObj.PFDvsElevationPlotVTVR
                     For i As Integer = 0 To .Count - 1
-                        ExportFile.WriteLine(.Item(i).Item(0).ToString("###0.00", FormatAndConstantModule.culture_enUS) & " , " & .Item(i).Item(1).ToString("######0.00", FormatAndConstantModule.culture_enUS))
+                        ExportFile.WriteLine(.Item(i)(0).ToString("###0.00", FormatAndConstantModule.culture_enUS) & " , " & .Item(i)(1).ToString("######0.00", FormatAndConstantModule.culture_enUS))
                     Next
                 End With
                 ExportFile.Close()
@@ -1350,7 +1350,7 @@ Module AuxFilePrintModule
                 ExportFile.WriteLine("Elevation Angle,Power Flux Density " & ResultsStatisticObj.PFDunitmeasure)
                 With ResultsStatisticObj.PFDvsElevationPlotITVR
                     For i As Integer = 0 To .Count - 1
-                        ExportFile.WriteLine(.Item(i).Item(0).ToString("###0.00", FormatAndConstantModule.culture_enUS) & " , " & .Item(i).Item(1).ToString("######0.00", FormatAndConstantModule.culture_enUS))
+                        ExportFile.WriteLine(.Item(i)(0).ToString("###0.00", FormatAndConstantModule.culture_enUS) & " , " & .Item(i)(1).ToString("######0.00", FormatAndConstantModule.culture_enUS))
                     Next
                 End With
                 ExportFile.Close()

@@ -32,15 +32,15 @@ Partial Public Class MultiRunManagerForm
             ' list no marker is switched on, but the charts are still exported.
             For i As Integer = 0 To simulationObj.SimulationResults.IoCriterionList.Count - 1
 
-                X_1 = getDBLfromTEXT(simulationObj.SimulationResults.IoCriterionList.Item(i).Item(1))
-                X_2 = getDBLfromTEXT(simulationObj.SimulationResults.IoCriterionList.Item(i).Item(2))
+                X_1 = getDBLfromTEXT(simulationObj.SimulationResults.IoCriterionList.Item(i)(1))
+                X_2 = getDBLfromTEXT(simulationObj.SimulationResults.IoCriterionList.Item(i)(2))
 
                 If i = 0 Then
 
                     InterferenceChartObj.MarkerFormObj.MarkerBtn1.Checked = True
                     InterferenceChartObj.MarkerFormObj.X1.Text = X_1.ToString
                     InterferenceChartObj.MarkerFormObj.Y1.Text = X_2.ToString
-                    InterferenceChartObj.MarkerFormObj.Label1.Text = simulationObj.SimulationResults.IoCriterionList.Item(i).Item(0)
+                    InterferenceChartObj.MarkerFormObj.Label1.Text = simulationObj.SimulationResults.IoCriterionList.Item(i)(0)
 
                 End If
 
@@ -49,7 +49,7 @@ Partial Public Class MultiRunManagerForm
                     InterferenceChartObj.MarkerFormObj.MarkerBtn2.Checked = True
                     InterferenceChartObj.MarkerFormObj.X2.Text = X_1.ToString
                     InterferenceChartObj.MarkerFormObj.Y2.Text = X_2.ToString
-                    InterferenceChartObj.MarkerFormObj.Label2.Text = simulationObj.SimulationResults.IoCriterionList.Item(i).Item(0)
+                    InterferenceChartObj.MarkerFormObj.Label2.Text = simulationObj.SimulationResults.IoCriterionList.Item(i)(0)
 
                 End If
 

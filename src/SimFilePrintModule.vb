@@ -91,9 +91,9 @@ Module SimFilePrintModule
 
             For j As Integer = 0 To SimulationObj.SimulationResults.IoCriterionList.Count - 1
 
-                criterion = SimulationObj.SimulationResults.IoCriterionList.Item(j).Item(0)
-                InterfDensity = getDBLfromTEXT(SimulationObj.SimulationResults.IoCriterionList.Item(j).Item(1))
-                ExceedProb = getDBLfromTEXT(SimulationObj.SimulationResults.IoCriterionList.Item(j).Item(2))
+                criterion = SimulationObj.SimulationResults.IoCriterionList.Item(j)(0)
+                InterfDensity = getDBLfromTEXT(SimulationObj.SimulationResults.IoCriterionList.Item(j)(1))
+                ExceedProb = getDBLfromTEXT(SimulationObj.SimulationResults.IoCriterionList.Item(j)(2))
 
                 SimFile.Add(" Criterion " & (j + 1).ToString() & " : " & criterion)
                 ' The unit label becomes part of a custom numeric format string. Characters such
@@ -1487,9 +1487,9 @@ skip_outputing_at_this_stage:
 
             For i As Integer = 0 To SimulationObj.SimulationResults.IoCriterionList.Count - 1
 
-                I_DENSITY_TXT = SimulationObj.SimulationResults.IoCriterionList.Item(i).Item(0)
-                I_DENSITY_VALUE = getDBLfromTEXT(SimulationObj.SimulationResults.IoCriterionList.Item(i).Item(1))
-                PROBABILITY_EXCEED = getDBLfromTEXT(SimulationObj.SimulationResults.IoCriterionList.Item(i).Item(2))
+                I_DENSITY_TXT = SimulationObj.SimulationResults.IoCriterionList.Item(i)(0)
+                I_DENSITY_VALUE = getDBLfromTEXT(SimulationObj.SimulationResults.IoCriterionList.Item(i)(1))
+                PROBABILITY_EXCEED = getDBLfromTEXT(SimulationObj.SimulationResults.IoCriterionList.Item(i)(2))
 
                 ' Density and probability are parsed from text columns 1 and 2 of each criterion
                 ' entry, and column 0 is the label. Each entry must hold at least three items.
@@ -1514,7 +1514,7 @@ skip_outputing_at_this_stage:
 
             For i As Integer = 0 To SimulationObj.SimulationResults.IoCriterionList.Count - 1
 
-                I_DENSITY_TXT = SimulationObj.SimulationResults.IoCriterionList.Item(i).Item(0)
+                I_DENSITY_TXT = SimulationObj.SimulationResults.IoCriterionList.Item(i)(0)
 
                 MarginCT_dens = ResultsStatisticsObj.MarginIoCriteriaCT.Item(i)
                 MarginCT_prob = ResultsStatisticsObj.MarginIoCriteriaST.Item(i)
