@@ -58,8 +58,8 @@ Public Class FDPDisplay
         Chart.CrosshairEnabled = DevExpress.Utils.DefaultBoolean.True
         Chart.Legend.Visibility = DevExpress.Utils.DefaultBoolean.False
         diagram.AxisX.Label.Visible = True
-        diagram.AxisX.Title.Font = New Drawing.Font("Tahoma", 8)
-        diagram.AxisY.Title.Font = New Drawing.Font("Tahoma", 8)
+        diagram.AxisX.Title.Font = New System.Drawing.Font("Tahoma", 8)
+        diagram.AxisY.Title.Font = New System.Drawing.Font("Tahoma", 8)
 
         diagram.AxisX.Title.Text = "Azimuth Angle [deg]"
         diagram.AxisX.GridLines.Visible = True

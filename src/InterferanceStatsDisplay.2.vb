@@ -82,7 +82,7 @@ Partial Public Class InterferanceStatsDisplay
         Chart.Titles(0).Text = ""
 
         diagram.AxisX.Title.Visibility = DevExpress.Utils.DefaultBoolean.True
-        diagram.AxisX.Title.Alignment = Drawing.StringAlignment.Center
+        diagram.AxisX.Title.Alignment = System.Drawing.StringAlignment.Center
         diagram.AxisX.Title.Text = " "
         diagram.AxisX.Title.Font = New Font("Tahoma", 8)
 
@@ -97,7 +97,7 @@ Partial Public Class InterferanceStatsDisplay
         diagram.AxisX.Visibility = DevExpress.Utils.DefaultBoolean.True
 
         diagram.AxisY.Title.Visibility = DevExpress.Utils.DefaultBoolean.True
-        diagram.AxisY.Title.Alignment = Drawing.StringAlignment.Center
+        diagram.AxisY.Title.Alignment = System.Drawing.StringAlignment.Center
         diagram.AxisY.Title.Text = " "
         diagram.AxisY.Title.Font = New Font("Tahoma", 8)
 
@@ -111,9 +111,9 @@ Partial Public Class InterferanceStatsDisplay
         Chart.CrosshairOptions.ShowValueLabels = False
         Chart.CrosshairOptions.ShowValueLine = True
         Chart.CrosshairOptions.ShowArgumentLine = True
-        diagram.AxisX.CrosshairAxisLabelOptions.BackColor = Drawing.Color.Orange
-        Chart.CrosshairOptions.ArgumentLineColor = Drawing.Color.GreenYellow
-        Chart.CrosshairOptions.ValueLineColor = Drawing.Color.GreenYellow
+        diagram.AxisX.CrosshairAxisLabelOptions.BackColor = System.Drawing.Color.Orange
+        Chart.CrosshairOptions.ArgumentLineColor = System.Drawing.Color.GreenYellow
+        Chart.CrosshairOptions.ValueLineColor = System.Drawing.Color.GreenYellow
 
         LCIIo.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Always
         ' One-way is tested before the IFIC flag, so with both set only the Io item stays visible.
