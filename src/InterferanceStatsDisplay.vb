@@ -83,19 +83,19 @@ Partial Public Class InterferanceStatsDisplay
     ''' <summary>
     ''' Public, so code outside the form can reach the marker form directly.
     ''' </summary>
-    Public MarkerFormObj As InterferenceMarker
+    Public MarkerFormObj As New InterferenceMarker
     ''' <summary>
     ''' Not WithEvents, so handlers on the diagram cannot use Handles clauses.
     ''' </summary>
     Private diagram As DevExpress.XtraCharts.XYDiagram
-    Private ChartPNGobj As ChartPNG
+    Private ChartPNGobj As New ChartPNG
     ''' <summary>
     ''' This starts as False until something sets it.
     ''' </summary>
     Private ManualScaleFlag As Boolean
     ''' <summary>
-    ''' This is Nothing until a list is assigned. Each entry is a string array.
+    ''' Each entry is a string array.
     ''' </summary>
-    Dim ResultsInfoList As List(Of String())
+    Dim ResultsInfoList As New List(Of String())
 
 End Class
