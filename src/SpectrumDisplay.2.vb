@@ -22,31 +22,31 @@ Partial Public Class SpectrumDisplay
         DataWindowFlag = Not SimulationObj.SystemObj.VTVRLink.isCarrierOnly
 
         '--- Victim series ---
-        WindowCarrier = AddSpectrumSeries("VR Carrier Loop Window", ViewType.Line, DashStyle.Solid)
+        WindowCarrier = AddSpectrumSeries("VR Carrier Loop Window", DashStyle.Solid)
         WindowCarrier.ShowInLegend = CarrierWindowFlag
-        WindowData = AddSpectrumSeries("VR Data Loop Window", ViewType.Line, DashStyle.Solid)
+        WindowData = AddSpectrumSeries("VR Data Loop Window", DashStyle.Solid)
         WindowData.ShowInLegend = DataWindowFlag
-        VRMatchedFilter = AddSpectrumSeries("VR Matched Filter", ViewType.Line, DashStyle.Dot)
+        VRMatchedFilter = AddSpectrumSeries("VR Matched Filter", DashStyle.Dot)
         VRMatchedFilter.ShowInLegend = SimulationObj.SystemObj.VTVRLink.Receiver.MatchedFilter
-        VictimStaticFrequency = AddSpectrumSeries("VT Frequency", ViewType.Line, DashStyle.Dash)
+        VictimStaticFrequency = AddSpectrumSeries("VT Frequency", DashStyle.Dash)
         AddStaticFrequency(VictimStaticFrequency, SimulationObj.SystemObj.VTVRLink.TransmittedFrequency)
 
         '--- Interferer series ---
         ChooseInterferer.Properties.Items.Add("ALL INTERFERERS")
         For i = 0 To SimulationObj.SystemObj.NumberofInterferer - 1
             Dim SeriesTitle As String = "IT" + (i + 1).ToString
-            ITSpectrum.Add(AddSpectrumSeries(SeriesTitle + " Spectrum", ViewType.Line, DashStyle.Solid))
-            ITSSSpectrum.Add(AddSpectrumSeries(SeriesTitle + " Spread Spectrum", ViewType.Line, DashStyle.Solid))
+            ITSpectrum.Add(AddSpectrumSeries(SeriesTitle + " Spectrum", DashStyle.Solid))
+            ITSSSpectrum.Add(AddSpectrumSeries(SeriesTitle + " Spread Spectrum", DashStyle.Solid))
             ITSSSpectrum(i).ShowInLegend = False
             ITDiscrete.Add(New Series(SeriesTitle + " Discrete", ViewType.RangeBar))
             SpectrumChart.Series.Add(ITDiscrete(i))
             SetScale2(ITDiscrete(i))
             ITDiscrete(i).ShowInLegend = False
-            ITUnfiltered.Add(AddSpectrumSeries(SeriesTitle + " Unfiltered", ViewType.Line, DashStyle.Dash))
+            ITUnfiltered.Add(AddSpectrumSeries(SeriesTitle + " Unfiltered", DashStyle.Dash))
             ITUnfiltered(i).Visible = UnfilteredSpectrum.Checked
-            ITFilter.Add(AddSpectrumSeries(SeriesTitle + " Filter Attenuation", ViewType.Line, DashStyle.Dot))
+            ITFilter.Add(AddSpectrumSeries(SeriesTitle + " Filter Attenuation", DashStyle.Dot))
             ITFilter(i).Visible = FilterAttenuation.Checked
-            ITStaticFrequency.Add(AddSpectrumSeries(SeriesTitle + " Frequency", ViewType.Line, DashStyle.Dash))
+            ITStaticFrequency.Add(AddSpectrumSeries(SeriesTitle + " Frequency", DashStyle.Dash))
             AddStaticFrequency(ITStaticFrequency(i), SimulationObj.SystemObj.ITVRLink(i).TransmittedFrequency)
             SetFormatInterfererSeries(False, i)
 
@@ -100,11 +100,10 @@ Partial Public Class SpectrumDisplay
     End Sub
 
     ''' <summary>
-    ''' Adds a point-filled series of one value per frequency to the chart, with the given line
-    ''' style.
+    ''' Adds a line series of one value per frequency to the chart, with the given dash style.
     ''' </summary>
-    Private Function AddSpectrumSeries(ByVal SeriesTitle As String, ByVal Type As ViewType, ByVal LineDash As DashStyle) As Series
-        Dim SeriesObj As New Series(SeriesTitle, Type)
+    Private Function AddSpectrumSeries(ByVal SeriesTitle As String, ByVal LineDash As DashStyle) As Series
+        Dim SeriesObj As New Series(SeriesTitle, ViewType.Line)
         SpectrumChart.Series.Add(SeriesObj)
         SetScale(SeriesObj)
         Dim View As LineSeriesView = TryCast(SeriesObj.View, LineSeriesView)
@@ -165,7 +164,7 @@ Partial Public Class SpectrumDisplay
                 AddWindow(WindowData, Centre - DataBW, Centre + DataBW, YminDW, YmaxDW)
             Next
 
-            If VTVRLinkObj.Receiver.MatchedFilter Then
+            If VTVRLinkObj.Receiver.MatchedFilter And DataBW > 0 Then
                 Dim Arg As Double
                 Dim LeveldB As Double
                 For Each Centre As Double In DataCentres
