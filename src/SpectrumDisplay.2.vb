@@ -168,6 +168,9 @@ Partial Public Class SpectrumDisplay
                 Dim Arg As Double
                 Dim LeveldB As Double
                 For Each Centre As Double In DataCentres
+                    ' Each sweep starts and ends below the axis floor, so the run from one
+                    ' window to the next is off scale.
+                    VRMatchedFilter.Points.Add(New SeriesPoint(Centre - DataBW, New Double() {Ymin}))
                     For f = Centre - DataBW To Centre + DataBW Step DataBW / 150
                         ' The same response, centred on the window, that SpectrumIntegral
                         ' weights the interference with.
@@ -177,6 +180,7 @@ Partial Public Class SpectrumDisplay
                             VRMatchedFilter.Points.Add(New SeriesPoint(f, New Double() {LeveldB}))
                         End If
                     Next
+                    VRMatchedFilter.Points.Add(New SeriesPoint(Centre + DataBW, New Double() {Ymin}))
                 Next
             End If
         End If
