@@ -1242,8 +1242,9 @@ Namespace Global.DevExpress.XtraCharts
         End Function
 
         Public Sub [ExportToImage](filePath As String, format As ImageFormat)
-            Using bmp = ChartImage()
-                bmp.Save(filePath, format)
+            ' Through a FileStream, so the program's backslash paths follow MONO_IOMAP.
+            Using stream As New FileStream(filePath, FileMode.Create)
+                ExportToImage(stream, format)
             End Using
         End Sub
 
