@@ -1,10 +1,10 @@
 ' Stand-in for the DevExpress.XtraEditors.ViewInfo and DevExpress.XtraEditors.Drawing namespaces of the DevExpress
 ' WinForms suite: the view info through which a CheckButton picks the painter of its text colour (the program's
-' CustomButton replaces it). EditorButtonPainter is declared in the ViewInfo namespace: a DevExpress.XtraEditors.Drawing
-' namespace would hide System.Drawing from the files that import DevExpress.XtraEditors and write Drawing.Color.
+' CustomButton replaces it).
 Imports DevExpress.Utils.Drawing
+Imports DevExpress.XtraEditors.Drawing
 
-Namespace Global.DevExpress.XtraEditors.ViewInfo
+Namespace Global.DevExpress.XtraEditors.Drawing
 
     Public Class EditorButtonPainter
         Public Sub New(painter As Office2003ButtonObjectPainter)
@@ -13,6 +13,9 @@ Namespace Global.DevExpress.XtraEditors.ViewInfo
 
         Friend ReadOnly Property Painter As Office2003ButtonObjectPainter
     End Class
+End Namespace
+
+Namespace Global.DevExpress.XtraEditors.ViewInfo
 
     Public Class BaseStyleControlViewInfo
         Public Sub New(owner As Control)
