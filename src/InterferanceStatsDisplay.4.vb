@@ -305,7 +305,7 @@ Partial Public Class InterferanceStatsDisplay
         Try
             ' The chart is exported to PNG in memory, and the image is drawn at the page origin.
             Chart.OptionsPrint.SizeMode = DevExpress.XtraCharts.Printing.PrintSizeMode.Zoom
-            Chart.ExportToImage(ms, Drawing.Imaging.ImageFormat.Png)
+            Chart.ExportToImage(ms, System.Drawing.Imaging.ImageFormat.Png)
 
             ' Load the image from MemoryStream.
             image1 = Image.FromStream(ms)
