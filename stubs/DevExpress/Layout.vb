@@ -1,0 +1,482 @@
+' Stand-in for DevExpress.XtraLayout (LayoutControl, LayoutControlGroup, LayoutControlItem, EmptySpaceItem and their
+' options) and DevExpress.XtraLayout.Utils (Padding, LayoutVisibility), written from the program's callers.
+' The layout control keeps each control where the designer placed it, paints the group frames and each item's caption
+' in the room the designer left beside its control, and shows or hides controls as items' and groups' Visibility change.
+Imports System.ComponentModel
+Imports DevExpress.Utils
+
+Namespace Global.DevExpress.XtraLayout.Utils
+    Public Enum LayoutVisibility
+        Always
+        Never
+    End Enum
+
+    ''' <summary>Item padding or group spacing: left, right, top, bottom.</summary>
+    Public Class Padding
+        Friend ReadOnly Left, Right, Top, Bottom As Integer
+        Public Sub New(left As Integer, right As Integer, top As Integer, bottom As Integer)
+            Me.Left = left : Me.Right = right : Me.Top = top : Me.Bottom = bottom
+        End Sub
+    End Class
+End Namespace
+
+Namespace Global.DevExpress.XtraLayout
+    Public Enum SizeConstraintsType
+        Custom
+    End Enum
+
+    Public Enum TextAlignModeGroup
+        AlignWithChildren
+    End Enum
+
+    Public Enum TextAlignModeItem
+        UseParentOptions
+        AutoSize
+        CustomSize
+    End Enum
+
+    Public Class OptionsCustomizationForm
+        Public Property DesignTimeCustomizationFormPositionAndSize As Rectangle
+    End Class
+
+    Public Class OptionsItemText
+        Public Property TextAlignMode As TextAlignModeGroup
+        Public Property TextToControlDistance As Integer
+    End Class
+
+    ''' <summary>What LayoutControl.OptionsView holds.</summary>
+    Public Class LayoutOptionsView
+        Public Property UseParentAutoScaleFactor As Boolean
+        Public Property AllowGlyphSkinning As Boolean
+    End Class
+
+    ''' <summary>What LayoutControl.Appearance holds.</summary>
+    Public Class LayoutAppearance
+        Public ReadOnly Property Control As New AppearanceObject()
+    End Class
+
+    ''' <summary>What LayoutControlItem.ImageOptions holds.</summary>
+    Public Class ItemImageOptions
+        Public Property ImageToTextDistance As Integer
+        Public Property AllowGlyphSkinning As DefaultBoolean
+        Public Property Alignment As ContentAlignment
+    End Class
+
+    ''' <summary>What LayoutControlGroup.CaptionImageOptions holds; the image is painted in the group's header.</summary>
+    Public Class GroupCaptionImageOptions
+        Public Property AllowGlyphSkinning As DefaultBoolean
+        Public Property Image As Image
+        Public Property Padding As Utils.Padding
+    End Class
+
+    ''' <summary>What LayoutControlGroup.OptionsTableLayoutItem holds.</summary>
+    Public Class TableLayoutItemOptions
+        Public Property RowIndex As Integer
+        Public Property ColumnIndex As Integer
+    End Class
+
+    Public Class LayoutGroupItemCollection
+        Friend ReadOnly List As New List(Of BaseLayoutItem)
+        Private ReadOnly _group As LayoutControlGroup
+        Friend Sub New(group As LayoutControlGroup)
+            _group = group
+        End Sub
+        Public Sub AddRange(items As BaseLayoutItem())
+            For Each it In items
+                List.Add(it)
+                it.Parent = _group
+                it.ShowState()
+            Next
+        End Sub
+    End Class
+
+    ''' <summary>Common part of layout items and groups: place, size, caption and visibility.</summary>
+    Public Class BaseLayoutItem
+        Implements ISupportInitialize
+        Friend Parent As LayoutControlGroup
+        Private _text As String = ""
+        Private _textVisible As Boolean = True
+        Private _visibility As Utils.LayoutVisibility
+
+        Public Property Name As String
+        Public Property CustomizationFormText As String
+        Public Property Location As Point
+        Public Property Size As Size
+        Public Property MinSize As Size
+        Public Property MaxSize As Size
+        Public Property SizeConstraintsType As SizeConstraintsType
+        Public Property Padding As New Utils.Padding(5, 5, 5, 5)
+        Public Property Spacing As New Utils.Padding(0, 0, 0, 0)
+        Public Property TextSize As Size
+        Public Property TextLocation As Locations
+        Public ReadOnly Property AppearanceItemCaption As New AppearanceObject()
+
+        Public Property Text As String
+            Get
+                Return _text
+            End Get
+            Set(value As String)
+                _text = If(value, "")
+                Owner?.Invalidate()
+            End Set
+        End Property
+
+        Public Property TextVisible As Boolean
+            Get
+                Return _textVisible
+            End Get
+            Set(value As Boolean)
+                _textVisible = value
+                Owner?.Invalidate()
+            End Set
+        End Property
+
+        Public Property Visibility As Utils.LayoutVisibility
+            Get
+                Return _visibility
+            End Get
+            Set(value As Utils.LayoutVisibility)
+                _visibility = value
+                ShowState()
+                Owner?.Invalidate()
+            End Set
+        End Property
+
+        ''' <summary>Widens or narrows the item; an item's control follows.</summary>
+        Public Property Width As Integer
+            Get
+                Return Size.Width
+            End Get
+            Set(value As Integer)
+                Dim delta = value - Size.Width
+                Size = New Size(value, Size.Height)
+                Resized(delta)
+                Owner?.Invalidate()
+            End Set
+        End Property
+
+        ''' <summary>The layout control this item belongs to, through its groups up to the root.</summary>
+        Friend ReadOnly Property Owner As LayoutControl
+            Get
+                Dim g = If(TryCast(Me, LayoutControlGroup), Parent)
+                While g IsNot Nothing AndAlso g.Parent IsNot Nothing
+                    g = g.Parent
+                End While
+                Return g?.OwnerControl
+            End Get
+        End Property
+
+        ''' <summary>True when this item and all the groups holding it are visible.</summary>
+        Friend ReadOnly Property Shown As Boolean
+            Get
+                Return _visibility = Utils.LayoutVisibility.Always AndAlso (Parent Is Nothing OrElse Parent.Shown)
+            End Get
+        End Property
+
+        ''' <summary>Shows or hides the controls under this item as its visibility says.</summary>
+        Friend Overridable Sub ShowState()
+        End Sub
+
+        Friend Overridable Sub Resized(delta As Integer)
+        End Sub
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+    Public Class EmptySpaceItem
+        Inherits BaseLayoutItem
+        Public Property AllowHotTrack As Boolean
+    End Class
+
+    Public Class LayoutControlItem
+        Inherits BaseLayoutItem
+        Private _control As System.Windows.Forms.Control
+        Private _enabled As Boolean = True
+
+        Public Event Click As EventHandler
+        Public Property ControlAlignment As ContentAlignment
+        Public Property TextAlignMode As TextAlignModeItem
+        Public Property TextToControlDistance As Integer
+        Public ReadOnly Property AppearanceItemCaptionDisabled As New AppearanceObject()
+        Public ReadOnly Property ImageOptions As New ItemImageOptions()
+
+        Public Property Control As System.Windows.Forms.Control
+            Get
+                Return _control
+            End Get
+            Set(value As System.Windows.Forms.Control)
+                _control = value
+                If value Is Nothing Then Return
+                If Not Shown Then value.Visible = False
+                If Not _enabled Then value.Enabled = False
+            End Set
+        End Property
+
+        ''' <summary>Enables or disables the item's control; the caption turns to its disabled appearance.</summary>
+        Public Property Enabled As Boolean
+            Get
+                Return _enabled
+            End Get
+            Set(value As Boolean)
+                _enabled = value
+                If _control IsNot Nothing Then _control.Enabled = value
+                Owner?.Invalidate()
+            End Set
+        End Property
+
+        Friend Overrides Sub ShowState()
+            If _control IsNot Nothing Then _control.Visible = Shown
+        End Sub
+
+        Friend Overrides Sub Resized(delta As Integer)
+            If _control IsNot Nothing Then _control.Width += delta
+        End Sub
+
+        Friend Sub OnClick()
+            RaiseEvent Click(Me, EventArgs.Empty)
+        End Sub
+    End Class
+
+    Public Class LayoutControlGroup
+        Inherits BaseLayoutItem
+        Friend OwnerControl As LayoutControl
+
+        Public Sub New()
+            Items = New LayoutGroupItemCollection(Me)
+        End Sub
+
+        Public ReadOnly Property Items As LayoutGroupItemCollection
+        Public Property AllowBorderColorBlending As Boolean
+        Public Property EnableIndentsWithoutBorders As DefaultBoolean
+        Public Property GroupBordersVisible As Boolean = True
+        Public Property Tag As String
+        Public ReadOnly Property AppearanceGroup As New AppearanceObject()
+        Public ReadOnly Property CaptionImageOptions As New GroupCaptionImageOptions()
+        Public ReadOnly Property OptionsItemText As New OptionsItemText()
+        Public ReadOnly Property OptionsTableLayoutItem As New TableLayoutItemOptions()
+
+        Friend Overrides Sub ShowState()
+            For Each it In Items.List
+                it.ShowState()
+            Next
+        End Sub
+    End Class
+
+    ''' <summary>
+    ''' A container whose controls stay where the designer put them. It paints the frames and captions of its groups and
+    ''' each shown item's caption beside its control, and raises an item's Click when its caption is clicked.
+    ''' </summary>
+    Public Class LayoutControl
+        Inherits Control
+        Implements ISupportInitialize
+        Private _root As LayoutControlGroup
+        Private _looks As Integer
+
+        Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor Or ControlStyles.OptimizedDoubleBuffer Or
+                     ControlStyles.ResizeRedraw, True)
+        End Sub
+
+        Public ReadOnly Property Appearance As New LayoutAppearance()
+        Public ReadOnly Property LookAndFeel As New Global.DevExpress.LookAndFeel.UserLookAndFeel()
+        Public ReadOnly Property OptionsCustomizationForm As New OptionsCustomizationForm()
+        Public ReadOnly Property OptionsView As New LayoutOptionsView()
+
+        Public Property Root As LayoutControlGroup
+            Get
+                Return _root
+            End Get
+            Set(value As LayoutControlGroup)
+                If _root IsNot Nothing Then _root.OwnerControl = Nothing
+                _root = value
+                If value IsNot Nothing Then value.OwnerControl = Me : value.ShowState()
+                Invalidate()
+            End Set
+        End Property
+
+        ''' <summary>Lays the items out again: each control shown or hidden as its item, and the captions repainted.</summary>
+        Public Sub BestFit()
+            _root?.ShowState()
+            Invalidate()
+        End Sub
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            BestFit()
+        End Sub
+
+        ' Caption colours and fonts are plain values the program may change at any time: repaint when they differ.
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            AddHandler Application.Idle, AddressOf CheckLooks
+        End Sub
+
+        Protected Overrides Sub OnHandleDestroyed(e As EventArgs)
+            RemoveHandler Application.Idle, AddressOf CheckLooks
+            MyBase.OnHandleDestroyed(e)
+        End Sub
+
+        Private Sub CheckLooks(sender As Object, e As EventArgs)
+            Dim h = 17
+            For Each it In AllItems(_root)
+                For Each a In {it.AppearanceItemCaption, TryCast(it, LayoutControlGroup)?.AppearanceGroup}
+                    If a IsNot Nothing Then h = (h << 5) Xor a.ForeColor.GetHashCode() Xor (a.BackColor.GetHashCode() << 1) Xor
+                        (a.BorderColor.GetHashCode() << 2) Xor If(a.Font?.GetHashCode(), 0)
+                Next
+            Next
+            If h <> _looks Then _looks = h : Invalidate()
+        End Sub
+
+        Private Iterator Function AllItems(g As LayoutControlGroup) As IEnumerable(Of BaseLayoutItem)
+            If g Is Nothing Then Return
+            Yield g
+            For Each it In g.Items.List
+                Dim inner = TryCast(it, LayoutControlGroup)
+                If inner Is Nothing Then
+                    Yield it
+                Else
+                    For Each s In AllItems(inner)
+                        Yield s
+                    Next
+                End If
+            Next
+        End Function
+
+        ''' <summary>The first of item, its groups upward, whose appearance uses the value; Nothing when none does.</summary>
+        Private Shared Function Look(Of T)(it As BaseLayoutItem, pick As Func(Of AppearanceObject, T),
+                                           used As Func(Of AppearanceOptions, Boolean), group As Boolean) As Object
+            While it IsNot Nothing
+                Dim a = If(group, TryCast(it, LayoutControlGroup)?.AppearanceGroup, it.AppearanceItemCaption)
+                If a IsNot Nothing AndAlso a.Options IsNot Nothing AndAlso used(a.Options) Then Return pick(a)
+                it = it.Parent
+            End While
+            Return Nothing
+        End Function
+
+        ''' <summary>
+        ''' Where an item's caption goes: beside its control on the side where the designer left room for it (the
+        ''' item's TextLocation when room is there), as far from the control as that room allows. Empty when the item
+        ''' has no caption.
+        ''' </summary>
+        Private Function CaptionBounds(it As LayoutControlItem, ByRef side As Locations) As Rectangle
+            Dim c = it.Control
+            Dim ts = it.TextSize
+            If ts.Width <= 0 OrElse ts.Height <= 0 Then ts = TextRenderer.MeasureText(it.Text, Font)
+            If c Is Nothing OrElse Not it.TextVisible OrElse ts.Width <= 0 Then Return Rectangle.Empty
+            Dim p = it.Padding
+            Dim roomX = it.Size.Width - p.Left - p.Right - c.Width
+            Dim roomY = it.Size.Height - p.Top - p.Bottom - c.Height
+            side = it.TextLocation
+            If side = Locations.Default Then side = Locations.Left
+            If side = Locations.Top AndAlso roomY <= 0 AndAlso roomX > 0 Then side = Locations.Left
+            If side <> Locations.Top AndAlso roomX <= 0 AndAlso roomY > 0 Then side = Locations.Top
+            Dim gap = If(side = Locations.Top, roomY - ts.Height, roomX - ts.Width)
+            If gap > 10 Then gap = If(it.TextToControlDistance > 0, it.TextToControlDistance, 5)
+            gap = Math.Max(gap, 0)
+            Select Case side
+                Case Locations.Top
+                    Return New Rectangle(c.Left, c.Top - gap - ts.Height, Math.Max(c.Width, ts.Width), ts.Height)
+                Case Locations.Right
+                    Return New Rectangle(c.Right + gap, c.Top, ts.Width, c.Height)
+                Case Else
+                    Return New Rectangle(c.Left - gap - ts.Width, c.Top, ts.Width, c.Height)
+            End Select
+        End Function
+
+        ''' <summary>Where a group's items start, found from a control the designer placed in one of them.</summary>
+        Private Function ItemsOrigin(g As LayoutControlGroup) As Point?
+            Dim votes As New Dictionary(Of Point, Integer)
+            For Each it In g.Items.List
+                Dim ci = TryCast(it, LayoutControlItem)
+                If ci Is Nothing OrElse ci.Control Is Nothing Then Continue For
+                Dim side As Locations
+                Dim r = CaptionBounds(ci, side)
+                Dim dx = ci.Padding.Left, dy = ci.Padding.Top
+                If Not r.IsEmpty AndAlso side = Locations.Top Then dy += ci.Control.Top - r.Top
+                If Not r.IsEmpty AndAlso side = Locations.Left Then dx += ci.Control.Left - r.Left
+                Dim o As New Point(ci.Control.Left - dx - ci.Location.X, ci.Control.Top - dy - ci.Location.Y)
+                votes(o) = If(votes.ContainsKey(o), votes(o), 0) + 1
+            Next
+            If votes.Count > 0 Then Return votes.OrderByDescending(Function(v) v.Value).First().Key
+            For Each sg In g.Items.List.OfType(Of LayoutControlGroup)()
+                If sg.GroupBordersVisible Then Continue For
+                Dim o = ItemsOrigin(sg)
+                If o.HasValue Then Return New Point(o.Value.X - sg.Location.X, o.Value.Y - sg.Location.Y)
+            Next
+            Return Nothing
+        End Function
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If _root Is Nothing OrElse Not _root.Shown Then Return
+            PaintGroup(e.Graphics, _root, ClientRectangle)
+            For Each ci In AllItems(_root).OfType(Of LayoutControlItem)()
+                Dim side As Locations
+                Dim r = CaptionBounds(ci, side)
+                If r.IsEmpty OrElse Not ci.Shown OrElse ci.Text.Length = 0 Then Continue For
+                Dim back = Look(ci, Function(a) a.BackColor, Function(o) o.UseBackColor, False)
+                If back IsNot Nothing Then Using b As New SolidBrush(CType(back, Color)) : e.Graphics.FillRectangle(b, r) : End Using
+                Dim fore = Look(ci, Function(a) a.ForeColor, Function(o) o.UseForeColor, False)
+                If Not ci.Enabled Then
+                    Dim dis = ci.AppearanceItemCaptionDisabled
+                    fore = If(dis.Options IsNot Nothing AndAlso dis.Options.UseForeColor, dis.ForeColor, SystemColors.GrayText)
+                End If
+                Dim align = Look(ci, Function(a) a.TextOptions?.HAlignment, Function(o) o.UseTextOptions, False)
+                Dim flags = TextFormatFlags.VerticalCenter Or TextFormatFlags.NoPrefix Or TextFormatFlags.NoClipping
+                If align IsNot Nothing AndAlso CType(align, HorzAlignment) = HorzAlignment.Center Then
+                    flags = flags Or TextFormatFlags.HorizontalCenter
+                ElseIf align IsNot Nothing AndAlso CType(align, HorzAlignment) = HorzAlignment.Far Then
+                    flags = flags Or TextFormatFlags.Right
+                End If
+                TextRenderer.DrawText(e.Graphics, ci.Text, If(CType(Look(ci, Function(a) a.Font, Function(o) o.UseFont, False), Font), Font), r,
+                                      If(fore Is Nothing, ForeColor, CType(fore, Color)), flags)
+            Next
+        End Sub
+
+        ''' <summary>Paints a group's back, border and header, then its inner groups.</summary>
+        Private Sub PaintGroup(g As Graphics, grp As LayoutControlGroup, outer As Rectangle)
+            If Not grp.Shown Then Return
+            Dim s = grp.Spacing
+            Dim frame As New Rectangle(outer.X + s.Left, outer.Y + s.Top, outer.Width - s.Left - s.Right, outer.Height - s.Top - s.Bottom)
+            Dim origin = ItemsOrigin(grp)
+            If Not origin.HasValue Then origin = If(grp.GroupBordersVisible, New Point(frame.X + 3, frame.Y + If(grp.TextVisible, 20, 3)), frame.Location)
+            Dim back = Look(grp, Function(a) a.BackColor, Function(o) o.UseBackColor, True)
+            If back IsNot Nothing Then Using b As New SolidBrush(CType(back, Color)) : g.FillRectangle(b, frame) : End Using
+            If grp.GroupBordersVisible AndAlso frame.Width > 1 AndAlso frame.Height > 1 Then
+                Dim border = Look(grp, Function(a) a.BorderColor, Function(o) o.UseBorderColor, True)
+                Using pen As New Pen(If(border Is Nothing, SystemColors.ControlDark, CType(border, Color)))
+                    g.DrawRectangle(pen, frame.X, frame.Y, frame.Width - 1, frame.Height - 1)
+                End Using
+                Dim header As New Rectangle(frame.X + 4, frame.Y, frame.Width - 8, origin.Value.Y - frame.Y)
+                If grp.TextVisible AndAlso header.Height > 4 Then
+                    Dim img = grp.CaptionImageOptions.Image
+                    If img IsNot Nothing Then
+                        g.DrawImage(img, header.X, header.Y + (header.Height - img.Height) \ 2, img.Width, img.Height)
+                        header = New Rectangle(header.X + img.Width + 4, header.Y, header.Width - img.Width - 4, header.Height)
+                    End If
+                    Dim fore = Look(grp, Function(a) a.ForeColor, Function(o) o.UseForeColor, True)
+                    TextRenderer.DrawText(g, grp.Text, If(CType(Look(grp, Function(a) a.Font, Function(o) o.UseFont, True), Font), Font),
+                                          header, If(fore Is Nothing, ForeColor, CType(fore, Color)),
+                                          TextFormatFlags.VerticalCenter Or TextFormatFlags.NoPrefix Or TextFormatFlags.EndEllipsis)
+                End If
+            End If
+            For Each sg In grp.Items.List.OfType(Of LayoutControlGroup)()
+                PaintGroup(g, sg, New Rectangle(origin.Value.X + sg.Location.X, origin.Value.Y + sg.Location.Y, sg.Size.Width, sg.Size.Height))
+            Next
+        End Sub
+
+        Protected Overrides Sub OnMouseClick(e As MouseEventArgs)
+            MyBase.OnMouseClick(e)
+            For Each ci In AllItems(_root).OfType(Of LayoutControlItem)()
+                Dim side As Locations
+                If ci.Shown AndAlso CaptionBounds(ci, side).Contains(e.Location) Then ci.OnClick() : Exit For
+            Next
+        End Sub
+    End Class
+End Namespace
