@@ -428,14 +428,12 @@ Namespace Global.DevExpress.XtraLayout
                     fore = If(dis.Options IsNot Nothing AndAlso dis.Options.UseForeColor, dis.ForeColor, SystemColors.GrayText)
                 End If
                 Dim align = Look(ci, Function(a) a.TextOptions?.HAlignment, Function(o) o.UseTextOptions, False)
-                Dim flags = TextFormatFlags.VerticalCenter Or TextFormatFlags.NoPrefix Or TextFormatFlags.NoClipping
-                If align IsNot Nothing AndAlso CType(align, HorzAlignment) = HorzAlignment.Center Then
-                    flags = flags Or TextFormatFlags.HorizontalCenter
-                ElseIf align IsNot Nothing AndAlso CType(align, HorzAlignment) = HorzAlignment.Far Then
-                    flags = flags Or TextFormatFlags.Right
-                End If
-                TextRenderer.DrawText(e.Graphics, ci.Text, If(CType(Look(ci, Function(a) a.Font, Function(o) o.UseFont, False), Font), Font), r,
-                                      If(fore Is Nothing, ForeColor, CType(fore, Color)), flags)
+                Dim font = If(CType(Look(ci, Function(a) a.Font, Function(o) o.UseFont, False), Font), Me.Font)
+                Dim w = CInt(Math.Ceiling(e.Graphics.MeasureString(ci.Text, font).Width))
+                If side = Locations.Left AndAlso w > r.Width Then r = New Rectangle(r.Right - w, r.Y, w, r.Height)
+                DrawText(e.Graphics, ci.Text, font, If(fore Is Nothing, ForeColor, CType(fore, Color)), r,
+                         If(align Is Nothing, HorzAlignment.Near, CType(align, HorzAlignment)),
+                         If(side = Locations.Top, StringAlignment.Far, StringAlignment.Center))
             Next
         End Sub
 
@@ -461,14 +459,22 @@ Namespace Global.DevExpress.XtraLayout
                         header = New Rectangle(header.X + img.Width + 4, header.Y, header.Width - img.Width - 4, header.Height)
                     End If
                     Dim fore = Look(grp, Function(a) a.ForeColor, Function(o) o.UseForeColor, True)
-                    TextRenderer.DrawText(g, grp.Text, If(CType(Look(grp, Function(a) a.Font, Function(o) o.UseFont, True), Font), Font),
-                                          header, If(fore Is Nothing, ForeColor, CType(fore, Color)),
-                                          TextFormatFlags.VerticalCenter Or TextFormatFlags.NoPrefix Or TextFormatFlags.EndEllipsis)
+                    DrawText(g, grp.Text, If(CType(Look(grp, Function(a) a.Font, Function(o) o.UseFont, True), Font), Font),
+                             If(fore Is Nothing, ForeColor, CType(fore, Color)), header, HorzAlignment.Near, StringAlignment.Center)
                 End If
             End If
             For Each sg In grp.Items.List.OfType(Of LayoutControlGroup)()
                 PaintGroup(g, sg, New Rectangle(origin.Value.X + sg.Location.X, origin.Value.Y + sg.Location.Y, sg.Size.Width, sg.Size.Height))
             Next
+        End Sub
+
+        Private Shared Sub DrawText(g As Graphics, text As String, font As Font, color As Color, r As Rectangle,
+                                    align As HorzAlignment, lineAlign As StringAlignment)
+            Using f As New StringFormat(StringFormatFlags.NoWrap Or StringFormatFlags.NoClip), b As New SolidBrush(color)
+                f.Alignment = If(align = HorzAlignment.Center, StringAlignment.Center, If(align = HorzAlignment.Far, StringAlignment.Far, StringAlignment.Near))
+                f.LineAlignment = lineAlign
+                g.DrawString(text, font, b, r, f)
+            End Using
         End Sub
 
         Protected Overrides Sub OnMouseClick(e As MouseEventArgs)
