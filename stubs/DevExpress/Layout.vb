@@ -40,8 +40,18 @@ Namespace Global.DevExpress.XtraLayout
     End Class
 
     Public Class OptionsItemText
+        Friend Distance As Integer?
         Public Property TextAlignMode As TextAlignModeGroup
+
+        ''' <summary>Room between the captions and the controls of the group's items, unless an item sets its own.</summary>
         Public Property TextToControlDistance As Integer
+            Get
+                Return Distance.GetValueOrDefault(5)
+            End Get
+            Set(value As Integer)
+                Distance = value
+            End Set
+        End Property
     End Class
 
     ''' <summary>What LayoutControl.OptionsView holds.</summary>
@@ -196,11 +206,26 @@ Namespace Global.DevExpress.XtraLayout
         Inherits BaseLayoutItem
         Private _control As System.Windows.Forms.Control
         Private _enabled As Boolean = True
+        Private _distance As Integer?
 
         Public Event Click As EventHandler
         Public Property ControlAlignment As ContentAlignment
         Public Property TextAlignMode As TextAlignModeItem
+
+        ''' <summary>Room between caption and control: the item's own, else the nearest group's setting.</summary>
         Public Property TextToControlDistance As Integer
+            Get
+                If _distance.HasValue Then Return _distance.Value
+                Dim g = Parent
+                While g IsNot Nothing AndAlso Not g.OptionsItemText.Distance.HasValue
+                    g = g.Parent
+                End While
+                Return If(g Is Nothing, 5, g.OptionsItemText.TextToControlDistance)
+            End Get
+            Set(value As Integer)
+                _distance = value
+            End Set
+        End Property
         Public ReadOnly Property AppearanceItemCaptionDisabled As New AppearanceObject()
         Public ReadOnly Property ImageOptions As New ItemImageOptions()
 
@@ -376,9 +401,7 @@ Namespace Global.DevExpress.XtraLayout
             If side = Locations.Default Then side = Locations.Left
             If side = Locations.Top AndAlso roomY <= 0 AndAlso roomX > 0 Then side = Locations.Left
             If side <> Locations.Top AndAlso roomX <= 0 AndAlso roomY > 0 Then side = Locations.Top
-            Dim gap = If(side = Locations.Top, roomY - ts.Height, roomX - ts.Width)
-            If gap > 10 Then gap = If(it.TextToControlDistance > 0, it.TextToControlDistance, 5)
-            gap = Math.Max(gap, 0)
+            Dim gap = Math.Max(0, Math.Min(it.TextToControlDistance, If(side = Locations.Top, roomY - ts.Height, roomX - ts.Width)))
             Select Case side
                 Case Locations.Top
                     Return New Rectangle(c.Left, c.Top - gap - ts.Height, Math.Max(c.Width, ts.Width), ts.Height)
