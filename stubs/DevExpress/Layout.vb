@@ -258,7 +258,7 @@ Namespace Global.DevExpress.XtraLayout
         End Sub
 
         Friend Overrides Sub Resized(delta As Integer)
-            If _control IsNot Nothing Then _control.Width += delta
+            If _control IsNot Nothing Then _control.Width += CInt(delta * If(Owner?.Scaling.Width, 1))
         End Sub
 
         Friend Sub OnClick()
@@ -300,6 +300,7 @@ Namespace Global.DevExpress.XtraLayout
         Implements ISupportInitialize
         Private _root As LayoutControlGroup
         Private _looks As Integer
+        Private _scale As New SizeF(1, 1)
 
         Public Sub New()
             SetStyle(ControlStyles.SupportsTransparentBackColor Or ControlStyles.OptimizedDoubleBuffer Or
@@ -335,6 +336,27 @@ Namespace Global.DevExpress.XtraLayout
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             BestFit()
         End Sub
+
+        ' The items keep the designer's sizes; when the form scales its controls to the font, the items scale with them.
+        Protected Overrides Sub ScaleControl(factor As SizeF, specified As BoundsSpecified)
+            _scale = New SizeF(_scale.Width * factor.Width, _scale.Height * factor.Height)
+            MyBase.ScaleControl(factor, specified)
+        End Sub
+
+        Friend ReadOnly Property Scaling As SizeF
+            Get
+                Return _scale
+            End Get
+        End Property
+
+        Private Function ToPixels(r As RectangleF) As Rectangle
+            Return Rectangle.Round(New RectangleF(r.X * _scale.Width, r.Y * _scale.Height, r.Width * _scale.Width, r.Height * _scale.Height))
+        End Function
+
+        ''' <summary>Where a control is, in the designer's units.</summary>
+        Private Function Placed(c As Control) As RectangleF
+            Return New RectangleF(c.Left / _scale.Width, c.Top / _scale.Height, c.Width / _scale.Width, c.Height / _scale.Height)
+        End Function
 
         ' Caption colours and fonts are plain values the program may change at any time: repaint when they differ.
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
@@ -385,52 +407,55 @@ Namespace Global.DevExpress.XtraLayout
         End Function
 
         ''' <summary>
-        ''' Where an item's caption goes: beside its control on the side where the designer left room for it (the
-        ''' item's TextLocation when room is there), as far from the control as that room allows. Empty when the item
-        ''' has no caption.
+        ''' Where an item's caption goes, in the designer's units: beside its control on the side where the designer
+        ''' left room for it (the item's TextLocation when room is there), at the item's text-to-control distance or
+        ''' nearer when the room is short. Empty when the item has no caption.
         ''' </summary>
-        Private Function CaptionBounds(it As LayoutControlItem, ByRef side As Locations) As Rectangle
-            Dim c = it.Control
-            Dim ts = it.TextSize
-            If ts.Width <= 0 OrElse ts.Height <= 0 Then ts = TextRenderer.MeasureText(it.Text, Font)
-            If c Is Nothing OrElse Not it.TextVisible OrElse ts.Width <= 0 Then Return Rectangle.Empty
+        Private Function CaptionBounds(it As LayoutControlItem, ByRef side As Locations) As RectangleF
+            If it.Control Is Nothing OrElse Not it.TextVisible Then Return RectangleF.Empty
+            Dim c = Placed(it.Control)
+            Dim ts As SizeF = it.TextSize
+            If ts.Width <= 0 OrElse ts.Height <= 0 Then
+                Dim m = TextRenderer.MeasureText(it.Text, Font)
+                ts = New SizeF(m.Width / _scale.Width, m.Height / _scale.Height)
+            End If
+            If ts.Width <= 0 Then Return RectangleF.Empty
             Dim p = it.Padding
             Dim roomX = it.Size.Width - p.Left - p.Right - c.Width
             Dim roomY = it.Size.Height - p.Top - p.Bottom - c.Height
-            side = it.TextLocation
-            If side = Locations.Default Then side = Locations.Left
-            If side = Locations.Top AndAlso roomY <= 0 AndAlso roomX > 0 Then side = Locations.Left
-            If side <> Locations.Top AndAlso roomX <= 0 AndAlso roomY > 0 Then side = Locations.Top
+            Dim fitsX = roomX * 2 >= ts.Width, fitsY = roomY * 2 >= ts.Height
+            side = If(it.TextLocation = Locations.Default, Locations.Left, it.TextLocation)
+            If side = Locations.Top AndAlso Not fitsY AndAlso fitsX Then side = Locations.Left
+            If side <> Locations.Top AndAlso Not fitsX AndAlso fitsY Then side = Locations.Top
             Dim gap = Math.Max(0, Math.Min(it.TextToControlDistance, If(side = Locations.Top, roomY - ts.Height, roomX - ts.Width)))
             Select Case side
                 Case Locations.Top
-                    Return New Rectangle(c.Left, c.Top - gap - ts.Height, Math.Max(c.Width, ts.Width), ts.Height)
+                    Return New RectangleF(c.Left, c.Top - gap - ts.Height, Math.Max(c.Width, ts.Width), ts.Height)
                 Case Locations.Right
-                    Return New Rectangle(c.Right + gap, c.Top, ts.Width, c.Height)
+                    Return New RectangleF(c.Right + gap, c.Top, ts.Width, c.Height)
                 Case Else
-                    Return New Rectangle(c.Left - gap - ts.Width, c.Top, ts.Width, c.Height)
+                    Return New RectangleF(c.Left - gap - ts.Width, c.Top, ts.Width, c.Height)
             End Select
         End Function
 
-        ''' <summary>Where a group's items start, found from a control the designer placed in one of them.</summary>
-        Private Function ItemsOrigin(g As LayoutControlGroup) As Point?
+        ''' <summary>Where a group's items start, in the designer's units, found from the controls placed in them.</summary>
+        Private Function ItemsOrigin(g As LayoutControlGroup) As PointF?
             Dim votes As New Dictionary(Of Point, Integer)
-            For Each it In g.Items.List
-                Dim ci = TryCast(it, LayoutControlItem)
-                If ci Is Nothing OrElse ci.Control Is Nothing Then Continue For
+            For Each ci In g.Items.List.OfType(Of LayoutControlItem)()
+                If ci.Control Is Nothing Then Continue For
                 Dim side As Locations
                 Dim r = CaptionBounds(ci, side)
-                Dim dx = ci.Padding.Left, dy = ci.Padding.Top
-                If Not r.IsEmpty AndAlso side = Locations.Top Then dy += ci.Control.Top - r.Top
-                If Not r.IsEmpty AndAlso side = Locations.Left Then dx += ci.Control.Left - r.Left
-                Dim o As New Point(ci.Control.Left - dx - ci.Location.X, ci.Control.Top - dy - ci.Location.Y)
+                Dim c = Placed(ci.Control)
+                Dim dx = ci.Padding.Left + If(Not r.IsEmpty AndAlso side = Locations.Left, c.Left - r.Left, 0)
+                Dim dy = ci.Padding.Top + If(Not r.IsEmpty AndAlso side = Locations.Top, c.Top - r.Top, 0)
+                Dim o = Point.Round(New PointF(c.Left - dx - ci.Location.X, c.Top - dy - ci.Location.Y))
                 votes(o) = If(votes.ContainsKey(o), votes(o), 0) + 1
             Next
             If votes.Count > 0 Then Return votes.OrderByDescending(Function(v) v.Value).First().Key
             For Each sg In g.Items.List.OfType(Of LayoutControlGroup)()
                 If sg.GroupBordersVisible Then Continue For
                 Dim o = ItemsOrigin(sg)
-                If o.HasValue Then Return New Point(o.Value.X - sg.Location.X, o.Value.Y - sg.Location.Y)
+                If o.HasValue Then Return New PointF(o.Value.X - sg.Location.X, o.Value.Y - sg.Location.Y)
             Next
             Return Nothing
         End Function
@@ -438,11 +463,12 @@ Namespace Global.DevExpress.XtraLayout
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
             If _root Is Nothing OrElse Not _root.Shown Then Return
-            PaintGroup(e.Graphics, _root, ClientRectangle)
+            PaintGroup(e.Graphics, _root, New RectangleF(0, 0, ClientSize.Width / _scale.Width, ClientSize.Height / _scale.Height))
             For Each ci In AllItems(_root).OfType(Of LayoutControlItem)()
                 Dim side As Locations
-                Dim r = CaptionBounds(ci, side)
-                If r.IsEmpty OrElse Not ci.Shown OrElse ci.Text.Length = 0 Then Continue For
+                Dim rd = CaptionBounds(ci, side)
+                If rd.IsEmpty OrElse Not ci.Shown OrElse ci.Text.Length = 0 Then Continue For
+                Dim r = ToPixels(rd)
                 Dim back = Look(ci, Function(a) a.BackColor, Function(o) o.UseBackColor, False)
                 If back IsNot Nothing Then Using b As New SolidBrush(CType(back, Color)) : e.Graphics.FillRectangle(b, r) : End Using
                 Dim fore = Look(ci, Function(a) a.ForeColor, Function(o) o.UseForeColor, False)
@@ -460,13 +486,16 @@ Namespace Global.DevExpress.XtraLayout
             Next
         End Sub
 
-        ''' <summary>Paints a group's back, border and header, then its inner groups.</summary>
-        Private Sub PaintGroup(g As Graphics, grp As LayoutControlGroup, outer As Rectangle)
+        ''' <summary>Paints a group's back, border and header (outer in the designer's units), then its inner groups.</summary>
+        Private Sub PaintGroup(g As Graphics, grp As LayoutControlGroup, outer As RectangleF)
             If Not grp.Shown Then Return
             Dim s = grp.Spacing
-            Dim frame As New Rectangle(outer.X + s.Left, outer.Y + s.Top, outer.Width - s.Left - s.Right, outer.Height - s.Top - s.Bottom)
+            Dim frameD As New RectangleF(outer.X + s.Left, outer.Y + s.Top, outer.Width - s.Left - s.Right, outer.Height - s.Top - s.Bottom)
             Dim origin = ItemsOrigin(grp)
-            If Not origin.HasValue Then origin = If(grp.GroupBordersVisible, New Point(frame.X + 3, frame.Y + If(grp.TextVisible, 20, 3)), frame.Location)
+            If Not origin.HasValue Then
+                origin = If(grp.GroupBordersVisible, New PointF(frameD.X + 3, frameD.Y + If(grp.TextVisible, 20, 3)), frameD.Location)
+            End If
+            Dim frame = ToPixels(frameD)
             Dim back = Look(grp, Function(a) a.BackColor, Function(o) o.UseBackColor, True)
             If back IsNot Nothing Then Using b As New SolidBrush(CType(back, Color)) : g.FillRectangle(b, frame) : End Using
             If grp.GroupBordersVisible AndAlso frame.Width > 1 AndAlso frame.Height > 1 Then
@@ -474,7 +503,7 @@ Namespace Global.DevExpress.XtraLayout
                 Using pen As New Pen(If(border Is Nothing, SystemColors.ControlDark, CType(border, Color)))
                     g.DrawRectangle(pen, frame.X, frame.Y, frame.Width - 1, frame.Height - 1)
                 End Using
-                Dim header As New Rectangle(frame.X + 4, frame.Y, frame.Width - 8, origin.Value.Y - frame.Y)
+                Dim header As New Rectangle(frame.X + 4, frame.Y, frame.Width - 8, CInt((origin.Value.Y - frameD.Y) * _scale.Height))
                 If grp.TextVisible AndAlso header.Height > 4 Then
                     Dim img = grp.CaptionImageOptions.Image
                     If img IsNot Nothing Then
@@ -487,7 +516,7 @@ Namespace Global.DevExpress.XtraLayout
                 End If
             End If
             For Each sg In grp.Items.List.OfType(Of LayoutControlGroup)()
-                PaintGroup(g, sg, New Rectangle(origin.Value.X + sg.Location.X, origin.Value.Y + sg.Location.Y, sg.Size.Width, sg.Size.Height))
+                PaintGroup(g, sg, New RectangleF(origin.Value.X + sg.Location.X, origin.Value.Y + sg.Location.Y, sg.Size.Width, sg.Size.Height))
             Next
         End Sub
 
@@ -504,7 +533,7 @@ Namespace Global.DevExpress.XtraLayout
             MyBase.OnMouseClick(e)
             For Each ci In AllItems(_root).OfType(Of LayoutControlItem)()
                 Dim side As Locations
-                If ci.Shown AndAlso CaptionBounds(ci, side).Contains(e.Location) Then ci.OnClick() : Exit For
+                If ci.Shown AndAlso ToPixels(CaptionBounds(ci, side)).Contains(e.Location) Then ci.OnClick() : Exit For
             Next
         End Sub
     End Class
