@@ -104,6 +104,7 @@ Namespace Global.DevExpress.XtraLayout
     Public Class BaseLayoutItem
         Implements ISupportInitialize
         Friend Parent As LayoutControlGroup
+        Friend OffsetX, Cut As Single
         Private _text As String = ""
         Private _textVisible As Boolean = True
         Private _visibility As Utils.LayoutVisibility
@@ -148,7 +149,7 @@ Namespace Global.DevExpress.XtraLayout
             Set(value As Utils.LayoutVisibility)
                 _visibility = value
                 ShowState()
-                Owner?.Invalidate()
+                Owner?.Arrange()
             End Set
         End Property
 
@@ -161,7 +162,7 @@ Namespace Global.DevExpress.XtraLayout
                 Dim delta = value - Size.Width
                 Size = New Size(value, Size.Height)
                 Resized(delta)
-                Owner?.Invalidate()
+                Owner?.Arrange()
             End Set
         End Property
 
@@ -301,6 +302,7 @@ Namespace Global.DevExpress.XtraLayout
         Private _root As LayoutControlGroup
         Private _looks As Integer
         Private _scale As New SizeF(1, 1)
+        Private _ready As Boolean
 
         Public Sub New()
             SetStyle(ControlStyles.SupportsTransparentBackColor Or ControlStyles.OptimizedDoubleBuffer Or
@@ -324,17 +326,114 @@ Namespace Global.DevExpress.XtraLayout
             End Set
         End Property
 
-        ''' <summary>Lays the items out again: each control shown or hidden as its item, and the captions repainted.</summary>
+        ''' <summary>Lays the items out again: each control shown or hidden as its item, and the rows closed up.</summary>
         Public Sub BestFit()
             _root?.ShowState()
-            Invalidate()
+            Arrange()
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            Ready()
+        End Sub
+
+        ''' <summary>
+        ''' Once the designer has set everything: where its view was scrolled (controls placed at negative positions, the
+        ''' content larger than the control less the designer's 17-pixel scroll bars), the controls move back to the
+        ''' unscrolled place; then the items are arranged.
+        ''' </summary>
+        Private Sub Ready()
+            If _ready OrElse _root Is Nothing Then Return
+            _ready = True
+            Dim shift As New System.Drawing.Size()
+            If Controls.Cast(Of Control)().Any(Function(c) c.Left < 0) Then shift.Width = Math.Max(0, _root.Size.Width - CInt(Width / _scale.Width) + 17)
+            If Controls.Cast(Of Control)().Any(Function(c) c.Top < 0) Then shift.Height = Math.Max(0, _root.Size.Height - CInt(Height / _scale.Height) + 17)
+            If Not shift.IsEmpty Then
+                For Each c As Control In Controls
+                    c.Location += shift
+                Next
+            End If
             BestFit()
+        End Sub
+
+        ''' <summary>
+        ''' Closes up the rows of every shown group: an item moves left to the right edge of the shown items beside it on
+        ''' its left, so hidden items leave no gap and widened items push their neighbours. A row wider than the room
+        ''' its group has narrows its widest item that can narrow. Each control follows its item.
+        ''' </summary>
+        Friend Sub Arrange()
+            If Not _ready OrElse _root Is Nothing OrElse ClientSize.Width <= 0 Then Return
+            Dim inset = ItemsOrigin(_root)
+            ArrangeGroup(_root, ClientSize.Width / _scale.Width - 2 * If(inset.HasValue, Math.Max(0, inset.Value.X), 0))
+            Invalidate()
+        End Sub
+
+        Private Sub ArrangeGroup(g As LayoutControlGroup, room As Single)
+            Dim shown = g.Items.List.Where(Function(i) i.Visibility = Utils.LayoutVisibility.Always).ToList()
+            Dim cut = shown.ToDictionary(Function(i) i, Function(i) 0!)
+            Dim x = Place(g, cut)
+            Dim narrowed = True
+            While narrowed
+                narrowed = False
+                For Each over In shown.Where(Function(i) x(i) + i.Size.Width - cut(i) - room >= 1).OrderByDescending(Function(i) x(i) + i.Size.Width - cut(i))
+                    Dim narrow = shown.Where(Function(i) Beside(i, over) AndAlso x(i) <= x(over) AndAlso Spare(i) - cut(i) > 0).
+                                       OrderByDescending(Function(i) i.Size.Width - cut(i)).FirstOrDefault()
+                    If narrow Is Nothing Then Continue For
+                    cut(narrow) += Math.Min(x(over) + over.Size.Width - cut(over) - room, Spare(narrow) - cut(narrow))
+                    x = Place(g, cut)
+                    narrowed = True
+                    Exit For
+                Next
+            End While
+            For Each it In shown
+                Dim offset = g.OffsetX + x(it) - it.Location.X
+                Dim c = TryCast(it, LayoutControlItem)?.Control
+                If c IsNot Nothing Then
+                    c.Left += Px(offset) - Px(it.OffsetX)
+                    c.Width -= Px(cut(it)) - Px(it.Cut)
+                End If
+                it.OffsetX = offset
+                it.Cut = cut(it)
+                Dim sg = TryCast(it, LayoutControlGroup)
+                If sg IsNot Nothing Then ArrangeGroup(sg, sg.Size.Width - sg.Cut - If(sg.GroupBordersVisible, 6, 0))
+            Next
+        End Sub
+
+        ''' <summary>Where each shown item of a group starts, its row closed up.</summary>
+        Private Shared Function Place(g As LayoutControlGroup, cut As Dictionary(Of BaseLayoutItem, Single)) As Dictionary(Of BaseLayoutItem, Single)
+            Dim x As New Dictionary(Of BaseLayoutItem, Single)
+            For Each it In cut.Keys.OrderBy(Function(i) i.Location.X)
+                Dim left = g.Items.List.Where(Function(j) j.Location.X < it.Location.X AndAlso Beside(j, it)).ToList()
+                Dim v As Single = If(left.Count = 0, it.Location.X, left.Min(Function(j) j.Location.X))
+                For Each j In left.Where(Function(i) x.ContainsKey(i))
+                    v = Math.Max(v, x(j) + j.Size.Width - cut(j))
+                Next
+                x(it) = v
+            Next
+            Return x
+        End Function
+
+        Private Shared Function Beside(a As BaseLayoutItem, b As BaseLayoutItem) As Boolean
+            Return a.Location.Y < b.Location.Y + b.Size.Height AndAlso b.Location.Y < a.Location.Y + a.Size.Height
+        End Function
+
+        ''' <summary>How much narrower an item can be: groups and items whose control has no fixed width, down to 30.</summary>
+        Private Shared Function Spare(it As BaseLayoutItem) As Single
+            Dim c = TryCast(it, LayoutControlItem)?.Control
+            If TypeOf it Is EmptySpaceItem OrElse it.MaxSize.Width > 0 OrElse
+               (c IsNot Nothing AndAlso (c.MinimumSize.Width > 0 OrElse c.MaximumSize.Width > 0)) Then Return 0
+            Return Math.Max(0, it.Size.Width - Math.Max(it.MinSize.Width, 30))
+        End Function
+
+        Private Function Px(v As Single) As Integer
+            Return CInt(Math.Round(v * _scale.Width))
+        End Function
+
+        Protected Overrides Sub OnSizeChanged(e As EventArgs)
+            MyBase.OnSizeChanged(e)
+            Arrange()
         End Sub
 
         ' The items keep the designer's sizes; when the form scales its controls to the font, the items scale with them.
@@ -361,6 +460,7 @@ Namespace Global.DevExpress.XtraLayout
         ' Caption colours and fonts are plain values the program may change at any time: repaint when they differ.
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
             MyBase.OnHandleCreated(e)
+            Ready()
             AddHandler Application.Idle, AddressOf CheckLooks
         End Sub
 
@@ -441,21 +541,22 @@ Namespace Global.DevExpress.XtraLayout
         ''' <summary>Where a group's items start, in the designer's units, found from the controls placed in them.</summary>
         Private Function ItemsOrigin(g As LayoutControlGroup) As PointF?
             Dim votes As New Dictionary(Of Point, Integer)
-            For Each ci In g.Items.List.OfType(Of LayoutControlItem)()
-                If ci.Control Is Nothing Then Continue For
+            Dim items = g.Items.List.OfType(Of LayoutControlItem)().Where(Function(i) i.Control IsNot Nothing).ToList()
+            If items.Any(Function(i) i.Visibility = Utils.LayoutVisibility.Always) Then items.RemoveAll(Function(i) i.Visibility <> Utils.LayoutVisibility.Always)
+            For Each ci In items
                 Dim side As Locations
                 Dim r = CaptionBounds(ci, side)
                 Dim c = Placed(ci.Control)
                 Dim dx = ci.Padding.Left + If(Not r.IsEmpty AndAlso side = Locations.Left, c.Left - r.Left, 0)
                 Dim dy = ci.Padding.Top + If(Not r.IsEmpty AndAlso side = Locations.Top, c.Top - r.Top, 0)
-                Dim o = Point.Round(New PointF(c.Left - dx - ci.Location.X, c.Top - dy - ci.Location.Y))
+                Dim o = Point.Round(New PointF(c.Left - dx - ci.Location.X - ci.OffsetX + g.OffsetX, c.Top - dy - ci.Location.Y))
                 votes(o) = If(votes.ContainsKey(o), votes(o), 0) + 1
             Next
             If votes.Count > 0 Then Return votes.OrderByDescending(Function(v) v.Value).First().Key
             For Each sg In g.Items.List.OfType(Of LayoutControlGroup)()
                 If sg.GroupBordersVisible Then Continue For
                 Dim o = ItemsOrigin(sg)
-                If o.HasValue Then Return New PointF(o.Value.X - sg.Location.X, o.Value.Y - sg.Location.Y)
+                If o.HasValue Then Return New PointF(o.Value.X - sg.Location.X - sg.OffsetX + g.OffsetX, o.Value.Y - sg.Location.Y)
             Next
             Return Nothing
         End Function
@@ -516,7 +617,8 @@ Namespace Global.DevExpress.XtraLayout
                 End If
             End If
             For Each sg In grp.Items.List.OfType(Of LayoutControlGroup)()
-                PaintGroup(g, sg, New RectangleF(origin.Value.X + sg.Location.X, origin.Value.Y + sg.Location.Y, sg.Size.Width, sg.Size.Height))
+                PaintGroup(g, sg, New RectangleF(origin.Value.X + sg.Location.X + sg.OffsetX - grp.OffsetX, origin.Value.Y + sg.Location.Y,
+                                                 sg.Size.Width - sg.Cut, sg.Size.Height))
             Next
         End Sub
 
