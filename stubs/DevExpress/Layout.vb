@@ -1,7 +1,8 @@
 ' Stand-in for DevExpress.XtraLayout (LayoutControl, LayoutControlGroup, LayoutControlItem, EmptySpaceItem and their
 ' options) and DevExpress.XtraLayout.Utils (Padding, LayoutVisibility), written from the program's callers.
-' The layout control keeps each control where the designer placed it, paints the group frames and each item's caption
-' in the room the designer left beside its control, and shows or hides controls as items' and groups' Visibility change.
+' The layout control keeps each control where the designer placed it, closing up a row where the program hides or resizes
+' items; it shows or hides controls as items' and groups' Visibility change, and paints the group frames and each item's
+' caption in the room the designer left beside its control.
 Imports System.ComponentModel
 Imports DevExpress.Utils
 
@@ -293,8 +294,9 @@ Namespace Global.DevExpress.XtraLayout
     End Class
 
     ''' <summary>
-    ''' A container whose controls stay where the designer put them. It paints the frames and captions of its groups and
-    ''' each shown item's caption beside its control, and raises an item's Click when its caption is clicked.
+    ''' A container whose controls stay where the designer put them, each row closed up over hidden items. It paints the
+    ''' frames and captions of its groups and each shown item's caption beside its control, and raises an item's Click
+    ''' when its caption is clicked.
     ''' </summary>
     Public Class LayoutControl
         Inherits Control
