@@ -110,6 +110,14 @@ Namespace Global.DevExpress.XtraLayout
         Private _textVisible As Boolean = True
         Private _visibility As Utils.LayoutVisibility
 
+        Public Sub New()
+            AddHandler AppearanceItemCaption.Changed, AddressOf Repaint
+        End Sub
+
+        Friend Sub Repaint(sender As Object, e As EventArgs)
+            Owner?.Invalidate()
+        End Sub
+
         Public Property Name As String
         Public Property CustomizationFormText As String
         Public Property Location As Point
@@ -210,6 +218,10 @@ Namespace Global.DevExpress.XtraLayout
         Private _enabled As Boolean = True
         Private _distance As Integer?
 
+        Public Sub New()
+            AddHandler AppearanceItemCaptionDisabled.Changed, AddressOf Repaint
+        End Sub
+
         Public Event Click As EventHandler
         Public Property ControlAlignment As ContentAlignment
         Public Property TextAlignMode As TextAlignModeItem
@@ -274,6 +286,7 @@ Namespace Global.DevExpress.XtraLayout
 
         Public Sub New()
             Items = New LayoutGroupItemCollection(Me)
+            AddHandler AppearanceGroup.Changed, AddressOf Repaint
         End Sub
 
         Public ReadOnly Property Items As LayoutGroupItemCollection
@@ -302,7 +315,6 @@ Namespace Global.DevExpress.XtraLayout
         Inherits Control
         Implements ISupportInitialize
         Private _root As LayoutControlGroup
-        Private _looks As Integer
         Private _scale As New SizeF(1, 1)
         Private _ready As Boolean
 
@@ -459,27 +471,9 @@ Namespace Global.DevExpress.XtraLayout
             Return New RectangleF(c.Left / _scale.Width, c.Top / _scale.Height, c.Width / _scale.Width, c.Height / _scale.Height)
         End Function
 
-        ' Caption colours and fonts are plain values the program may change at any time: repaint when they differ.
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
             MyBase.OnHandleCreated(e)
             Ready()
-            AddHandler Application.Idle, AddressOf CheckLooks
-        End Sub
-
-        Protected Overrides Sub OnHandleDestroyed(e As EventArgs)
-            RemoveHandler Application.Idle, AddressOf CheckLooks
-            MyBase.OnHandleDestroyed(e)
-        End Sub
-
-        Private Sub CheckLooks(sender As Object, e As EventArgs)
-            Dim h = 17
-            For Each it In AllItems(_root)
-                For Each a In {it.AppearanceItemCaption, TryCast(it, LayoutControlGroup)?.AppearanceGroup}
-                    If a IsNot Nothing Then h = (h << 5) Xor a.ForeColor.GetHashCode() Xor (a.BackColor.GetHashCode() << 1) Xor
-                        (a.BorderColor.GetHashCode() << 2) Xor If(a.Font?.GetHashCode(), 0)
-                Next
-            Next
-            If h <> _looks Then _looks = h : Invalidate()
         End Sub
 
         Private Iterator Function AllItems(g As LayoutControlGroup) As IEnumerable(Of BaseLayoutItem)
@@ -502,7 +496,7 @@ Namespace Global.DevExpress.XtraLayout
                                            used As Func(Of AppearanceOptions, Boolean), group As Boolean) As Object
             While it IsNot Nothing
                 Dim a = If(group, TryCast(it, LayoutControlGroup)?.AppearanceGroup, it.AppearanceItemCaption)
-                If a IsNot Nothing AndAlso a.Options IsNot Nothing AndAlso used(a.Options) Then Return pick(a)
+                If a IsNot Nothing AndAlso used(a.Options) Then Return pick(a)
                 it = it.Parent
             End While
             Return Nothing
@@ -577,7 +571,7 @@ Namespace Global.DevExpress.XtraLayout
                 Dim fore = Look(ci, Function(a) a.ForeColor, Function(o) o.UseForeColor, False)
                 If Not ci.Enabled Then
                     Dim dis = ci.AppearanceItemCaptionDisabled
-                    fore = If(dis.Options IsNot Nothing AndAlso dis.Options.UseForeColor, dis.ForeColor, SystemColors.GrayText)
+                    fore = If(dis.Options.UseForeColor, dis.ForeColor, SystemColors.GrayText)
                 End If
                 Dim align = Look(ci, Function(a) a.TextOptions?.HAlignment, Function(o) o.UseTextOptions, False)
                 Dim font = If(CType(Look(ci, Function(a) a.Font, Function(o) o.UseFont, False), Font), Me.Font)
