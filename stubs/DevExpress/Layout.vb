@@ -437,7 +437,7 @@ Namespace Global.DevExpress.XtraLayout
         Private Shared Function Spare(it As BaseLayoutItem) As Single
             Dim c = TryCast(it, LayoutControlItem)?.Control
             If TypeOf it Is EmptySpaceItem OrElse it.MaxSize.Width > 0 OrElse
-               (c IsNot Nothing AndAlso (c.MinimumSize.Width > 0 OrElse c.MaximumSize.Width > 0)) Then Return 0
+               (c IsNot Nothing AndAlso (c.AutoSize OrElse c.MinimumSize.Width > 0 OrElse c.MaximumSize.Width > 0)) Then Return 0
             Return Math.Max(0, it.Size.Width - Math.Max(it.MinSize.Width, 30))
         End Function
 
