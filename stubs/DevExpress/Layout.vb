@@ -340,9 +340,8 @@ Namespace Global.DevExpress.XtraLayout
             End Set
         End Property
 
-        ''' <summary>Lays the items out again: each control shown or hidden as its item, and the rows closed up.</summary>
+        ''' <summary>Lays the items out again, the rows closed up.</summary>
         Public Sub BestFit()
-            _root?.ShowState()
             Arrange()
         End Sub
 
@@ -369,7 +368,7 @@ Namespace Global.DevExpress.XtraLayout
                     c.Location += shift
                 Next
             End If
-            BestFit()
+            Arrange()
         End Sub
 
         ''' <summary>
