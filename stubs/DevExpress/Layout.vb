@@ -574,11 +574,16 @@ Namespace Global.DevExpress.XtraLayout
                 End If
                 Dim align = Look(ci, Function(a) a.TextOptions?.HAlignment, Function(o) o.UseTextOptions, False)
                 Dim font = If(CType(Look(ci, Function(a) a.Font, Function(o) o.UseFont, False), Font), Me.Font)
-                Dim w = CInt(Math.Ceiling(e.Graphics.MeasureString(ci.Text, font).Width))
-                If side = Locations.Left AndAlso w > r.Width Then r = New Rectangle(r.Right - w, r.Y, w, r.Height)
-                DrawText(e.Graphics, ci.Text, font, If(fore Is Nothing, ForeColor, CType(fore, Color)), r,
-                         If(align Is Nothing, HorzAlignment.Near, CType(align, HorzAlignment)),
-                         If(side = Locations.Top, StringAlignment.Far, StringAlignment.Center))
+                ' A font wider than the designer's (mono's substitutes) gets a smaller size where the caption has no room.
+                Dim room = If(side = Locations.Top, Math.Max(r.Width, Px(ci.Size.Width - ci.Cut - ci.Padding.Left - ci.Padding.Right)), r.Width)
+                Dim w = e.Graphics.MeasureString(ci.Text, font).Width
+                Using small = If(w > room, New Font(font.FontFamily, font.Size * Math.Max(0.8!, room / w), font.Style, font.Unit), Nothing)
+                    If small IsNot Nothing Then w = e.Graphics.MeasureString(ci.Text, small).Width
+                    If side = Locations.Left AndAlso w > r.Width Then r = New Rectangle(r.Right - CInt(Math.Ceiling(w)), r.Y, CInt(Math.Ceiling(w)), r.Height)
+                    DrawText(e.Graphics, ci.Text, If(small, font), If(fore Is Nothing, ForeColor, CType(fore, Color)), r,
+                             If(align Is Nothing, HorzAlignment.Near, CType(align, HorzAlignment)),
+                             If(side = Locations.Top, StringAlignment.Far, StringAlignment.Center))
+                End Using
             Next
         End Sub
 
