@@ -17,13 +17,13 @@ Public Class MainFormBehindLicence
     Public Shared Function Start() As MainFormBehindLicence
         Dim form As New MainFormBehindLicence()
         form.Show()
-        Call Invoke(form, "InitializeMainForm")
+        CallPrivate(form, "InitializeMainForm")
         Application.DoEvents()
         Return form
     End Function
 
     ''' <summary>Calls a private member of a form of the program, the way its own code does.</summary>
-    Public Shared Function Invoke(target As Object, name As String, ParamArray args As Object()) As Object
+    Public Shared Function CallPrivate(target As Object, name As String, ParamArray args As Object()) As Object
         Dim t As Type = target.GetType()
         Do
             Dim m = t.GetMethod(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.DeclaredOnly)
