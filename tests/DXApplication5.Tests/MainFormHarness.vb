@@ -14,7 +14,13 @@ Public Class MainFormBehindLicence
     Protected Overrides Sub OnLoad(e As EventArgs)
     End Sub
 
-    Public Shared Function Start() As MainFormBehindLicence
+    ''' <summary>
+    ''' Opens the main window with the given setup as the last one used (LastSetup.txt), or with none,
+    ''' so that the new default setup is written and loaded.
+    ''' </summary>
+    Public Shared Function Start(Optional lastSetup As String = Nothing) As MainFormBehindLicence
+        Dim lastSetupFile = Path.Combine(FormatAndConstantModule.SetupFolder, "LastSetup.txt")
+        If lastSetup Is Nothing Then File.Delete(lastSetupFile) Else File.WriteAllText(lastSetupFile, lastSetup & vbCrLf)
         Dim form As New MainFormBehindLicence()
         form.Show()
         CallPrivate(form, "InitializeMainForm")

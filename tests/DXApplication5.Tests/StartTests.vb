@@ -6,7 +6,6 @@ Public Class StartTests
 
     <Fact>
     Public Sub WithoutALastSetupTheNewFileIsWrittenAndEveryPageShows()
-        File.Delete(Path.Combine(FormatAndConstantModule.SetupFolder, "LastSetup.txt"))
         Using main = MainFormBehindLicence.Start()
             Assert.True(File.Exists(Path.Combine(FormatAndConstantModule.SetupFolder, "NewFile.xml")))
             Assert.Equal(1, main.DSworking.Tables("VTVRLink").Rows.Count)
