@@ -196,8 +196,8 @@ Module SETfileModule
             CurrentStringArray = ReadOneLineSETfile(StreamReader)
             CurrentStringArray = ReadOneLineSETfile(StreamReader)
             CurrentStringArray = ReadOneLineSETfile(StreamReader)   'Lf 672 and feeder loss
-            If DRVTVR("TXAntennaPattern").ToString() = "Parabolic-S.672 Modified" Then DRVTVR("TXLF672") = CurrentStringArray(2)
-            If DRVTVR("RXAntennaPattern").ToString() = "Parabolic-S.672 Modified" Then DRVTVR("RXLF672") = CurrentStringArray(3)
+            If DRVTVR("TXAntennaPattern").ToString() = "Parabolic-S.672 Modified" Then DRVTVR("TXLF") = CurrentStringArray(2)
+            If DRVTVR("RXAntennaPattern").ToString() = "Parabolic-S.672 Modified" Then DRVTVR("RXLF") = CurrentStringArray(3)
             DRVTVR("RXFeederLoss") = CurrentStringArray(4)
             CurrentStringArray = ReadOneLineSETfile(StreamReader)
             CurrentStringArray = ReadOneLineSETfile(StreamReader) 'LAT/LONG of TX and RX Airborne Stations
@@ -285,7 +285,7 @@ Module SETfileModule
             Else
                 DRVTVR("RXMatchedFilter") = "False"
             End If
-            If DRVTVR("RXAntennaPattern").ToString() = "Parabolic-S.672 Modified" Then DRVTVR("RXLN672") = CurrentStringArray(9)
+            If DRVTVR("RXAntennaPattern").ToString() = "Parabolic-S.672 Modified" Then DRVTVR("RXLN") = CurrentStringArray(9)
             CurrentStringArray = ReadOneLineSETfile(StreamReader) 'IFIC RX
             If CurrentStringArray(0) = "ON" Then
                 DRVTVR("RXIFIC") = "True"
@@ -301,11 +301,11 @@ Module SETfileModule
                 ' becomes 500 after the earlier * 1000, 1000 here and 2000 after the second
                 ' doubling.
                 DRVTVR("BWDataLoop") = (DSMgmModule.DBLParameterToDBL(DRVTVR, "BWDataLoop") * 2).ToString(culture_enUS)
-                DRVTVR("ProtectionCriterion") = CurrentStringArray(0)
+                DRGenInfo("ProtectionCriterion") = CurrentStringArray(0)
                 ' The two long file texts are shortened to the names used in the data set. Any
                 ' other criterion text is stored as read.
-                If CurrentStringArray(0) = "Io over No = -10 dB" Then DRVTVR("ProtectionCriterion") = "Io over No"
-                If CurrentStringArray(0) = "Link Degradation = 1dB" Then DRVTVR("ProtectionCriterion") = "Link Degradation"
+                If CurrentStringArray(0) = "Io over No = -10 dB" Then DRGenInfo("ProtectionCriterion") = "Io over No"
+                If CurrentStringArray(0) = "Link Degradation = 1dB" Then DRGenInfo("ProtectionCriterion") = "Link degradation"
             End If
             If RxPlayerType = "RADAR" Or RxPlayerType = "FSS" Or RxPlayerType = "AIRBORNE" Then
                 DRVTVR("BWDataLoop") = (DSMgmModule.DBLParameterToDBL(DRVTVR, "BWDataLoop") * 2).ToString(culture_enUS)
@@ -332,7 +332,7 @@ Module SETfileModule
             ' Replaces the TX environment attenuation read from the RX data line.
             DRVTVR("TXEnvAttenuation") = CurrentStringArray(2)
             If TXPlayerType = "SAT" Then DRVTVR("TXMinimumRange") = CurrentStringArray(3)
-            If DRVTVR("TXAntennaPattern").ToString() = "Parabolic-S.672 Modified" Then DRVTVR("TXLN672") = CurrentStringArray(4)
+            If DRVTVR("TXAntennaPattern").ToString() = "Parabolic-S.672 Modified" Then DRVTVR("TXLN") = CurrentStringArray(4)
             ' Twelve lines are skipped here. The line after them starts the first interferer
             ' block.
             CurrentStringArray = ReadOneLineSETfile(StreamReader)
@@ -398,7 +398,7 @@ Module SETfileModule
                 ' is therefore only reached when the TX side is not HAPS.
                 If TXPlayerType = "HAPS" Then RxPlayerType = "HAPS AIRSHIP"
                 If TXPlayerType = "FS" Then RxPlayerType = "NONE (FS)"
-                If RxPlayerType = "MOBILE" Then RxPlayerType = "NONE (MOBILE)"
+                If RxPlayerType = "MOBILE" Then RxPlayerType = "NONE (Mobile)"
                 InterferingLInkRow("TXPlayerType") = TXPlayerType
                 InterferingLInkRow("RXPlayerType") = RxPlayerType
                 If TXPlayerType = "EXT" Then InterferingLInkRow("TXExternalFilename") = CurrentStringArray(0) & ".OUT"
@@ -525,7 +525,7 @@ Module SETfileModule
                 If TXPlayerType = "FS" Then InterferingLInkRow("AzimuthStart") = CurrentStringArray(2)
                 If TXPlayerType = "FS" Then InterferingLInkRow("AzimuthEnd") = CurrentStringArray(3)
                 CurrentStringArray = ReadOneLineSETfile(StreamReader)
-                If InterferingLInkRow("TXAntennaPattern").ToString() = "Parabolic-S.672 Modified" Then InterferingLInkRow("TXLF672") = CurrentStringArray(0)
+                If InterferingLInkRow("TXAntennaPattern").ToString() = "Parabolic-S.672 Modified" Then InterferingLInkRow("TXLF") = CurrentStringArray(0)
                 If TXPlayerType = "EESS" Then InterferingLInkRow("TiltAngle") = CurrentStringArray(1)
                 If TXPlayerType = "EESS" Then InterferingLInkRow("RotationSpeed") = CurrentStringArray(2)
                 If TXPlayerType = "FS" Or TXPlayerType = "MOBILE" Then
@@ -633,7 +633,7 @@ Module SETfileModule
                     InterferingLInkRow("VcmAcmGain") = s8
                 End If
                 If TXPlayerType = "SAT" Then InterferingLInkRow("TXMinimumRange") = CurrentStringArray(2)
-                If InterferingLInkRow("TXAntennaPattern").ToString() = "Parabolic-S.672 Modified" Then InterferingLInkRow("TXLN672") = CurrentStringArray(3)
+                If InterferingLInkRow("TXAntennaPattern").ToString() = "Parabolic-S.672 Modified" Then InterferingLInkRow("TXLN") = CurrentStringArray(3)
                 CurrentStringArray = ReadOneLineSETfile(StreamReader) 'N
                 CurrentStringArray = ReadOneLineSETfile(StreamReader) 'N
                 CurrentStringArray = ReadOneLineSETfile(StreamReader) 'N

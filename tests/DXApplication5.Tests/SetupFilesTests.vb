@@ -1,0 +1,106 @@
+Imports DXApplication5
+Imports DevExpress.XtraEditors
+
+''' <summary>
+''' M3, M10-M14: legacy .SET import, Link Setup Manager, setup-file generator, SFCG workbook,
+''' multi-run batch and the consistency check before a run.
+''' </summary>
+Public Class SetupFilesTests
+
+    Private ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "SetupFilesTests", Guid.NewGuid().ToString("N"))
+
+    Public Sub New()
+        Directory.CreateDirectory(Folder)
+    End Sub
+
+    ''' <summary>A line of a legacy .SET file: the given columns, padded with zeros to 16.</summary>
+    Private Shared Function SetLine(ParamArray fields As String()) As String
+        Return String.Join(",", fields.Concat(Enumerable.Repeat("0", 16 - fields.Length)))
+    End Function
+
+    ''' <summary>
+    ''' A legacy .SET file in the reader's layout (SETfileModule.ReadSETFile): 53 victim lines,
+    ''' then 18 lines per interferer; lines not given are zeros. Keys are 1-based line numbers.
+    ''' </summary>
+    Private Function WriteSetFile(name As String, victim As Dictionary(Of Integer, String), ParamArray interferers As Dictionary(Of Integer, String)()) As String
+        Dim lines As New List(Of String)
+        For n = 1 To 53
+            lines.Add(If(victim.ContainsKey(n), victim(n), SetLine()))
+        Next
+        For Each block In interferers
+            For n = 1 To 18
+                lines.Add(If(block.ContainsKey(n), block(n), SetLine()))
+            Next
+        Next
+        Dim file = Path.Combine(Folder, name)
+        IO.File.WriteAllText(file, String.Join(vbCrLf, lines) & vbCrLf)
+        Return file
+    End Function
+
+    ''' <summary>A satellite-to-earth-station victim with IFIC on, a mobile and a satellite interferer.</summary>
+    Private Function LegacySetFile() As String
+        Dim victim As New Dictionary(Of Integer, String) From {
+            {3, SetLine("""Satellite""", """Earth Station""", """QPSK""", """SATV""", """ESV""")},
+            {4, SetLine("""Omnidirectional""", """Parabolic-S.672 Modified""")},
+            {7, SetLine("60", "48", "0", "-6.5", "10", "20", "3", "5")},
+            {13, SetLine("2200000000", "2.5", "10", "1", "0.6", "10", "0", "1", "0", "0", "1")},
+            {14, SetLine("200", "40", "10", "0.6", ".1", ".5", "1", "1", "0")},
+            {15, SetLine("7000", "1.5E-04", "98", "10", "20", "30")},
+            {16, SetLine("0", "0", "0", "0", "0", "0", "10", "45", "0.1", "5")},
+            {20, SetLine("#2020-01-15#", "#1899-12-30 12:30:00#", "#2020-01-15#", "#1899-12-30 12:30:00#")},
+            {24, SetLine("0", "0", "0", "-5", "0.5")},
+            {34, SetLine("0", "0", "0", "0", "0", "0", "0", """ON""", """sinxoverx""", "-25")},
+            {35, SetLine("""ON""")},
+            {36, SetLine("""Link Degradation = 1dB""", """OFF""")},
+            {37, SetLine("0", "-25", """""", """""", "0", "0", """ON""")},
+            {41, SetLine("0", "0", "0.2", "100")}}
+        Dim mobile As New Dictionary(Of Integer, String) From {
+            {1, SetLine("""MOB1""", """Mobile Stations""", "0", """ON""", "50", "0", """MOBRX""", """Mobile Stations""")},
+            {2, SetLine("2200000000", "1", "0", """BPSK""", "1", "2")},
+            {3, SetLine("""Omnidirectional""", "0", "0", "0", "-10")},
+            {6, SetLine("-10", "10", "40", "50", "0", "90", "0.01", "0", "360")},
+            {9, SetLine("0", "0", "0", "0", """OFF""", """ON""")}}
+        Dim satellite As New Dictionary(Of Integer, String) From {
+            {1, SetLine("""SATI""", """Satellite""", "0", """ON""", "0", "0", """ESI""", """Earth Station""")},
+            {2, SetLine("2200000000", "1", "0", """QPSK""", "1", "2")},
+            {3, SetLine("""Parabolic-S.672 Modified""", "1", "0.6", "30", "5")},
+            {4, SetLine("26000", "0", "0", "0", "0", "0", "#2020-01-15#", "#1899-12-30 12:30:00#")},
+            {5, SetLine("0", "0", "0", "0", "0", "0", "0", "0", "12", "44", "0", "5")},
+            {9, SetLine("-3")},
+            {10, SetLine("0", "0", "0", "0", "0", "-60", """ON""")},
+            {15, SetLine("0", "0", "0", "-20")}}
+        Return WriteSetFile("legacy.SET", victim, mobile, satellite)
+    End Function
+
+    ''' <summary>M3: loading a legacy .SET through the setup page converts it and writes an .xml beside it.</summary>
+    <Fact>
+    Public Sub LoadingALegacySetFileFillsTheSetupAndWritesItsXml()
+        Dim setFile = LegacySetFile()
+        Using main = MainFormBehindLicence.Start()
+            Using answers As New DialogAnswerer(Sub(dlg) DialogAnswerer.ChooseFile(dlg, setFile))
+                MainFormBehindLicence.Ctl(Of SimpleButton)(main.HomeFormObject, "LoadButton").PerformClick()
+            End Using
+            Dim xml = Path.Combine(Folder, "legacy.xml")
+            Assert.Equal(xml, main.SetupFilePath)
+            Dim saved As New DataSet
+            saved.ReadXml(xml)
+            For Each ds In {main.DSworking, main.DSclean, saved}
+                Dim gen = ds.Tables("GeneralInfo").Rows(0)
+                Dim vic = ds.Tables("VTVRLink").Rows(0)
+                Assert.Equal("2", gen("NumberOfInterferers").ToString())
+                Assert.Equal("Link degradation", gen("ProtectionCriterion").ToString())
+                Assert.Equal("15/01/2020", gen("EpochDate").ToString())
+                Assert.Equal("SAT", vic("TXPlayerType").ToString())
+                Assert.Equal("-5", vic("RXLF").ToString())
+                Assert.Equal("-25", vic("RXLN").ToString())
+                Dim itf = ds.Tables("ITIRLink")
+                Assert.Equal("NONE (Mobile)", itf.Rows(0)("RXPlayerType").ToString())
+                Assert.Equal("-3", itf.Rows(1)("TXLF").ToString())
+                Assert.Equal("-20", itf.Rows(1)("TXLN").ToString())
+            Next
+            Assert.Equal(xml, File.ReadAllLines(Path.Combine(FormatAndConstantModule.SetupFolder, "LastSetup.txt"))(0))
+            Assert.Equal(2, main.InterfererFormObject.NumberOfInterferer)
+        End Using
+    End Sub
+
+End Class
