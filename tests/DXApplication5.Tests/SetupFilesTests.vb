@@ -103,4 +103,59 @@ Public Class SetupFilesTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' .SET conversion rules: a passive-sensor victim (orbit and scan fields, User-Design curve
+    ''' cut where the angle decreases, no C threshold gives PSK interferers -30 leakage), a
+    ''' fixed-service interferer whose K maps to a distribution; an unreadable file leaves OKflag
+    ''' False and writes nothing.
+    ''' </summary>
+    <Fact>
+    Public Sub SetConversionOfAPassiveSensorVictimAndAnUnreadableFile()
+        Dim victim As New Dictionary(Of Integer, String) From {
+            {3, SetLine("""Passive Sensor""", """Passive Sensor""", """QPSK""", """PS1""", """PS1""")},
+            {4, SetLine("""Omnidirectional""", """User-design""")},
+            {6, SetLine("""Circular""")},
+            {7, SetLine("10", "12", "0", "-3")},
+            {13, SetLine("1400000000")},
+            {14, SetLine("0", "40", "2", "0.6", "0", "27", "1")},
+            {16, SetLine("7078", "0.001", "98", "10", "0", "0")},
+            {17, SetLine("30", "20", "10")},
+            {18, SetLine("40", "39", "30", "20", "10", "0", "1", "2", "5", "10")},
+            {20, SetLine("#2021-06-01#", "#1899-12-30#")},
+            {28, SetLine("0", "360")},
+            {31, SetLine("5", "0", "-5", "-10", "-10", "20", "30", "3", "40", "50")},
+            {37, SetLine("0", "0", """""", """""")}}
+        Dim fixedService As New Dictionary(Of Integer, String) From {
+            {1, SetLine("""FS1""", """Fixed Stations""", "0", """ON""", "20", "0", """X""", """Fixed Stations""")},
+            {2, SetLine("1400000000", "1", "0", """QPSK""")},
+            {10, SetLine("0.35")}}
+        Dim file = WriteSetFile("sensor.set", victim, fixedService)
+
+        Dim ds As New DataSet
+        DSMgmModule.initDS(ds)
+        Dim xml As String = "", ok As Boolean
+        SETfileModule.ReadSETFile(ds, file, xml, ok)
+        Assert.True(ok)
+        Assert.Equal(Path.Combine(Folder, "sensor.xml"), xml)
+        Assert.True(IO.File.Exists(xml))
+        Dim gen = ds.Tables("GeneralInfo").Rows(0)
+        Dim vic = ds.Tables("VTVRLink").Rows(0)
+        Assert.Equal({"NONE (PS)", "PS", "CIRCULAR", "User-Design", "30"}, {vic("TXPlayerType"), vic("RXPlayerType"), vic("SensorMode"), vic("RXAntennaPattern"), vic("TiltAngle")})
+        Assert.Equal({"0.5", "-3.00", "01/06/2021", "00:00:00"}, {gen("SimulationDuration").ToString(), gen("Io"), gen("EpochDate"), gen("EpochTime")})
+        Assert.Equal({"27000", "0.0010000", "0", "360"}, {vic("BWDataLoop"), vic("RXEccentricity"), vic("ScanStartAngle"), vic("ScanStopAngle")})
+        Assert.Equal("0;1;2;5;10;20;30", vic("RXUserAngle"))
+        Assert.Equal("40;39;30;20;10;5;0", vic("RXUserGain"))
+        Assert.Equal("Earth Centre", vic("RXUDAPointing"))
+        Assert.Equal("1", gen("NumberOfInterferers"))
+        Dim fs = ds.Tables("ITIRLink").Rows(0)
+        Assert.Equal({"FS1", "FS", "NONE (FS)", "20", "Linear", "-30", "1000"}, {fs("TXPlayerID"), fs("TXPlayerType"), fs("RXPlayerType"), fs("NumberOfStations"), fs("ElevationDistribution"), fs("Leakage"), fs("SymbolRate")})
+
+        Dim missing = Path.Combine(Folder, "missing.SET")
+        xml = ""
+        SETfileModule.ReadSETFile(ds, missing, xml, ok)
+        Assert.False(ok)
+        Assert.Equal("", xml)
+        Assert.False(IO.File.Exists(Path.Combine(Folder, "missing.xml")))
+    End Sub
+
 End Class
