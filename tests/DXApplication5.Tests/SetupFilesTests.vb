@@ -158,4 +158,122 @@ Public Class SetupFilesTests
         Assert.False(IO.File.Exists(Path.Combine(Folder, "missing.xml")))
     End Sub
 
+    ''' <summary>M14: Start with a zero time step on the setup page: the consistency pop-up lists it and no run starts.</summary>
+    <Fact>
+    Public Sub StartWithAnInconsistentSetupShowsTheConsistencyPopUpAndDoesNotRun()
+        Using main = MainFormBehindLicence.Start()
+            main.HomeFormObject.TimeStep.Text = "0"
+            Using answers As New DialogAnswerer(Sub(dlg) DialogAnswerer.Press(dlg, "OK"))
+                MainFormBehindLicence.Ctl(Of SimpleButton)(main.HomeFormObject, "StartButton").PerformClick()
+                Assert.Equal(1, answers.Seen.Count)
+                Assert.Contains("unconsistencies found on NewFile.xml", answers.Seen(0))
+                Assert.Contains("SimulationStep = 0.00 s", answers.Seen(0))
+            End Using
+            Assert.Null(main.SimulationObj)
+            Assert.True(main.Visible)
+        End Using
+    End Sub
+
+    ''' <summary>The default new setup that the main window writes (NewFile.xml).</summary>
+    Private Shared ReadOnly NewFileXml As New Lazy(Of String)(
+        Function()
+            Using main = MainFormBehindLicence.Start()
+            End Using
+            Return File.ReadAllText(Path.Combine(FormatAndConstantModule.SetupFolder, "NewFile.xml"))
+        End Function)
+
+    ''' <summary>The default new setup, read as the main window loads a setup.</summary>
+    Private Shared Function NewSetup() As DataSet
+        Dim ds As New DataSet
+        DSMgmModule.initDS(ds)
+        For Each table In {"GeneralInfo", "VTVRLink", "ITIRLink"}
+            ds.Tables(table).Rows(0).Delete()
+        Next
+        ds.ReadXml(New StringReader(NewFileXml.Value))
+        Return ds
+    End Function
+
+    ''' <summary>Writes a setup file into the test folder.</summary>
+    Private Function SaveSetup(ds As DataSet, name As String) As String
+        Dim file = Path.Combine(Folder, name)
+        ds.WriteXml(file)
+        Return file
+    End Function
+
+    ''' <summary>Runs the check before a run, answering its pop-ups; returns its result and what they showed.</summary>
+    Private Shared Function Check(ds As DataSet, ByRef shown As String, ParamArray answers As String()) As Boolean
+        Dim seen As List(Of String)
+        Dim result As Boolean
+        Using answerer As New DialogAnswerer(Sub(dlg) DialogAnswerer.Press(dlg, answers))
+            result = DSCheckModule.CheckConsistencySETUP(ds, "C:\runs\case.xml", False)
+            seen = answerer.Seen
+        End Using
+        shown = String.Join(vbLf, seen)
+        Return result
+    End Function
+
+    ''' <summary>M14 rules: the default setup passes; each value out of range is reported in the pop-up.</summary>
+    <Theory>
+    <InlineData("", "", "", "")>
+    <InlineData("GeneralInfo", "EpochDate", "31/02/2024", "EpochDate = 31/02/2024  not applicable")>
+    <InlineData("GeneralInfo", "IoCriterion1", "a ; b", "Io criterion #1 format not valid")>
+    <InlineData("GeneralInfo", "NumberOfInterferers", "0", "NumberOfInterferers = 0")>
+    <InlineData("VTVRLink", "TXEccentricity", "1.5", "TXEccentricity = 1.50")>
+    <InlineData("VTVRLink", "RXLatitude", "95", "RXLatitude = 95.00 deg")>
+    <InlineData("VTVRLink", "RXAntennaPattern", "Dish", "RXAntennaPattern = Dish is not applicable")>
+    <InlineData("VTVRLink", "RXPlayerType", "RADAR", "VICTIM SYSTEM PARAMETERS")>
+    <InlineData("ITIRLink", "SubsetID", "LONGID", "Subset ID shall be not longer than 5 characters")>
+    <InlineData("ITIRLink", "TXPolarisationLoss", "-1", "INTERFERING SYSTEM PARAMETERS  #1")>
+    Public Sub TheCheckBeforeARunReportsEachValueOutOfRange(table As String, column As String, value As String, message As String)
+        Dim ds = NewSetup()
+        If table <> "" Then ds.Tables(table).Rows(0)(column) = value
+        Dim shown As String = ""
+        Dim ok = Check(ds, shown, "OK")
+        Assert.Equal(table = "", ok)
+        Assert.Contains(message, shown)
+    End Sub
+
+    ''' <summary>
+    ''' M14 external trajectories: a missing file stops the run; a file shorter than the run, once
+    ''' the proposed step and duration are accepted, sets them into the setup.
+    ''' </summary>
+    <Fact>
+    Public Sub TheCheckBeforeARunChecksExternalTrajectoryFiles()
+        Dim ds = NewSetup()
+        Dim gen = ds.Tables("GeneralInfo").Rows(0)
+        Dim vic = ds.Tables("VTVRLink").Rows(0)
+        vic("TXPlayerType") = "EXT"
+        vic("TXEpochDate") = gen("EpochDate")
+        vic("TXEpochTime") = gen("EpochTime")
+        vic("TXExternalFilename") = Path.Combine(Folder, "missing.OUT")
+        Dim shown As String = ""
+        Assert.False(Check(ds, shown, "OK"))
+        Assert.Contains("missing.OUT" & vbNewLine & " HAS NOT BEEN FOUND", shown)
+
+        ' Half a day at 120 s: shorter than the one-day run, with a coarser step than its 60 s.
+        Dim trajectory = Path.Combine(Folder, "track.OUT")
+        File.WriteAllLines(trajectory, Enumerable.Range(0, 361).Select(Function(i) $"{i * 120} {7000 + i} 0 0"))
+        vic("TXExternalFilename") = trajectory
+        Assert.True(Check(ds, shown, "YES", "OK"))
+        Assert.Contains("Simulation duration > External File duration", shown)
+        Assert.Contains("Simulation time step: 60 s", shown)
+        Assert.Equal({"60.00", "0.50"}, {gen("SimulationStep"), gen("SimulationDuration")})
+    End Sub
+
+    ''' <summary>M14 memory estimate: a consistent but huge run (10000 days at 1 s) asks first; No starts nothing.</summary>
+    <Fact>
+    Public Sub StartOfARunBeyondTheMemoryEstimateAsksAndNoStartsNothing()
+        Dim ds = NewSetup()
+        ds.Tables("GeneralInfo").Rows(0)("SimulationDuration") = "10000"
+        ds.Tables("GeneralInfo").Rows(0)("SimulationStep") = "1"
+        Using main = MainFormBehindLicence.Start(SaveSetup(ds, "huge.xml"))
+            Using answers As New DialogAnswerer(Sub(dlg) DialogAnswerer.Press(dlg, "NO"))
+                MainFormBehindLicence.Ctl(Of SimpleButton)(main.HomeFormObject, "StartButton").PerformClick()
+                Assert.Equal(1, answers.Seen.Count)
+                Assert.Contains("Excessive memory usage", answers.Seen(0))
+            End Using
+            Assert.Null(main.SimulationObj)
+        End Using
+    End Sub
+
 End Class
