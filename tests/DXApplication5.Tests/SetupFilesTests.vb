@@ -174,6 +174,150 @@ Public Class SetupFilesTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Runs a user's steps in a modal window of the program once its answer returns, so that the
+    ''' dialogs the steps open are answered in turn.
+    ''' </summary>
+    Private Shared Sub Script(dialog As Form, steps As Action)
+        dialog.BeginInvoke(steps)
+    End Sub
+
+    ''' <summary>
+    ''' M10: the Link Setup Manager opened from the setup page: a satellite receiver and an earth
+    ''' station transmitter with a time frame set, saved as a LinkSetup XML and loaded back.
+    ''' </summary>
+    <Fact>
+    Public Sub LinkSetupManagerSavesALinkSetupAndLoadsItBack()
+        Dim linkFile = Path.Combine(Folder, "link.xml")
+        Using main = MainFormBehindLicence.Start()
+            Dim form = main.HomeFormObject.LinkSetupMgmObj
+            Using answers As New DialogAnswerer(
+                Sub(dlg)
+                    If dlg Is form Then
+                        Script(form,
+                            Sub()
+                                form.ReceiverTypeCombo.SelectedIndex = 0
+                                form.TransmitterTypeCombo.SelectedIndex = 1
+                                form.DynSat_RX.ID.Text = "SATRX"
+                                form.DynES_TX.ID.Text = "ESTX"
+                                form.TXPars.Frequency.Text = "2.2"
+                                form.TimeFrameBtn.PerformClick()
+                                form.SaveButton.PerformClick()
+                                form.DynSat_RX.ID.Text = "changed"
+                                form.TimeFrameCriteriaObj.TimeStep.Text = "60"
+                                form.LoadButton.PerformClick()
+                                form.CloseButton.PerformClick()
+                            End Sub)
+                    ElseIf dlg Is form.TimeFrameCriteriaObj Then
+                        form.TimeFrameCriteriaObj.SimDuration.Text = "0.5"
+                        form.TimeFrameCriteriaObj.TimeStep.Text = "30"
+                        DialogAnswerer.Press(dlg, "OK")
+                    ElseIf TypeOf dlg Is MsgPopUp Then
+                        DialogAnswerer.Press(dlg, "OK")
+                    Else
+                        DialogAnswerer.ChooseFile(dlg, linkFile)
+                    End If
+                End Sub)
+                MainFormBehindLicence.Ctl(Of SimpleButton)(main.HomeFormObject, "LinkMgmBtn").PerformClick()
+                Assert.Contains(answers.Seen, Function(s) s.Contains("PLEASE REMEMBER TO PROPERLY SET TIME FRAME AND CRITERIA"))
+            End Using
+            Dim saved As New DataSet
+            saved.ReadXml(linkFile)
+            Assert.Equal("LinkSetup", saved.DataSetName)
+            Dim link = saved.Tables("Link").Rows(0)
+            Assert.Equal({"ES", "SAT", "ESTX", "SATRX", "2.2"}, {link("TXPlayerType"), link("RXPlayerType"), link("TXPlayerID"), link("RXPlayerID"), link("Frequency")})
+            Dim info = saved.Tables("GeneralInfo").Rows(0)
+            Assert.Equal({"True", "0.5", "30"}, {info("CompleteLink"), info("SimulationDuration"), info("SimulationStep")})
+            Assert.Equal("SATRX", form.DynSat_RX.ID.Text)
+            Assert.Equal(30.0, TextBoxToDouble(form.TimeFrameCriteriaObj.TimeStep.Text))
+            Assert.Equal("link", form.SetupFile.Text)
+            Assert.True(main.Visible)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' M10 rules: an interferer-only IFIC link keeps no receiver and no time frame, and its power
+    ''' density, bandwidth and power come back on loading.
+    ''' </summary>
+    <Fact>
+    Public Sub AnInterfererOnlyIficLinkSetupRoundTrips()
+        Dim linkFile = Path.Combine(Folder, "ific.xml")
+        Using form As New LinkSetupMgmForm()
+            form.Show()
+            form.InterfererOnlyBtn.PerformClick()
+            form.ModulationPars.IficButton.PerformClick()
+            form.TXPars.SymbolRate.Text = "100"
+            form.TXIficPars.TXIFICPowerDensity.Text = "-70"
+            Assert.Equal(0, form.PC2_RX.Controls.Count)
+            Assert.Same(form.TXIficPars, form.PC3_TX.Controls(0))
+            Assert.Equal(-20.0, TextBoxToDouble(form.TXPars.TXPower.Text), 3)
+            LinkSetupMgmModule.StoreLinkSetup(form, linkFile)
+        End Using
+        Dim saved As New DataSet
+        saved.ReadXml(linkFile)
+        Assert.Equal("False", saved.Tables("GeneralInfo").Rows(0)("CompleteLink"))
+        Assert.False(saved.Tables("GeneralInfo").Columns.Contains("SimulationStep"))
+        Dim link = saved.Tables("Link").Rows(0)
+        Assert.Equal({"True", "100000", "-70"}, {link("TXIFIC"), link("TXIFICBandwidth"), TextBoxToDouble(link("IFICPowerDensity").ToString()).ToString()})
+        Assert.False(saved.Tables("Link").Columns.Contains("RXAntennaPattern"))
+        Using form As New LinkSetupMgmForm()
+            form.Show()
+            LinkSetupMgmModule.LoadLinkSetup(form, linkFile)
+            Assert.False(form.CompleteLink)
+            Assert.True(form.TXRXIFIC)
+            Assert.False(form.TimeFrameBtn.Enabled)
+            Assert.Equal(0, form.PC2_RX.Controls.Count)
+            Assert.Equal(-70.0, TextBoxToDouble(form.TXIficPars.TXIFICPowerDensity.Text), 3)
+            Assert.Equal(100.0, TextBoxToDouble(form.TXPars.SymbolRate.Text), 3)
+            Assert.Equal(-20.0, TextBoxToDouble(form.TXPars.TXPower.Text), 3)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' M10 imports: the victim, and the interferer picked in the list, from a setup file; a setup
+    ''' file is refused as a link setup.
+    ''' </summary>
+    <Fact>
+    Public Sub LinkSetupManagerImportsTheVictimAndAChosenInterfererFromASetupFile()
+        Dim ds = NewSetup()
+        ds.Tables("GeneralInfo").Rows(0)("SimulationStep") = "20"
+        Dim second = ds.Tables("ITIRLink").Rows.Add(ds.Tables("ITIRLink").Rows(0).ItemArray)
+        second("TXPlayerType") = "GSO"
+        second("TXPlayerID") = "GSO2"
+        second("TXLongitude") = "13"
+        ds.Tables("GeneralInfo").Rows(0)("NumberOfInterferers") = "2"
+        Dim setup = SaveSetup(ds, "two.xml")
+        Using form As New LinkSetupMgmForm()
+            form.Show()
+            Using answers As New DialogAnswerer(
+                Sub(dlg)
+                    If TypeOf dlg Is InterfererListForm Then
+                        Dim list = CType(dlg, InterfererListForm)
+                        Assert.Equal(2, list.InterfererCombo.Properties.Items.Count)
+                        list.InterfererCombo.SelectedIndex = 1
+                        Assert.Equal("GSO2", list.InterfererCombo.SelectedItem)
+                        DialogAnswerer.Press(dlg, "OK")
+                    ElseIf TypeOf dlg Is MsgPopUp Then
+                        DialogAnswerer.Press(dlg, "OK")
+                    Else
+                        DialogAnswerer.ChooseFile(dlg, setup)
+                    End If
+                End Sub)
+                form.InterfererOnlyBtn.PerformClick()
+                form.LoadSetfileVictim.PerformClick()
+                Assert.True(form.CompleteLink)
+                Assert.Equal({"ES", "SAT"}, {form.RXPlayerType, form.TXPlayerType})
+                Assert.Equal(20.0, TextBoxToDouble(form.TimeFrameCriteriaObj.TimeStep.Text))
+                form.LoadSetfileInterferer.PerformClick()
+                Assert.Equal({"ES", "GSO"}, {form.RXPlayerType, form.TXPlayerType})
+                Assert.Equal("GSO2", form.DynGSO_TX.ID.Text)
+                Assert.Equal(13.0, TextBoxToDouble(form.DynGSO_TX.GSOLongitude.Text))
+                form.LoadButton.PerformClick()
+                Assert.Contains("LINK SETUP FILE NOT VALID", answers.Seen.Last())
+            End Using
+        End Using
+    End Sub
+
     ''' <summary>The default new setup that the main window writes (NewFile.xml).</summary>
     Private Shared ReadOnly NewFileXml As New Lazy(Of String)(
         Function()
