@@ -6,11 +6,16 @@ Imports DevExpress.XtraEditors
 ''' multi-run batch and the consistency check before a run.
 ''' </summary>
 Public Class SetupFilesTests
+    Implements IDisposable
 
     Private ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "SetupFilesTests", Guid.NewGuid().ToString("N"))
 
     Public Sub New()
         Directory.CreateDirectory(Folder)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Directory.Delete(Folder, True)
     End Sub
 
     ''' <summary>A line of a legacy .SET file: the given columns, padded with zeros to 16.</summary>
@@ -315,6 +320,82 @@ Public Class SetupFilesTests
                 form.LoadButton.PerformClick()
                 Assert.Contains("LINK SETUP FILE NOT VALID", answers.Seen.Last())
             End Using
+        End Using
+    End Sub
+
+    ''' <summary>The folder browser that shows this window of mono's, if it is one.</summary>
+    Private Shared Function FolderBrowser(dialog As Form) As FolderBrowserDialog
+        Dim owner = dialog.GetType().GetField("owner", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        Return If(owner Is Nothing, Nothing, TryCast(owner.GetValue(dialog), FolderBrowserDialog))
+    End Function
+
+    ''' <summary>Chooses a folder in mono's folder browser and confirms it.</summary>
+    Private Shared Sub ChooseFolder(dialog As Form, folderPath As String)
+        FolderBrowser(dialog).SelectedPath = folderPath
+        DialogAnswerer.Press(dialog, "OK")
+    End Sub
+
+    ''' <summary>A link setup file saved by the Link Setup Manager: a full link or an interferer only.</summary>
+    Private Function SaveLinkSetup(name As String, completeLink As Boolean, txID As String, rxID As String) As String
+        Dim file = Path.Combine(Folder, name)
+        Using form As New LinkSetupMgmForm()
+            form.Show()
+            If Not completeLink Then form.InterfererOnlyBtn.PerformClick()
+            form.DynSat_TX.ID.Text = txID
+            form.DynES_RX.ID.Text = rxID
+            LinkSetupMgmModule.StoreLinkSetup(form, file)
+        End Using
+        Return file
+    End Function
+
+    ''' <summary>
+    ''' M11: the setup-file generator opened from the setup page, one victim link and two
+    ''' interferer files (a link and a setup), not merged: one I_itf-V_vic.xml per interferer and
+    ''' the logfile.
+    ''' </summary>
+    <Fact>
+    Public Sub SetupFileGeneratorWritesOneSetupPerInterfererAndALogfile()
+        Dim files As New Queue(Of String)({SaveLinkSetup("vic.xml", True, "SATV", "ESV"),
+                                           SaveLinkSetup("itf1.xml", False, "SATI", "ESI"),
+                                           SaveSetup(NewSetup(), "itf2.xml")})
+        Dim output = Directory.CreateDirectory(Path.Combine(Folder, "out")).FullName
+        Using main = MainFormBehindLicence.Start()
+            Dim form = main.HomeFormObject.SetupGeneratorObj
+            Using answers As New DialogAnswerer(
+                Sub(dlg)
+                    If dlg Is form Then
+                        Script(form,
+                            Sub()
+                                form.AddVictimButton.PerformClick()
+                                form.AddInterfererButton.PerformClick()
+                                form.AddInterfererButton.PerformClick()
+                                form.GenerateSimulationFilesButton.PerformClick()
+                                form.CancelBtn.PerformClick()
+                            End Sub)
+                    ElseIf TypeOf dlg Is TimeFrameForm OrElse TypeOf dlg Is MsgPopUp_SetFileGenerated Then
+                        DialogAnswerer.Press(dlg, "OK")
+                    ElseIf FolderBrowser(dlg) IsNot Nothing Then
+                        ChooseFolder(dlg, output)
+                    Else
+                        DialogAnswerer.ChooseFile(dlg, files.Dequeue())
+                    End If
+                End Sub)
+                MainFormBehindLicence.Ctl(Of SimpleButton)(main.HomeFormObject, "SimpleButton1").PerformClick()
+                Assert.Contains(answers.Seen, Function(s) s.Contains("2 SETFILES GENERATED:"))
+            End Using
+            Assert.Equal({"logfile.txt", "I_itf1-V_vic.xml", "I_Satellite-Earth Station-V_vic.xml"}.OrderBy(Function(f) f),
+                         Directory.GetFiles(output).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f))
+            Dim generated As New DataSet
+            generated.ReadXml(Path.Combine(output, "I_itf1-V_vic.xml"))
+            Assert.True(LinkSetupMgmModule.isSetFile(Path.Combine(output, "I_itf1-V_vic.xml")))
+            Assert.Equal({"SATV", "ESV"}, {generated.Tables("VTVRLink").Rows(0)("TXPlayerID"), generated.Tables("VTVRLink").Rows(0)("RXPlayerID")})
+            Assert.Equal("SATI", generated.Tables("ITIRLink").Rows(0)("TXPlayerID"))
+            Assert.Equal("1", generated.Tables("GeneralInfo").Rows(0)("NumberOfInterferers"))
+            Dim log = File.ReadAllText(Path.Combine(output, "logfile.txt"))
+            Assert.Contains("vic      Type: LINK", log)
+            Assert.Contains("itf2      Type: SIMULATION", log)
+            Assert.Contains("2 OUTPUT FILES GENERATED:", log)
+            Assert.Contains("I_Satellite-Earth Station-V_vic.xml", log)
         End Using
     End Sub
 
