@@ -399,6 +399,67 @@ Public Class SetupFilesTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' M11 rules: an interferer-only link is refused as victim and a file given twice is refused;
+    ''' a multi-interferer setup needs merging; merged, all interferers go into one file named after
+    ''' the typed name (a dot in it kept), with the time frame set in the dialog, and the logfile.
+    ''' </summary>
+    <Fact>
+    Public Sub SetupFileGeneratorMergesInterferersIntoOneNamedFileWithTheTimeFrameSet()
+        Dim ds = NewSetup()
+        Dim second = ds.Tables("ITIRLink").Rows.Add(ds.Tables("ITIRLink").Rows(0).ItemArray)
+        second("TXPlayerID") = "SAT2"
+        second("SubsetID") = "B"
+        ds.Tables("GeneralInfo").Rows(0)("NumberOfInterferers") = "2"
+        Dim interfererOnly = SaveLinkSetup("itf1.xml", False, "SATI", "ESI")
+        Dim victim = SaveLinkSetup("vic.xml", True, "SATV", "ESV")
+        Dim files As New Queue(Of String)({interfererOnly, victim, victim, interfererOnly, SaveSetup(ds, "two.xml")})
+        Dim output = Directory.CreateDirectory(Path.Combine(Folder, "out")).FullName
+        Using form As New SimulationFileGeneratorForm()
+            form.Show()
+            Using answers As New DialogAnswerer(
+                Sub(dlg)
+                    If TypeOf dlg Is TimeFrameForm Then
+                        Dim timeFrame = CType(dlg, TimeFrameForm)
+                        timeFrame.SimDuration.Text = "0.25"
+                        timeFrame.TimeStep.Text = "30"
+                        DialogAnswerer.Press(dlg, "OK")
+                    ElseIf TypeOf dlg Is MsgPopUp OrElse TypeOf dlg Is MsgPopUp_SetFileGenerated Then
+                        DialogAnswerer.Press(dlg, "OK")
+                    ElseIf FolderBrowser(dlg) IsNot Nothing Then
+                        ChooseFolder(dlg, output)
+                    Else
+                        DialogAnswerer.ChooseFile(dlg, files.Dequeue())
+                    End If
+                End Sub)
+                form.AddVictimButton.PerformClick()
+                Assert.Contains("ONLY INTERFERER LINK FILE CANNOT BE USED AS VICTIM", answers.Seen.Last())
+                form.AddVictimButton.PerformClick()
+                form.AddVictimButton.PerformClick()
+                Assert.Contains("IT IS A DUPLICATE!", answers.Seen.Last())
+                form.AddInterfererButton.PerformClick()
+                form.AddInterfererButton.PerformClick()
+                Assert.Equal(1, form.VictimFilesTable.Rows.Count)
+                Assert.Equal("Type Interferer(s) Link Name", form.InterfererFilesTable.Rows(1)("LinkName"))
+                form.GenerateSimulationFilesButton.PerformClick()
+                Assert.Contains("PLEASE SETS NAME ID", answers.Seen.Last())
+                form.MultiInterfererButton.Checked = True
+                form.InterferersName.Text = "ALL.v2"
+                form.GenerateSimulationFilesButton.PerformClick()
+                Assert.Contains("1 SETFILE GENERATED:", answers.Seen.Last())
+            End Using
+        End Using
+        Dim file = Path.Combine(output, "I_ALL.v2-V_vic.xml")
+        Dim generated As New DataSet
+        generated.ReadXml(file)
+        Dim gen = generated.Tables("GeneralInfo").Rows(0)
+        Assert.Equal({"3", "0.25", "30"}, {gen("NumberOfInterferers"), gen("SimulationDuration"), gen("SimulationStep")})
+        Assert.Equal({"SATI", "Satellite", "SAT2"}, generated.Tables("ITIRLink").Rows.Cast(Of DataRow)().Select(Function(r) r("TXPlayerID")))
+        Assert.Equal("B", generated.Tables("ITIRLink").Rows(2)("SubsetID"))
+        Dim log = IO.File.ReadAllLines(Path.Combine(output, "logfile.txt")).ToList()
+        Assert.Equal("I_ALL.v2-V_vic.xml", log(log.IndexOf("1 OUTPUT FILE GENERATED:") + 2))
+    End Sub
+
     ''' <summary>The default new setup that the main window writes (NewFile.xml).</summary>
     Private Shared ReadOnly NewFileXml As New Lazy(Of String)(
         Function()
