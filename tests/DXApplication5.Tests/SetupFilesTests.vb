@@ -460,6 +460,86 @@ Public Class SetupFilesTests
         Assert.Equal("I_ALL.v2-V_vic.xml", log(log.IndexOf("1 OUTPUT FILE GENERATED:") + 2))
     End Sub
 
+    ''' <summary>Column order of the SFCG sheets, as SFCGModule's tables read them (transmitting spacecraft, receiving stations and networks).</summary>
+    Private Const SpacecraftColumns = "MissionSpacecraft,Name,RFCarrierName,Agency,SufficientInfoForCoordination,SFCGMembersNotified,AvailableForPublicRelease,FileWithITU,ITUName,APIIFICNumber,AgencyAdmin,ReferenceBody,OrbitType,Apogee,Perigee,MeanAltitude,Eccentricity,Inclination,SunAngle,SunSync,OrbitLongitude,CenterFrequency,Bandwidth,FrequencyMin,FrequencyMax,AntennaGain,TXPower,SPD,SatUnderDevelopment,SatInOrbit,TotalSats,LaunchDate,Lifetime,AntennaType,Polarisation,Broadcast,EmissionDesignator,ModulationType,Subcarrier,Coding,DataRate,SymbolRate,OtherRFCarrierInfo,InfoSource,Comments,RFCarrierLastModifiedDate,PointOfContact,Email,PhoneNumber,Address,POCComments"
+    Private Const GroundStationColumns = "MissionSpacecraft,RFCarrierName,Abbreviation,Name,Latitude,Longitude,AntennaGain,NoiseTemperature,EarthStationDesig,AgencyStationAdmin,InfoSource,Comments"
+    Private Const SpaceNetworkColumns = "MissionSpacecraft,RFCarrierName,SpaceNetwork,ReferenceBody,OrbitLongitude,Inclination,NumSatellites,AntennaGain,LaunchDate,NoiseTemperature,Lifetime,OtherOrbitParameter,InfoSource,Comments"
+
+    ''' <summary>
+    ''' A small SFCG workbook: a Ka-band pair of non-GSO spacecraft transmitting to one ground
+    ''' station, and a space network; cells given as "Column=value".
+    ''' </summary>
+    Private Function WriteSFCGWorkbook(name As String, ParamArray spacecraftChanges As String()) As String
+        Dim spacecraft = {"MissionSpacecraft=MS1", "RFCarrierName=KA1", "SufficientInfoForCoordination=True", "ReferenceBody=Earth", "OrbitType=NonGeo",
+                          "Apogee=700", "Perigee=700", "MeanAltitude=700", "Eccentricity=0", "Inclination=98", "SunSync=False", "CenterFrequency=26000",
+                          "Bandwidth=10", "FrequencyMin=25995", "FrequencyMax=26005", "AntennaGain=30", "TXPower=10", "TotalSats=2", "AntennaType=Parabolic"}.Concat(spacecraftChanges)
+        Dim groundStation = {"MissionSpacecraft=MS1", "RFCarrierName=KA1", "Abbreviation=GS1", "Name=Ground 1", "Latitude=45", "Longitude=10", "AntennaGain=50", "NoiseTemperature=150"}
+        Dim spaceNetwork = {"MissionSpacecraft=MS1", "RFCarrierName=KA1", "SpaceNetwork=SN1", "ReferenceBody=Earth", "OrbitLongitude=20", "Inclination=0", "AntennaGain=40", "NoiseTemperature=500"}
+        Dim file = Path.Combine(Folder, name)
+        Using book As New ClosedXML.Excel.XLWorkbook()
+            For Each sheet In {("Mission Spacecraft", SpacecraftColumns, spacecraft), ("Ground Station", GroundStationColumns, groundStation), ("Space Networks", SpaceNetworkColumns, spaceNetwork)}
+                Dim ws = book.Worksheets.Add(sheet.Item1)
+                Dim columns = sheet.Item2.Split(","c).ToList()
+                For c = 0 To columns.Count - 1
+                    ws.Cell(1, c + 1).Value = columns(c)
+                Next
+                For Each cell In sheet.Item3
+                    Dim nameValue = cell.Split("="c)
+                    ws.Cell(2, columns.IndexOf(nameValue(0)) + 1).Value = nameValue(1)
+                Next
+            Next
+            book.SaveAs(file)
+        End Using
+        Return file
+    End Function
+
+    ''' <summary>
+    ''' M12: an SFCG workbook added as the interferer of the generator (downlink); its Ka-band
+    ''' spacecraft antenna is chosen in the SFCG antenna window; one setup per constellation member.
+    ''' </summary>
+    <Fact>
+    Public Sub SFCGWorkbookFeedsTheGeneratorWithOneSetupPerSpacecraft()
+        Dim files As New Queue(Of String)({WriteSFCGWorkbook("sfcg.xlsx"), SaveLinkSetup("vic.xml", True, "SATV", "ESV")})
+        Dim output = Directory.CreateDirectory(Path.Combine(Folder, "out")).FullName
+        Using form As New SimulationFileGeneratorForm()
+            form.Show()
+            Using answers As New DialogAnswerer(
+                Sub(dlg)
+                    If TypeOf dlg Is MsgPopUp4Btn Then
+                        DialogAnswerer.Press(dlg, "DOWNLINK")
+                    ElseIf TypeOf dlg Is SFCGAntennaSubForm Then
+                        Dim antenna = CType(dlg, SFCGAntennaSubForm)
+                        antenna.AntennaType.SelectedItem = "Parabolic-S.672 Modified"
+                        DialogAnswerer.Press(dlg, "ACCEPT" & vbCrLf & "DATA")
+                    ElseIf TypeOf dlg Is TimeFrameForm OrElse TypeOf dlg Is MsgPopUp_SetFileGenerated Then
+                        DialogAnswerer.Press(dlg, "OK")
+                    ElseIf FolderBrowser(dlg) IsNot Nothing Then
+                        ChooseFolder(dlg, output)
+                    Else
+                        DialogAnswerer.ChooseFile(dlg, files.Dequeue())
+                    End If
+                End Sub)
+                form.AddInterfererSFCGButton.PerformClick()
+                Assert.Equal({"SFCG", "sfcg", "2"}, {form.InterfererFilesTable.Rows(0)("Type"), form.InterfererFilesTable.Rows(0)("Name"), form.InterfererFilesTable.Rows(0)("Number of links")})
+                form.AddVictimButton.PerformClick()
+                form.GenerateSimulationFilesButton.PerformClick()
+                Assert.Contains(answers.Seen, Function(s) s.Contains("Select Satellite Antenna"))
+                Assert.Contains("2 SETFILES GENERATED:", answers.Seen.Last())
+            End Using
+        End Using
+        Dim generated As New DataSet
+        generated.ReadXml(Path.Combine(output, "I_SFCG-DL1_2-ES1-V_vic.xml"))
+        Dim itf = generated.Tables("ITIRLink").Rows(0)
+        Assert.Equal({"SAT", "DL1_2", "180.0", "7078.137", "ES", "ES1", "45", "10"}, {itf("TXPlayerType"), itf("TXPlayerID"), itf("TXMeanAnomaly"), itf("TXSemiMajorAxis"), itf("RXPlayerType"), itf("RXPlayerID"), itf("RXLatitude"), itf("RXLongitude")})
+        Assert.Equal({"True", "26", "10000000.0", "-60.0", "10"}, {itf("TXIFIC"), itf("Frequency"), itf("TXIFICBandwidth"), itf("IFICPowerDensity"), itf("TXPower")})
+        Assert.Equal("Parabolic-S.672 Modified", itf("TXAntennaPattern"))
+        Assert.Equal(30.0, TextBoxToDouble(itf("TXGainMaxdB").ToString()), 1)
+        Assert.Equal("SATV", generated.Tables("VTVRLink").Rows(0)("TXPlayerID"))
+        Dim log = File.ReadAllText(Path.Combine(output, "logfile.txt"))
+        Assert.Contains("SFCG LINK: MS1 - KA1 - GS1", log)
+        Assert.Contains("WARNING - ASSUMPTION: MS1:KA1:ANTENNA=Parabolic-S.672 Modified", log)
+    End Sub
+
     ''' <summary>The default new setup that the main window writes (NewFile.xml).</summary>
     Private Shared ReadOnly NewFileXml As New Lazy(Of String)(
         Function()
