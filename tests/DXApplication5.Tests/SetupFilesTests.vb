@@ -540,6 +540,52 @@ Public Class SetupFilesTests
         Assert.Contains("WARNING - ASSUMPTION: MS1:KA1:ANTENNA=Parabolic-S.672 Modified", log)
     End Sub
 
+    ''' <summary>
+    ''' M12 rules: a workbook with a missing centre frequency is refused with its errors listed; an
+    ''' SFCG victim (downlink) takes its criteria from the interference criteria window and its
+    ''' earth-station receiver from the ground-station sheet.
+    ''' </summary>
+    <Fact>
+    Public Sub SFCGVictimWorkbookTakesItsCriteriaFromTheCriteriaWindowAndABadWorkbookIsRefused()
+        Dim files As New Queue(Of String)({WriteSFCGWorkbook("bad.xlsx", "CenterFrequency="), WriteSFCGWorkbook("sfcg.xlsx", "TotalSats=1"), SaveSetup(NewSetup(), "itf.xml")})
+        Dim output = Directory.CreateDirectory(Path.Combine(Folder, "out")).FullName
+        Using form As New SimulationFileGeneratorForm()
+            form.Show()
+            Using answers As New DialogAnswerer(
+                Sub(dlg)
+                    If TypeOf dlg Is MsgPopUp4Btn Then
+                        DialogAnswerer.Press(dlg, "DOWNLINK")
+                    ElseIf TypeOf dlg Is InterferenceCriteriaForm Then
+                        CType(dlg, InterferenceCriteriaForm).HomeIo.Text = "-170"
+                        DialogAnswerer.Press(dlg, "OK")
+                    ElseIf TypeOf dlg Is TimeFrameForm OrElse TypeOf dlg Is MsgPopUp_SetFileGenerated OrElse TypeOf dlg Is ConsistencyPopUp Then
+                        DialogAnswerer.Press(dlg, "OK")
+                    ElseIf FolderBrowser(dlg) IsNot Nothing Then
+                        ChooseFolder(dlg, output)
+                    Else
+                        DialogAnswerer.ChooseFile(dlg, files.Dequeue())
+                    End If
+                End Sub)
+                form.AddVictimSFCGButton.PerformClick()
+                Assert.Contains("ERRORS in SFCG file", answers.Seen.Last())
+                Assert.Contains("ERROR: MS1:KA1:Center Freq (MHz)=N/A", answers.Seen.Last())
+                Assert.Equal(0, form.VictimFilesTable.Rows.Count)
+                form.AddVictimSFCGButton.PerformClick()
+                form.AddInterfererButton.PerformClick()
+                form.GenerateSimulationFilesButton.PerformClick()
+                Assert.Contains("1 SETFILE GENERATED:", answers.Seen.Last())
+            End Using
+        End Using
+        Dim generated As New DataSet
+        generated.ReadXml(Path.Combine(output, "I_Satellite-Earth Station-V_SFCG-DL1-ES1.xml"))
+        Dim gen = generated.Tables("GeneralInfo").Rows(0)
+        Assert.Equal({"-170.00", "-6.84", "Io over No", "6.84"}, {gen("Io"), gen("NoverI"), gen("ProtectionCriterion"), gen("IFICIoNo")})
+        Dim vic = generated.Tables("VTVRLink").Rows(0)
+        Assert.Equal({"SAT", "DL1", "ES", "ES1", "True", "150", "26", "10000000.0"}, {vic("TXPlayerType"), vic("TXPlayerID"), vic("RXPlayerType"), vic("RXPlayerID"), vic("RXIFIC"), vic("NoiseTemp"), vic("Frequency"), vic("BWDataLoop")})
+        Assert.Equal({"Parabolic-APP 8 / Annex 3", "50", "60.0"}, {vic("RXAntennaPattern"), vic("RXGainMaxdB"), vic("RXEfficiency")})
+        Assert.Equal("Satellite", generated.Tables("ITIRLink").Rows(0)("TXPlayerID"))
+    End Sub
+
     ''' <summary>The default new setup that the main window writes (NewFile.xml).</summary>
     Private Shared ReadOnly NewFileXml As New Lazy(Of String)(
         Function()
