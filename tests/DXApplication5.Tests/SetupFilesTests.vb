@@ -586,6 +586,95 @@ Public Class SetupFilesTests
         Assert.Equal("Satellite", generated.Tables("ITIRLink").Rows(0)("TXPlayerID"))
     End Sub
 
+    ''' <summary>The default setup as a tiny run (0.05 days at 360 s, 12 steps) from geostationary transmitters.</summary>
+    Private Function SaveTinyRun(name As String) As String
+        Dim ds = NewSetup()
+        ds.Tables("GeneralInfo").Rows(0)("SimulationDuration") = "0.05"
+        ds.Tables("GeneralInfo").Rows(0)("SimulationStep") = "360"
+        For Each link In {ds.Tables("VTVRLink").Rows(0), ds.Tables("ITIRLink").Rows(0)}
+            link("TXPlayerType") = "GSO"
+            link("TXLongitude") = "0"
+        Next
+        Return SaveSetup(ds, name)
+    End Function
+
+    ''' <summary>
+    ''' M13: the multi-run manager opened from the setup page runs a setup file in the background
+    ''' with the interference and spectrum charts and writes its outputs beside it.
+    ''' </summary>
+    <Fact>
+    Public Sub MultiRunManagerRunsASetupFileAndWritesItsOutputs()
+        Dim setup = SaveTinyRun("tiny.xml")
+        Using main = MainFormBehindLicence.Start()
+            Dim multiRun = CType(MainFormBehindLicence.Field(main, "MultiRunMgmObj"), MultiRunManagerForm)
+            MainFormBehindLicence.Ctl(Of SimpleButton)(main.HomeFormObject, "MultiRunBtn").PerformClick()
+            Assert.True(multiRun.Visible)
+            Assert.False(main.Visible)
+            Using answers As New DialogAnswerer(Sub(dlg) DialogAnswerer.ChooseFile(dlg, setup))
+                multiRun.AddButton.PerformClick()
+                Assert.Equal(1, answers.Seen.Count)
+            End Using
+            multiRun.IoCHART.Checked = True
+            multiRun.SectrumCHART.Checked = True
+            multiRun.OKBtn.PerformClick()
+            Assert.StartsWith("SIMULATIONS COMPLETED", multiRun.LabelMulti.Text)
+            Assert.Equal("OK", multiRun.OKBtn.Text)
+            Dim outputs = Directory.GetFiles(Path.Combine(Folder, "tiny")).Select(Function(f) Path.GetFileName(f)).ToList()
+            Assert.Contains("tiny.SIM", outputs)
+            Assert.Contains("tiny.CDF", outputs)
+            Assert.Contains("tiny_Io_CDF_CT.png", outputs)
+            Assert.Contains("tiny_Spectrum_1.png", outputs)
+            multiRun.OKBtn.PerformClick()
+            Assert.Equal("START SIMULATION", multiRun.OKBtn.Text)
+            multiRun.CancelBtn.PerformClick()
+            Assert.False(multiRun.Visible)
+            Assert.True(main.Visible)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' M13 rules: a file that is no setup or fails the consistency check is not added; ABORT during
+    ''' the first run stops the batch before the second file.
+    ''' </summary>
+    <Fact>
+    Public Sub MultiRunManagerRefusesBadFilesAndAbortStopsTheBatch()
+        Dim inconsistent = NewSetup()
+        inconsistent.Tables("GeneralInfo").Rows(0)("SimulationStep") = "0"
+        Dim longRun = NewSetup()
+        longRun.Tables("GeneralInfo").Rows(0)("SimulationDuration") = "1"
+        Dim files As New Queue(Of String)({SaveLinkSetup("link.xml", True, "S", "E"), SaveSetup(inconsistent, "zero.xml"), SaveSetup(longRun, "first.xml"), SaveTinyRun("second.xml")})
+        Using form As New MultiRunManagerForm()
+            form.Show()
+            Using answers As New DialogAnswerer(
+                Sub(dlg)
+                    If TypeOf dlg Is MsgPopUp OrElse TypeOf dlg Is ConsistencyPopUp Then
+                        DialogAnswerer.Press(dlg, "OK")
+                    Else
+                        DialogAnswerer.ChooseFile(dlg, files.Dequeue())
+                    End If
+                End Sub)
+                For i = 1 To 4
+                    form.AddButton.PerformClick()
+                Next
+                Assert.Contains("link.xml" & vbNewLine & "FILE NOT VALID", answers.Seen(1))
+                Assert.Contains("unconsistencies found on zero.xml", answers.Seen(3))
+            End Using
+            Assert.Equal(2, form.CardView1.RowCount)
+            Using abort As New Timer With {.Interval = 1}
+                AddHandler abort.Tick, Sub()
+                                           abort.Stop()
+                                           form.OKBtn.PerformClick()
+                                       End Sub
+                abort.Start()
+                form.OKBtn.PerformClick()
+            End Using
+            Assert.Equal("SIMULATIONS ABORTED", form.LabelMulti.Text)
+            Assert.Equal("OK", form.OKBtn.Text)
+            Assert.False(File.Exists(Path.Combine(Folder, "first", "first.SIM")))
+            Assert.False(Directory.Exists(Path.Combine(Folder, "second")))
+        End Using
+    End Sub
+
     ''' <summary>The default new setup that the main window writes (NewFile.xml).</summary>
     Private Shared ReadOnly NewFileXml As New Lazy(Of String)(
         Function()
