@@ -1,0 +1,87 @@
+Imports System.Runtime.CompilerServices
+Imports DXApplication5
+Imports DevExpress.XtraEditors
+
+Public Class LiveWindowsTests
+
+    Shared Sub New()
+        If Reflection.Assembly.GetEntryAssembly() IsNot Nothing Then Return
+        Dim folder = Path.GetTempPath()
+        Dim entry = AppDomain.CurrentDomain.DefineDynamicAssembly(New Reflection.AssemblyName("LiveWindowsEntry"), Reflection.Emit.AssemblyBuilderAccess.Save, folder)
+        Dim program = entry.DefineDynamicModule("LiveWindowsEntry", "LiveWindowsEntry.exe").DefineType("Program")
+        Dim main = program.DefineMethod("Main", Reflection.MethodAttributes.Public Or Reflection.MethodAttributes.Static, GetType(Void), Type.EmptyTypes)
+        main.GetILGenerator().Emit(Reflection.Emit.OpCodes.Ret)
+        program.CreateType()
+        entry.SetEntryPoint(main)
+        entry.Save("LiveWindowsEntry.exe")
+        AppDomain.CurrentDomain.ExecuteAssembly(Path.Combine(folder, "LiveWindowsEntry.exe"))
+    End Sub
+
+    Private Shared Function DataFolder(<CallerFilePath> Optional source As String = "") As String
+        Return Path.Combine(Path.GetDirectoryName(source), "Data", "LiveWindows")
+    End Function
+
+    ''' <summary>
+    ''' Copies the run's setup (a victim link, two interferers and a fixed-service population) into an
+    ''' empty folder, so the run's output folder is new too.
+    ''' </summary>
+    Private Shared Function RunSetup() As String
+        Dim folder = Path.Combine(Path.GetTempPath(), "LiveWindows")
+        If Directory.Exists(folder) Then Directory.Delete(folder, True)
+        Directory.CreateDirectory(folder)
+        Dim setup = Path.Combine(folder, "LiveRun.xml")
+        File.Copy(Path.Combine(DataFolder(), "LiveRun.xml"), setup)
+        Return setup
+    End Function
+
+    ''' <summary>Starts the run in single step from the setup page, as the user does.</summary>
+    Private Shared Function StartSingleStep(main As MainFormBehindLicence) As SimulationCls
+        main.HomeFormObject.SINGLEbtn.PerformClick()
+        Using answers As New DialogAnswerer(Sub(dlg) DialogAnswerer.Press(dlg, "OK", "Yes"))
+            main.HomeFormObject.StartButton.PerformClick()
+        End Using
+        Return main.SimulationObj
+    End Function
+
+    ''' <summary>Stops the run from its own STOP button, which closes every window of the run.</summary>
+    Private Shared Sub StopRun(sim As SimulationCls)
+        If sim?.ResultsObj IsNot Nothing Then sim.ResultsObj.InteractionObj.Break.PerformClick()
+    End Sub
+
+    ''' <summary>Presses a button and answers the export pop-up it opens; returns the text it showed.</summary>
+    Private Shared Function PressAndConfirm(button As SimpleButton) As String
+        Using answers As New DialogAnswerer(Sub(dlg) DialogAnswerer.Press(dlg, "OK", "Yes", "CLOSE"))
+            button.PerformClick()
+            Return String.Join(" / ", answers.Seen)
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub LinkPanelShowsEachStepAndExportsItsReport()
+        Using main = MainFormBehindLicence.Start(RunSetup())
+            Dim sim = StartSingleStep(main)
+            Try
+                Dim results = sim.ResultsObj
+                results.InteractionObj.NextStep.PerformClick()
+                Assert.Equal(2, sim.iStep)
+                Dim vt = sim.SystemObj.VTVRLink.Transmitter
+                Assert.Contains("Step:          2     Relative Time: 60 s", results.LinkTopObj.InfoLabel.Text)
+                Dim link = CType(MainFormBehindLicence.Field(results, "LinkDisplayObj"), LinkDisplayForm)
+                Assert.StartsWith(vt.Longitude.ToString(" ###0.00 °", FormatAndConstantModule.culture_enUS), link.ColumnLongitude.Text)
+
+                Dim seen = PressAndConfirm(MainFormBehindLicence.Ctl(Of SimpleButton)(results.LinkTopObj, "ExportTxt"))
+                Dim report = Path.Combine(Path.GetDirectoryName(main.SetupFilePath), "LiveRun", "LiveRun_Info_2")
+                Assert.Contains("LiveRun_Info_2", seen)
+                Dim text As String
+                Using box As New RichTextBox
+                    box.LoadFile(report, RichTextBoxStreamType.RichText)
+                    text = box.Text
+                End Using
+                Assert.Contains(vt.Longitude.ToString("###0.00", FormatAndConstantModule.culture_enUS), text)
+            Finally
+                StopRun(sim)
+            End Try
+        End Using
+    End Sub
+
+End Class
