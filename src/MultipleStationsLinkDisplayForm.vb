@@ -163,9 +163,10 @@ Public Class MultipleStationsLinkDisplayForm
 
     Sub UpdateDisplay(ByVal SelectedInterferer_ As Integer)
 
-        ' On a new selection the rows are rebuilt because the station count may differ. Clear
+        ' On a new selection of a multiple link the rows are rebuilt because the station count may
+        ' differ; a single link has no stations, so the last multiple link stays shown. Clear
         ' drops only rows, so the conditional columns still follow the state at initForm.
-        If SelectedInterferer_ <> SelectedInterferer Then
+        If SelectedInterferer_ <> SelectedInterferer AndAlso SystemObj.ITVRLink(SelectedInterferer_).isMultipleLink Then
             SelectedInterferer = SelectedInterferer_
             TableGeometry.Clear()
             TableBudget.Clear()

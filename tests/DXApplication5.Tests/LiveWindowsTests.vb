@@ -84,4 +84,26 @@ Public Class LiveWindowsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub MultipleStationsGridsShowEachStationOfTheStep()
+        Using main = MainFormBehindLicence.Start(RunSetup())
+            Dim sim = StartSingleStep(main)
+            Try
+                Dim results = sim.ResultsObj
+                results.ShowObj.ShowMultipleStations.Checked = True
+                Dim window = CType(MainFormBehindLicence.Field(results, "MultipleStationsDisplayObj"), MultipleStationsLinkDisplayForm)
+                Assert.True(window.Visible)
+                results.InteractionObj.NextStep.PerformClick()
+                Dim fs = sim.SystemObj.ITVRLink(2)
+                Dim info = CType(MainFormBehindLicence.Field(window, "TableInfo"), DataTable)
+                Assert.Equal(fs.MultipleLink.Count, info.Rows.Count)
+                For i = 0 To fs.MultipleLink.Count - 1
+                    Assert.Equal(fs.MultipleLink(i).RangeTXRX.ToString("#########0.0 km", FormatAndConstantModule.culture_enUS), info.Rows(i)("ITVR Range"))
+                Next
+            Finally
+                StopRun(sim)
+            End Try
+        End Using
+    End Sub
+
 End Class
