@@ -56,6 +56,10 @@ Public Class LiveWindowsTests
         End Using
     End Function
 
+    Private Shared Function Named(chart As DevExpress.XtraCharts.ChartControl, name As String) As DevExpress.XtraCharts.Series
+        Return Enumerable.Range(0, chart.Series.Count).Select(Function(i) chart.Series(i)).First(Function(x) x.Name = name)
+    End Function
+
     <Fact>
     Public Sub LinkPanelShowsEachStepAndExportsItsReport()
         Using main = MainFormBehindLicence.Start(RunSetup())
@@ -100,6 +104,40 @@ Public Class LiveWindowsTests
                 For i = 0 To fs.MultipleLink.Count - 1
                     Assert.Equal(fs.MultipleLink(i).RangeTXRX.ToString("#########0.0 km", FormatAndConstantModule.culture_enUS), info.Rows(i)("ITVR Range"))
                 Next
+            Finally
+                StopRun(sim)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SpectrumChartDrawsTheStepAndExportsItsImage()
+        Using main = MainFormBehindLicence.Start(RunSetup())
+            Dim sim = StartSingleStep(main)
+            Try
+                Dim results = sim.ResultsObj
+                results.ShowObj.ShowSpectrumChart.Checked = True
+                Dim window = results.SpectrumDisplayObj
+                Assert.True(window.Visible)
+                window.ChooseInterferer.SelectedIndex = 2
+                results.InteractionObj.NextStep.PerformClick()
+                Dim vtvr = sim.SystemObj.VTVRLink
+                Dim chart = window.SpectrumChart
+                Dim data = Named(chart, "VR Data Loop Window")
+                Assert.Equal(vtvr.ReceivedFrequency - vtvr.Receiver.BWDataLoop / 1000000000.0, data.Points(0).NumericalArgument, 9)
+                Assert.Equal(vtvr.ReceivedFrequency + vtvr.Receiver.BWDataLoop / 1000000000.0, data.Points(3).NumericalArgument, 9)
+                Dim carrier = Named(chart, "VR Carrier Loop Window")
+                Assert.Equal(vtvr.ReceivedFrequency - vtvr.Receiver.BWCarrierLoop / 2000000000.0, carrier.Points(0).NumericalArgument, 9)
+                ' Only the chosen interferer (IT2) is drawn, and its fractions are shown.
+                Assert.Equal({0, 1, 0}, {1, 2, 3}.Select(Function(i) Math.Min(1, Named(chart, "IT" & i & " Spectrum").Points.Count)))
+                Assert.Equal(sim.SystemObj.ITVRLink(1).DataLoopIntFraction.ToString("0.0000"), window.DFraction.Text)
+
+                Dim seen = PressAndConfirm(window.Image)
+                Dim png = Path.Combine(Path.GetDirectoryName(main.SetupFilePath), "LiveRun", "LiveRun_Spectrum_2.png")
+                Assert.Contains("LiveRun_Spectrum_2.png", seen)
+                Using img As New Bitmap(png)
+                    Assert.Equal(FormatAndConstantModule.PngWidth, img.Width)
+                End Using
             Finally
                 StopRun(sim)
             End Try
