@@ -60,6 +60,10 @@ Public Class LiveWindowsTests
         Return Enumerable.Range(0, chart.Series.Count).Select(Function(i) chart.Series(i)).First(Function(x) x.Name = name)
     End Function
 
+    Private Shared Function LatLon(point As DevExpress.XtraMap.GeoPoint) As Double()
+        Return {CDbl(MainFormBehindLicence.Field(point, "Latitude")), CDbl(MainFormBehindLicence.Field(point, "Longitude"))}
+    End Function
+
     <Fact>
     Public Sub LinkPanelShowsEachStepAndExportsItsReport()
         Using main = MainFormBehindLicence.Start(RunSetup())
@@ -137,6 +141,36 @@ Public Class LiveWindowsTests
                 Assert.Contains("LiveRun_Spectrum_2.png", seen)
                 Using img As New Bitmap(png)
                     Assert.Equal(FormatAndConstantModule.PngWidth, img.Width)
+                End Using
+            Finally
+                StopRun(sim)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WorldMapFollowsThePlayersAndExportsItsImage()
+        Using main = MainFormBehindLicence.Start(RunSetup())
+            Dim sim = StartSingleStep(main)
+            Try
+                Dim results = sim.ResultsObj
+                results.ShowObj.ShowMapChart.Checked = True
+                Dim window = results.MapDisplayObj
+                Assert.True(window.Visible)
+                window.NextStep.PerformClick()
+                Assert.Equal(2, sim.iStep)
+                Dim markers = CType(MainFormBehindLicence.Field(window, "PositionStorage"), DevExpress.XtraMap.MapItemStorage).Items.OfType(Of DevExpress.XtraMap.MapCustomElement)()
+                Dim vt = sim.SystemObj.VTVRLink.Transmitter
+                Dim it1 = sim.SystemObj.ITIRLink(0).Transmitter
+                Assert.Equal({vt.Latitude, vt.Longitude}, LatLon(markers.Single(Function(m) m.Text = "VT").Location))
+                Assert.Equal({it1.Latitude, it1.Longitude}, LatLon(markers.Single(Function(m) m.Text = "IT1").Location))
+                Dim stations = CType(MainFormBehindLicence.Field(window, "MultiplePositionStorage"), DevExpress.XtraMap.MapItemStorage).Items.OfType(Of DevExpress.XtraMap.MapCustomElement)()
+                Assert.Equal(sim.SystemObj.ITVRLink(2).MultipleLink.Count, stations.Count())
+
+                Dim seen = PressAndConfirm(window.Image)
+                Assert.Contains("LiveRun_Map_2.png", seen)
+                Using img As New Bitmap(Path.Combine(Path.GetDirectoryName(main.SetupFilePath), "LiveRun", "LiveRun_Map_2.png"))
+                    Assert.Equal(window.MapSubTrack.Width, img.Width)
                 End Using
             Finally
                 StopRun(sim)
