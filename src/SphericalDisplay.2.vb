@@ -592,7 +592,7 @@ Partial Public Class SphericalDisplay
             ImageSave = SimulationObj.SetupName & "_Spherical_" & iString & ".bmp"
             If IO.Directory.Exists(SimulationObj.OutputFolderPath) = True Then
 
-                BGbmp.Save(SimulationObj.OutputFolderPath & "\" & ImageSave)
+                BGbmp.Save(SimulationObj.OutputFolderPath & "/" & ImageSave)
 
                 Dim Dialog1 As New MsgPopUp(ImageSave & vbCrLf & "succesfully created")
                 Dialog1.ShowDialog()

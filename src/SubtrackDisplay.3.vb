@@ -402,7 +402,7 @@ Partial Public Class SubtrackDisplay
             Try
                 ' The step number in the file name gives each step its own file. Exporting the
                 ' same step again overwrites that file.
-                Dim ImageFileName As String = SimulationObj.OutputFolderPath & "\" & _
+                Dim ImageFileName As String = SimulationObj.OutputFolderPath & "/" & _
                                          SimulationObj.SetupName & "_" & _
                                         "Subtrack" & "_" & SimulationObj.iStep.ToString & ".bmp"
 
