@@ -473,7 +473,7 @@ Partial Class LinkDisplayForm
 		If SystemObj.InterferenceEventFlag = True Then Call OutFile.Add("Obtained Current Margin     " & TDV_CUR.PadLeft(10) & "  " & TDV_CUR_CI.PadLeft(10) & "  " & TDV_CUR_ESNO.PadLeft(10) & "  " & TDV_CUR_CANI.PadLeft(10))
 
 		Call OutFile.Add("")
-		Call OutFile.Add("Maximum maxerion Excess     " & TDV_MAX.PadLeft(10) & "  " & TDV_MAX_CI.PadLeft(10) & "  " & TDV_MAX_ESNO.PadLeft(10) & "  " & TDV_MAX_CANI.PadLeft(10))
+		Call OutFile.Add("Maximum Criterion Excess    " & TDV_MAX.PadLeft(10) & "  " & TDV_MAX_CI.PadLeft(10) & "  " & TDV_MAX_ESNO.PadLeft(10) & "  " & TDV_MAX_CANI.PadLeft(10))
 
 		Call OutFile.Add("Objective criterion not met " & TDV_EXC.PadLeft(10) & "  " & TDV_EXC_CI.PadLeft(10) & "  " & TDV_EXC_ESNO.PadLeft(10) & "  " & TDV_EXC_CANI.PadLeft(10))
 

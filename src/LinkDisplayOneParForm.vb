@@ -854,7 +854,7 @@ Public Class LinkDisplayOneParForm
             If SystemObj.InterferenceEventFlag Then outFile.Add("Obtained Current Levels     " & RLCITDRR5.PadLeft(12))
             If SystemObj.InterferenceEventFlag Then outFile.Add("Obtained Current Margin     " & LCNRLCELV5.PadLeft(12))
             outFile.Add("")
-            outFile.Add("Maximum maxerion Excess     " & LCNT439NA410.PadLeft(12))
+            outFile.Add("Maximum Criterion Excess    " & LCNT439NA410.PadLeft(12))
             outFile.Add("Objective criterion not met " & RLCITRSFR5.PadLeft(12))
             outFile.Add("Number of Failure Events    " & RLCITDSFR5.PadLeft(12))
         Else
@@ -894,7 +894,7 @@ Public Class LinkDisplayOneParForm
             If SystemObj.InterferenceEventFlag Then outFile.Add("Obtained Current Levels     " & RLCITDRR5.PadLeft(12))
             If SystemObj.InterferenceEventFlag Then outFile.Add("Obtained Current Margin     " & LCNRLCELV5.PadLeft(12))
             outFile.Add("")
-            outFile.Add("Maximum maxerion Excess     " & LCNT439NA410.PadLeft(12))
+            outFile.Add("Maximum Criterion Excess    " & LCNT439NA410.PadLeft(12))
             outFile.Add("Objective criterion not met " & RLCITRSFR5.PadLeft(12))
             outFile.Add("Number of Failure Events    " & RLCITDSFR5.PadLeft(12))
         End If
