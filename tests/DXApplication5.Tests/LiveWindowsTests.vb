@@ -178,4 +178,69 @@ Public Class LiveWindowsTests
         End Using
     End Sub
 
+    ''' <summary>True when a pixel within one of (x, y) has the colour: the program draws each position as a 1-pixel ellipse.</summary>
+    Private Shared Function DrawnNear(bmp As Bitmap, x As Integer, y As Integer, colour As Color) As Boolean
+        Return (From dx In {-1, 0, 1} From dy In {-1, 0, 1} Select bmp.GetPixel(x + dx, y + dy).ToArgb()).Contains(colour.ToArgb())
+    End Function
+
+    <Fact>
+    Public Sub GlobeViewDrawsTheStepAndExportsItsImage()
+        Using main = MainFormBehindLicence.Start(RunSetup())
+            Dim sim = StartSingleStep(main)
+            Try
+                Dim results = sim.ResultsObj
+                results.ShowObj.ShowSphericalChart.Checked = True
+                Dim window = results.SphericalDisplayObj
+                Assert.True(window.Visible)
+                window.NextStep.PerformClick()
+                Assert.Equal(2, sim.iStep)
+                ' The observer sits over the North Pole (the window's default view).
+                Dim view(2) As Double
+                window.CoordTransform(sim.SystemObj.VTVRLink.Transmitter.Position, -40 / 57.29577951308232, -90 / 57.29577951308232, view)
+                Dim dot = window.ScalePoint(view)
+                ' Step 2 is an interference in excess: the victim's colour is the excess one.
+                Assert.True(sim.SystemObj.InterferenceExcessFlag)
+                Assert.Equal(Color.Red.ToArgb(), window.GetVictimColor().ToArgb())
+                Assert.True(DrawnNear(window.BGbmp, dot(0), dot(1), Color.Red))
+
+                Dim seen = PressAndConfirm(window.Image)
+                Assert.Contains("LiveRun_Spherical_2.bmp", seen)
+                Using img As New Bitmap(Path.Combine(Path.GetDirectoryName(main.SetupFilePath), "LiveRun", "LiveRun_Spherical_2.bmp"))
+                    Assert.True(DrawnNear(img, dot(0), dot(1), Color.Red))
+                End Using
+            Finally
+                StopRun(sim)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SubtrackDrawsTheStepAndExportsItsImage()
+        Using main = MainFormBehindLicence.Start(RunSetup())
+            Dim sim = StartSingleStep(main)
+            Try
+                Dim results = sim.ResultsObj
+                results.ShowObj.ShowSubtrackChart.Checked = True
+                Dim window = results.SubtrackObj
+                Assert.True(window.Visible)
+                window.NextStep.PerformClick()
+                Assert.Equal(2, sim.iStep)
+                Dim vt = sim.SystemObj.VTVRLink.Transmitter
+                Dim dot = window.LonLatToXY(vt.Longitude, vt.Latitude)
+                Assert.Equal(Color.Red.ToArgb(), window.BGBmp.GetPixel(dot(0), dot(1)).ToArgb())
+                Dim it1 = sim.SystemObj.ITIRLink(0).Transmitter
+                Dim dot1 = window.LonLatToXY(it1.Longitude, it1.Latitude)
+                Assert.Equal(Color.Violet.ToArgb(), window.BGBmp.GetPixel(dot1(0), dot1(1)).ToArgb())
+
+                Dim seen = PressAndConfirm(window.Image)
+                Assert.Contains("LiveRun_Subtrack_2.bmp", seen)
+                Using img As New Bitmap(Path.Combine(Path.GetDirectoryName(main.SetupFilePath), "LiveRun", "LiveRun_Subtrack_2.bmp"))
+                    Assert.Equal(Color.Red.ToArgb(), img.GetPixel(dot(0), dot(1)).ToArgb())
+                End Using
+            Finally
+                StopRun(sim)
+            End Try
+        End Using
+    End Sub
+
 End Class
