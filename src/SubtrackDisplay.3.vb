@@ -188,7 +188,7 @@ Partial Public Class SubtrackDisplay
         Dim LinkInterferer As LinkCls
 
         Select Case LinkVictim.Transmitter.PlayerType
-            Case = "SAT", "EXT", "GEO"
+            Case = "SAT", "EXT", "GSO"
 
                 If HorizonBtn.Checked = True Then
                     ' Elevation 0 draws the horizon of this player.
@@ -207,7 +207,7 @@ Partial Public Class SubtrackDisplay
 
 
         Select Case LinkVictim.Receiver.PlayerType
-            Case = "SAT", "EXT", "GEO"
+            Case = "SAT", "EXT", "GSO"
 
                 If HorizonBtn.Checked = True Then
                     UpdateObjContour(LinkVictim.Receiver, GetVictimColor(), 0)
@@ -235,7 +235,7 @@ Partial Public Class SubtrackDisplay
             'Check Selected Interferer
             If ChooseInterferer.SelectedIndex = 0 Or ChooseInterferer.SelectedIndex = i + 1 Then
                 Select Case LinkInterferer.Transmitter.PlayerType
-                    Case = "SAT", "EXT", "GEO"
+                    Case = "SAT", "EXT", "GSO"
 
                         If HorizonBtn.Checked = True Then
                             UpdateObjContour(LinkInterferer.Transmitter, GetInterfererColor(i), 0)
@@ -255,7 +255,7 @@ Partial Public Class SubtrackDisplay
 
 
                 Select Case LinkInterferer.Receiver.PlayerType
-                    Case = "SAT", "EXT", "GEO"
+                    Case = "SAT", "EXT", "GSO"
 
                         If HorizonBtn.Checked = True Then
                             UpdateObjContour(LinkInterferer.Receiver, GetInterfererColor(i), 0)
