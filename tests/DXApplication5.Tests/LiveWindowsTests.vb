@@ -223,10 +223,19 @@ Public Class LiveWindowsTests
                 results.ShowObj.ShowSubtrackChart.Checked = True
                 Dim window = results.SubtrackObj
                 Assert.True(window.Visible)
+                window.HorizonBtn.Checked = True
                 window.NextStep.PerformClick()
                 Assert.Equal(2, sim.iStep)
                 Dim vt = sim.SystemObj.VTVRLink.Transmitter
                 Dim dot = window.LonLatToXY(vt.Longitude, vt.Latitude)
+                ' The geostationary interferer's horizon is drawn in its colour on the contour layer.
+                Dim gso = sim.SystemObj.ITIRLink(1).Transmitter
+                Dim horizon(,) As Double = Nothing
+                MapProjectionModule.CreateElevationsContour(gso.Altitude, gso.Longitude, gso.Latitude, 0, horizon)
+                For k = 0 To 359
+                    Dim p = window.LonLatToXY(horizon(k, 1), horizon(k, 0))
+                    Assert.Equal(Color.Violet.ToArgb(), window.Bmp.GetPixel(p(0), p(1)).ToArgb())
+                Next
                 Assert.Equal(Color.Red.ToArgb(), window.BGBmp.GetPixel(dot(0), dot(1)).ToArgb())
                 Dim it1 = sim.SystemObj.ITIRLink(0).Transmitter
                 Dim dot1 = window.LonLatToXY(it1.Longitude, it1.Latitude)
