@@ -252,4 +252,36 @@ Public Class LiveWindowsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AntennaDisplayMarksTheStepsCrossAnglesAndExportsItsImage()
+        Using main = MainFormBehindLicence.Start(RunSetup())
+            Dim sim = StartSingleStep(main)
+            Try
+                Dim results = sim.ResultsObj
+                results.ShowObj.ShowAntennaChart.Checked = True
+                Dim window = results.AntennaDisplayObj
+                Assert.True(window.Visible)
+                results.InteractionObj.NextStep.PerformClick()
+                Dim chart = window.AntennaPattern
+                Dim vtvr = sim.SystemObj.VTVRLink
+                Dim victim = Named(chart, "VTVR CrossAngle")
+                Assert.Equal(2, victim.Points.Count)
+                Assert.Equal(CSng(vtvr.RXCrossAngle * 180 / Math.PI), CSng(victim.Points(1).NumericalArgument))
+                Assert.Equal(CSng(vtvr.RXGain), CSng(victim.Points(1).Values(0)))
+                Dim it1 = sim.SystemObj.ITVRLink(0)
+                Dim interferer = Named(chart, "IT1VR CrossAngle")
+                Assert.Equal(CSng(it1.RXCrossAngle * 180 / Math.PI), CSng(interferer.Points(1).NumericalArgument))
+                Assert.Equal(CSng(it1.RXGain), CSng(interferer.Points(1).Values(0)))
+
+                Dim seen = PressAndConfirm(window.Image)
+                Assert.Contains("LiveRun_AntennaPattern_2.png", seen)
+                Using img As New Bitmap(Path.Combine(Path.GetDirectoryName(main.SetupFilePath), "LiveRun", "LiveRun_AntennaPattern_2.png"))
+                    Assert.Equal(FormatAndConstantModule.PngWidth, img.Width)
+                End Using
+            Finally
+                StopRun(sim)
+            End Try
+        End Using
+    End Sub
+
 End Class
