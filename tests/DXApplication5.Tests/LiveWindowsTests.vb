@@ -86,6 +86,16 @@ Public Class LiveWindowsTests
                     text = box.Text
                 End Using
                 Assert.Contains(vt.Longitude.ToString("###0.00", FormatAndConstantModule.culture_enUS), text)
+                ' Each geometry row (receiver, transmitter, then every interferer) ends its values under
+                ' the header's units: the column's last digit sits where the header's "]" does.
+                Dim lines = text.Split(ChrW(10))
+                Dim top = Array.FindIndex(lines, Function(l) l.Contains(" GEOMETRY "))
+                Dim ends = Enumerable.Range(0, lines(top + 1).Length).Where(Function(c) lines(top + 1)(c) = "]"c).ToList()
+                Dim rows = lines.Skip(top + 2).TakeWhile(Function(l) Not l.Contains("LINK BUDGET")).Where(Function(l) l.Trim() <> "").ToList()
+                Assert.Equal(2 + 2 + 2 + 1, rows.Count)
+                For Each row In rows
+                    Assert.All(ends, Sub(c) Assert.True(Char.IsDigit(row(c)) AndAlso (c + 1 = row.Length OrElse row(c + 1) = " "c), row))
+                Next
             Finally
                 StopRun(sim)
             End Try
@@ -281,6 +291,76 @@ Public Class LiveWindowsTests
             Finally
                 StopRun(sim)
             End Try
+        End Using
+    End Sub
+
+    ''' <summary>The great-circle angle in degrees between two points given in degrees.</summary>
+    Private Shared Function CentralAngle(lat1 As Double, lon1 As Double, lat2 As Double, lon2 As Double) As Double
+        Dim r = Math.PI / 180
+        Dim c = Math.Sin(lat1 * r) * Math.Sin(lat2 * r) + Math.Cos(lat1 * r) * Math.Cos(lat2 * r) * Math.Cos((lon2 - lon1) * r)
+        Return Math.Acos(Math.Max(-1, Math.Min(1, c))) / r
+    End Function
+
+    <Theory>
+    <InlineData(35786, -100, 0, 0, 81.2995)>
+    <InlineData(35786, -100, 0, 10, 71.4327)>
+    <InlineData(700, 30, 40, 0, 25.6964)>
+    <InlineData(700, -120, -60, 20, 12.1389)>
+    Public Sub ElevationContourIsACircleAtTheCentralAngleOfThatElevation(altitude As Double, lon As Double, lat As Double, elevation As Double, angle As Double)
+        Dim contour(,) As Double = Nothing
+        MapProjectionModule.CreateElevationsContour(altitude, lon, lat, elevation, contour)
+        Assert.Equal(360, contour.GetLength(0))
+        For k = 0 To 359
+            Assert.Equal(angle, CentralAngle(lat, lon, contour(k, 0), contour(k, 1)), 3)
+        Next
+    End Sub
+
+    <Theory>
+    <InlineData(700, 30, 40, 10, 1.1107)>
+    <InlineData(35786, -100, 0, 8, 58.9313)>
+    Public Sub NadirFootprintIsACircleAroundTheSubSatellitePoint(altitude As Double, lon As Double, lat As Double, cone As Double, angle As Double)
+        Dim position(2) As Double
+        ConvertLonLatXYZ(6378.1366 + altitude, lon, lat, position)
+        Dim lons As New List(Of Double), lats As New List(Of Double)
+        MapProjectionModule.AntennaFootprintComputation(position, {0.0, 0.0, 0.0}, cone, True, lons, lats)
+        Assert.Equal(360, lons.Count)
+        For k = 0 To 359
+            Assert.Equal(angle, CentralAngle(lat, lon, lats(k), lons(k)), 3)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The globe view looks down from the observer: the point below it is the picture's centre, north is
+    ''' up, east is right, the zoom widens the span, and the far side is hidden.
+    ''' </summary>
+    <Theory>
+    <InlineData(40, 0, 1, 40, 0, 300, 287, True)>
+    <InlineData(40, 0, 1, 100, 0, 498, 287, True)>
+    <InlineData(40, 30, 1, 0, 90, 300, 90, True)>
+    <InlineData(40, 0, 2, 100, 0, 399, 287, True)>
+    <InlineData(40, 0, 1, -140, 0, 300, 287, False)>
+    Public Sub GlobeViewPlacesSurfacePointsAsSeenByTheObserver(obsLon As Double, obsLat As Double, zoom As Integer, lon As Double, lat As Double, x As Integer, y As Integer, visible As Boolean)
+        Using window As New SphericalDisplay
+            window.Longitude.Text = obsLon.ToString()
+            window.Latitude.Text = obsLat.ToString()
+            window.Zoom.Text = zoom.ToString()
+            window.RecomputeScales()
+            Dim point(2) As Double, view(2) As Double
+            ConvertEarthlonlatXYZ(0, lon, lat, point)
+            window.CoordTransform(point, CDbl(MainFormBehindLicence.Field(window, "ObsLongitudeRad")), CDbl(MainFormBehindLicence.Field(window, "ObsLatitudeRad")), view)
+            Assert.Equal({x, y}, window.ScalePoint(view))
+            Assert.Equal(visible, window.VisibilityOnEarth(point, CType(MainFormBehindLicence.Field(window, "PositionObs"), Double())))
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData(0, 0, 416, 216)>
+    <InlineData(-100, 20, 194, 172)>
+    <InlineData(-180, 90, 16, 16)>
+    <InlineData(180, -90, 816, 415)>
+    Public Sub SubtrackProjectsLongitudeAndLatitudeOntoItsFrame(lon As Double, lat As Double, x As Integer, y As Integer)
+        Using window As New SubtrackDisplay
+            Assert.Equal({x, y}, window.LonLatToXY(lon, lat))
         End Using
     End Sub
 
