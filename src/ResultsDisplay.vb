@@ -180,8 +180,6 @@ Public Class ResultsDisplay
             If isBlank = True Then FillPanel(PCShow, ShowObj)
 
             LinkTopObj.UpdateInfo(SimulationObj)
-            ' Subtrack and multiple-stations windows do not keep this flag set on their own. See
-            ' CloseForm.
             If ChartUpdatingFlag = True Then
                 If ShowObj.ShowAntennaChart.Checked = True Then AntennaDisplayObj.UpdateCrossAngle()
                 If ShowObj.ShowMapChart.Checked = True Then MapDisplayObj.UpdateMapDisplay()
@@ -261,10 +259,9 @@ Public Class ResultsDisplay
 
         End Select
 
-        ' Only the antenna, map, spectrum and spherical boxes keep chart updates running after a
-        ' close.
+        ' Chart updates keep running after a close while any chart window is still shown.
         ChartUpdatingFlag = False
-        If (ShowObj.ShowAntennaChart.Checked Or ShowObj.ShowMapChart.Checked Or ShowObj.ShowSpectrumChart.Checked Or ShowObj.ShowSphericalChart.Checked) Then
+        If (ShowObj.ShowAntennaChart.Checked Or ShowObj.ShowMapChart.Checked Or ShowObj.ShowSpectrumChart.Checked Or ShowObj.ShowSphericalChart.Checked Or ShowObj.ShowSubtrackChart.Checked) Then
             ChartUpdatingFlag = True
         End If
 
