@@ -233,6 +233,10 @@ Public Class LiveWindowsTests
                 results.ShowObj.ShowSubtrackChart.Checked = True
                 Dim window = results.SubtrackObj
                 Assert.True(window.Visible)
+                ' Closing another chart window leaves the subtrack updating.
+                results.ShowObj.ShowMapChart.Checked = True
+                results.MapDisplayObj.CloseButton.PerformClick()
+                Assert.False(results.MapDisplayObj.Visible)
                 window.HorizonBtn.Checked = True
                 window.NextStep.PerformClick()
                 Assert.Equal(2, sim.iStep)
