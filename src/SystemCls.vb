@@ -54,7 +54,7 @@ Public Class SystemCls
 
         'SS or single carrier: Criteria based on Ec/Io
         If Not VTVRLink.isOneWay And Not VTVRLink.Receiver.IFICflag Then
-            If Not VTVRLink.Transmitter.ModulationObj.ModulationScheme = "Carrier only" Then
+            If Not VTVRLink.Transmitter.ModulationObj.ModulationScheme = "Carrier Only" Then
                 dr = ds.Tables("GeneralInfo").Rows(0)
                 If STRParameterToBOOLEAN(dr, "REC363") Then
                     Mode363 = True
@@ -123,7 +123,7 @@ Public Class SystemCls
 
         'SS or single carrier: Criteria based on Ec/Io
         If Not VTVRLink.isOneWay And Not VTVRLink.Receiver.IFICflag Then
-            If Not VTVRLink.Transmitter.ModulationObj.ModulationScheme = "Carrier only" Then
+            If Not VTVRLink.Transmitter.ModulationObj.ModulationScheme = "Carrier Only" Then
                 dr = ds.Tables("GeneralInfo").Rows(0)
                 If STRParameterToBOOLEAN(dr, "REC363") Then
                     Mode363 = True
