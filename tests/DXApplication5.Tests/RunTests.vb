@@ -84,8 +84,11 @@ Public Class RunTests
             Assert.Equal(3, system.ITVRLink(3).MultipleLink.Count)
             ' Two equal interferers add up to 3 dB more than one.
             Assert.Equal(system.ITVRLink(1).Io + 10 * Math.Log10(2), system.AggregatedMetrics.Io, 3)
-            Assert.Equal(4, sim.SimulationResults.SingleLinkStatisticsList.Count)
-            Assert.NotNull(sim.SimulationResults.AggregatedStatisticsObj)
+            ' The statistics count an interference event at every step, for the aggregate and for
+            ' each GSO interferer, and none for the satellite below the earth station's horizon.
+            Dim statistics = sim.SimulationResults
+            Assert.Equal(9, statistics.AggregatedStatisticsObj.NumberOfInterferenceEvents)
+            Assert.Equal({0, 9, 9}, statistics.SingleLinkStatisticsList.Take(3).Select(Function(s) s.NumberOfInterferenceEvents))
             Assert.True(File.Exists(Path.Combine(sim.OutputFolderPath, sim.SetupName & ".SIM")))
 
             Dim summary = OpenForm(Of SummaryDisplay)()
