@@ -211,14 +211,14 @@ Public Class RunTests
     ''' <summary>
     ''' The part of the interferer's power in the victim's ±10 kHz data loop: the sinc² main lobe
     ''' (0.9028) plus the -30 dB leakage tone; a narrow spectrum wholly inside (1 + 0.001); a narrow
-    ''' one centred on the loop's edge (half, the tone on the edge not counted); one 1 MHz away (the
-    ''' far tail of sinc², about 2e-5).
+    ''' one centred on the loop's edge (half, less the tail beyond 200 lobes, 1/(π²·200) = 0.0005; the
+    ''' tone on the edge not counted); one 1 MHz away (two lobes of the far tail, 1/(π²·100²) = 1.01e-5).
     ''' </summary>
     <Theory>
     <InlineData("8", "10000", 0.903823, 0.000005)>
     <InlineData("8", "100", 1.001, 0.000005)>
-    <InlineData("8.00001", "100", 0.5, 0.002)>
-    <InlineData("8.001", "10000", 0.00002, 0.00002)>
+    <InlineData("8.00001", "100", 0.4995, 0.0003)>
+    <InlineData("8.001", "10000", 0.0000101, 0.0000005)>
     Public Sub TheSpectralOverlapIsThePartOfTheSpectrumInsideTheVictimLoop(frequency As String, symbolRate As String, fraction As Double, tolerance As Double)
         Dim system = FirstStep(SetupWith(1, Sub(victim, interferer)
                                                 interferer("Frequency") = frequency
