@@ -14,6 +14,27 @@ Public Class MainFormBehindLicence
     Protected Overrides Sub OnLoad(e As EventArgs)
     End Sub
 
+    Shared Sub New()
+        EnsureEntryAssembly()
+    End Sub
+
+    ''' <summary>
+    ''' The map windows resolve their shapefiles against the entry assembly, as the program does when
+    ''' it runs as its own exe; the test domain has none, so a bare exe is run once to be it.
+    ''' </summary>
+    Public Shared Sub EnsureEntryAssembly()
+        If Reflection.Assembly.GetEntryAssembly() IsNot Nothing Then Return
+        Dim folder = Path.GetTempPath()
+        Dim entry = AppDomain.CurrentDomain.DefineDynamicAssembly(New Reflection.AssemblyName("TestsEntry"), Reflection.Emit.AssemblyBuilderAccess.Save, folder)
+        Dim program = entry.DefineDynamicModule("TestsEntry", "TestsEntry.exe").DefineType("Program")
+        Dim main = program.DefineMethod("Main", Reflection.MethodAttributes.Public Or Reflection.MethodAttributes.Static, GetType(Void), Type.EmptyTypes)
+        main.GetILGenerator().Emit(Reflection.Emit.OpCodes.Ret)
+        program.CreateType()
+        entry.SetEntryPoint(main)
+        entry.Save("TestsEntry.exe")
+        AppDomain.CurrentDomain.ExecuteAssembly(Path.Combine(folder, "TestsEntry.exe"))
+    End Sub
+
     ''' <summary>
     ''' Opens the main window with the given setup as the last one used (LastSetup.txt), or with none,
     ''' so that the new default setup is written and loaded.

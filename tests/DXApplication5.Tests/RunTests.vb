@@ -10,21 +10,8 @@ Imports DevExpress.XtraEditors
 ''' </summary>
 Public Class RunTests
 
-    ''' <summary>
-    ''' The map windows resolve their shapefiles against the entry assembly, as the program does when
-    ''' it runs as its own exe; the test domain has none, so a bare exe is run once to be it.
-    ''' </summary>
     Shared Sub New()
-        If Reflection.Assembly.GetEntryAssembly() IsNot Nothing Then Return
-        Dim folder = Path.GetTempPath()
-        Dim entry = AppDomain.CurrentDomain.DefineDynamicAssembly(New Reflection.AssemblyName("RunTestsEntry"), Reflection.Emit.AssemblyBuilderAccess.Save, folder)
-        Dim program = entry.DefineDynamicModule("RunTestsEntry", "RunTestsEntry.exe").DefineType("Program")
-        Dim main = program.DefineMethod("Main", Reflection.MethodAttributes.Public Or Reflection.MethodAttributes.Static, GetType(Void), Type.EmptyTypes)
-        main.GetILGenerator().Emit(Reflection.Emit.OpCodes.Ret)
-        program.CreateType()
-        entry.SetEntryPoint(main)
-        entry.Save("RunTestsEntry.exe")
-        AppDomain.CurrentDomain.ExecuteAssembly(Path.Combine(folder, "RunTestsEntry.exe"))
+        MainFormBehindLicence.EnsureEntryAssembly()
     End Sub
 
     ''' <summary>Sets the victim and the interferers on their pages, then the time frame and run mode.</summary>
