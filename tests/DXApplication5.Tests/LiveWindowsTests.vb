@@ -4,19 +4,6 @@ Imports DevExpress.XtraEditors
 
 Public Class LiveWindowsTests
 
-    Shared Sub New()
-        If Reflection.Assembly.GetEntryAssembly() IsNot Nothing Then Return
-        Dim folder = Path.GetTempPath()
-        Dim entry = AppDomain.CurrentDomain.DefineDynamicAssembly(New Reflection.AssemblyName("LiveWindowsEntry"), Reflection.Emit.AssemblyBuilderAccess.Save, folder)
-        Dim program = entry.DefineDynamicModule("LiveWindowsEntry", "LiveWindowsEntry.exe").DefineType("Program")
-        Dim main = program.DefineMethod("Main", Reflection.MethodAttributes.Public Or Reflection.MethodAttributes.Static, GetType(Void), Type.EmptyTypes)
-        main.GetILGenerator().Emit(Reflection.Emit.OpCodes.Ret)
-        program.CreateType()
-        entry.SetEntryPoint(main)
-        entry.Save("LiveWindowsEntry.exe")
-        AppDomain.CurrentDomain.ExecuteAssembly(Path.Combine(folder, "LiveWindowsEntry.exe"))
-    End Sub
-
     Private Shared Function DataFolder(<CallerFilePath> Optional source As String = "") As String
         Return Path.Combine(Path.GetDirectoryName(source), "Data", "LiveWindows")
     End Function
