@@ -9,7 +9,7 @@ Public Class LiveWindowsTests
     End Function
 
     ''' <summary>
-    ''' Copies the run's setup (a victim link, two interferers and a fixed-service population) into an
+    ''' Copies the run's setup (a victim satellite link; a LEO, a geostationary and a fixed-service interferer) into an
     ''' empty folder, so the run's output folder is new too.
     ''' </summary>
     Private Shared Function RunSetup() As String
