@@ -339,7 +339,7 @@ Partial Public Class SetupForm
     End Sub
 
 
-    Private Sub SetupFile_EditValueChanged(sender As Object, e As EventArgs)
+    Private Sub SetupFile_EditValueChanged(sender As Object, e As EventArgs) Handles SetupFile.EditValueChanged
         If SetupFile.Text.Length > MaxXMLLength Then
             ' Only the disabled appearance changes, so the warning border shows while the editor
             ' is disabled.
