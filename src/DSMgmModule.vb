@@ -897,6 +897,8 @@ Module DSMgmModule
                     fileready.Dispose()
                 End If
             End If
+            ' Reported once: the next update shows only its own errors.
+            ErrorDSMgm.Clear()
         End If
     End Sub
 
