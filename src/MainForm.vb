@@ -284,9 +284,7 @@ Public Class MainForm
                                  HomeFormObject.VRCarrierLoopBW.Text,
                                  HomeFormObject.VRDataLoopBW.Text)
 
-        ' This label is overwritten by the Select below for every listed player type, so "IFIC
-        ' Bandwidth" stays only for other types. The data-loop visibility set here is kept in all
-        ' cases.
+        ' An IFIC receiver shows its IFIC bandwidth in the carrier-loop slot and has no data loop.
         If VictimFormObject.VRMainFormObject.IficFlag Then
             HomeFormObject.LCICarrierLoop.Text = "IFIC Bandwidth"
             HomeFormObject.VRDataLoopBW.Visible = False
@@ -298,7 +296,7 @@ Public Class MainForm
         Select Case VictimFormObject.VRPlayerType
             Case "SAT", "ES", "EXT", "AIRPLANE"
                 HomeFormObject.LCINoise.Text = "Noise Temperature"
-                HomeFormObject.LCICarrierLoop.Text = "Carrier Loop Bandwidth"
+                If Not VictimFormObject.VRMainFormObject.IficFlag Then HomeFormObject.LCICarrierLoop.Text = "Carrier Loop Bandwidth"
                 HomeFormObject.LCIDataLoop.Text = "Data Loop Bandwidth"
             Case "FSS", "RADAR", "AIRBORNE"
                 ' For these receiver types the transmitter summary is hidden, even if it was made
