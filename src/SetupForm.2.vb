@@ -177,7 +177,7 @@ Partial Public Class SetupForm
                 RaiseEvent ActionHome("AREATOOL")
         End Select
     End Sub
-    Private Sub AntennaPatterns_Click(sender As Object, e As EventArgs)
+    Private Sub AntennaPatterns_Click(sender As Object, e As EventArgs) Handles AntennaPatterns.Click
         RaiseEvent ActionHome("ANTENNAMANAGER")
     End Sub
 

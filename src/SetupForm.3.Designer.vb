@@ -36,12 +36,12 @@ Partial Class SetupForm
 		Me.REC363.AppearancePressed.Options.UseForeColor = True
 		Me.REC363.Cursor = System.Windows.Forms.Cursors.Hand
 		Me.REC363.ImageOptions.AllowGlyphSkinning = DevExpress.Utils.DefaultBoolean.[True]
-		Me.REC363.Location = New System.Drawing.Point(171, 462)
-		Me.REC363.MaximumSize = New System.Drawing.Size(164, 0)
-		Me.REC363.MinimumSize = New System.Drawing.Size(164, 33)
+		Me.REC363.Location = New System.Drawing.Point(130, 462)
+		Me.REC363.MaximumSize = New System.Drawing.Size(121, 0)
+		Me.REC363.MinimumSize = New System.Drawing.Size(121, 33)
 		Me.REC363.Name = "REC363"
 		Me.REC363.ShowFocusRectangle = DevExpress.Utils.DefaultBoolean.[False]
-		Me.REC363.Size = New System.Drawing.Size(164, 33)
+		Me.REC363.Size = New System.Drawing.Size(121, 33)
 		Me.REC363.StyleController = Me.LayoutControlMain
 		Me.REC363.TabIndex = 19
 		Me.REC363.Text = "REC 363"
@@ -256,10 +256,10 @@ Partial Class SetupForm
 		Me.DataStorage.ImageOptions.AllowGlyphSkinning = DevExpress.Utils.DefaultBoolean.[True]
 		Me.DataStorage.ImageOptions.Location = CType(2, DevExpress.XtraEditors.ImageLocation)
 		Me.DataStorage.Location = New System.Drawing.Point(5, 462)
-		Me.DataStorage.MaximumSize = New System.Drawing.Size(163, 0)
-		Me.DataStorage.MinimumSize = New System.Drawing.Size(164, 33)
+		Me.DataStorage.MaximumSize = New System.Drawing.Size(121, 0)
+		Me.DataStorage.MinimumSize = New System.Drawing.Size(121, 33)
 		Me.DataStorage.Name = "DataStorage"
-		Me.DataStorage.Size = New System.Drawing.Size(164, 33)
+		Me.DataStorage.Size = New System.Drawing.Size(121, 33)
 		Me.DataStorage.StyleController = Me.LayoutControlMain
 		Me.DataStorage.TabIndex = 40
 		Me.DataStorage.Text = "DATA STORAGE"
@@ -404,15 +404,45 @@ Partial Class SetupForm
 		Me.MapPostProcessing.AppearancePressed.Options.UseForeColor = True
 		Me.MapPostProcessing.Cursor = System.Windows.Forms.Cursors.Hand
 		Me.MapPostProcessing.ImageOptions.AllowGlyphSkinning = DevExpress.Utils.DefaultBoolean.[True]
-		Me.MapPostProcessing.Location = New System.Drawing.Point(337, 462)
-		Me.MapPostProcessing.MaximumSize = New System.Drawing.Size(163, 0)
-		Me.MapPostProcessing.MinimumSize = New System.Drawing.Size(164, 33)
+		Me.MapPostProcessing.Location = New System.Drawing.Point(255, 462)
+		Me.MapPostProcessing.MaximumSize = New System.Drawing.Size(121, 0)
+		Me.MapPostProcessing.MinimumSize = New System.Drawing.Size(121, 33)
 		Me.MapPostProcessing.Name = "MapPostProcessing"
 		Me.MapPostProcessing.ShowFocusRectangle = DevExpress.Utils.DefaultBoolean.[False]
-		Me.MapPostProcessing.Size = New System.Drawing.Size(164, 33)
+		Me.MapPostProcessing.Size = New System.Drawing.Size(121, 33)
 		Me.MapPostProcessing.StyleController = Me.LayoutControlMain
 		Me.MapPostProcessing.TabIndex = 19
 		Me.MapPostProcessing.Text = "POST PROCESSING" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "2D / 3D DISPLAY"
+		'
+		'AntennaPatterns
+		'
+		Me.AntennaPatterns.AllowFocus = False
+		Me.AntennaPatterns.Appearance.BackColor = System.Drawing.Color.SlateGray
+		Me.AntennaPatterns.Appearance.BorderColor = System.Drawing.Color.SlateGray
+		Me.AntennaPatterns.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
+		Me.AntennaPatterns.Appearance.ForeColor = System.Drawing.Color.Snow
+		Me.AntennaPatterns.Appearance.Options.UseBackColor = True
+		Me.AntennaPatterns.Appearance.Options.UseBorderColor = True
+		Me.AntennaPatterns.Appearance.Options.UseFont = True
+		Me.AntennaPatterns.Appearance.Options.UseForeColor = True
+		Me.AntennaPatterns.AppearanceHovered.BackColor = System.Drawing.Color.LightSlateGray
+		Me.AntennaPatterns.AppearanceHovered.BorderColor = System.Drawing.Color.LightSlateGray
+		Me.AntennaPatterns.AppearanceHovered.ForeColor = System.Drawing.Color.White
+		Me.AntennaPatterns.AppearanceHovered.Options.UseBackColor = True
+		Me.AntennaPatterns.AppearanceHovered.Options.UseBorderColor = True
+		Me.AntennaPatterns.AppearanceHovered.Options.UseForeColor = True
+		Me.AntennaPatterns.AppearancePressed.BorderColor = System.Drawing.Color.Transparent
+		Me.AntennaPatterns.AppearancePressed.Options.UseBorderColor = True
+		Me.AntennaPatterns.Cursor = System.Windows.Forms.Cursors.Hand
+		Me.AntennaPatterns.ImageOptions.AllowGlyphSkinning = DevExpress.Utils.DefaultBoolean.[True]
+		Me.AntennaPatterns.Location = New System.Drawing.Point(380, 462)
+		Me.AntennaPatterns.MaximumSize = New System.Drawing.Size(121, 0)
+		Me.AntennaPatterns.MinimumSize = New System.Drawing.Size(121, 33)
+		Me.AntennaPatterns.Name = "AntennaPatterns"
+		Me.AntennaPatterns.Size = New System.Drawing.Size(121, 33)
+		Me.AntennaPatterns.StyleController = Me.LayoutControlMain
+		Me.AntennaPatterns.TabIndex = 41
+		Me.AntennaPatterns.Text = "ALL ANTENNA" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "PATTERNS"
 		'
 		'MultiRunBtn
 		'

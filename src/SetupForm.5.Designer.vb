@@ -304,7 +304,7 @@ Partial Class SetupForm
         Me.LCGOptions.AppearanceItemCaption.Options.UseImage = True
         Me.LCGOptions.CaptionImageOptions.AllowGlyphSkinning = DevExpress.Utils.DefaultBoolean.[True]
         Me.LCGOptions.CaptionImageOptions.Image = CType(resources.GetObject("LCGOptions.CaptionImageOptions.Image"), System.Drawing.Image)
-        Me.LCGOptions.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.LCIDataStorage, Me.LCI363, Me.LCI1})
+        Me.LCGOptions.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.LCIDataStorage, Me.LCI363, Me.LCI1, Me.LCIAntennaPatterns})
         Me.LCGOptions.Location = New System.Drawing.Point(0, 434)
         Me.LCGOptions.Name = "LCGOptions"
         Me.LCGOptions.OptionsItemText.TextToControlDistance = 5
@@ -317,11 +317,11 @@ Partial Class SetupForm
         Me.LCIDataStorage.Control = Me.DataStorage
         Me.LCIDataStorage.CustomizationFormText = "LCISatDB"
         Me.LCIDataStorage.Location = New System.Drawing.Point(0, 0)
-        Me.LCIDataStorage.MaxSize = New System.Drawing.Size(166, 37)
-        Me.LCIDataStorage.MinSize = New System.Drawing.Size(166, 37)
+        Me.LCIDataStorage.MaxSize = New System.Drawing.Size(125, 37)
+        Me.LCIDataStorage.MinSize = New System.Drawing.Size(125, 37)
         Me.LCIDataStorage.Name = "LCIDataStorage"
         Me.LCIDataStorage.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 0, 2, 2)
-        Me.LCIDataStorage.Size = New System.Drawing.Size(166, 37)
+        Me.LCIDataStorage.Size = New System.Drawing.Size(125, 37)
         Me.LCIDataStorage.SizeConstraintsType = DevExpress.XtraLayout.SizeConstraintsType.Custom
         Me.LCIDataStorage.Text = "LCISatDB"
         Me.LCIDataStorage.TextSize = New System.Drawing.Size(0, 0)
@@ -331,12 +331,12 @@ Partial Class SetupForm
         '
         Me.LCI363.Control = Me.REC363
         Me.LCI363.CustomizationFormText = "LCINoFiltering"
-        Me.LCI363.Location = New System.Drawing.Point(166, 0)
-        Me.LCI363.MaxSize = New System.Drawing.Size(168, 37)
-        Me.LCI363.MinSize = New System.Drawing.Size(168, 37)
+        Me.LCI363.Location = New System.Drawing.Point(125, 0)
+        Me.LCI363.MaxSize = New System.Drawing.Size(125, 37)
+        Me.LCI363.MinSize = New System.Drawing.Size(125, 37)
         Me.LCI363.Name = "LCI363"
         Me.LCI363.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
-        Me.LCI363.Size = New System.Drawing.Size(168, 37)
+        Me.LCI363.Size = New System.Drawing.Size(125, 37)
         Me.LCI363.SizeConstraintsType = DevExpress.XtraLayout.SizeConstraintsType.Custom
         Me.LCI363.Text = "LCINoFiltering"
         Me.LCI363.TextSize = New System.Drawing.Size(0, 0)
@@ -346,16 +346,31 @@ Partial Class SetupForm
         '
         Me.LCI1.Control = Me.MapPostProcessing
         Me.LCI1.CustomizationFormText = "LCINoFiltering"
-        Me.LCI1.Location = New System.Drawing.Point(334, 0)
-        Me.LCI1.MaxSize = New System.Drawing.Size(166, 37)
-        Me.LCI1.MinSize = New System.Drawing.Size(166, 37)
+        Me.LCI1.Location = New System.Drawing.Point(250, 0)
+        Me.LCI1.MaxSize = New System.Drawing.Size(125, 37)
+        Me.LCI1.MinSize = New System.Drawing.Size(125, 37)
         Me.LCI1.Name = "LCI1"
-        Me.LCI1.Padding = New DevExpress.XtraLayout.Utils.Padding(0, 2, 2, 2)
-        Me.LCI1.Size = New System.Drawing.Size(166, 37)
+        Me.LCI1.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
+        Me.LCI1.Size = New System.Drawing.Size(125, 37)
         Me.LCI1.SizeConstraintsType = DevExpress.XtraLayout.SizeConstraintsType.Custom
         Me.LCI1.Text = "LCINoFiltering"
         Me.LCI1.TextSize = New System.Drawing.Size(0, 0)
         Me.LCI1.TextVisible = False
+        '
+        'LCIAntennaPatterns
+        '
+        Me.LCIAntennaPatterns.Control = Me.AntennaPatterns
+        Me.LCIAntennaPatterns.CustomizationFormText = "LCIAntennaPatterns"
+        Me.LCIAntennaPatterns.Location = New System.Drawing.Point(375, 0)
+        Me.LCIAntennaPatterns.MaxSize = New System.Drawing.Size(125, 37)
+        Me.LCIAntennaPatterns.MinSize = New System.Drawing.Size(125, 37)
+        Me.LCIAntennaPatterns.Name = "LCIAntennaPatterns"
+        Me.LCIAntennaPatterns.Padding = New DevExpress.XtraLayout.Utils.Padding(2, 2, 2, 2)
+        Me.LCIAntennaPatterns.Size = New System.Drawing.Size(125, 37)
+        Me.LCIAntennaPatterns.SizeConstraintsType = DevExpress.XtraLayout.SizeConstraintsType.Custom
+        Me.LCIAntennaPatterns.Text = "LCIAntennaPatterns"
+        Me.LCIAntennaPatterns.TextSize = New System.Drawing.Size(0, 0)
+        Me.LCIAntennaPatterns.TextVisible = False
         '
         'EmptySpaceCENTRAL
         '
@@ -640,6 +655,7 @@ Partial Class SetupForm
         CType(Me.LCIDataStorage, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.LCI363, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.LCI1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LCIAntennaPatterns, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.EmptySpaceCENTRAL, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.LCIStartButton, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.LCIQUIT, System.ComponentModel.ISupportInitialize).EndInit()

@@ -57,4 +57,6 @@ Partial Class SetupForm
     Friend WithEvents LinkMgmBtn As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents SimpleButton1 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents LCIESDB3 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents AntennaPatterns As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LCIAntennaPatterns As DevExpress.XtraLayout.LayoutControlItem
 End Class

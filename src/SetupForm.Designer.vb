@@ -147,6 +147,8 @@ Partial Class SetupForm
         Me.NoFiltering = New DevExpress.XtraEditors.CheckButton()
         Me.SimpleButton2 = New DevExpress.XtraEditors.SimpleButton()
         Me.LCIGSOUtilities2 = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.AntennaPatterns = New DevExpress.XtraEditors.SimpleButton()
+        Me.LCIAntennaPatterns = New DevExpress.XtraLayout.LayoutControlItem()
         CType(Me.LayoutControlMain, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.LayoutControlMain.SuspendLayout()
         CType(Me.SetupFile.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -243,6 +245,7 @@ Partial Class SetupForm
         CType(Me.LCIDataStorage, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.LCI363, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.LCI1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LCIAntennaPatterns, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.EmptySpaceCENTRAL, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.LCIStartButton, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.LCIQUIT, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -309,6 +312,7 @@ Partial Class SetupForm
         Me.LayoutControlMain.Controls.Add(Me.IoProbability)
         Me.LayoutControlMain.Controls.Add(Me.IoCritName)
         Me.LayoutControlMain.Controls.Add(Me.IFICProtBtn)
+        Me.LayoutControlMain.Controls.Add(Me.AntennaPatterns)
         Me.LayoutControlMain.Dock = System.Windows.Forms.DockStyle.Fill
         Me.LayoutControlMain.Location = New System.Drawing.Point(0, 0)
         Me.LayoutControlMain.Name = "LayoutControlMain"
