@@ -279,6 +279,49 @@ Public Class SetupFilesTests
     End Sub
 
     ''' <summary>
+    ''' M10 rules: a full IFIC link takes its protection criterion from the time frame and criteria
+    ''' window (link degradation of 2 dB gives No/Io 2.33 dB) and keeps it through save and load.
+    ''' </summary>
+    <Fact>
+    Public Sub AFullIficLinkKeepsTheProtectionCriterionSetInTheCriteriaWindow()
+        Dim linkFile = Path.Combine(Folder, "ificfull.xml")
+        Using form As New LinkSetupMgmForm()
+            form.Show()
+            form.ModulationPars.IficButton.PerformClick()
+            Using answers As New DialogAnswerer(
+                Sub(dlg)
+                    If dlg Is form.TimeFrameCriteriaObj Then
+                        Script(dlg, Sub()
+                                        form.TimeFrameCriteriaObj.IFICProtBtn.PerformClick()
+                                        DialogAnswerer.Press(dlg, "OK")
+                                    End Sub)
+                    Else
+                        Dim criteria = form.TimeFrameCriteriaObj.IFICProtectionObj
+                        criteria.LinkDegradationBtn.Checked = True
+                        criteria.LinkDeg.Text = "2"
+                        DialogAnswerer.Press(dlg, "OK")
+                    End If
+                End Sub)
+                form.TimeFrameBtn.PerformClick()
+            End Using
+            Assert.Equal(2.33, TextBoxToDouble(form.TimeFrameCriteriaObj.NoIo.Text), 2)
+            LinkSetupMgmModule.StoreLinkSetup(form, linkFile)
+        End Using
+        Dim saved As New DataSet
+        saved.ReadXml(linkFile)
+        Dim info = saved.Tables("GeneralInfo").Rows(0)
+        Assert.Equal({"Link degradation", "2", "2.33"}, {info("ProtectionCriterion"), TextBoxToDouble(info("IFICLinkDeg").ToString()).ToString(), TextBoxToDouble(info("NoverI").ToString()).ToString()})
+        Assert.False(saved.Tables("GeneralInfo").Columns.Contains("CoverI"))
+        Using form As New LinkSetupMgmForm()
+            form.Show()
+            LinkSetupMgmModule.LoadLinkSetup(form, linkFile)
+            Assert.True(form.TXRXIFIC)
+            Assert.True(form.TimeFrameCriteriaObj.IFICProtectionObj.LinkDegradationBtn.Checked)
+            Assert.Equal(2.33, TextBoxToDouble(form.TimeFrameCriteriaObj.NoIo.Text), 2)
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' M10 imports: the victim, and the interferer picked in the list, from a setup file; a setup
     ''' file is refused as a link setup.
     ''' </summary>
