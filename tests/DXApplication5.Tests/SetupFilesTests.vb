@@ -379,13 +379,14 @@ Public Class SetupFilesTests
     End Sub
 
     ''' <summary>A link setup file saved by the Link Setup Manager: a full link or an interferer only.</summary>
-    Private Function SaveLinkSetup(name As String, completeLink As Boolean, txID As String, rxID As String) As String
+    Private Function SaveLinkSetup(name As String, completeLink As Boolean, txID As String, rxID As String, Optional settings As Action(Of LinkSetupMgmForm) = Nothing) As String
         Dim file = Path.Combine(Folder, name)
         Using form As New LinkSetupMgmForm()
             form.Show()
             If Not completeLink Then form.InterfererOnlyBtn.PerformClick()
             form.DynSat_TX.ID.Text = txID
             form.DynES_RX.ID.Text = rxID
+            settings?.Invoke(form)
             LinkSetupMgmModule.StoreLinkSetup(form, file)
         End Using
         Return file
@@ -445,7 +446,8 @@ Public Class SetupFilesTests
     ''' <summary>
     ''' M11 rules: an interferer-only link is refused as victim and a file given twice is refused;
     ''' a multi-interferer setup needs merging; merged, all interferers go into one file named after
-    ''' the typed name (a dot in it kept), with the time frame set in the dialog, and the logfile.
+    ''' the typed name (a dot in it kept), with the time frame set in the dialog and the victim link's
+    ''' matched filter, and the logfile.
     ''' </summary>
     <Fact>
     Public Sub SetupFileGeneratorMergesInterferersIntoOneNamedFileWithTheTimeFrameSet()
@@ -455,7 +457,11 @@ Public Class SetupFilesTests
         second("SubsetID") = "B"
         ds.Tables("GeneralInfo").Rows(0)("NumberOfInterferers") = "2"
         Dim interfererOnly = SaveLinkSetup("itf1.xml", False, "SATI", "ESI")
-        Dim victim = SaveLinkSetup("vic.xml", True, "SATV", "ESV")
+        Dim victim = SaveLinkSetup("vic.xml", True, "SATV", "ESV",
+                                   Sub(link)
+                                       link.HWPars.RXMatchedFilter.Checked = True
+                                       link.HWPars.sinxx2.Checked = True
+                                   End Sub)
         Dim files As New Queue(Of String)({interfererOnly, victim, victim, interfererOnly, SaveSetup(ds, "two.xml")})
         Dim output = Directory.CreateDirectory(Path.Combine(Folder, "out")).FullName
         Using form As New SimulationFileGeneratorForm()
@@ -497,6 +503,7 @@ Public Class SetupFilesTests
         generated.ReadXml(file)
         Dim gen = generated.Tables("GeneralInfo").Rows(0)
         Assert.Equal({"3", "0.25", "30"}, {gen("NumberOfInterferers"), gen("SimulationDuration"), gen("SimulationStep")})
+        Assert.Equal({"True", "sinxoverxsquared"}, {generated.Tables("VTVRLink").Rows(0)("RXMatchedFilter"), generated.Tables("VTVRLink").Rows(0)("MatchedFilterType")})
         Assert.Equal({"SATI", "Satellite", "SAT2"}, generated.Tables("ITIRLink").Rows.Cast(Of DataRow)().Select(Function(r) r("TXPlayerID")))
         Assert.Equal("B", generated.Tables("ITIRLink").Rows(2)("SubsetID"))
         Dim log = IO.File.ReadAllLines(Path.Combine(output, "logfile.txt")).ToList()
