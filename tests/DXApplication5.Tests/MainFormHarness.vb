@@ -24,7 +24,7 @@ Public Class MainFormBehindLicence
     ''' </summary>
     Public Shared Sub EnsureEntryAssembly()
         If Reflection.Assembly.GetEntryAssembly() IsNot Nothing Then Return
-        Dim folder = Path.GetTempPath()
+        Dim folder = AppDomain.CurrentDomain.BaseDirectory
         Dim entry = AppDomain.CurrentDomain.DefineDynamicAssembly(New Reflection.AssemblyName("TestsEntry"), Reflection.Emit.AssemblyBuilderAccess.Save, folder)
         Dim program = entry.DefineDynamicModule("TestsEntry", "TestsEntry.exe").DefineType("Program")
         Dim main = program.DefineMethod("Main", Reflection.MethodAttributes.Public Or Reflection.MethodAttributes.Static, GetType(Void), Type.EmptyTypes)
