@@ -1,0 +1,236 @@
+Imports System.Reflection
+Imports DXApplication5
+Imports DevExpress.XtraEditors
+
+''' <summary>
+''' The victim page (issue 12, V1-V10): edits made on MainForm's victim page reach the VTVRLink row when the
+''' user goes back to the setup page, and come back when the setup is loaded again.
+''' </summary>
+Public Class VictimTests
+
+    ''' <summary>Clicks a tile of a victim menu the way the mouse does (press and release over it).</summary>
+    Private Shared Sub ClickTile(menu As VictimMenuTile, name As String)
+        Dim tiles = menu.TileControl1
+        Dim bounds = CType(MainFormBehindLicence.CallPrivate(tiles, "TileBounds"), List(Of KeyValuePair(Of TileItem, Rectangle)))
+        Dim r = bounds.First(Function(t) t.Key.Name = name).Value
+        Dim p As New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
+        MainFormBehindLicence.CallPrivate(tiles, "OnMouseDown", p)
+        MainFormBehindLicence.CallPrivate(tiles, "OnMouseUp", p)
+    End Sub
+
+    ''' <summary>Goes back to the setup page, saves the setup as the program does and opens it in a new main window.</summary>
+    Private Shared Function LeaveSaveAndLoad(ByRef main As MainFormBehindLicence, name As String) As DataRow
+        MainFormBehindLicence.Ctl(Of SimpleButton)(main, "SetupButton").PerformClick()
+        Dim row As DataRow = main.DSworking.Tables("VTVRLink").Rows(0)
+        Dim file = Path.Combine(FormatAndConstantModule.SetupFolder, name & ".xml")
+        UItoDSModule.StoreSetup(main.DSworking, main.DSclean, main, file)
+        main.Dispose()
+        main = MainFormBehindLicence.Start(file)
+        MainFormBehindLicence.Ctl(Of SimpleButton)(main, "VictimButton").PerformClick()
+        Return row
+    End Function
+
+    ''' <summary>
+    ''' Answers a file dialog with the given file, and every other pop-up with NO/OK (so the offer to align the
+    ''' setup epoch with the victim's is declined).
+    ''' </summary>
+    Private Shared Function Answer(Optional file As String = Nothing) As DialogAnswerer
+        Return New DialogAnswerer(
+            Sub(d)
+                If DialogAnswerer.AllControls(d).OfType(Of Button)().Any(Function(b) b.Text.Replace("&", "") = "Open" Or b.Text.Replace("&", "") = "Save") Then
+                    DialogAnswerer.ChooseFile(d, file)
+                Else
+                    DialogAnswerer.Press(d, "NO", "OK", "Cancel")
+                End If
+            End Sub)
+    End Function
+
+    ''' <summary>The pop-ups seen, but for the offer to align the epochs.</summary>
+    Private Shared Function Problems(answers As DialogAnswerer) As IEnumerable(Of String)
+        Return answers.Seen.Where(Function(t) Not t.Contains("allign") And Not t.StartsWith("Open") And Not t.StartsWith("Save"))
+    End Function
+
+    ''' <summary>Writes a one-row database file the way the program's DataSet XML holds it.</summary>
+    Private Shared Function WriteDB(file As String, table As String, ParamArray fields As String()) As String
+        Dim ds As New DataSet(Path.GetFileName(file))
+        ds.Tables.Add(table)
+        For i = 0 To fields.Length - 1 Step 2
+            ds.Tables(table).Columns.Add(fields(i))
+        Next
+        ds.Tables(table).Rows.Add(Enumerable.Range(0, fields.Length \ 2).Select(Function(i) CObj(fields(2 * i + 1))).ToArray())
+        Dim full = Path.Combine(Path.GetTempPath(), file)
+        ds.WriteXml(full, XmlWriteMode.WriteSchema)
+        Return full
+    End Function
+
+    <Fact>
+    Public Sub V1_ReceiverTypeIsChosenStoredAndLoaded()
+        Using answers = Answer()
+            Dim main = MainFormBehindLicence.Start()
+            Try
+                MainFormBehindLicence.Ctl(Of SimpleButton)(main, "VictimButton").PerformClick()
+                Dim victim = main.VictimFormObject
+                victim.ButtonRX.PerformClick()
+                ClickTile(victim.VRMenuObject, "RADAR")
+                Assert.Equal("RADAR", victim.VRPlayerType)
+                Assert.Same(victim.VRMainFormObject.DynRadar, victim.VRMainFormObject.PC1.Controls(0))
+                victim.VRMainFormObject.DynRadar.ID.Text = "Radar 7"
+                victim.VRMainFormObject.DynRadar.Longitude.Text = "12.5"
+                Dim row = LeaveSaveAndLoad(main, "VictimV1")
+                Assert.Equal("RADAR", row("RXPlayerType"))
+                Assert.Equal("NONE (Radar)", row("TXPlayerType"))
+                Assert.Equal("12.5", row("RXLongitude"))
+                victim = main.VictimFormObject
+                Assert.Equal("RADAR", victim.VRPlayerType)
+                Assert.Equal("Radar 7", victim.VRMainFormObject.DynRadar.ID.Text)
+                Assert.Equal(12.5, FormatAndConstantModule.TextBoxToDouble(victim.VRMainFormObject.DynRadar.Longitude.Text))
+                Assert.Same(victim.VRMainFormObject.DynRadar, victim.VRMainFormObject.PC1.Controls(0))
+            Finally
+                main.Dispose()
+            End Try
+            Assert.Empty(Problems(answers))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub V2_TransmitterTypeIsChosenStoredAndLoaded()
+        Using answers = Answer()
+            Dim main = MainFormBehindLicence.Start()
+            Try
+                MainFormBehindLicence.Ctl(Of SimpleButton)(main, "VictimButton").PerformClick()
+                Dim victim = main.VictimFormObject
+                victim.ButtonTX.PerformClick()
+                ClickTile(victim.VTMenuObject, "GSO")
+                Assert.Equal("GSO", victim.VTPlayerType)
+                Assert.Same(victim.VTMainFormObject.DynGSO, victim.VTMainFormObject.PC1.Controls(0))
+                victim.VTMainFormObject.DynGSO.GSOLongitude.Text = "-30.25"
+                victim.VTMainFormObject.DynGSO.ID.Text = "GEO-A"
+                Dim row = LeaveSaveAndLoad(main, "VictimV2")
+                Assert.Equal("GSO", row("TXPlayerType"))
+                Assert.Equal("-30.25", row("TXLongitude"))
+                victim = main.VictimFormObject
+                Assert.Equal("GSO", victim.VTPlayerType)
+                Assert.Equal("GEO-A", victim.VTMainFormObject.DynGSO.ID.Text)
+                Assert.Equal(-30.25, FormatAndConstantModule.TextBoxToDouble(victim.VTMainFormObject.DynGSO.GSOLongitude.Text))
+            Finally
+                main.Dispose()
+            End Try
+            Assert.Empty(Problems(answers))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub V3_OrbitEntryDerivesApogeePerigeePeriodAndAnomalies()
+        Using answers = Answer()
+            Dim main = MainFormBehindLicence.Start()
+            Try
+                MainFormBehindLicence.Ctl(Of SimpleButton)(main, "VictimButton").PerformClick()
+                Dim sat = main.VictimFormObject.VTMainFormObject.DynSat
+                sat.SemiMajorAxis.Text = "7378.1366"
+                sat.Eccentricity.Text = "0.1"
+                sat.MeanAnomaly.Text = "90"
+                Assert.Equal(1737.8137, FormatAndConstantModule.TextBoxToDouble(sat.Apogee.Text), 3)
+                Assert.Equal(262.1863, FormatAndConstantModule.TextBoxToDouble(sat.Perigee.Text), 3)
+                Assert.Equal(105.118, FormatAndConstantModule.TextBoxToDouble(sat.RevolutionTime.Text), 2)
+                Assert.Equal(101.40, FormatAndConstantModule.TextBoxToDouble(sat.TrueAnomaly.Text), 1)
+                sat.Perigee.Text = "1000"
+                Assert.Equal(7747.0435, FormatAndConstantModule.TextBoxToDouble(sat.SemiMajorAxis.Text), 3)
+                Dim row = LeaveSaveAndLoad(main, "VictimV3")
+                Assert.Equal(7747.0435, Double.Parse(row("TXSemiMajorAxis"), Globalization.CultureInfo.InvariantCulture), 3)
+                sat = main.VictimFormObject.VTMainFormObject.DynSat
+                Assert.Equal(7747.0435, FormatAndConstantModule.TextBoxToDouble(sat.SemiMajorAxis.Text), 3)
+                Assert.Equal(1000.0, FormatAndConstantModule.TextBoxToDouble(sat.Perigee.Text), 3)
+                Assert.Equal(1737.81, FormatAndConstantModule.TextBoxToDouble(sat.Apogee.Text), 2)
+                Assert.Equal(90.0, FormatAndConstantModule.TextBoxToDouble(sat.MeanAnomaly.Text), 3)
+            Finally
+                main.Dispose()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub V4_SunSynchronousRightAscensionFollowsMltanAndTheEpoch()
+        Using answers = Answer()
+            Dim main = MainFormBehindLicence.Start()
+            Try
+                main.HomeFormObject.EpochDate.DateTime = New Date(2000, 1, 1)
+                main.HomeFormObject.EpochTime.Text = "12:00:00"
+                MainFormBehindLicence.Ctl(Of SimpleButton)(main, "VictimButton").PerformClick()
+                Dim sat = main.VictimFormObject.VTMainFormObject.DynSat
+                sat.SSObutton.PerformClick()
+                Assert.Equal(100.46, FormatAndConstantModule.TextBoxToDouble(sat.RightAscension.Text), 2)
+                sat.MLTAN.Text = "18:00:00"
+                MainFormBehindLicence.CallPrivate(sat.MLTAN, "OnKeyUp", New KeyEventArgs(Keys.D0))
+                Assert.Equal(10.46, FormatAndConstantModule.TextBoxToDouble(sat.RightAscension.Text), 2)
+                Dim row = LeaveSaveAndLoad(main, "VictimV4")
+                Assert.Equal("True", row("TXSSO"))
+                Assert.Equal("18:00:00", row("TXMLTAN"))
+                sat = main.VictimFormObject.VTMainFormObject.DynSat
+                Assert.True(sat.SSObutton.Checked)
+                Assert.Equal("18:00:00", sat.MLTAN.Text)
+            Finally
+                main.Dispose()
+            End Try
+            Assert.Empty(Problems(answers))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub V5_SatelliteIsPickedFromTheSatelliteDatabase()
+        Dim db = WriteDB("VictimV5.SCdb", "SatelliteDatabase", "ID", "SAT-DB", "SemiMajorAxis", "7078.1366", "Eccentricity", "0.001",
+                         "PerigeeArgument", "45", "RightAscension", "120", "Inclination", "98.2", "MeanAnomaly", "10",
+                         "EpochDate", "15/03/2021", "EpochTime", "06:30:00")
+        Using answers = Answer(db)
+            Dim main = MainFormBehindLicence.Start()
+            Try
+                MainFormBehindLicence.Ctl(Of SimpleButton)(main, "VictimButton").PerformClick()
+                Dim sat = main.VictimFormObject.VTMainFormObject.DynSat
+                sat.LoadDB.PerformClick()
+                Assert.Equal(1, sat.ComboBoxStation.Properties.Items.Count)
+                sat.ComboBoxStation.SelectedIndex = 0
+                Assert.Equal("SAT-DB", sat.ID.Text)
+                Assert.Equal(707.078, FormatAndConstantModule.TextBoxToDouble(sat.Apogee.Text), 3)
+                Dim row = LeaveSaveAndLoad(main, "VictimV5")
+                Assert.Equal("SAT-DB", row("TXPlayerID"))
+                Assert.Equal("98.2", row("TXInclination"))
+                Assert.Equal("15/03/2021", row("TXEpochDate"))
+                Assert.Equal("06:30:00", row("TXEpochTime"))
+                sat = main.VictimFormObject.VTMainFormObject.DynSat
+                Assert.Equal("SAT-DB", sat.ID.Text)
+                Assert.Equal(120.0, FormatAndConstantModule.TextBoxToDouble(sat.RightAscension.Text), 3)
+                Assert.Equal(New Date(2021, 3, 15), sat.EpochDate.DateTime.Date)
+            Finally
+                main.Dispose()
+            End Try
+            Assert.Empty(Problems(answers))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub V6_EarthStationIsPickedFromTheEarthStationDatabase()
+        Dim db = WriteDB("VictimV6.ESdb", "EarthStationDatabase", "ID", "Kiruna", "Longitude", "20.96", "Latitude", "67.86", "Altitude", "0.4")
+        Using answers = Answer(db)
+            Dim main = MainFormBehindLicence.Start()
+            Try
+                MainFormBehindLicence.Ctl(Of SimpleButton)(main, "VictimButton").PerformClick()
+                Dim es = main.VictimFormObject.VRMainFormObject.DynES
+                es.LoadDB.PerformClick()
+                es.ComboBoxStation.SelectedIndex = 0
+                Assert.Equal("Kiruna", es.ID.Text)
+                es.MinimumElevation.Text = "5"
+                Dim row = LeaveSaveAndLoad(main, "VictimV6")
+                Assert.Equal("Kiruna", row("RXPlayerID"))
+                Assert.Equal("67.86", row("RXLatitude"))
+                Assert.Equal("5", row("RXMinElevation"))
+                es = main.VictimFormObject.VRMainFormObject.DynES
+                Assert.Equal("Kiruna", es.ID.Text)
+                Assert.Equal(20.96, FormatAndConstantModule.TextBoxToDouble(es.Longitude.Text), 3)
+                Assert.Equal(0.4, FormatAndConstantModule.TextBoxToDouble(es.Altitude.Text), 3)
+            Finally
+                main.Dispose()
+            End Try
+            Assert.Empty(Problems(answers))
+        End Using
+    End Sub
+
+End Class
