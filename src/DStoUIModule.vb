@@ -340,7 +340,7 @@ Module DStoUIModule
 
                     Try
                         Vform.VTMainFormObject.DynExt.StrFileName = STRParameterToString(row, "TXExternalFileName")
-                        Vform.VTMainFormObject.DynExt.ID.Text = DBLParameterToString(row, "TXPlayerID")
+                        Vform.VTMainFormObject.DynExt.ID.Text = STRParameterToString(row, "TXPlayerID")
                         Vform.VTMainFormObject.DynExt.EpochDate.DateTime = STRParameterToEpochDate(row, "TXEpochDate")
                         Vform.VTMainFormObject.DynExt.EpochTime.Text = DBLParameterToString(row, "TXEpochTime")
 
@@ -426,7 +426,7 @@ Module DStoUIModule
 
                     Try
                         Vform.VRMainFormObject.DynExt.StrFileName = STRParameterToString(row, "RXExternalFileName")
-                        Vform.VRMainFormObject.DynExt.ID.Text = DBLParameterToString(row, "RXPlayerID")
+                        Vform.VRMainFormObject.DynExt.ID.Text = STRParameterToString(row, "RXPlayerID")
                         Vform.VRMainFormObject.DynExt.EpochDate.DateTime = STRParameterToEpochDate(row, "RXEpochDate")
                         Vform.VRMainFormObject.DynExt.EpochTime.Text = DBLParameterToString(row, "RXEpochTime")
                         Vform.VRMainFormObject.DynExt.ComputeExtInfo()

@@ -31,14 +31,15 @@ Public Class VictimTests
     End Function
 
     ''' <summary>
-    ''' Answers a file dialog with the given file, and every other pop-up with NO/OK (so the offer to align the
+    ''' Answers the file dialogs with the given files in turn, and every other pop-up with NO/OK (so the offer to align the
     ''' setup epoch with the victim's is declined).
     ''' </summary>
-    Private Shared Function Answer(Optional file As String = Nothing) As DialogAnswerer
+    Private Shared Function Answer(ParamArray files As String()) As DialogAnswerer
+        Dim nextFile As New Queue(Of String)(files)
         Return New DialogAnswerer(
             Sub(d)
                 If DialogAnswerer.AllControls(d).OfType(Of Button)().Any(Function(b) b.Text.Replace("&", "") = "Open" Or b.Text.Replace("&", "") = "Save") Then
-                    DialogAnswerer.ChooseFile(d, file)
+                    DialogAnswerer.ChooseFile(d, nextFile.Dequeue())
                 Else
                     DialogAnswerer.Press(d, "NO", "OK", "Cancel")
                 End If
@@ -226,6 +227,67 @@ Public Class VictimTests
                 Assert.Equal("Kiruna", es.ID.Text)
                 Assert.Equal(20.96, FormatAndConstantModule.TextBoxToDouble(es.Longitude.Text), 3)
                 Assert.Equal(0.4, FormatAndConstantModule.TextBoxToDouble(es.Altitude.Text), 3)
+            Finally
+                main.Dispose()
+            End Try
+            Assert.Empty(Problems(answers))
+        End Using
+    End Sub
+
+    ''' <summary>A CCSDS OEM file of three records one minute apart, from 15/03/2021 06:00:00.</summary>
+    Private Shared Function WriteOEM(file As String) As String
+        Dim full = Path.Combine(Path.GetTempPath(), file)
+        IO.File.WriteAllLines(full, {"CCSDS_OEM_VERS = 2.0", "CREATION_DATE = 2021-03-01T00:00:00.000", "ORIGINATOR = TEST", "",
+            "META_START", "OBJECT_NAME = OEM-SC", "OBJECT_ID = 2021-001A", "CENTER_NAME = EARTH", "REF_FRAME = EME2000",
+            "TIME_SYSTEM = UTC", "START_TIME = 2021-03-15T06:00:00.000", "STOP_TIME = 2021-03-15T06:02:00.000", "META_STOP", "",
+            "2021-03-15T06:00:00.000 7000.0 0.0 0.0 0.0 7.546 0.0",
+            "2021-03-15T06:01:00.000 6994.0 452.7 0.0 -0.487 7.530 0.0",
+            "2021-03-15T06:02:00.000 6976.0 904.2 0.0 -0.972 7.483 0.0"})
+        Return full
+    End Function
+
+    ''' <summary>A time, x, y, z file of four records ten seconds apart.</summary>
+    Private Shared Function WriteTXYZ(file As String) As String
+        Dim full = Path.Combine(Path.GetTempPath(), file)
+        IO.File.WriteAllLines(full, {"0,7000.0,0.0,0.0", "10,6999.6,75.5,0.0", "20,6998.4,150.9,0.0", "30,6996.3,226.4,0.0"})
+        Return full
+    End Function
+
+    <Fact>
+    Public Sub V7_ExternalTrajectoryFilesOfBothKindsAreLoadedStoredAndReloaded()
+        Dim oem = WriteOEM("VictimV7.oem"), txyz = WriteTXYZ("VictimV7.txt")
+        Using answers = Answer(oem, txyz)
+            Dim main = MainFormBehindLicence.Start()
+            Try
+                MainFormBehindLicence.Ctl(Of SimpleButton)(main, "VictimButton").PerformClick()
+                Dim victim = main.VictimFormObject
+                victim.ButtonTX.PerformClick()
+                ClickTile(victim.VTMenuObject, "EXT")
+                Dim tx = victim.VTMainFormObject.DynExt
+                tx.LoadButton.PerformClick()
+                tx.ID.Text = "OEM-SC"
+                Assert.EndsWith("VictimV7.oem", tx.ExternalFile.Text)
+                Assert.Equal(New Date(2021, 3, 15), tx.EpochDate.DateTime.Date)
+                Assert.Equal("06:00:00", tx.EpochTime.Text)
+                Assert.False(tx.EpochDate.Enabled)
+                Assert.Equal("3", tx.OrbitPoints.Text)
+                victim.ButtonRX.PerformClick()
+                ClickTile(victim.VRMenuObject, "EXT")
+                Dim rx = victim.VRMainFormObject.DynExt
+                rx.LoadButton.PerformClick()
+                rx.ID.Text = "Relay"
+                Assert.Equal(10.0, FormatAndConstantModule.TextBoxToDouble(rx.TimeStep.Text))
+                Assert.Equal("4", rx.OrbitPoints.Text)
+                Assert.True(rx.EpochDate.Enabled)
+                Dim row = LeaveSaveAndLoad(main, "VictimV7")
+                Assert.Equal(oem, row("TXExternalFileName"))
+                Assert.Equal(txyz, row("RXExternalFileName"))
+                victim = main.VictimFormObject
+                Assert.Equal("OEM-SC", victim.VTMainFormObject.DynExt.ID.Text)
+                Assert.Equal("Relay", victim.VRMainFormObject.DynExt.ID.Text)
+                Assert.EndsWith("VictimV7.oem", victim.VTMainFormObject.DynExt.ExternalFile.Text)
+                Assert.Equal("3", victim.VTMainFormObject.DynExt.OrbitPoints.Text)
+                Assert.Equal("4", victim.VRMainFormObject.DynExt.OrbitPoints.Text)
             Finally
                 main.Dispose()
             End Try
