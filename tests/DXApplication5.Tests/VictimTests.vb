@@ -295,4 +295,93 @@ Public Class VictimTests
         End Using
     End Sub
 
+    <Theory>
+    <InlineData("GSO")>
+    <InlineData("AIRPLANE")>
+    <InlineData("RADAR")>
+    <InlineData("FSS")>
+    <InlineData("AIRBORNE")>
+    <InlineData("PS")>
+    Public Sub V8_ReceiverPositionAndSensorFormsAreStoredAndLoaded(receiver As String)
+        Using answers = Answer()
+            Dim main = MainFormBehindLicence.Start()
+            Try
+                MainFormBehindLicence.Ctl(Of SimpleButton)(main, "VictimButton").PerformClick()
+                main.VictimFormObject.ButtonRX.PerformClick()
+                ClickTile(main.VictimFormObject.VRMenuObject, receiver)
+                Dim vr = main.VictimFormObject.VRMainFormObject
+                Select Case receiver
+                    Case "GSO"
+                        vr.DynGSO.GSOLongitude.Text = "19.2"
+                    Case "AIRPLANE", "AIRBORNE"
+                        vr.DynAirplane.LongitudeStart.Text = "5"
+                        vr.DynAirplane.AltitudeEnd.Text = "11"
+                        vr.AirbornePars.TiltAngle.Text = "-10"
+                        vr.AirbornePars.DataLoopBW.Text = "2000"
+                    Case "RADAR"
+                        vr.RadarBW.CenterFrequency.Text = "5.6"
+                        vr.RadarBW.BW.Text = "500"
+                        vr.RadarBW.RotationSpeed.Text = "36"
+                    Case "FSS"
+                        vr.DynVRFSS.Latitude.Text = "45"
+                        vr.FSSPars.Azimuth.Text = "180"
+                        vr.FSSPars.FDP.PerformClick()
+                        vr.FSSPars.AzimuthEnd.Text = "270"
+                        vr.FSSPars.CenterFrequency.Text = "18"
+                    Case "PS"
+                        vr.PSpars.LinearPS.PerformClick()
+                        vr.PSpars.ScanStart.Text = "-45"
+                        vr.PSfrequency.Frequency.Text = "10.65"
+                        vr.PSfrequency.RS2017.PerformClick()
+                        Assert.True(vr.PSfrequency.RS2017FormObj.Visible)
+                        vr.PSfrequency.RS2017FormObj.LatitudeEnd.Text = "50"
+                        vr.PSfrequency.RS2017FormObj.CloseButton.PerformClick()
+                        Assert.False(vr.PSfrequency.RS2017FormObj.Visible)
+                End Select
+                Dim row = LeaveSaveAndLoad(main, "VictimV8" & receiver)
+                Assert.Equal(receiver, row("RXPlayerType"))
+                vr = main.VictimFormObject.VRMainFormObject
+                Assert.Equal(receiver, main.VictimFormObject.VRPlayerType)
+                Select Case receiver
+                    Case "GSO"
+                        Assert.Equal("19.2", row("RXLongitude"))
+                        Assert.Equal(19.2, FormatAndConstantModule.TextBoxToDouble(vr.DynGSO.GSOLongitude.Text))
+                    Case "AIRPLANE"
+                        Assert.Equal("11", row("AltitudeEnd"))
+                        Assert.Equal(5.0, FormatAndConstantModule.TextBoxToDouble(vr.DynAirplane.LongitudeStart.Text))
+                        Assert.Same(vr.LoopPars, vr.PC3.Controls(0))
+                    Case "AIRBORNE"
+                        Assert.Equal("-10", row("RadarTiltAngle"))
+                        Assert.Equal("2000000", row("BWDataLoop"))
+                        Assert.Equal(11.0, FormatAndConstantModule.TextBoxToDouble(vr.DynAirplane.AltitudeEnd.Text))
+                        Assert.Equal(2000.0, FormatAndConstantModule.TextBoxToDouble(vr.AirbornePars.DataLoopBW.Text))
+                    Case "RADAR"
+                        Assert.Equal("5.6", row("Frequency"))
+                        Assert.Equal("500000", row("BWDataLoop"))
+                        Assert.Equal(36.0, FormatAndConstantModule.TextBoxToDouble(vr.RadarBW.RotationSpeed.Text))
+                        Assert.Equal(500.0, FormatAndConstantModule.TextBoxToDouble(vr.RadarBW.BW.Text))
+                    Case "FSS"
+                        Assert.Equal("True", row("FDPmode"))
+                        Assert.Equal("270", row("FDPAzimuthEnd"))
+                        Assert.True(vr.FSSPars.FDP.Checked)
+                        Assert.Equal(45.0, FormatAndConstantModule.TextBoxToDouble(vr.DynVRFSS.Latitude.Text))
+                        Assert.Equal(180.0, FormatAndConstantModule.TextBoxToDouble(vr.FSSPars.Azimuth.Text))
+                        Assert.Equal(18.0, FormatAndConstantModule.TextBoxToDouble(vr.FSSPars.CenterFrequency.Text))
+                    Case "PS"
+                        Assert.Equal("LINEAR", row("SensorMode"))
+                        Assert.Equal("50", row("LatitudeUpper"))
+                        Assert.True(vr.PSpars.LinearPS.Checked)
+                        Assert.Equal(-45.0, FormatAndConstantModule.TextBoxToDouble(vr.PSpars.ScanStart.Text))
+                        Assert.Equal(10.65, FormatAndConstantModule.TextBoxToDouble(vr.PSfrequency.Frequency.Text))
+                        Assert.True(vr.PSfrequency.RS2017.Checked)
+                        Assert.Equal(50.0, FormatAndConstantModule.TextBoxToDouble(vr.PSfrequency.RS2017FormObj.LatitudeEnd.Text))
+                End Select
+            Finally
+                main.VictimFormObject.VRMainFormObject.PSfrequency.RS2017FormObj.Dispose()
+                main.Dispose()
+            End Try
+            Assert.Empty(Problems(answers))
+        End Using
+    End Sub
+
 End Class
