@@ -384,4 +384,70 @@ Public Class VictimTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub V9_ReceiverHardwareLoopsIficTransmitterAndModulationAreStoredAndLoaded()
+        Using answers = Answer()
+            Dim main = MainFormBehindLicence.Start()
+            Try
+                MainFormBehindLicence.Ctl(Of SimpleButton)(main, "VictimButton").PerformClick()
+                Dim vt = main.VictimFormObject.VTMainFormObject, vr = main.VictimFormObject.VRMainFormObject
+                vt.TXPars.Frequency.Text = "2.2"
+                vt.TXPars.TXPower.Text = "13"
+                vt.ModulationPars.ModulationType.SelectedItem = "QPSK"
+                vt.TXPars.SymbolRate.Text = "64"
+                Assert.Equal(32.0, FormatAndConstantModule.TextBoxToDouble(vr.LoopPars.DataLoopBW.Text))
+                Assert.Equal(12.0, FormatAndConstantModule.TextBoxToDouble(vr.LoopPars.SquaringLoss.Text))
+                vr.LoopPars.CarrierLoopBW.Text = "0.5"
+                vr.HWPars.NoiseTemp.Text = "290"
+                vr.HWPars.FeederLoss.Text = "1"
+                ' 1 m, 90 % at 2.2 GHz: 26.80 dBi; G/T = 26.80 - 1 - 10 log10(290).
+                Assert.Equal(26.8, FormatAndConstantModule.TextBoxToDouble(vr.AntennaPars.MaxGain.Text), 2)
+                Assert.Equal(1.18, FormatAndConstantModule.TextBoxToDouble(vr.HWPars.GT.Text), 2)
+                vr.HWPars.RXMatchedFilter.PerformClick()
+                vr.HWPars.sinxx2.PerformClick()
+                Dim row = LeaveSaveAndLoad(main, "VictimV9")
+                Assert.Equal("2.2", row("Frequency"))
+                Assert.Equal("13", row("TXPower"))
+                Assert.Equal("64000", row("SymbolRate"))
+                Assert.Equal("QPSK", row("ModulationScheme"))
+                Assert.Equal("500", row("BWCarrierLoop"))
+                Assert.Equal("32000", row("BWDataLoop"))
+                Assert.Equal("12", row("SquaringLoss"))
+                Assert.Equal("290", row("NoiseTemp"))
+                Assert.Equal("sinxoverxsquared", row("MatchedFilterType"))
+                vt = main.VictimFormObject.VTMainFormObject : vr = main.VictimFormObject.VRMainFormObject
+                Assert.Equal("QPSK", vt.ModulationPars.ModulationType.SelectedItem)
+                Assert.Equal(64.0, FormatAndConstantModule.TextBoxToDouble(vt.TXPars.SymbolRate.Text))
+                Assert.Equal(0.5, FormatAndConstantModule.TextBoxToDouble(vr.LoopPars.CarrierLoopBW.Text))
+                Assert.Equal(32.0, FormatAndConstantModule.TextBoxToDouble(vr.LoopPars.DataLoopBW.Text))
+                Assert.Equal(1.18, FormatAndConstantModule.TextBoxToDouble(vr.HWPars.GT.Text), 2)
+                Assert.True(vr.HWPars.RXMatchedFilter.Checked)
+                Assert.True(vr.HWPars.sinxx2.Checked)
+
+                ' IFIC on: both sides switch, the receiver shows the IFIC bandwidth.
+                vr.LoopPars.IficButton.PerformClick()
+                Assert.True(vt.IficFlag)
+                Assert.Same(vr.RXIficPars, vr.PC3.Controls(0))
+                Assert.Equal(0, vt.PC3.Controls.Count)
+                vr.RXIficPars.IFICBandwidth.Text = "250"
+                row = LeaveSaveAndLoad(main, "VictimV9")
+                Assert.Equal("True", row("RXIFIC"))
+                Assert.Equal("250000", row("BWDataLoop"))
+                vt = main.VictimFormObject.VTMainFormObject : vr = main.VictimFormObject.VRMainFormObject
+                Assert.True(vr.IficFlag)
+                Assert.True(vt.IficFlag)
+                Assert.Equal(250.0, FormatAndConstantModule.TextBoxToDouble(vr.RXIficPars.IFICBandwidth.Text))
+                Assert.Same(vr.RXIficPars, vr.PC3.Controls(0))
+                ' IFIC off again.
+                vr.RXIficPars.StdButton.PerformClick()
+                Assert.False(vt.IficFlag)
+                Assert.Same(vr.LoopPars, vr.PC3.Controls(0))
+                Assert.Same(vt.ModulationPars, vt.PC3.Controls(0))
+            Finally
+                main.Dispose()
+            End Try
+            Assert.Empty(Problems(answers))
+        End Using
+    End Sub
+
 End Class
