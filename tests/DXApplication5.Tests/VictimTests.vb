@@ -450,4 +450,71 @@ Public Class VictimTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub V10_AntennaPatternsUserDesignTableAndSpecialEnvelopeAreStoredAndLoaded()
+        Dim uda = Path.Combine(Path.GetTempPath(), "VictimV10.csv"), saved = Path.Combine(Path.GetTempPath(), "VictimV10saved.csv")
+        Dim table = {"POINTING = EARTH-CENTER", "ANGLE [deg]; GAIN [dBi]", "0.00,35.00", "10.00,20.00", "90.00,-5.00"}
+        IO.File.WriteAllLines(uda, {"USER DESIGN ANTENNA FILE"}.Concat(table))
+        File.Delete(saved)
+        Using answers = Answer(uda, saved)
+            Dim main = MainFormBehindLicence.Start()
+            Try
+                MainFormBehindLicence.Ctl(Of SimpleButton)(main, "VictimButton").PerformClick()
+                Dim vt = main.VictimFormObject.VTMainFormObject.AntennaPars, vr = main.VictimFormObject.VRMainFormObject.AntennaPars
+                ' Transmitter: a user-designed pattern loaded from a file, accepted, and saved again.
+                vt.AntennaType.SelectedItem = "User-Design"
+                Assert.True(vt.UDAformObj.Visible)
+                vt.UDAformObj.LoadButton.PerformClick()
+                vt.UDAformObj.AcceptData.PerformClick()
+                Assert.False(vt.UDAformObj.Visible)
+                Assert.Equal(35.0, FormatAndConstantModule.TextBoxToDouble(vt.MaxGain.Text))
+                vt.UDAformObj.SaveButton.PerformClick()
+                Assert.Equal(table, IO.File.ReadAllLines(saved).Skip(1))
+                ' Receiver: the parabolic-special envelope.
+                vr.AntennaType.SelectedItem = "Parabolic-special"
+                Dim special = vr.SpecialFormObj
+                Assert.True(special.Visible)
+                special.Diam.Text = "3"
+                special.RollOffStart.Text = "2"
+                special.GainConstant.Text = "30"
+                MainFormBehindLicence.CallPrivate(special.GainConstant, "OnLeave", EventArgs.Empty)
+                special.AcceptData.PerformClick()
+                Dim gain = FormatAndConstantModule.TextBoxToDouble(special.MaxGainBox.Text)
+                Assert.Equal(gain, FormatAndConstantModule.TextBoxToDouble(vr.MaxGain.Text))
+                Assert.Equal(3.0, FormatAndConstantModule.TextBoxToDouble(vr.Diameter.Text))
+                Dim row = LeaveSaveAndLoad(main, "VictimV10")
+                Assert.Equal("User-Design", row("TXAntennaPattern"))
+                Assert.Equal("0.00 ; 10.00 ; 90.00", row("TXUserAngle"))
+                Assert.Equal("35.00 ; 20.00 ; -5.00", row("TXUserGain"))
+                Assert.Equal("Earth Centre", row("TXUDAPointing"))
+                Assert.Equal("Parabolic-special", row("RXAntennaPattern"))
+                Assert.Equal("2", row("RXRollOffStart"))
+                Assert.Equal("30", row("RXGainConstant"))
+                vt = main.VictimFormObject.VTMainFormObject.AntennaPars : vr = main.VictimFormObject.VRMainFormObject.AntennaPars
+                Assert.Equal("User-Design", vt.AntennaType.SelectedItem)
+                Assert.Equal(35.0, FormatAndConstantModule.TextBoxToDouble(vt.MaxGain.Text))
+                Assert.Equal("Earth Centre", vt.UDAformObj.GetPointing())
+                Assert.Equal("Parabolic-special", vr.AntennaType.SelectedItem)
+                Assert.Equal(2.0, FormatAndConstantModule.TextBoxToDouble(vr.SpecialFormObj.RollOffStart.Text))
+                Assert.Equal(gain, FormatAndConstantModule.TextBoxToDouble(vr.MaxGain.Text))
+
+                ' A pattern with a side-lobe level chosen from a list and a pointing.
+                vr.AntennaType.SelectedItem = "Parabolic-S.1528"
+                vr.LNCombo.SelectedIndex = 2
+                vr.Z.Text = "0.5"
+                vr.SteerableBtn.PerformClick()
+                row = LeaveSaveAndLoad(main, "VictimV10")
+                Assert.Equal("-25", row("RXLN"))
+                Assert.Equal("Earth Centre", row("RXPointing"))
+                vr = main.VictimFormObject.VRMainFormObject.AntennaPars
+                Assert.Equal("-25 dB", vr.LNCombo.SelectedItem)
+                Assert.Equal(0.5, FormatAndConstantModule.TextBoxToDouble(vr.Z.Text))
+                Assert.False(vr.SteerableBtn.Checked)
+            Finally
+                main.Dispose()
+            End Try
+            Assert.Empty(Problems(answers))
+        End Using
+    End Sub
+
 End Class
