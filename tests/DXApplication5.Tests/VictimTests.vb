@@ -517,4 +517,91 @@ Public Class VictimTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' The orbit element conversions behind the orbit panel, on a = 7378.1366 km, e = 0.1 worked by hand:
+    ''' apogee/perigee heights a(1 +/- e) - Re, period 2 pi sqrt(a^3/mu), the anomalies through Kepler's equation
+    ''' in each quadrant.
+    ''' </summary>
+    <Fact>
+    Public Sub OrbitElementConversions()
+        Const a = 7378.1366, e = 0.1, deg = Math.PI / 180
+        Assert.Equal(1737.81366, DynamicPropagationModule.ComputeApogee(a, e), 5)
+        Assert.Equal(262.18634, DynamicPropagationModule.ComputePerigee(a, e), 5)
+        Assert.Equal(105.118648 * 60, DynamicPropagationModule.ComputeRevolutionTime(a), 2)
+        Assert.Equal(a, DynamicPropagationModule.ComputeSemiMajorAxis(1737.81366, 262.18634), 5)
+        Assert.Equal(e, DynamicPropagationModule.ComputeEccentricity(1737.81366, a), 9)
+        Assert.Equal(78.55997, DynamicPropagationModule.ComputeMeanAnomaly(90 * deg, e) / deg, 4)
+        Assert.Equal(101.3838, DynamicPropagationModule.ComputeTrueAnomaly(e, 90 * deg) / deg, 2)
+        Assert.Equal(258.6162, DynamicPropagationModule.ComputeTrueAnomaly(e, 270 * deg) / deg, 2)
+        Assert.Equal(-101.3838, DynamicPropagationModule.ComputeTrueAnomaly(e, -90 * deg) / deg, 2)
+    End Sub
+
+    ''' <summary>
+    ''' Sun-synchronous right ascension: the mean sun's right ascension at the epoch (280.4606 deg + 0.98564737
+    ''' deg/day from J2000) plus 15 deg per hour of MLTAN away from noon, wrapped into [0, 360).
+    ''' </summary>
+    <Theory>
+    <InlineData("2000-01-01 12:00:00", "12:00:00", 280.4606)>
+    <InlineData("2000-01-01 12:00:00", "18:00:00", 10.4606)>
+    <InlineData("2021-03-15 06:30:00", "10:30:00", 330.5879)>
+    Public Sub SunSynchronousRightAscension(epoch As String, mltan As String, expected As Double)
+        Dim raan = DynamicPropagationModule.GetSSORAAN(Date.Parse(epoch, Globalization.CultureInfo.InvariantCulture), Date.Parse(mltan, Globalization.CultureInfo.InvariantCulture))
+        Assert.Equal(expected, raan, 2)
+    End Sub
+
+    ''' <summary>
+    ''' The bounds check of the victim forms' fields: the leading number is compared (a unit after it is ignored), an
+    ''' "=" includes its bound, an empty or non-numeric field fails; a failing field gets a red border.
+    ''' </summary>
+    <Theory>
+    <InlineData("", ">", 0.0, Double.NaN, False)>
+    <InlineData("0", ">", 0.0, Double.NaN, False)>
+    <InlineData("0.00 dB", ">=", 0.0, Double.NaN, True)>
+    <InlineData("90", "=<>=", 0.0, 90.0, True)>
+    <InlineData("90", "=<>", 0.0, 90.0, False)>
+    <InlineData("-0.1 deg", "=<>=", 0.0, 90.0, False)>
+    Public Sub FieldBoundsCheck(text As String, check As String, low As Double, high As Double, expected As Boolean)
+        Using box As New TextEdit
+            box.Text = text
+            Dim ok = If(Double.IsNaN(high), FormatAndConstantModule.checkTextEditValue(box, check, low), FormatAndConstantModule.checkTextEditValue(box, check, low, high))
+            Assert.Equal(expected, ok)
+            Assert.Equal(If(expected, Color.SlateGray, Color.Red), box.Properties.Appearance.BorderColor)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Detection of the external trajectory file format: a CCSDS OEM file (epoch and step from its records, EME2000
+    ''' and UTC required) or a time, x, y, z file (four numbers a line, not all-zero position); anything else is refused
+    ''' with a message naming the file.
+    ''' </summary>
+    <Theory>
+    <InlineData("oem", True, True, 60.0, 3, "")>
+    <InlineData("txyz", True, False, 10.0, 4, "")>
+    <InlineData("txyz-short-line", False, False, 10.0, 3, "FORMAT NOT VALID")>
+    <InlineData("txyz-zero", False, False, 10.0, 4, "FORMAT NOT VALID")>
+    <InlineData("oem-frame", False, True, 0.0, 0, "REF_FRAME shall be EME2000")>
+    <InlineData("missing", False, False, 0.0, 0, "HAS NOT BEEN FOUND")>
+    Public Sub ExternalFileFormatDetection(kind As String, valid As Boolean, oem As Boolean, stepSeconds As Double, records As Integer, message As String)
+        Dim file = Path.Combine(Path.GetTempPath(), "VictimExt-" & kind & ".txt")
+        Select Case kind
+            Case "oem" : file = WriteOEM("VictimExt-oem.txt")
+            Case "txyz" : file = WriteTXYZ("VictimExt-txyz.txt")
+            Case "txyz-short-line" : IO.File.WriteAllLines(file, {"0 7000 0 0", "10 6999.6 75.5 0", "20 6998.4", "30 6996.3 226.4 0"})
+            Case "txyz-zero" : IO.File.WriteAllLines(file, {"0,7000,0,0", "10,0,0,0", "20,6998.4,150.9,0", "30,6996.3,226.4,0"})
+            Case "oem-frame" : IO.File.WriteAllLines(file, IO.File.ReadAllLines(WriteOEM("VictimExt-oem.txt")).Select(Function(l) l.Replace("EME2000", "GCRF")))
+            Case "missing" : IO.File.Delete(file)
+        End Select
+        Dim epoch As Date, timeStep As Double, lines As Integer, isOEM As Boolean, errorText As String = ""
+        Assert.Equal(valid, ExternalFileHandlerModule.CheckExternalFileFormat(file, epoch, timeStep, lines, isOEM, errorText))
+        Assert.Equal(oem, isOEM)
+        If valid Then
+            Assert.Equal(stepSeconds, timeStep)
+            Assert.Equal(records, lines)
+            If oem Then Assert.Equal(New Date(2021, 3, 15, 6, 0, 0), epoch)
+        Else
+            Assert.Contains(message, errorText)
+            Assert.Contains(Path.GetFileName(file), errorText)
+        End If
+    End Sub
+
 End Class
