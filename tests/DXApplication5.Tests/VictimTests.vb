@@ -169,6 +169,8 @@ Public Class VictimTests
                 sat = main.VictimFormObject.VTMainFormObject.DynSat
                 Assert.True(sat.SSObutton.Checked)
                 Assert.Equal("18:00:00", sat.MLTAN.Text)
+                ' Showing the page derives the right ascension again from the loaded setup's epoch.
+                Assert.Equal(10.46, FormatAndConstantModule.TextBoxToDouble(sat.RightAscension.Text), 2)
             Finally
                 main.Dispose()
             End Try
