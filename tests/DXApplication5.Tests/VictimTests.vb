@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports DXApplication5
 Imports DevExpress.XtraEditors
 
