@@ -173,9 +173,10 @@ Module DStoUIModule
             If STRParameterToString(row, "TXPlayerType") <> "" Then VForm.VTPlayerType = STRParameterToString(row, "TXPlayerType")
             If STRParameterToString(row, "RXPlayerType") <> "" Then VForm.VRPlayerType = STRParameterToString(row, "RXPlayerType")
 
+            ' The modulation goes first: choosing it resets the loop values, which DStoUI_VictimPars then loads.
+            DStoUI_Modulation(VForm.VTMainFormObject.ModulationPars, row)
             DStoUI_VictimPars(VForm, row)
             DStoUI_Dynamic(VForm, row)
-            DStoUI_Modulation(VForm.VTMainFormObject.ModulationPars, row)
 
             ' The victim loads both antennas; DStoUI_Interferer loads only the transmitter
             ' antenna.

@@ -399,6 +399,8 @@ Public Class VictimTests
                 Assert.Equal(32.0, FormatAndConstantModule.TextBoxToDouble(vr.LoopPars.DataLoopBW.Text))
                 Assert.Equal(12.0, FormatAndConstantModule.TextBoxToDouble(vr.LoopPars.SquaringLoss.Text))
                 vr.LoopPars.CarrierLoopBW.Text = "0.5"
+                vr.LoopPars.DataLoopBW.Text = "20"
+                vr.LoopPars.SquaringLoss.Text = "9"
                 vr.HWPars.NoiseTemp.Text = "290"
                 vr.HWPars.FeederLoss.Text = "1"
                 ' 1 m, 90 % at 2.2 GHz: 26.80 dBi; G/T = 26.80 - 1 - 10 log10(290).
@@ -412,15 +414,17 @@ Public Class VictimTests
                 Assert.Equal("64000", row("SymbolRate"))
                 Assert.Equal("QPSK", row("ModulationScheme"))
                 Assert.Equal("500", row("BWCarrierLoop"))
-                Assert.Equal("32000", row("BWDataLoop"))
-                Assert.Equal("12", row("SquaringLoss"))
+                Assert.Equal("20000", row("BWDataLoop"))
+                Assert.Equal("9", row("SquaringLoss"))
                 Assert.Equal("290", row("NoiseTemp"))
                 Assert.Equal("sinxoverxsquared", row("MatchedFilterType"))
                 vt = main.VictimFormObject.VTMainFormObject : vr = main.VictimFormObject.VRMainFormObject
                 Assert.Equal("QPSK", vt.ModulationPars.ModulationType.SelectedItem)
                 Assert.Equal(64.0, FormatAndConstantModule.TextBoxToDouble(vt.TXPars.SymbolRate.Text))
                 Assert.Equal(0.5, FormatAndConstantModule.TextBoxToDouble(vr.LoopPars.CarrierLoopBW.Text))
-                Assert.Equal(32.0, FormatAndConstantModule.TextBoxToDouble(vr.LoopPars.DataLoopBW.Text))
+                ' The loop values typed by the user come back, not the ones the modulation scheme proposes.
+                Assert.Equal(20.0, FormatAndConstantModule.TextBoxToDouble(vr.LoopPars.DataLoopBW.Text))
+                Assert.Equal(9.0, FormatAndConstantModule.TextBoxToDouble(vr.LoopPars.SquaringLoss.Text))
                 Assert.Equal(1.18, FormatAndConstantModule.TextBoxToDouble(vr.HWPars.GT.Text), 2)
                 Assert.True(vr.HWPars.RXMatchedFilter.Checked)
                 Assert.True(vr.HWPars.sinxx2.Checked)
