@@ -173,9 +173,10 @@ Module DStoUIModule
             If STRParameterToString(row, "TXPlayerType") <> "" Then VForm.VTPlayerType = STRParameterToString(row, "TXPlayerType")
             If STRParameterToString(row, "RXPlayerType") <> "" Then VForm.VRPlayerType = STRParameterToString(row, "RXPlayerType")
 
+            ' The modulation goes first: choosing it resets the loop values, which DStoUI_VictimPars then loads.
+            DStoUI_Modulation(VForm.VTMainFormObject.ModulationPars, row)
             DStoUI_VictimPars(VForm, row)
             DStoUI_Dynamic(VForm, row)
-            DStoUI_Modulation(VForm.VTMainFormObject.ModulationPars, row)
 
             ' The victim loads both antennas; DStoUI_Interferer loads only the transmitter
             ' antenna.
@@ -340,7 +341,7 @@ Module DStoUIModule
 
                     Try
                         Vform.VTMainFormObject.DynExt.StrFileName = STRParameterToString(row, "TXExternalFileName")
-                        Vform.VTMainFormObject.DynExt.ID.Text = DBLParameterToString(row, "TXPlayerID")
+                        Vform.VTMainFormObject.DynExt.ID.Text = STRParameterToString(row, "TXPlayerID")
                         Vform.VTMainFormObject.DynExt.EpochDate.DateTime = STRParameterToEpochDate(row, "TXEpochDate")
                         Vform.VTMainFormObject.DynExt.EpochTime.Text = DBLParameterToString(row, "TXEpochTime")
 
@@ -426,7 +427,7 @@ Module DStoUIModule
 
                     Try
                         Vform.VRMainFormObject.DynExt.StrFileName = STRParameterToString(row, "RXExternalFileName")
-                        Vform.VRMainFormObject.DynExt.ID.Text = DBLParameterToString(row, "RXPlayerID")
+                        Vform.VRMainFormObject.DynExt.ID.Text = STRParameterToString(row, "RXPlayerID")
                         Vform.VRMainFormObject.DynExt.EpochDate.DateTime = STRParameterToEpochDate(row, "RXEpochDate")
                         Vform.VRMainFormObject.DynExt.EpochTime.Text = DBLParameterToString(row, "RXEpochTime")
                         Vform.VRMainFormObject.DynExt.ComputeExtInfo()
