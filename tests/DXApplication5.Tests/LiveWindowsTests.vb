@@ -13,7 +13,7 @@ Public Class LiveWindowsTests
     ''' empty folder, so the run's output folder is new too.
     ''' </summary>
     Private Shared Function RunSetup() As String
-        Dim folder = Path.Combine(Path.GetTempPath(), "LiveWindows")
+        Dim folder = Path.Combine(Path.GetTempPath(), "LiveWindows" & Process.GetCurrentProcess().Id)
         If Directory.Exists(folder) Then Directory.Delete(folder, True)
         Directory.CreateDirectory(folder)
         Dim setup = Path.Combine(folder, "LiveRun.xml")
