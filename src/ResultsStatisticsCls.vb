@@ -508,7 +508,7 @@ Public Class ResultsStatisticsCls
         Next
 
         ' this is only related to critical event (i.e. Go after -DPD)
-        If AdditionalCritEvent > -999 Then
+        If AdditionalIoCrit > -999 Then
             ' A step counts when Margin(0) + AdditionalIoCrit is below IoCrit. Only Margin(0) is
             ' used, so this runs for every victim type.
             If Margin(0) - IoCrit + AdditionalIoCrit < 0 Then AdditionalCritEvent += 1
