@@ -528,7 +528,7 @@ Partial Public Class SphericalDisplayPost
         Dim sImageName As String
         sImageName = SimulationObj.SetupName & "_3dMAP.bmp"
         If Directory.Exists(SimulationObj.OutputFolderPath) Then
-            bmp.Save(SimulationObj.OutputFolderPath & "\" & sImageName)
+            bmp.Save(SimulationObj.OutputFolderPath & "/" & sImageName)
             Dim MyPopup As MsgPopUp
             MyPopup = New MsgPopUp(sImageName & vbCrLf & "succesfully created")
             MyPopup.ShowDialog()

@@ -264,7 +264,7 @@ Partial Public Class SubtrackDisplayPost
 
         ' When the output folder does not exist, nothing is saved and no message appears.
         If IO.Directory.Exists(SimulationObj.OutputFolderPath) = True Then
-            Bmp.Save(SimulationObj.OutputFolderPath & "\" & img_name)
+            Bmp.Save(SimulationObj.OutputFolderPath & "/" & img_name)
             Dim MsgPopup As New MsgPopUp(img_name & vbNewLine & "succesfully created")
             MsgPopup.ShowDialog()
             If MsgPopup.DialogResult = DialogResult.Yes Then
