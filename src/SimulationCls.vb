@@ -120,7 +120,7 @@ Public Class SimulationCls
         SetupName = MainFormObject.HomeFormObject.SetupFile.Text
         SetupFolderPath = getFolderFromFilePath(MainFormObject.SetupFilePath)
 
-        OutputFolderPath = SetupFolderPath & "\" & Trim(SetupName)
+        OutputFolderPath = SetupFolderPath & "/" & Trim(SetupName)
 
         If Not System.IO.Directory.Exists(OutputFolderPath) Then System.IO.Directory.CreateDirectory(OutputFolderPath)
 
