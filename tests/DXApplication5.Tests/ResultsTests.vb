@@ -214,4 +214,236 @@ Public Class ResultsTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Writes Rules.xml in the folder: the default setup the main window wrote (NewFile.xml) with
+    ''' the given number of interferers (IDs IT1, IT2...) over one day of 600 s steps.
+    ''' </summary>
+    Friend Shared Function WriteSetup(folder As String, interferers As Integer) As String
+        Dim setup = XDocument.Load(Path.Combine(FormatAndConstantModule.SetupFolder, "NewFile.xml"))
+        Dim general = setup.Root.Element("GeneralInfo")
+        general.Element("SimulationDuration").Value = "1"
+        general.Element("SimulationStep").Value = "600"
+        general.Element("NumberOfInterferers").Value = CStr(interferers)
+        Dim interferer = setup.Root.Element("ITIRLink")
+        interferer.Element("TXPlayerID").Value = "IT1"
+        For i = 2 To interferers
+            Dim copy As New XElement(interferer)
+            copy.Element("TXPlayerID").Value = "IT" & i
+            setup.Root.Add(copy)
+        Next
+        Dim setupFile = Path.Combine(folder, "Rules.xml")
+        setup.Save(setupFile)
+        Return setupFile
+    End Function
+
+    ''' <summary>A run of the setup in the background, as the multi-run manager starts one.</summary>
+    Friend Shared Function BackgroundRun(setupFile As String) As SimulationCls
+        Dim sim As New SimulationCls
+        Using bar As New ProgressBarControl
+            sim.InitBGSimulation(setupFile, False, False, True, 0, 0, False, bar)
+        End Using
+        Return sim
+    End Function
+
+    ''' <summary>
+    ''' One step of the victim link with the first interferer: Nothing when the victim does not
+    ''' transmit, else every interference metric of the step at the given margin from its criterion.
+    ''' </summary>
+    Friend Shared Sub Advance(sim As SimulationCls, results As ResultsStatisticsCls, margin As Double?, Optional level As Double = -999)
+        Dim sys = sim.SystemObj
+        Dim transmits = margin.HasValue
+        sys.VTVRLink.LinkVisibility = transmits
+        sys.VTVRLink.LinkTransmission = transmits
+        sys.ITIRLink(0).LinkVisibility = transmits
+        sys.ITIRLink(0).LinkTransmission = transmits
+        sys.ITVRLink(0).LinkVisibility = transmits
+        If transmits Then
+            With sys.ITVRLink(0)
+                .NoverI = results.Criterion(0) + margin.Value
+                .DoverI = results.Criterion(1) + margin.Value
+                .EboverNoIo = results.Criterion(2) + margin.Value
+                .CoverNI = results.Criterion(3) + margin.Value
+                .Io = level
+            End With
+        End If
+        results.UpdateStatistics(sys)
+    End Sub
+
+    <Fact>
+    Public Sub ImportedCdfFilesAreComparedMeasuredAndExported()
+        Dim folder = NewFolder()
+        Using main = MainFormBehindLicence.Start()
+            Dim setupFile = WriteSetup(folder, 2)
+            Dim sim = BackgroundRun(setupFile)
+            ' A CDF of four Io values written the way a run writes its .CDF files.
+            Dim hand As New ResultsStatisticsCls(sim, False, False, 0, True, "_Hand")
+            For Each level In {-199.95, -189.95, -179.95, -169.95}
+                Advance(sim, hand, 0.5, level)
+            Next
+            hand.StoreInterferenceCDF()
+
+            MainFormBehindLicence.Ctl(Of SimpleButton)(main, "ImportStatsButton").PerformClick()
+            Dim page = CType(MainFormBehindLicence.Field(main, "ImportStats"), ImportStatisticsDisplay)
+            Assert.Same(MainFormBehindLicence.Ctl(Of PanelControl)(main, "MainPanelControl"), page.Parent)
+            Dim margins As New List(Of String)
+            Dim choices As New Queue(Of String)({setupFile, Path.Combine(folder, "Rules", "Rules_Hand.CDF"), Path.Combine(folder, "compare.png")})
+            Using answers As New DialogAnswerer(
+                Sub(dlg)
+                    If TypeOf dlg Is MsgPopUp4Btn Then
+                        CType(dlg, MsgPopUp4Btn).Button4.PerformClick()
+                    ElseIf dlg.Text = "Open File Dialog" Then
+                        DialogAnswerer.ChooseFile(dlg, choices.Dequeue())
+                    Else
+                        If TypeOf dlg Is MarginPopUp Then margins.Add(CType(dlg, MarginPopUp).MarginText.Text)
+                        DialogAnswerer.Press(dlg, "OK")
+                    End If
+                End Sub)
+                ' The setup file brings the run's aggregate CDF (the "total only" choice), then the
+                ' hand-made one is added beside it.
+                page.AddButton.PerformClick()
+                page.AddButton.PerformClick()
+                Dim files = CType(MainFormBehindLicence.Field(page, "FilesTable"), DataTable)
+                Assert.Equal(2, files.Rows.Count)
+                Assert.EndsWith("Rules", files.Rows(0)("Name").ToString())
+                Assert.EndsWith("Rules_Hand", files.Rows(1)("Name").ToString())
+                Assert.Equal(5, CInt(files.Rows(1)("Pars")))
+                Assert.Equal(2 + 3, page.Chart.Series.Count)
+
+                ' Read back: 3 of the 4 values lie at or above -190 (Io in dBW/kHz, contact time).
+                Dim curve = page.Chart.Series(1)
+                Assert.Equal(1000, curve.Points.Count)
+                Assert.Equal(75.0, Enumerable.Range(0, curve.Points.Count).Select(Function(i) curve.Points(i)).Single(Function(p) Math.Abs(p.NumericalArgument + 190) < 0.01).Values(0), 3)
+                Assert.Equal("-180.00", page.IoCrit.Text)
+
+                ' A 60 % marker at -185: the curve falls from 75 % to 50 % at -190, 0.06 dB past
+                ' the 60 % point, so the margin is 4.94 dB.
+                Dim markers = CType(MainFormBehindLicence.Field(page, "MarkerFormObj"), InterferenceMarker)
+                markers.MarkerBtn1.Checked = True
+                markers.X1.Text = "-185"
+                markers.Y1.Text = "60"
+                markers.MarginButton.PerformClick()
+                Assert.Matches("Rules_Hand +4\.94 dB", margins.Single())
+
+                page.Image.PerformClick()
+                Using picture = Image.FromFile(Path.Combine(folder, "compare.png"))
+                    Assert.True(picture.Width > 0)
+                End Using
+            End Using
+        End Using
+    End Sub
+End Class
+
+''' <summary>
+''' The rules the results rest on, worked on small values by hand: burst and excess-event
+''' statistics, CDFs and their margins, and the Rec. 363 daily counts. They run on the results of a
+''' background run of the default link.
+''' </summary>
+Public Class ResultsRulesTests
+
+    Private Shared ReadOnly Context As New Lazy(Of SimulationCls)(
+        Function()
+            Dim folder = ResultsTests.NewFolder()
+            Using main = MainFormBehindLicence.Start()
+            End Using
+            Return ResultsTests.BackgroundRun(ResultsTests.WriteSetup(folder, 1))
+        End Function)
+
+    Private Shared Function Lines(sim As SimulationCls, suffix As String) As String()
+        Return File.ReadAllLines(sim.OutputFolderPath & "\" & sim.SetupName & suffix)
+    End Function
+
+    <Fact>
+    Public Sub BurstsGapsAndExcessEventsFollowTheStepMargins()
+        Dim sim = Context.Value
+        Dim results As New ResultsStatisticsCls(sim, False, False, 0, True, "_B")
+        Dim margins As Double?() = {1, -1, -2, 3, -1, Nothing, -1, 1, 1}
+        For Each margin In margins
+            Advance(sim, results, margin)
+        Next
+
+        ' Bursts of 2, 1 and 1 steps below the criterion (a step without transmission ends one),
+        ' and gaps of 1, 1 and 2 steps.
+        Assert.Equal({4, 3, 1, 2}, {results.TotalEvents(0), results.NumberOfBurst(0), results.MinLengthBurst(0), results.MaxLengthBurst(0)})
+        Assert.Equal({3, 1, 2, 4}, {results.NumberOfGaps(0), results.MinLengthGap(0), results.MaxLengthGap(0), results.TotalGaps(0)})
+        Assert.Equal(-2.0, results.MarginMin(0), 6)
+        Assert.Equal(8, results.VTVRContact)
+        Assert.Equal(4, results.NumberofExcessOccurrance)
+        ' No second Io criterion was set, so no step counts against one.
+        Assert.Equal(0, results.AdditionalCritEvent)
+
+        ' Two interference events (steps 1-5 and 7-9): 3 and 1 of their steps fall below the
+        ' criterion.
+        Dim status As New List(Of Byte)(margins.Select(Function(m) CByte(If(m.HasValue, 2, 0))))
+        results.GenerateExcessHistograms(status)
+        Assert.Equal({New Integer() {3, 1}, New Integer() {1, 1}}, results.BurstNoIo)
+        Assert.Equal({New Integer() {3, 1}, New Integer() {1, 1}}, results.BurstCaNI)
+
+        ' With a second criterion 1.5 dB above the Io criterion only the step 2 dB down counts.
+        Dim second As New ResultsStatisticsCls(sim, False, False, 0, True, "_B2")
+        second.AdditionalIoCrit = second.IoCrit + 1.5
+        For Each margin In margins
+            Advance(sim, second, margin)
+        Next
+        Assert.Equal(1, second.AdditionalCritEvent)
+    End Sub
+
+    Private Shared Sub Advance(sim As SimulationCls, results As ResultsStatisticsCls, margin As Double?, Optional level As Double = -999)
+        ResultsTests.Advance(sim, results, margin, level)
+    End Sub
+
+    <Fact>
+    Public Sub CdfTablesAndDensityMarginsCountTheContactSteps()
+        Dim sim = Context.Value
+        Dim results As New ResultsStatisticsCls(sim, False, False, 0, True, "_C")
+        For Each level In {-199.95, -189.95, -179.95, -169.95}
+            Advance(sim, results, 0.5, level)
+        Next
+
+        ' 1 dB bins from -230; Io is shown per reference bandwidth (40 dB: +10 dB). At -190 three
+        ' of the four contact steps, and 3 of the run's 144 steps, are at or above the level.
+        results.ComputeInterferenceCDFAndPrint(1.0F, 40, False)
+        Dim table = Lines(sim, "_C_CDF_1.txt").Skip(3).Select(Function(l) l.Split(","c).Select(Function(c) c.Trim()).ToArray()).ToList()
+        Dim at180 = table.Single(Function(r) r(0) = "-180.00")
+        Assert.Equal({"75.000000", "2.083333"}, {at180(1), at180(2)})
+        ' N/I margins (+0.5 dB) count at or below: none at 0 dB, all four at 1 dB.
+        Assert.Equal("0.000000", table.Single(Function(r) r(4) = "0.00")(5))
+        Assert.Equal("100.000000", table.Single(Function(r) r(4) = "1.00")(5))
+
+        ' Density margins of -185 dBW/kHz at 60 % and at 10 %: the curve crosses 60 % 0.06 dB
+        ' past -190 + 10, and its last non-zero level (25 %) ends at -170 + 10. Against 8 steps
+        ' the curve never reaches 60 %.
+        Dim criteria As New List(Of String()) From {New String() {"A", "-185", "60"}, New String() {"B", "-185", "10"}}
+        results.ComputeInterferenceDensityMargin(criteria, 40, 8)
+        Assert.Equal(-5.06, results.MarginIoCriteriaCT(0), 3)
+        Assert.Equal(-25.0, results.MarginIoCriteriaCT(1), 3)
+        Assert.Equal(-1000000.0, results.MarginIoCriteriaST(0))
+        Assert.Equal(-25.0, results.MarginIoCriteriaST(1), 3)
+    End Sub
+
+    <Fact>
+    Public Sub Rec363DaysCountTheStepsBelow20dB()
+        Dim sim = Context.Value
+        Dim results As New ResultsStatisticsCls(sim, False, False, 0, True, "_D")
+        Dim victim = sim.SystemObj.VTVRLink.StatisticObj
+        Dim runStatus = victim.LinkStatus
+        Try
+            ' Transmission at steps 10-12 of day 1 and 150-151 of day 2 (600 s steps), with C/I
+            ' 25, 15, 18 and 30, 10 dB.
+            victim.LinkStatus = New List(Of Byte)(New Byte(299) {})
+            For Each i In {10, 11, 12, 150, 151}
+                victim.LinkStatus(i) = 2
+            Next
+            results.CIList.AddRange({25, 15, 18, 30, 10})
+            results.CI363List.AddRange({25, 15, 18, 30, 10})
+            Print363Statistics(results, sim)
+        Finally
+            victim.LinkStatus = runStatus
+        End Try
+
+        ' Day 1: 2 of 3 steps below 20 dB (1200 s), 5 dB at worst; day 2: 1 of 2 (600 s), 10 dB.
+        Assert.Equal(2, results.Statistics363.Count)
+        Assert.Equal({1, 1200, 1.3889, 66.6667, 5}, results.Statistics363(0).Select(Function(v) Math.Round(v, 4)))
+        Assert.Equal({2, 600, 0.6944, 50, 10}, results.Statistics363(1).Select(Function(v) Math.Round(v, 4)))
+        Assert.Equal({"1,6600,15.00", "1,7200,18.00", "2,4200,10.00"}, Lines(sim, "_D_363Events.txt").Skip(1).Select(Function(l) l.Replace(" ", "")))
+    End Sub
 End Class
