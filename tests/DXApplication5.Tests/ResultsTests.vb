@@ -214,6 +214,31 @@ Public Class ResultsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub FssVictimPageShowsAndExportsTheDegradationAgainstAzimuth()
+        Dim folder = NewFolder()
+        Using main = MainFormBehindLicence.Start()
+            ' An FSS victim receiver with the FDP mode on over 0-10 deg azimuth in 1 deg steps.
+            main.VictimButton.PerformClick()
+            Dim victim = main.VictimFormObject
+            victim.VRPlayerChanged(Nothing, New TileItemEventArgs(victim.VRMenuObject.FSS))
+            victim.VRMainFormObject.FSSPars.FDP.Checked = True
+            victim.VRMainFormObject.DynVRFSS.ID.Text = "FSS"
+            RunFromSetupPage(main, folder, Sub() Return)
+
+            Dim summary = main.SimulationSummaryObj
+            Using answers As New DialogAnswerer(Sub(dlg) DialogAnswerer.Press(dlg, "OK"))
+                Dim fdp = CType(ShowPage(summary, "FDPButton"), FDPDisplay)
+                Assert.Equal(11, fdp.Chart.Series(0).Points.Count)
+                Press(fdp, "Excel", "Image")
+            End Using
+            Dim table = File.ReadAllLines(Path.Combine(folder, "Run", "Run_FDP.csv"))
+            Assert.Equal(Enumerable.Range(0, 11).Select(Function(a) a & ".0"), table.Select(Function(l) l.Split(","c)(0).Trim()))
+            Assert.True(File.Exists(Path.Combine(folder, "Run", "Run_FDP.png")))
+            summary.ENDbutton.PerformClick()
+        End Using
+    End Sub
+
     ''' <summary>
     ''' Writes Rules.xml in the folder: the default setup the main window wrote (NewFile.xml) with
     ''' the given number of interferers (IDs IT1, IT2...) over one day of 600 s steps.
