@@ -8,6 +8,14 @@ Imports DevExpress.XtraCharts
 ''' import of .CDF files on the main window's statistics page.
 ''' </summary>
 Public Class ResultsTests
+    Implements IDisposable
+
+    ''' <summary>The test's setup and output folder, removed after the test.</summary>
+    Private ReadOnly folder As String = NewFolder()
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Directory.Delete(folder, True)
+    End Sub
 
     ''' <summary>
     ''' The live map resolves its shapefiles against the entry assembly, which the program's exe is
@@ -71,7 +79,6 @@ Public Class ResultsTests
 
     <Fact>
     Public Sub EndOfRunWritesTheOutputFolderAndOpensTheSummary()
-        Dim folder = NewFolder()
         Using main = MainFormBehindLicence.Start()
             RunFromSetupPage(main, folder,
                 Sub()
@@ -144,7 +151,6 @@ Public Class ResultsTests
 
     <Fact>
     Public Sub SummaryPagesShowTheRunExportTheirChartsAndComputeMargins()
-        Dim folder = NewFolder()
         Using main = MainFormBehindLicence.Start()
             RunFromSetupPage(main, folder,
                 Sub()
@@ -216,7 +222,6 @@ Public Class ResultsTests
 
     <Fact>
     Public Sub FssVictimPageShowsAndExportsTheDegradationAgainstAzimuth()
-        Dim folder = NewFolder()
         Using main = MainFormBehindLicence.Start()
             ' An FSS victim receiver with the FDP mode on over 0-10 deg azimuth in 1 deg steps.
             main.VictimButton.PerformClick()
@@ -296,7 +301,6 @@ Public Class ResultsTests
 
     <Fact>
     Public Sub ImportedCdfFilesAreComparedMeasuredAndExported()
-        Dim folder = NewFolder()
         Using main = MainFormBehindLicence.Start()
             Dim setupFile = WriteSetup(folder, 2)
             Dim sim = BackgroundRun(setupFile)
