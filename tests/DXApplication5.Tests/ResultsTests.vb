@@ -42,8 +42,8 @@ Public Class ResultsTests
     End Function
 
     ''' <summary>
-    ''' Sets up three satellite interferers next to the default victim link, a day of 300 s steps
-    ''' cut to 0.3 days, and starts the run from the setup page in FAST mode; the changed setup is
+    ''' Sets up three satellite interferers next to the default victim link and 0.3 days of 300 s
+    ''' steps, and starts the run from the setup page in FAST mode; the changed setup is
     ''' saved as Run.xml in the folder when the program asks. The run ends at the summary window.
     ''' </summary>
     Private Shared Sub RunFromSetupPage(main As MainFormBehindLicence, folder As String, setOptions As Action)
