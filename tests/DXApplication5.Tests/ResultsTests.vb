@@ -17,24 +17,6 @@ Public Class ResultsTests
         Directory.Delete(folder, True)
     End Sub
 
-    ''' <summary>
-    ''' The live map resolves its shapefiles against the entry assembly, which the program's exe is
-    ''' and the test domain has none of: running an empty exe in this domain makes it the entry
-    ''' assembly.
-    ''' </summary>
-    Friend Shared Sub EnsureEntryAssembly()
-        If Reflection.Assembly.GetEntryAssembly() IsNot Nothing Then Return
-        Dim dir = Path.GetTempPath()
-        Dim ab = AppDomain.CurrentDomain.DefineDynamicAssembly(New Reflection.AssemblyName("ResultsEntry"), Reflection.Emit.AssemblyBuilderAccess.Save, dir)
-        Dim tb = ab.DefineDynamicModule("ResultsEntry", "ResultsEntry.exe").DefineType("Entry")
-        Dim entry = tb.DefineMethod("Main", Reflection.MethodAttributes.Static Or Reflection.MethodAttributes.Public, GetType(Void), Type.EmptyTypes)
-        entry.GetILGenerator().Emit(Reflection.Emit.OpCodes.Ret)
-        tb.CreateType()
-        ab.SetEntryPoint(entry)
-        ab.Save("ResultsEntry.exe")
-        AppDomain.CurrentDomain.ExecuteAssembly(Path.Combine(dir, "ResultsEntry.exe"))
-    End Sub
-
     Friend Shared Function NewFolder() As String
         Dim folder = Path.Combine(Path.GetTempPath(), "ResultsTests_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
@@ -47,7 +29,6 @@ Public Class ResultsTests
     ''' saved as Run.xml in the folder when the program asks. The run ends at the summary window.
     ''' </summary>
     Private Shared Sub RunFromSetupPage(main As MainFormBehindLicence, folder As String, setOptions As Action)
-        EnsureEntryAssembly()
         MainFormBehindLicence.Ctl(Of SimpleButton)(main, "InterferersButton").PerformClick()
         Dim itf = main.InterfererFormObject
         itf.ITMainFormObject.DynSat.ID.Text = "IT1"
