@@ -967,10 +967,9 @@ Public Class ResultsStatisticsCls
     End Sub
 
     Public Sub OutputEPFD()
-        If epfdflag Then
+        ' A run without a complete-link step has no EPFD value to give a distribution of.
+        If epfdflag And epfdList.Count > 0 Then
 
-            ' Max and Min throw InvalidOperationException on an empty list, so at least one
-            ' complete-link step must have been recorded.
             Dim max As Double = epfdList.Max
             Dim min As Double = epfdList.Min
             Dim binsize As Single = 0.1
