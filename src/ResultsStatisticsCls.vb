@@ -508,7 +508,7 @@ Public Class ResultsStatisticsCls
         Next
 
         ' this is only related to critical event (i.e. Go after -DPD)
-        If AdditionalCritEvent > -999 Then
+        If AdditionalIoCrit > -999 Then
             ' A step counts when Margin(0) + AdditionalIoCrit is below IoCrit. Only Margin(0) is
             ' used, so this runs for every victim type.
             If Margin(0) - IoCrit + AdditionalIoCrit < 0 Then AdditionalCritEvent += 1
@@ -967,10 +967,9 @@ Public Class ResultsStatisticsCls
     End Sub
 
     Public Sub OutputEPFD()
-        If epfdflag Then
+        ' A run without a complete-link step has no EPFD value to give a distribution of.
+        If epfdflag And epfdList.Count > 0 Then
 
-            ' Max and Min throw InvalidOperationException on an empty list, so at least one
-            ' complete-link step must have been recorded.
             Dim max As Double = epfdList.Max
             Dim min As Double = epfdList.Min
             Dim binsize As Single = 0.1
