@@ -209,9 +209,7 @@ Partial Module LinkSetupMgmModule
                 Try
                     'EXT dynamics                   
                     LinkSetupObj.DynExt_RX.StrFileName = STRParameterToString(row, "RXExternalFileName")
-                    ' ID and epoch time go through the numeric reader here, unlike the other
-                    ' player types.
-                    LinkSetupObj.DynExt_RX.ID.Text = DBLParameterToString(row, "RXPlayerID")
+                    LinkSetupObj.DynExt_RX.ID.Text = STRParameterToString(row, "RXPlayerID")
                     LinkSetupObj.DynExt_RX.EpochDate.DateTime = STRParameterToEpochDate(row, "RXEpochDate")
                     LinkSetupObj.DynExt_RX.EpochTime.Text = DBLParameterToString(row, "RXEpochTime")
 
@@ -313,7 +311,7 @@ Partial Module LinkSetupMgmModule
 
                     'EXT dynamics                  
                     LinkSetupObj.DynExt_TX.StrFileName = STRParameterToString(row, "TXExternalFileName")
-                    LinkSetupObj.DynExt_TX.ID.Text = DBLParameterToString(row, "TXPlayerID")
+                    LinkSetupObj.DynExt_TX.ID.Text = STRParameterToString(row, "TXPlayerID")
                     LinkSetupObj.DynExt_TX.EpochDate.DateTime = STRParameterToEpochDate(row, "TXEpochDate")
                     LinkSetupObj.DynExt_TX.EpochTime.Text = DBLParameterToString(row, "TXEpochTime")
 

@@ -321,6 +321,33 @@ Public Class SetupFilesTests
         End Using
     End Sub
 
+    ''' <summary>M10 rules: external spacecraft on both ends keep their identifiers and trajectory files through save and load.</summary>
+    <Fact>
+    Public Sub ExternalSpacecraftLinkKeepsItsIdentifiersThroughSaveAndLoad()
+        Dim linkFile = Path.Combine(Folder, "ext.xml")
+        For Each track In {"rx.OUT", "tx.OUT"}
+            File.WriteAllLines(Path.Combine(Folder, track), Enumerable.Range(0, 11).Select(Function(i) $"{i * 60} {7000 + i} 0 0"))
+        Next
+        Using form As New LinkSetupMgmForm(), answers As New DialogAnswerer(Sub(dlg) DialogAnswerer.Press(dlg, "OK"))
+            form.Show()
+            form.ReceiverTypeCombo.SelectedIndex = 2
+            form.TransmitterTypeCombo.SelectedIndex = 2
+            form.DynExt_RX.ID.Text = "Sentinel-1"
+            form.DynExt_RX.StrFileName = Path.Combine(Folder, "rx.OUT")
+            form.DynExt_TX.ID.Text = "Data relay"
+            form.DynExt_TX.StrFileName = Path.Combine(Folder, "tx.OUT")
+            LinkSetupMgmModule.StoreLinkSetup(form, linkFile)
+        End Using
+        Using form As New LinkSetupMgmForm(), answers As New DialogAnswerer(Sub(dlg) DialogAnswerer.Press(dlg, "OK"))
+            form.Show()
+            LinkSetupMgmModule.LoadLinkSetup(form, linkFile)
+            Assert.Equal({"EXT", "EXT"}, {form.RXPlayerType, form.TXPlayerType})
+            Assert.Equal({"Sentinel-1", "Data relay"}, {form.DynExt_RX.ID.Text, form.DynExt_TX.ID.Text})
+            Assert.Equal({Path.Combine(Folder, "rx.OUT"), Path.Combine(Folder, "tx.OUT")}, {form.DynExt_RX.StrFileName, form.DynExt_TX.StrFileName})
+            Assert.Empty(answers.Seen)
+        End Using
+    End Sub
+
     ''' <summary>
     ''' M10 imports: the victim, and the interferer picked in the list, from a setup file; a setup
     ''' file is refused as a link setup.
