@@ -41,10 +41,11 @@ Partial Module LinkSetupMgmModule
             DStoUILink_TXDynamic(LinkSetupObj, rowLink)
 
             'Link setup (Parameters)
-            DStoUILink_RXPars(LinkSetupObj, rowLink)
             DStoUILink_TXPars(LinkSetupObj, rowLink)
             ' Modulation and the antennas get sub-objects of the form rather than the form itself.
             DStoUILink_Modulation(LinkSetupObj.ModulationPars, rowLink)
+            ' The receiver goes last: a new symbol rate or scheme resets the loop values it loads.
+            DStoUILink_RXPars(LinkSetupObj, rowLink)
 
             'Antenna
             DStoUILink_Antenna(LinkSetupObj.AntennaPars_RX, "RX", rowLink)

@@ -31,6 +31,46 @@ Partial Module LinkSetupMgmModule
             DStoUILink_VictimPars &= "Error on UI updating:  TX PARAMETERS"
         End Try
 
+        'UPDATE MODULATION PARAMETERS UI
+        ' The modulation goes before the receiver: choosing a scheme resets the loop values that
+        ' the receiver section then loads.
+        Try
+            ' This checks RXIFIC from the row, not the TXRXIFIC flag, so it still runs correctly
+            ' when the TX section failed.
+            If STRParameterToBOOLEAN(row, "RXIFIC") = False Then
+                LinkSetupObj.ModulationPars.ModulationType.SelectedItem = STRParameterToString(row, "ModulationScheme")
+                ' The switch uses what the combo box holds after the assignment, not the file
+                ' string.
+                Select Case CStr(LinkSetupObj.ModulationPars.ModulationType.SelectedItem)
+                    Case "Carrier Only"
+                    Case "BPSK"
+                        ' Victim PSK leakage is always shown as -30. The interferer loader reads
+                        ' it from the file instead.
+                        LinkSetupObj.ModulationPars.Leakage.Text = "-30"
+                    Case "8PSK"
+                        LinkSetupObj.ModulationPars.Leakage.Text = "-30"
+                    Case "QPSK"
+                        LinkSetupObj.ModulationPars.Leakage.Text = "-30"
+                    Case "16PSK"
+                        LinkSetupObj.ModulationPars.Leakage.Text = "-30"
+                    Case "Squarewave Subcarrier"
+                        LinkSetupObj.ModulationPars.ModulationIndex.Text = DBLParameterToString(row, "ModulationIndex")
+                        LinkSetupObj.ModulationPars.Subcarrier.Text = (DBLParameterToDBL(row, "SubcarrierFrequency") / 1000).ToString()
+                    Case "Sinewave Subcarrier"
+                        LinkSetupObj.ModulationPars.ModulationIndex.Text = DBLParameterToString(row, "ModulationIndex")
+                        LinkSetupObj.ModulationPars.Subcarrier.Text = (DBLParameterToDBL(row, "SubcarrierFrequency") / 1000).ToString()
+                    Case "BI-PHASE"
+                        LinkSetupObj.ModulationPars.ModulationIndex.Text = DBLParameterToString(row, "ModulationIndex")
+                    Case "Ranging Signal"
+                        LinkSetupObj.ModulationPars.ModulationIndex.Text = DBLParameterToString(row, "ModulationIndex")
+                    Case Else
+                End Select
+                LinkSetupObj.ModulationPars.RefreshView()
+            End If
+        Catch
+            DStoUILink_VictimPars &= "Error on UI updating:  MODULATION"
+        End Try
+
         'UPDATE RX PARAMETERS
         Try
             LinkSetupObj.HWPars.NoiseTemp.Text = DBLParameterToString(row, "NoiseTemp")
@@ -74,44 +114,6 @@ Partial Module LinkSetupMgmModule
             End If
         Catch
             DStoUILink_VictimPars &= "Error on UI updating:  RX PARAMETERS"
-        End Try
-
-        'UPDATE MODULATION PARAMETERS UI
-        Try
-            ' This checks RXIFIC from the row, not the TXRXIFIC flag, so it still runs correctly
-            ' when the TX section failed.
-            If STRParameterToBOOLEAN(row, "RXIFIC") = False Then
-                LinkSetupObj.ModulationPars.ModulationType.SelectedItem = STRParameterToString(row, "ModulationScheme")
-                ' The switch uses what the combo box holds after the assignment, not the file
-                ' string.
-                Select Case CStr(LinkSetupObj.ModulationPars.ModulationType.SelectedItem)
-                    Case "Carrier Only"
-                    Case "BPSK"
-                        ' Victim PSK leakage is always shown as -30. The interferer loader reads
-                        ' it from the file instead.
-                        LinkSetupObj.ModulationPars.Leakage.Text = "-30"
-                    Case "8PSK"
-                        LinkSetupObj.ModulationPars.Leakage.Text = "-30"
-                    Case "QPSK"
-                        LinkSetupObj.ModulationPars.Leakage.Text = "-30"
-                    Case "16PSK"
-                        LinkSetupObj.ModulationPars.Leakage.Text = "-30"
-                    Case "Squarewave Subcarrier"
-                        LinkSetupObj.ModulationPars.ModulationIndex.Text = DBLParameterToString(row, "ModulationIndex")
-                        LinkSetupObj.ModulationPars.Subcarrier.Text = (DBLParameterToDBL(row, "SubcarrierFrequency") / 1000).ToString()
-                    Case "Sinewave Subcarrier"
-                        LinkSetupObj.ModulationPars.ModulationIndex.Text = DBLParameterToString(row, "ModulationIndex")
-                        LinkSetupObj.ModulationPars.Subcarrier.Text = (DBLParameterToDBL(row, "SubcarrierFrequency") / 1000).ToString()
-                    Case "BI-PHASE"
-                        LinkSetupObj.ModulationPars.ModulationIndex.Text = DBLParameterToString(row, "ModulationIndex")
-                    Case "Ranging Signal"
-                        LinkSetupObj.ModulationPars.ModulationIndex.Text = DBLParameterToString(row, "ModulationIndex")
-                    Case Else
-                End Select
-                LinkSetupObj.ModulationPars.RefreshView()
-            End If
-        Catch
-            DStoUILink_VictimPars &= "Error on UI updating:  MODULATION"
         End Try
 
     End Function

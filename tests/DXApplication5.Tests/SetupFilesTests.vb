@@ -321,6 +321,27 @@ Public Class SetupFilesTests
         End Using
     End Sub
 
+    ''' <summary>M10 rules: the receiver's loop bandwidths and squaring loss set by hand come back on loading, not the ones the modulation and symbol rate suggest.</summary>
+    <Fact>
+    Public Sub LinkSetupKeepsTheLoopSettingsSetByHand()
+        Dim linkFile = Path.Combine(Folder, "loops.xml")
+        Using form As New LinkSetupMgmForm()
+            form.Show()
+            form.ModulationPars.ModulationType.SelectedItem = "QPSK"
+            form.TXPars.SymbolRate.Text = "20"
+            form.LoopPars.DataLoopBW.Text = "5"
+            form.LoopPars.CarrierLoopBW.Text = "2"
+            form.LoopPars.SquaringLoss.Text = "3"
+            LinkSetupMgmModule.StoreLinkSetup(form, linkFile)
+        End Using
+        Using form As New LinkSetupMgmForm()
+            form.Show()
+            LinkSetupMgmModule.LoadLinkSetup(form, linkFile)
+            Assert.Equal("QPSK", form.ModulationPars.ModulationType.SelectedItem)
+            Assert.Equal({20.0, 5.0, 2.0, 3.0}, {TextBoxToDouble(form.TXPars.SymbolRate.Text), TextBoxToDouble(form.LoopPars.DataLoopBW.Text), TextBoxToDouble(form.LoopPars.CarrierLoopBW.Text), TextBoxToDouble(form.LoopPars.SquaringLoss.Text)})
+        End Using
+    End Sub
+
     ''' <summary>M10 rules: external spacecraft on both ends keep their identifiers and trajectory files through save and load.</summary>
     <Fact>
     Public Sub ExternalSpacecraftLinkKeepsItsIdentifiersThroughSaveAndLoad()
@@ -349,13 +370,16 @@ Public Class SetupFilesTests
     End Sub
 
     ''' <summary>
-    ''' M10 imports: the victim, and the interferer picked in the list, from a setup file; a setup
-    ''' file is refused as a link setup.
+    ''' M10 imports: the victim (with its own loop settings), and the interferer picked in the list,
+    ''' from a setup file; a setup file is refused as a link setup.
     ''' </summary>
     <Fact>
     Public Sub LinkSetupManagerImportsTheVictimAndAChosenInterfererFromASetupFile()
         Dim ds = NewSetup()
         ds.Tables("GeneralInfo").Rows(0)("SimulationStep") = "20"
+        ds.Tables("VTVRLink").Rows(0)("ModulationScheme") = "QPSK"
+        ds.Tables("VTVRLink").Rows(0)("BWDataLoop") = "4000"
+        ds.Tables("VTVRLink").Rows(0)("SquaringLoss") = "2"
         Dim second = ds.Tables("ITIRLink").Rows.Add(ds.Tables("ITIRLink").Rows(0).ItemArray)
         second("TXPlayerType") = "GSO"
         second("TXPlayerID") = "GSO2"
@@ -383,6 +407,7 @@ Public Class SetupFilesTests
                 Assert.True(form.CompleteLink)
                 Assert.Equal({"ES", "SAT"}, {form.RXPlayerType, form.TXPlayerType})
                 Assert.Equal(20.0, TextBoxToDouble(form.TimeFrameCriteriaObj.TimeStep.Text))
+                Assert.Equal({4.0, 2.0}, {TextBoxToDouble(form.LoopPars.DataLoopBW.Text), TextBoxToDouble(form.LoopPars.SquaringLoss.Text)})
                 form.LoadSetfileInterferer.PerformClick()
                 Assert.Equal({"ES", "GSO"}, {form.RXPlayerType, form.TXPlayerType})
                 Assert.Equal("GSO2", form.DynGSO_TX.ID.Text)
