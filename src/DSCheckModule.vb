@@ -436,11 +436,6 @@ Module DSCheckModule
                 If Not checkDSValue(rowObj, "LatitudeEnd", "=<>=", -90, 90, "#0.000 deg", errorMsg) Then checkDSPlayerDynamics = False
                 If Not checkDSValue(rowObj, "AltitudeStart", ">=", 0, "####0.000 km", errorMsg) Then checkDSPlayerDynamics = False
                 If Not checkDSValue(rowObj, "AltitudeEnd", ">=", 0, "#####0.000 km", errorMsg) Then checkDSPlayerDynamics = False
-                ' The longitude step must be strictly positive, while the latitude and altitude
-                ' steps may be 0.
-                If Not checkDSValue(rowObj, "PlaneLongitudeStep", ">", 0, "##0.000 deg", errorMsg) Then checkDSPlayerDynamics = False
-                If Not checkDSValue(rowObj, "PlaneLatitudeStep", ">=", 0, "##0.000 deg", errorMsg) Then checkDSPlayerDynamics = False
-                If Not checkDSValue(rowObj, "PlaneAltitudeStep", ">=", 0, "##0.000 km", errorMsg) Then checkDSPlayerDynamics = False
             Case Else
                 Return False
         End Select

@@ -837,6 +837,23 @@ Public Class SetupFilesTests
     End Sub
 
     ''' <summary>
+    ''' M14 aircraft track: the steps along the track are worked out by the run from the time frame, so a
+    ''' track given by its start and end passes the check.
+    ''' </summary>
+    <Fact>
+    Public Sub TheCheckBeforeARunPassesAnAircraftTrackGivenByItsEnds()
+        Dim ds = NewSetup()
+        Dim victim = ds.Tables("VTVRLink").Rows(0)
+        victim("RXPlayerType") = "AIRPLANE"
+        victim("RXPlayerID") = "Flight 1"
+        For Each column In {"LongitudeStart", "LatitudeStart", "AltitudeStart", "LongitudeEnd", "LatitudeEnd", "AltitudeEnd"}
+            victim(column) = If(column.EndsWith("End"), "10", "1")
+        Next
+        Dim shown As String = ""
+        Assert.True(Check(ds, shown, "OK"), shown)
+    End Sub
+
+    ''' <summary>
     ''' M14 external trajectories: a missing file stops the run; a file shorter than the run, once
     ''' the proposed step and duration are accepted, sets them into the setup.
     ''' </summary>
