@@ -35,7 +35,6 @@ Public Class InterfererForm
 
         AddHandler ITMainFormObject.ModulationPars.UserInteraction, AddressOf ITUserInteraction 'Symbol Rate update with frequency 
         AddHandler ITMainFormObject.TXPars.UserInteraction, AddressOf ITUserInteraction  ' for TX Power update to IFIC
-        AddHandler ITMainFormObject.ModulationPars.UserInteraction, AddressOf ITUserInteraction  'To Update IFIC power density 
         AddHandler ITMainFormObject.IficPars.UserInteraction, AddressOf ITUserInteraction  'To change interface to IFIC from STD 
         AddHandler ITMainFormObject.AntennaPars.UserInteraction, AddressOf ITUserInteraction  'To keep same antenna pattern  
         AddHandler ITMainFormObject.UserInteraction, AddressOf ITUserInteraction 'CardView update with TX and RX ID 
@@ -733,7 +732,7 @@ Public Class InterfererForm
                 End If
                 ITMainFormObject.ModulationPars.RefreshView()
 
-            Case "UpdateITPowerDensity" ' change of frequncy 
+            Case "UpdateITPowerDensity" ' power and symbol rate from the power density sub-form
 
                 ITMainFormObject.UpdateIFICPowerDensity()
 

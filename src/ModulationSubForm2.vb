@@ -366,6 +366,7 @@ Public Class ModulationSubForm2
         ' Selecting BPSK raises ChangedModulationType before InterferenceDensity is raised.
         Me.ModulationType.SelectedItem = "BPSK"
         RaiseEvent UserInteraction("InterferenceDensity")
+        RaiseEvent UserInteraction("UpdateITPowerDensity")
     End Sub
 
     Sub PDClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles IntPowerDensityCancel.Click

@@ -1,5 +1,6 @@
 Imports DXApplication5
 Imports DevExpress.XtraEditors
+Imports DevExpress.XtraLayout.Utils
 Imports H = DXApplication5.Tests.MainFormBehindLicence
 
 ''' <summary>
@@ -46,6 +47,10 @@ Public Class InterfererTests
         End Using
     End Function
 
+    Private Shared Function Num(edit As TextEdit) As Double
+        Return FormatAndConstantModule.TextBoxToDouble(edit.Text)
+    End Function
+
     Private Shared Function Row(main As MainForm, index As Integer) As DataRow
         Return main.DSworking.Tables("ITIRLink").Rows(index)
     End Function
@@ -86,6 +91,106 @@ Public Class InterfererTests
             Assert.Equal(2, page.CardView1.RowCount)
             Assert.Equal("Third ES", page.CardView1.GetDataRow(1)("TRANSMITTER"))
             Assert.Equal("B", page.CardView1.GetDataRow(1)("SUBSET"))
+        Finally
+            main.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub I3_TransmitterRFWithMaskTableAndConeIsStoredAndLoaded()
+        Dim main = OpenPage()
+        Try
+            Dim tx = main.InterfererFormObject.ITMainFormObject.TXPars
+            tx.TXPower.Text = "12.5"
+            tx.Frequency.Text = "2.25"
+            tx.SymbolRate.Text = "64"
+            tx.DutyCycleValue.Text = "40"
+            Using answers As New DialogAnswerer(
+                Sub(dlg)
+                    If TypeOf dlg Is ButterworthFilterForm Then
+                        CType(dlg, ButterworthFilterForm).Order.Text = "3"
+                        CType(dlg, ButterworthFilterForm).Frequency.Text = "0.5"
+                    ElseIf TypeOf dlg Is VcmAcmForm Then
+                        With CType(dlg, VcmAcmForm)
+                            .Angle1.Text = "10" : .Gain1.Text = "1.5"
+                            .Angle2.Text = "20" : .Gain2.Text = "3"
+                        End With
+                    Else
+                        CType(dlg, ExclusionConeForm).ExclusionAngle.Text = "12.5"
+                    End If
+                    H.Ctl(Of SimpleButton)(dlg, "AcceptData").PerformClick()
+                End Sub)
+                Click(tx, "TXButterworth")
+                Click(tx, "VcmAcmButton")
+                Click(tx, "ExclusionButton")
+            End Using
+            Assert.Equal("DL EXCLUSION CONE" & vbCrLf & "12.50 deg", tx.ExclusionButton.Text)
+            Click(main, "SetupButton")
+            Dim r = Row(main, 0)
+            Assert.Equal({"12.5", "2.25", "64000", "40"}, {r("TXPower"), r("Frequency"), r("SymbolRate"), r("DutyCycle")})
+            Assert.Equal({"True", "3", "0.5"}, {r("ButterWorth"), r("ButterWorthOrder"), r("ButterWorthFrequency")})
+            Assert.Equal({"True", "10;20", "1.5;3"}, {r("VcmAcmMode"), r("VcmAcmAngle"), r("VcmAcmGain")})
+            Assert.Equal("12.5", r("ExclusionAngle"))
+
+            main = SaveAndReload(main, "I3")
+            tx = main.InterfererFormObject.ITMainFormObject.TXPars
+            Assert.Equal({12.5, 2.25, 64, 40}, {tx.TXPower, tx.Frequency, tx.SymbolRate, tx.DutyCycleValue}.Select(AddressOf Num))
+            Assert.True(tx.ButterworthFilter AndAlso tx.VcmAcm AndAlso tx.ExclusionCone)
+            Assert.Equal(3, Num(tx.ButterWorthObj.Order), 6)
+            Assert.Equal(20, Num(tx.VcmAcmObj.Angle2), 6)
+            Assert.Equal(12.5, Num(tx.ExclusionConeObj.ExclusionAngle), 6)
+        Finally
+            main.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub I4_PowerDensityIficAndHybridRangingAreStoredAndLoaded()
+        Dim main = OpenPage()
+        Try
+            Dim page = main.InterfererFormObject
+            Dim it = page.ITMainFormObject
+            ' First card: satellite to earth station with hybrid ranging at 22.5 deg.
+            it.ModulationPars.ModulationType.SelectedItem = "Hybrid Ranging Signal"
+            it.ModulationPars.ModulationIndex.Text = "1.2"
+            it.ModulationPars.Subcarrier.Text = "500"
+            Click(it.ModulationPars, "Mod225")
+            Assert.Equal(LayoutVisibility.Never, it.TXPars.LCISymbolRate.Visibility)
+
+            ' Second card: a power density emulated by BPSK, then given in IFIC form.
+            Click(page, "AddButton")
+            ClickTile(page.ITMenuObject, "SAT")
+            ClickTile(page.IRMenuObject, "ES")
+            it.ModulationPars.ModulationType.SelectedItem = "Interference Power Density"
+            Dim density = it.ModulationPars.PowerDensityObj
+            Assert.True(density.Visible)
+            density.Bandwidth.Text = "100"
+            density.PowerLevel.Text = "-20"
+            Click(density, "AcceptData")
+            Assert.Equal("BPSK", it.ModulationPars.ModulationType.SelectedItem)
+            Assert.Equal(-10, Num(it.TXPars.TXPower), 6)
+            Assert.Equal(1000, Num(it.TXPars.SymbolRate), 6)
+            ' The IFIC density follows the new power: -10 dBW over 1000 ks/s is -70 dBW/Hz.
+            Assert.Equal(-70, Num(it.IficPars.TXIFICPowerDensity), 6)
+            Click(it.ModulationPars, "IficButton")
+            Assert.True(it.IficFlag)
+            Assert.StartsWith("IFIC SAT - ES", page.CardView1.GetDataRow(1)("SYSTEMS").ToString())
+            it.IficPars.TXIFICPowerDensity.Text = "-60"
+            Assert.Equal(0, Num(it.TXPars.TXPower), 6)
+
+            Click(main, "SetupButton")
+            Assert.Equal({"Hybrid Ranging Signal", "1.2", "500000", "22.5"}, {Row(main, 0)("ModulationScheme"), Row(main, 0)("ModulationIndex"), Row(main, 0)("ToneFrequency"), Row(main, 0)("ToneModulationIndex")})
+            Assert.Equal({"True", "-60", "1000000"}, {Row(main, 1)("TXIFIC"), Row(main, 1)("IFICPowerDensity"), Row(main, 1)("TXIFICBandwidth")})
+
+            main = SaveAndReload(main, "I4")
+            page = main.InterfererFormObject
+            it = page.ITMainFormObject
+            Assert.Equal("Hybrid Ranging Signal", it.ModulationPars.ModulationType.SelectedItem)
+            Assert.True(it.ModulationPars.Mod225.Checked)
+            Assert.Equal(500, Num(it.ModulationPars.Subcarrier), 6)
+            page.CardView1.FocusedRowHandle = 1
+            Assert.True(it.IficFlag)
+            Assert.Equal(-60, Num(it.IficPars.TXIFICPowerDensity), 6)
         Finally
             main.Dispose()
         End Try
