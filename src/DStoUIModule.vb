@@ -1110,7 +1110,7 @@ Module DStoUIModule
 
                 End Try
 
-            Case "MOBILE"
+            Case "MOBILE", "HAPS"
 
                 Try
                     IForm.ITMainFormObject.TXPars.TXPower.Text = DBLParameterToString(row, "TXPower")

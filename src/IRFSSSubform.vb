@@ -99,9 +99,9 @@ Public Class IRFSSSubform
                     Linear.Checked = False
                     Squared.Checked = False
                     Uniform.Checked = False
-                    Manual.Enabled = False
+                    ManualDist.Enabled = False
                 Else
-                    Manual.Enabled = True
+                    ManualDist.Enabled = True
                 End If
 
         End Select

@@ -196,6 +196,109 @@ Public Class InterfererTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub I5_StationPopulationsAreStoredAndLoaded()
+        Dim main = OpenPage()
+        Try
+            Dim page = main.InterfererFormObject
+            Dim it = page.ITMainFormObject, ir = page.IRMainFormObject
+            ' Fixed service stations at sea, with a manual elevation distribution.
+            ClickTile(page.ITMenuObject, "FS")
+            it.DynFS.ID.Text = "FS net"
+            it.DynFS.NumberStations.Text = "25"
+            it.DynFS.ElevationEnd.Text = "30"
+            Click(ir.DynFS, "Maritime")
+            Click(ir.DynFS, "ManualDist")
+            Assert.False(ir.DynFS.ManualDist.Enabled)
+            Assert.True(ir.DynFS.Kdist.Enabled)
+            ir.DynFS.Kdist.Text = "0.4"
+            ' Mobile stations.
+            Click(page, "AddButton")
+            ClickTile(page.ITMenuObject, "MOBILE")
+            it.DynMobile.ID.Text = "Mobiles"
+            it.DynMobile.NumberStations.Text = "7"
+            ' HAPS over an area, seen by an airship, at 7 dBW.
+            Click(page, "AddButton")
+            ClickTile(page.ITMenuObject, "HAPS")
+            it.DynHAPS.ID.Text = "HAPS net"
+            Click(it.DynHAPS, "DeplArea")
+            it.DynHAPS.NumberStations.Text = "3"
+            it.TXPars.TXPower.Text = "7"
+            ir.DynHAPS.Longitude.Text = "12"
+            ir.DynHAPS.Altitude.Text = "20"
+            ' An EESS active radar scanning linearly.
+            Click(page, "AddButton")
+            ClickTile(page.ITMenuObject, "EESS")
+            it.DynSat.ID.Text = "Radar sat"
+            Click(ir.EESSPars, "LinearScan")
+            ir.EESSPars.ScanStart.Text = "-10"
+            ir.EESSPars.NadirTiltAngle.Text = "30"
+
+            Click(main, "SetupButton")
+            Assert.Equal({"FS net", "25", "30", "True", "Manual", "0.4"}, {"TXPlayerID", "NumberOfStations", "ElevationUpper", "MaritimeStations", "ElevationDistribution", "Kmanual"}.Select(Function(c) Row(main, 0)(c)))
+            Assert.Equal({"Mobiles", "7"}, {"TXPlayerID", "NumberOfStations"}.Select(Function(c) Row(main, 1)(c).ToString()))
+            Assert.Equal({"HAPS net", "AREA", "3", "7", "12", "20"}, {"TXPlayerID", "DeploymentStrategy", "NumberOfStations", "TXPower", "RXLongitude", "RXAltitude"}.Select(Function(c) Row(main, 2)(c).ToString()))
+            Assert.Equal({"Radar sat", "LINEAR", "30"}, {"TXPlayerID", "SensorMode", "TiltAngle"}.Select(Function(c) Row(main, 3)(c)))
+            Assert.Equal(-10, Row(main, 3).DBLParameterToDBL("ScanStartAngle"), 6)
+
+            main = SaveAndReload(main, "I5")
+            page = main.InterfererFormObject
+            it = page.ITMainFormObject
+            ir = page.IRMainFormObject
+            Assert.Equal("FS net", it.DynFS.ID.Text)
+            Assert.True(ir.DynFS.Maritime.Checked AndAlso ir.DynFS.ManualDist.Checked)
+            Assert.Equal(0.4, Num(ir.DynFS.Kdist), 6)
+            page.CardView1.FocusedRowHandle = 1
+            Assert.Equal(7, Num(it.DynMobile.NumberStations), 6)
+            page.CardView1.FocusedRowHandle = 2
+            Assert.True(it.DynHAPS.DeplArea.Checked)
+            Assert.Equal({3, 7, 12}, {it.DynHAPS.NumberStations, it.TXPars.TXPower, ir.DynHAPS.Longitude}.Select(AddressOf Num))
+            page.CardView1.FocusedRowHandle = 3
+            Assert.True(ir.EESSPars.LinearScan.Checked)
+            Assert.Equal({-10, 30}, {ir.EESSPars.ScanStart, ir.EESSPars.NadirTiltAngle}.Select(AddressOf Num))
+        Finally
+            main.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub I6_OneParameterIsEditedOnTheChosenInterferers()
+        Dim main = OpenPage()
+        Try
+            Dim page = main.InterfererFormObject
+            Click(page, "AddButton")
+            ClickTile(page.ITMenuObject, "SAT")
+            ClickTile(page.IRMenuObject, "ES")
+            Click(page, "AddButton")
+            ClickTile(page.ITMenuObject, "GSO")
+            ClickTile(page.IRMenuObject, "ES")
+            Dim summary As String = ""
+            Using answers As New DialogAnswerer(
+                Sub(dlg)
+                    Dim edit = CType(dlg, MultipleEdit)
+                    edit.ParametersCombo.SelectedItem = "SymbolRate"
+                    edit.newValue.Text = "250"
+                    Click(edit, "SelectBtn")
+                    edit.InterferersIndeces.Text = "2,3"
+                    Click(edit, "ReplaceBtn")
+                    summary = edit.MemoEdit1.Text
+                    Click(edit, "CancelBtn")
+                End Sub)
+                Click(page, "EditButton")
+            End Using
+            Assert.Contains("INTERFERER #3   ITEM: SymbolRate   VALUE: 250", summary)
+            Assert.Equal({"10000", "250000", "250000"}, main.DSworking.Tables("ITIRLink").Rows.Cast(Of DataRow).Select(Function(r) r("SymbolRate")))
+            page.CardView1.FocusedRowHandle = 2
+            Assert.Equal(250, Num(page.ITMainFormObject.TXPars.SymbolRate), 6)
+
+            main = SaveAndReload(main, "I6")
+            main.InterfererFormObject.CardView1.FocusedRowHandle = 1
+            Assert.Equal(250, Num(main.InterfererFormObject.ITMainFormObject.TXPars.SymbolRate), 6)
+        Finally
+            main.Dispose()
+        End Try
+    End Sub
+
     <Theory>
     <InlineData("SAT", "GSO", "GSO")>
     <InlineData("ES", "SAT", "SAT")>
