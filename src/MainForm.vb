@@ -781,12 +781,14 @@ Public Class MainForm
                     ESDataBaseMgm.Close()
                     ESDataBaseMgm.Dispose()
                     ESDataBaseMgm = Nothing
-                    ' All four earth-station panels reload their database after the editor closes,
+                    ' All the earth-station panels reload their database after the editor closes,
                     ' so records changed there become visible in the panels.
                     VictimFormObject.VTMainFormObject.DynES.RefreshDB()
                     VictimFormObject.VRMainFormObject.DynES.RefreshDB()
                     InterfererFormObject.ITMainFormObject.DynES.RefreshDB()
                     InterfererFormObject.IRMainFormObject.DynES.RefreshDB()
+                    HomeFormObject.LinkSetupMgmObj.DynES_TX.RefreshDB()
+                    HomeFormObject.LinkSetupMgmObj.DynES_RX.RefreshDB()
                 End If
             Case "SATDB"
                 If SCDataBaseMgm IsNot Nothing Then
@@ -799,6 +801,8 @@ Public Class MainForm
                     VictimFormObject.VRMainFormObject.DynSat.RefreshDB()
                     InterfererFormObject.ITMainFormObject.DynSat.RefreshDB()
                     InterfererFormObject.IRMainFormObject.DynSat.RefreshDB()
+                    HomeFormObject.LinkSetupMgmObj.DynSat_TX.RefreshDB()
+                    HomeFormObject.LinkSetupMgmObj.DynSat_RX.RefreshDB()
                 End If
             Case "AREATOOL"
                 If EarthArea IsNot Nothing Then
@@ -867,6 +871,8 @@ Public Class MainForm
                     VictimFormObject.VRMainFormObject.DynES.RefreshDB()
                     InterfererFormObject.ITMainFormObject.DynES.RefreshDB()
                     InterfererFormObject.IRMainFormObject.DynES.RefreshDB()
+                    HomeFormObject.LinkSetupMgmObj.DynES_TX.RefreshDB()
+                    HomeFormObject.LinkSetupMgmObj.DynES_RX.RefreshDB()
                 End If
                 If SCDataBaseMgm IsNot Nothing Then
                     RemoveHandler SCDataBaseMgm.CloseEvent, AddressOf CloseWindow
@@ -877,6 +883,8 @@ Public Class MainForm
                     VictimFormObject.VRMainFormObject.DynSat.RefreshDB()
                     InterfererFormObject.ITMainFormObject.DynSat.RefreshDB()
                     InterfererFormObject.IRMainFormObject.DynSat.RefreshDB()
+                    HomeFormObject.LinkSetupMgmObj.DynSat_TX.RefreshDB()
+                    HomeFormObject.LinkSetupMgmObj.DynSat_RX.RefreshDB()
                 End If
                 If EarthArea IsNot Nothing Then
                     RemoveHandler EarthArea.CloseEvent, AddressOf CloseWindow
