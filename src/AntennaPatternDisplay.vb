@@ -121,12 +121,12 @@ Public Class AntennaPatternDisplay
             If CInt(AntennaObj.getGain(Angle)) > YMax Then
                 YMax = CInt(AntennaObj.getGain(Angle))
             End If
-            If AntennaObj.AntennaType = "User-design" Then
+            If AntennaObj.AntennaType = "User-Design" Then
                 If CInt(AntennaObj.getGain(Angle)) < YMin Then
                     YMin = CInt(AntennaObj.getGain(Angle))
                 End If
             Else
-                ' For all types but "User-design", gains below -30 are left out of YMin, so deep
+                ' For all types but "User-Design", gains below -30 are left out of YMin, so deep
                 ' nulls do not stretch the default Y range.
                 If (CInt(AntennaObj.getGain(Angle)) < YMin) And (CInt(AntennaObj.getGain(Angle)) >= -30) Then
                     YMin = CInt(AntennaObj.getGain(Angle))

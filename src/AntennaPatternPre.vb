@@ -54,7 +54,7 @@ Public Class AntennaPatternPre
 
         Select Case MainFormObj.VictimFormObject.VRPlayerType
             Case "SAT", "EXT", "ES"
-                Frequency = TextBoxToDouble(MainForm.VictimFormObject.VTMainFormObject.TXPars.Frequency.Text)
+                Frequency = TextBoxToDouble(MainFormObj.VictimFormObject.VTMainFormObject.TXPars.Frequency.Text)
                 Dim SeriesTitle As String
 
                 'Create Victim RX series
@@ -93,7 +93,7 @@ Public Class AntennaPatternPre
                     AntennaChart.Series.Add(VRSeries)
                     VRSeries.View.Color = ColorVR
 
-                    Frequency = TextBoxToDouble(MainForm.VictimFormObject.VRMainFormObject.PSfrequency.Frequency.Text)
+                    Frequency = TextBoxToDouble(MainFormObj.VictimFormObject.VRMainFormObject.PSfrequency.Frequency.Text)
                     'Make VR Antenna Pattern
                     VRAntenna = New AntennaCls(MainFormObj.DSclean.Tables.Item("VTVRLink").Rows(0), "RX")
                     VRAntenna.SetFrequency(Frequency)
