@@ -94,4 +94,56 @@ Public Class ToolsTests
         Assert.Equal({"Alpha", "Beta"}, Rows(copy).Select(Function(r) r("ID")))
     End Sub
 
+    ''' <summary>Two-line elements as the catalogue importer reads them: a name line and lines 1 and 2.</summary>
+    Private Const IssTle As String =
+        "ISS (ZARYA)" & vbLf &
+        "1 25544U 98067A   08264.51782528 -.00002182  00000-0 -11606-4 0  2927" & vbLf &
+        "2 25544  51.6416 247.4627 0006703 130.5360 325.0288 15.72125391563537"
+
+    <Fact>
+    Public Sub T2_SatellitesAreEditedAndATleCatalogueIsImported()
+        Dim folder = NewFolder("T2")
+        Dim sats = Path.Combine(folder, "Sats.SCdb"), catalogue = Path.Combine(folder, "Catalogue.tle"), copy = Path.Combine(folder, "SatsCopy.SCdb")
+        File.WriteAllText(catalogue, IssTle & vbLf &
+            "TESTSAT" & vbLf &
+            "1 99999U 20001A   20032.25000000  .00000000  00000-0  00000-0 0  9990" & vbLf &
+            "2 99999  98.0000  10.0000 0010000  90.0000 270.0000 14.00000000    10")
+        Using main = H.Start()
+            Click(main.HomeFormObject, "SatDB")
+            Dim editor = CType(H.Field(main, "SCDataBaseMgm"), DataBaseSatelliteForm)
+            Using Answering(sats)
+                Click(editor, "NewDB")
+            End Using
+            editor.ID.Text = "Relay"
+            editor.SemiMajorAxis.Text = "7200"
+            editor.Inclination.Text = "45"
+            editor.EpochTime.Text = "06:30:00"
+            Click(editor, "AddItem")
+            editor.ID.Text = "Spare"
+            Click(editor, "AddItem")
+            editor.ComboBoxStation.SelectedIndex = 0
+            editor.Eccentricity.Text = "0.01"
+            Click(editor, "ModifyItem")
+            Assert.Equal(7200 * 1.01 - 6378.1366, Num(editor.Apogee), 3)
+            editor.ComboBoxStation.SelectedIndex = 1
+            Assert.Equal("Spare", editor.ID.Text)
+            Click(editor, "DeleteItem")
+            Using answers = Answering(catalogue, copy)
+                Click(editor, "TLEButton")
+                Assert.Contains(answers.Seen, Function(s) s.Contains("Number of new satellites : 2"))
+                Assert.Contains(answers.Seen, Function(s) s.Contains("2 Satellites Added"))
+                Click(editor, "CopyDB")
+            End Using
+            Click(editor, "CloseWindow")
+        End Using
+        Dim saved = Rows(sats)
+        Assert.Equal({"ISS (ZARYA)", "Relay", "TESTSAT"}, saved.Select(Function(r) r("ID")))
+        Assert.Equal({"7200", "0.01", "45"}, {"SemiMajorAxis", "Eccentricity", "Inclination"}.Select(Function(c) saved(1)(c).ToString()))
+        Assert.Equal(New TimeSpan(6, 30, 0), CDate(saved(1)("EpochTime")).TimeOfDay)
+        Assert.Equal({"20/09/2008", "12:25:40", "51.6416", "247.4627", "0.0006703", "130.536", "325.0288"},
+                     {"EpochDate", "EpochTime", "Inclination", "RightAscension", "Eccentricity", "PerigeeArgument", "MeanAnomaly"}.Select(Function(c) saved(0)(c).ToString()))
+        Assert.Equal(6730.9655, Double.Parse(saved(0)("SemiMajorAxis").ToString(), FormatAndConstantModule.culture_enUS), 3)
+        Assert.Equal(3, Rows(copy).Length)
+    End Sub
+
 End Class
