@@ -146,4 +146,55 @@ Public Class ToolsTests
         Assert.Equal(3, Rows(copy).Length)
     End Sub
 
+    <Fact>
+    Public Sub T3_PreviewDrawsTheSetupAntennasAtTheVictimFrequency()
+        Using main = H.Start()
+            Click(main, "VictimButton")
+            main.VictimFormObject.VTMainFormObject.TXPars.Frequency.Text = "2"
+            Using New DialogAnswerer(Sub(dlg) DialogAnswerer.Press(dlg, "NO"))
+                Click(main, "SetupButton")
+            End Using
+            Click(main.HomeFormObject, "AntennaPatternPreview")
+            Dim preview = CType(H.Field(main, "AntennaPatternPreviewObj"), AntennaPatternPre)
+            Dim chart = H.Ctl(Of ChartControl)(preview, "AntennaChart")
+            Assert.Equal(3, chart.Series.Count)
+            Assert.StartsWith("Victim RX", chart.Series(0).Name)
+            Assert.StartsWith("Interferer 001", chart.Series(2).Name)
+            ' The receiver pattern at 2 deg off axis, as the antenna model gives it at 2 GHz.
+            Dim antenna As New AntennaCls(main.DSclean.Tables("VTVRLink").Rows(0), "RX")
+            antenna.SetFrequency(2)
+            Assert.Equal(antenna.getGain(2 * Math.PI / 180), chart.Series(0).Points(10).Values(0), 6)
+            Click(preview, "CloseAntennaPatternPre")
+            Assert.Null(H.Field(main, "AntennaPatternPreviewObj"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub T3_ComparisonWritesEveryPatternAndTakesTheS672Levels()
+        Using main = H.Start()
+            H.CallPrivate(main.HomeFormObject, "AntennaPatterns_Click", Nothing, EventArgs.Empty)
+            Using all = CType(H.Field(main, "AntennaPatternMgM"), AllAntennaPatternsShow)
+                Dim table = File.ReadAllLines("AntennaPattern.txt")
+                ' A header of the 26 pattern names, then per angle step an index and gain for each.
+                Assert.StartsWith("Parabolic-APP 7 / Annex 6 Parabolic-APP 7 / Annex 3 ", table(0))
+                Assert.Equal(2 * 26, table(1).Split({" "c}, StringSplitOptions.RemoveEmptyEntries).Length)
+                Assert.Equal(1 + 361, table.Length)
+                ' A near-in side-lobe level typed for S.672 reaches its curve on REFRESH.
+                all.LN672.Text = "-20"
+                Click(all, "SimpleButton1")
+                Dim chart = H.Ctl(Of ChartControl)(all, "AntennaChart")
+                Dim s672 = Enumerable.Range(0, chart.Series.Count).Select(Function(i) chart.Series(i)).First(Function(s) s.Name = "Parabolic-S.672")
+                Dim row = New DataTable()
+                For Each c In {"TXAntennaPattern", "TXGainMaxdB", "TXDiameter", "TXEfficiency", "TXLN"}
+                    row.Columns.Add(c)
+                Next
+                row.Rows.Add("Parabolic-S.672", all.MaxGain.Text, "1", "90", "-20")
+                Dim antenna As New AntennaCls(row.Rows(0), "TX")
+                antenna.SetFrequency(8.4)
+                Assert.Equal(antenna.getGain(Math.PI / 180), s672.Points(4).Values(0), 6)
+                Assert.NotEqual(0, s672.Points(4).Values(0))
+            End Using
+        End Using
+    End Sub
+
 End Class
