@@ -197,4 +197,92 @@ Public Class ToolsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub T4_GsoUtilitiesGiveLookAnglesRaanAndMltan()
+        Using main = H.Start()
+            Click(main.HomeFormObject, "GSOUtilities")
+            Dim tool = CType(H.Field(main, "GSOUtilitiesObj"), GSOUtilities)
+            ' A station at 45 N 10 E sees a satellite at 0 E to the south-west.
+            tool.LatitudeLocation.Text = "45"
+            tool.LongitudeLocation.Text = "10"
+            Assert.Equal({37.22071, 194.00194}, {tool.ElevationGEO, tool.AzimuthGEO}.Select(AddressOf Num))
+            Assert.Equal(37980.9344, Num(tool.RangeGEO), 3)
+            ' The Earth rotation angle on 2 January 2000 at 06:00.
+            tool.EpochDate.DateTime = New Date(2000, 1, 2)
+            tool.EpochTime.Text = "06:00:00"
+            Click(tool, "ComputeGSORAAN")
+            Assert.Equal(191.19985, Num(tool.RAAN), 5)
+            ' An 18:00 sun-synchronous node on 1 January 2000 at 12:00, and back.
+            tool.EpochDateSSO.DateTime = New Date(2000, 1, 1)
+            tool.EpochTimeSSO.Text = "12:00:00"
+            tool.MLTAN.Text = "18:00:00"
+            Click(tool, "ComputeSSORAAN")
+            Assert.Equal(10.4603, Num(tool.RAANSSO), 4)
+            tool.MLTAN.Text = "00:00:00"
+            Click(tool, "SimpleButton1")
+            Assert.Equal("18:00:00", tool.MLTAN.Text)
+            Click(tool, "CloseButton")
+            Assert.Null(H.Field(main, "GSOUtilitiesObj"))
+        End Using
+    End Sub
+
+    ''' <summary>A trajectory of t,x,y,z records, one every step seconds, x growing 1 km/s.</summary>
+    Private Shared Sub WritePlainOrbit(file As String, records As Integer, stepSeconds As Integer)
+        IO.File.WriteAllLines(file, Enumerable.Range(0, records).Select(Function(i) $"{i * stepSeconds},{7000 + i * stepSeconds},0,100"))
+    End Sub
+
+    <Fact>
+    Public Sub T5_AnExternalOrbitIsResampledBesideIt()
+        ' The tool writes beside the input: in the working folder for a path it cannot split.
+        Dim input = Path.GetFullPath("ToolsTestsOrbit.txt"), output = Path.GetFullPath("Resampled.OUT")
+        WritePlainOrbit(input, 7, 600)
+        File.Delete(output)
+        Try
+            Using main = H.Start()
+                Click(main.HomeFormObject, "ExternalConversion")
+                Dim tool = CType(H.Field(main, "ExternalConversionObj"), ExternalConversionForm)
+                Using Answering(input)
+                    Click(tool, "LoadButton")
+                    Assert.Equal({7, 600, 1}, {tool.OrbitPoints, tool.TimeStep, tool.Duration}.Select(AddressOf Num))
+                    tool.InterpolationSteps.Text = "3"
+                    tool.NewName.Text = "Resampled"
+                    Click(tool, "InterpolateButton")
+                End Using
+                ' The written file is loaded in its place.
+                Assert.Equal({19, 200}, {tool.OrbitPoints, tool.TimeStep}.Select(AddressOf Num))
+                Click(tool, "CloseButton")
+                Assert.Null(H.Field(main, "ExternalConversionObj"))
+            End Using
+            Dim lines = File.ReadAllLines(output)
+            Assert.Equal("200 7200.0000000 0.0000000 100.0000000 ", lines(1))
+            Assert.Equal("3600 10600.0000000 0.0000000 100.0000000 ", lines.Last())
+        Finally
+            File.Delete(input)
+            File.Delete(output)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub T6_AreaToolBuildsABoxFromAPointAndGivesItsArea()
+        Using main = H.Start()
+            Click(main.HomeFormObject, "AreaTool")
+            Dim tool = CType(H.Field(main, "EarthArea"), SurfaceAreaForm)
+            ' One degree of latitude south and about one of longitude from 10 N 0 E.
+            tool.Latitude1.Text = "10"
+            tool.Longitude1.Text = "0"
+            tool.South.Text = "111.3195"
+            tool.East.Text = "109.63"
+            Click(tool, "Compute")
+            Assert.Equal(9, Num(tool.LatitudeStart), 2)
+            Assert.Equal(10, Num(tool.LatitudeEnd), 6)
+            Assert.Equal(-1, Num(tool.LongitudeStart), 2)
+            Assert.Equal(0, Num(tool.LongitudeEnd), 6)
+            ' R² Δλ (sin 10° - sin 9°) for the box the tool built.
+            Dim expected = 6378.1366 ^ 2 * (Num(tool.LongitudeEnd) - Num(tool.LongitudeStart)) * Math.PI / 180 * (Math.Sin(Num(tool.LatitudeEnd) * Math.PI / 180) - Math.Sin(Num(tool.LatitudeStart) * Math.PI / 180))
+            Assert.Equal(expected, Num(tool.SurfaceArea), expected * 0.001)
+            Click(tool, "CloseButton")
+            Assert.Null(H.Field(main, "EarthArea"))
+        End Using
+    End Sub
+
 End Class
