@@ -252,10 +252,10 @@ Public Class InterfererTests
             Assert.Equal(7, Num(it.DynMobile.NumberStations), 6)
             page.CardView1.FocusedRowHandle = 2
             Assert.True(it.DynHAPS.DeplArea.Checked)
-            Assert.Equal({3, 7, 12}, {it.DynHAPS.NumberStations, it.TXPars.TXPower, ir.DynHAPS.Longitude}.Select(AddressOf Num))
+            Assert.Equal({3.0, 7, 12}, {it.DynHAPS.NumberStations, it.TXPars.TXPower, ir.DynHAPS.Longitude}.Select(AddressOf Num))
             page.CardView1.FocusedRowHandle = 3
             Assert.True(ir.EESSPars.LinearScan.Checked)
-            Assert.Equal({-10, 30}, {ir.EESSPars.ScanStart, ir.EESSPars.NadirTiltAngle}.Select(AddressOf Num))
+            Assert.Equal({-10.0, 30}, {ir.EESSPars.ScanStart, ir.EESSPars.NadirTiltAngle}.Select(AddressOf Num))
         Finally
             main.Dispose()
         End Try
@@ -297,6 +297,41 @@ Public Class InterfererTests
         Finally
             main.Dispose()
         End Try
+    End Sub
+
+    ' ---- The rules the jobs rest on ----
+
+    <Theory>
+    <InlineData(10, 0, 10, 100)>
+    <InlineData(2.5, -33.2, -23.2, 25)>
+    Public Sub APowerDensityIsEmulatedByABpskTenTimesWider(bandwidth As Double, level As Double, power As Double, symbolRate As Double)
+        Using density As New InterferencePowerDensitySubForm
+            density.Bandwidth.Text = bandwidth.ToString()
+            density.PowerLevel.Text = level.ToString()
+            Assert.Equal(power, Num(density.PowerLevelOut), 6)
+            Assert.Equal(symbolRate, Num(density.SymbolRate), 6)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub InIficModeTheDensityHoldsAndThePowerFollowsTheBandwidth()
+        Using main = OpenPage()
+            Dim it = main.InterfererFormObject.ITMainFormObject
+            it.TXPars.TXPower.Text = "10"
+            ' Outside IFIC mode the power stays as typed whatever the symbol rate.
+            it.TXPars.SymbolRate.Text = "1000"
+            Assert.Equal(10, Num(it.TXPars.TXPower), 6)
+            Click(it.ModulationPars, "IficButton")
+            Assert.Equal(-50, Num(it.IficPars.TXIFICPowerDensity), 6)
+            Assert.False(it.TXPars.TXPower.Enabled)
+            it.TXPars.SymbolRate.Text = "100"
+            Assert.Equal(0, Num(it.TXPars.TXPower), 6)
+            Assert.Equal(-50, Num(it.IficPars.TXIFICPowerDensity), 6)
+            ' Back to the standard form the power can be typed again.
+            Click(it.IficPars, "StdButton")
+            Assert.False(it.IficFlag)
+            Assert.True(it.TXPars.TXPower.Enabled)
+        End Using
     End Sub
 
     <Theory>

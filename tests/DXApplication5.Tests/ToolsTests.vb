@@ -243,13 +243,13 @@ Public Class ToolsTests
                 Dim tool = CType(H.Field(main, "ExternalConversionObj"), ExternalConversionForm)
                 Using Answering(input)
                     Click(tool, "LoadButton")
-                    Assert.Equal({7, 600, 1}, {tool.OrbitPoints, tool.TimeStep, tool.Duration}.Select(AddressOf Num))
+                    Assert.Equal({7.0, 600, 1}, {tool.OrbitPoints, tool.TimeStep, tool.Duration}.Select(AddressOf Num))
                     tool.InterpolationSteps.Text = "3"
                     tool.NewName.Text = "Resampled"
                     Click(tool, "InterpolateButton")
                 End Using
                 ' The written file is loaded in its place.
-                Assert.Equal({19, 200}, {tool.OrbitPoints, tool.TimeStep}.Select(AddressOf Num))
+                Assert.Equal({19.0, 200}, {tool.OrbitPoints, tool.TimeStep}.Select(AddressOf Num))
                 Click(tool, "CloseButton")
                 Assert.Null(H.Field(main, "ExternalConversionObj"))
             End Using
@@ -282,6 +282,109 @@ Public Class ToolsTests
             Assert.Equal(expected, Num(tool.SurfaceArea), expected * 0.001)
             Click(tool, "CloseButton")
             Assert.Null(H.Field(main, "EarthArea"))
+        End Using
+    End Sub
+
+    ' ---- The rules the tools rest on ----
+
+    <Fact>
+    Public Sub TleCataloguesThatAddNothingLeaveTheDatabase()
+        Dim folder = NewFolder("Tle")
+        Dim sats = Path.Combine(folder, "Sats.SCdb"), broken = Path.Combine(folder, "Broken.tle"), iss = Path.Combine(folder, "Iss.tle")
+        File.WriteAllText(broken, IssTle.Substring(0, IssTle.LastIndexOf(vbLf)))
+        File.WriteAllText(iss, IssTle)
+        Using editor As New DataBaseSatelliteForm
+            Using answers = Answering(sats, broken, iss, iss)
+                Click(editor, "NewDB")
+                Click(editor, "TLEButton")
+                Assert.Contains("FILE FORMAT ERROR", answers.Seen.Last())
+                Assert.Empty(Rows(sats))
+                Click(editor, "TLEButton")
+                Click(editor, "TLEButton")
+                Assert.Contains("NO NEW SATELLITES", answers.Seen.Last())
+            End Using
+        End Using
+        Assert.Single(Rows(sats))
+    End Sub
+
+    <Theory>
+    <InlineData(0, 0, 0, 90, 0, 35768)>
+    <InlineData(0, 10, 0, 78.23304, 270, 35881.9599)>
+    <InlineData(0, -10, 0, 78.23304, 90, 35881.9599)>
+    <InlineData(-45, -10, 0, 37.22071, 14.00194, 37980.9344)>
+    Public Sub GsoLookAnglesFromTheSubSatellitePointToTheSouth(latitude As Double, longitude As Double, satellite As Double, elevation As Double, azimuth As Double, range As Double)
+        Using tool As New GSOUtilities
+            tool.LatitudeLocation.Text = latitude.ToString()
+            tool.LongitudeLocation.Text = longitude.ToString()
+            tool.LongitudeGEO.Text = satellite.ToString()
+            Assert.Equal({elevation, azimuth}, {tool.ElevationGEO, tool.AzimuthGEO}.Select(AddressOf Num))
+            Assert.Equal(range, Num(tool.RangeGEO), 3)
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData(0, 10, 0, 10)>
+    <InlineData(-1, 0, 9, 10)>
+    <InlineData(-180, 180, -90, 90)>
+    Public Sub SurfaceAreaOfABoxAndTheBoxOfAnArea(west As Double, east As Double, south As Double, north As Double)
+        Dim exact = 6378.1366 ^ 2 * (east - west) * Math.PI / 180 * (Math.Sin(north * Math.PI / 180) - Math.Sin(south * Math.PI / 180))
+        Using tool As New SurfaceAreaForm
+            tool.LongitudeStart.Text = west.ToString()
+            tool.LongitudeEnd.Text = east.ToString()
+            tool.LatitudeStart.Text = south.ToString()
+            tool.LatitudeEnd.Text = north.ToString()
+            tool.AdjustArea()
+            Assert.Equal(exact, Num(tool.SurfaceArea), exact * 0.0001)
+            ' With the area fixed, the upper latitude follows the area typed.
+            tool.LimitedArea.Checked = True
+            tool.LatitudeEnd.Text = south.ToString()
+            tool.SurfaceArea.Text = exact.ToString(FormatAndConstantModule.culture_enUS)
+            tool.AdjustArea()
+            Assert.Equal(north, Num(tool.LatitudeEnd), 2)
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData(False)>
+    <InlineData(True)>
+    Public Sub ResamplingInterpolatesAndStopsAtTheDuration(oem As Boolean)
+        Dim folder = NewFolder("Resample")
+        Dim input = Path.Combine(folder, "orbit"), output = Path.Combine(folder, "resampled")
+        Dim start As New Date(2020, 1, 1)
+        ' Two hours of records every 600 s, x growing 1 km/s.
+        If oem Then
+            IO.File.WriteAllLines(input, {"CCSDS_OEM_VERS = 2.0", "", "META_START", "OBJECT_NAME = TESTSAT", "OBJECT_ID = 2020-001A",
+                "CENTER_NAME = EARTH", "REF_FRAME = EME2000", "TIME_SYSTEM = UTC", "START_TIME = 2020-01-01T00:00:00.000",
+                "STOP_TIME = 2020-01-01T02:00:00.000", "META_STOP", ""}.Concat(Enumerable.Range(0, 13).Select(
+                Function(i) ExternalFileHandlerModule.getOEMTimeTagString(start.AddSeconds(600 * i)) & $" {7000 + 600 * i} 0 100 1 0 0")))
+        Else
+            WritePlainOrbit(input, 13, 600)
+        End If
+        ' Halved steps over the first hour only.
+        ExternalFileHandlerModule.ExternalConversion(input, output, 2, 1)
+        Dim data = File.ReadAllLines(output).Where(Function(l) l.Split({" "c}, StringSplitOptions.RemoveEmptyEntries).Length >= 4).ToList()
+        If oem Then
+            Assert.Contains("STOP_TIME = 2020-01-01T01:00:00.000", File.ReadAllText(output))
+            data = data.Where(Function(l) l.StartsWith("2020")).ToList()
+            Assert.StartsWith("2020-01-01T00:05:00.000 7300.0000000 ", data(1))
+            Assert.StartsWith("2020-01-01T01:00:00.000 10600.0000000 ", data.Last())
+        Else
+            Assert.StartsWith("300 7300.0000000 ", data(1))
+            Assert.StartsWith("3600 10600.0000000 ", data.Last())
+        End If
+        Assert.Equal(13, data.Count)
+    End Sub
+
+    <Fact>
+    Public Sub AUserDesignedPatternsDeepNullsSetTheDisplayRange()
+        Dim table As New DataTable
+        For Each c In {"TXAntennaPattern", "TXUserAngle", "TXUserGain"}
+            table.Columns.Add(c)
+        Next
+        table.Rows.Add("User-Design", "0;20;180", "10;-45;-45")
+        Using display As New AntennaPatternDisplay
+            display.AddAntennaPattern(New AntennaCls(table.Rows(0), "TX"), New DataTable, New Series("UDA", ViewType.Line), Color.Red)
+            Assert.Equal(-45.0, display.YMin)
         End Using
     End Sub
 
