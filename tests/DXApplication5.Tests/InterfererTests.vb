@@ -334,30 +334,32 @@ Public Class InterfererTests
         End Using
     End Sub
 
-    <Theory>
-    <InlineData("SAT", "GSO", "GSO")>
-    <InlineData("ES", "SAT", "SAT")>
-    <InlineData("EXT", "ES", "ES")>
-    <InlineData("GSO", "ES", "ES")>
-    <InlineData("FS", Nothing, "NONE (FS)")>
-    <InlineData("MOBILE", Nothing, "NONE (Mobile)")>
-    <InlineData("HAPS", Nothing, "HAPS AIRSHIP")>
-    <InlineData("EESS", Nothing, "NONE (EESS)")>
-    Public Sub I2_TheChosenTransmitterAndReceiverTypesAreStoredAndLoaded(transmitter As String, receiverTile As String, receiver As String)
+    <Fact>
+    Public Sub I2_EachTransmitterTypeWithItsReceiverIsStoredAndLoaded()
+        ' Transmitter tile, receiver tile (none for the single-sided systems) and the receiver type.
+        Dim cards = {({"SAT", "GSO", "GSO"}), ({"ES", "SAT", "SAT"}), ({"EXT", "ES", "ES"}), ({"GSO", "ES", "ES"}),
+                     ({"FS", Nothing, "NONE (FS)"}), ({"MOBILE", Nothing, "NONE (Mobile)"}), ({"HAPS", Nothing, "HAPS AIRSHIP"}), ({"EESS", Nothing, "NONE (EESS)"})}
         Dim main = OpenPage()
         Try
             Dim page = main.InterfererFormObject
-            ClickTile(page.ITMenuObject, transmitter)
-            If receiverTile IsNot Nothing Then ClickTile(page.IRMenuObject, receiverTile)
-            Assert.Equal(receiver, page.IRPlayerType)
+            For i = 0 To cards.Length - 1
+                If i > 0 Then Click(page, "AddButton")
+                ClickTile(page.ITMenuObject, cards(i)(0))
+                If cards(i)(1) IsNot Nothing Then ClickTile(page.IRMenuObject, cards(i)(1))
+                Assert.Equal(cards(i)(2), page.IRPlayerType)
+            Next
             Click(main, "SetupButton")
-            Assert.Equal(transmitter, Row(main, 0)("TXPlayerType"))
-            Assert.Equal(receiver, Row(main, 0)("RXPlayerType"))
+            Assert.Equal(cards.Select(Function(c) c(0) & "/" & c(2)), main.DSworking.Tables("ITIRLink").Rows.Cast(Of DataRow).Select(Function(r) r("TXPlayerType").ToString() & "/" & r("RXPlayerType").ToString()))
 
-            main = SaveAndReload(main, "I2" & transmitter)
+            main = SaveAndReload(main, "I2")
             page = main.InterfererFormObject
-            Assert.Equal(transmitter, page.ITPlayerType)
-            Assert.Equal(receiver, page.IRPlayerType)
+            ' An external trajectory not given is reported when its card is shown.
+            Using New DialogAnswerer(Sub(dlg) DialogAnswerer.Press(dlg, "OK"))
+                For i = 0 To cards.Length - 1
+                    page.CardView1.FocusedRowHandle = i
+                    Assert.Equal(cards(i)(0) & "/" & cards(i)(2), page.ITPlayerType & "/" & page.IRPlayerType)
+                Next
+            End Using
         Finally
             main.Dispose()
         End Try
