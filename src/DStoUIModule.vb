@@ -1160,6 +1160,8 @@ Module DStoUIModule
                     IForm.ITMainFormObject.TXPars.RefreshButton()
 
                     'Elevation distribution and relevant manual parameter k
+                    IForm.IRMainFormObject.DynFS.Terrestrial.Checked = False
+                    IForm.IRMainFormObject.DynFS.Maritime.Checked = False
                     If STRParameterToString(row, "TerrestrialStations") = "True" Then
                         IForm.IRMainFormObject.DynFS.Terrestrial.Checked = True
                     End If

@@ -208,6 +208,7 @@ Public Class InterfererTests
             it.DynFS.NumberStations.Text = "25"
             it.DynFS.ElevationEnd.Text = "30"
             Click(ir.DynFS, "Maritime")
+            Click(ir.DynFS, "Terrestrial")
             Click(ir.DynFS, "ManualDist")
             Assert.False(ir.DynFS.ManualDist.Enabled)
             Assert.True(ir.DynFS.Kdist.Enabled)
@@ -235,7 +236,7 @@ Public Class InterfererTests
             ir.EESSPars.NadirTiltAngle.Text = "30"
 
             Click(main, "SetupButton")
-            Assert.Equal({"FS net", "25", "30", "True", "Manual", "0.4"}, {"TXPlayerID", "NumberOfStations", "ElevationUpper", "MaritimeStations", "ElevationDistribution", "Kmanual"}.Select(Function(c) Row(main, 0)(c)))
+            Assert.Equal({"FS net", "25", "30", "True", "False", "Manual", "0.4"}, {"TXPlayerID", "NumberOfStations", "ElevationUpper", "MaritimeStations", "TerrestrialStations", "ElevationDistribution", "Kmanual"}.Select(Function(c) Row(main, 0)(c)))
             Assert.Equal({"Mobiles", "7"}, {"TXPlayerID", "NumberOfStations"}.Select(Function(c) Row(main, 1)(c).ToString()))
             Assert.Equal({"HAPS net", "AREA", "3", "7", "12", "20"}, {"TXPlayerID", "DeploymentStrategy", "NumberOfStations", "TXPower", "RXLongitude", "RXAltitude"}.Select(Function(c) Row(main, 2)(c).ToString()))
             Assert.Equal({"Radar sat", "LINEAR", "30"}, {"TXPlayerID", "SensorMode", "TiltAngle"}.Select(Function(c) Row(main, 3)(c)))
@@ -247,6 +248,7 @@ Public Class InterfererTests
             ir = page.IRMainFormObject
             Assert.Equal("FS net", it.DynFS.ID.Text)
             Assert.True(ir.DynFS.Maritime.Checked AndAlso ir.DynFS.ManualDist.Checked)
+            Assert.False(ir.DynFS.Terrestrial.Checked)
             Assert.Equal(0.4, Num(ir.DynFS.Kdist), 6)
             page.CardView1.FocusedRowHandle = 1
             Assert.Equal(7, Num(it.DynMobile.NumberStations), 6)
