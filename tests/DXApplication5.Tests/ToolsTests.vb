@@ -108,16 +108,22 @@ Public Class ToolsTests
             "TESTSAT" & vbLf &
             "1 99999U 20001A   20032.25000000  .00000000  00000-0  00000-0 0  9990" & vbLf &
             "2 99999  98.0000  10.0000 0010000  90.0000 270.0000 14.00000000    10")
+        Call New DataSet("Sats.SCdb").WriteXml(sats)
         Using main = H.Start()
-            Click(main.HomeFormObject, "SatDB")
-            Dim editor = CType(H.Field(main, "SCDataBaseMgm"), DataBaseSatelliteForm)
+            ' Opened from the interferer's satellite panel, the editor opens the panel's database
+            ' and takes the panel's satellite.
+            Click(main, "InterferersButton")
+            Dim panel = main.InterfererFormObject.ITMainFormObject.DynSat
             Using Answering(sats)
-                Click(editor, "NewDB")
+                Click(panel, "LoadDB")
             End Using
-            editor.ID.Text = "Relay"
-            editor.SemiMajorAxis.Text = "7200"
-            editor.Inclination.Text = "45"
-            editor.EpochTime.Text = "06:30:00"
+            panel.ID.Text = "Relay"
+            panel.SemiMajorAxis.Text = "7200"
+            panel.Inclination.Text = "45"
+            panel.EpochTime.Text = "06:30:00"
+            Click(panel, "OpenDB")
+            Dim editor = CType(H.Field(main, "SCDataBaseMgm"), DataBaseSatelliteForm)
+            Assert.Equal({"Relay", "7200", "45"}, {editor.ID.Text, Num(editor.SemiMajorAxis).ToString(), Num(editor.Inclination).ToString()})
             Click(editor, "AddItem")
             editor.ID.Text = "Spare"
             Click(editor, "AddItem")
@@ -135,6 +141,7 @@ Public Class ToolsTests
                 Click(editor, "CopyDB")
             End Using
             Click(editor, "CloseWindow")
+            Assert.Equal({"ISS (ZARYA)", "Relay", "TESTSAT"}, CType(panel.ComboBoxStation, ComboBox).Items.Cast(Of String)())
         End Using
         Dim saved = Rows(sats)
         Assert.Equal({"ISS (ZARYA)", "Relay", "TESTSAT"}, saved.Select(Function(r) r("ID")))
