@@ -209,9 +209,10 @@ Public Class ToolsTests
         Using main = H.Start()
             Click(main.HomeFormObject, "GSOUtilities")
             Dim tool = CType(H.Field(main, "GSOUtilitiesObj"), GSOUtilities)
-            ' A station at 45 N 10 E sees a satellite at 0 E to the south-west.
-            tool.LatitudeLocation.Text = "45"
-            tool.LongitudeLocation.Text = "10"
+            ' The victim earth station at 45 N 10 E, taken over, sees a satellite at 0 E to the south-west.
+            main.VictimFormObject.VRMainFormObject.DynES.Latitude.Text = "45"
+            main.VictimFormObject.VRMainFormObject.DynES.Longitude.Text = "10"
+            Click(tool, "DateFromVictim")
             Assert.Equal({37.22071, 194.00194}, {tool.ElevationGEO, tool.AzimuthGEO}.Select(AddressOf Num))
             Assert.Equal(37980.9344, Num(tool.RangeGEO), 3)
             ' The Earth rotation angle on 2 January 2000 at 06:00.
