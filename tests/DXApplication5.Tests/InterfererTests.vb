@@ -7,6 +7,7 @@ Imports H = DXApplication5.Tests.MainFormBehindLicence
 ''' I: the interferer page of the main window, its cards and sub-forms, as a user runs them: each
 ''' edit reaches the ITIRLink row when the page is left, and comes back when the setup is loaded.
 ''' </summary>
+<ClosesItsWindows>
 Public Class InterfererTests
 
     Private Shared ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "InterfererTests")

@@ -5,6 +5,7 @@ Imports DXApplication5
 ''' S1: the licence check at the start. The licence library accepts no key, so the start ends at the
 ''' activation dialog and is refused.
 ''' </summary>
+<ClosesItsWindows>
 Public Class LicenceTests
 
     Private Const Refused As String = "Your license failed to register."

@@ -2,6 +2,7 @@ Imports System.Runtime.CompilerServices
 Imports DXApplication5
 Imports DevExpress.XtraEditors
 
+<ClosesItsWindows>
 Public Class LiveWindowsTests
 
     Private Shared Function DataFolder(<CallerFilePath> Optional source As String = "") As String

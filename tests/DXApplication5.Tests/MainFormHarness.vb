@@ -76,3 +76,20 @@ Public Class MainFormBehindLicence
         Throw New MissingFieldException(target.GetType().Name, name)
     End Function
 End Class
+
+''' <summary>
+''' Disposes every window a test left open (the program shows some on their own), so that none outlives its test,
+''' and finalizes what it dropped while GDI+ still runs (finalized at the end, mono's fonts may crash the test host).
+''' </summary>
+Public Class ClosesItsWindowsAttribute
+    Inherits Xunit.Sdk.BeforeAfterTestAttribute
+
+    Public Overrides Sub After(methodUnderTest As MethodInfo)
+        For Each form In Application.OpenForms.Cast(Of Form)().ToList()
+            form.Dispose()
+        Next
+        Application.DoEvents()
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+    End Sub
+End Class

@@ -7,6 +7,7 @@ Imports DevExpress.XtraCharts
 ''' R4-R6: the end of a run (its output folder and the summary window), the summary pages and the
 ''' import of .CDF files on the main window's statistics page.
 ''' </summary>
+<ClosesItsWindows>
 Public Class ResultsTests
     Implements IDisposable
 
@@ -348,6 +349,7 @@ End Class
 ''' statistics, CDFs and their margins, and the Rec. 363 daily counts. They run on the results of a
 ''' background run of the default link.
 ''' </summary>
+<ClosesItsWindows>
 Public Class ResultsRulesTests
 
     Private Shared ReadOnly Context As New Lazy(Of SimulationCls)(

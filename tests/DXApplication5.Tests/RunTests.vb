@@ -8,6 +8,7 @@ Imports DevExpress.XtraEditors
 ''' at 0°E, and four interferers: the default satellite, two GSO satellites at 0°E and a fixed-service
 ''' population; 0.001 day at 10 s, so 9 steps.
 ''' </summary>
+<ClosesItsWindows>
 Public Class RunTests
 
     Shared Sub New()

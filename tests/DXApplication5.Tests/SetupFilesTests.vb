@@ -5,6 +5,7 @@ Imports DevExpress.XtraEditors
 ''' M3, M10-M14: legacy .SET import, Link Setup Manager, setup-file generator, SFCG workbook,
 ''' multi-run batch and the consistency check before a run.
 ''' </summary>
+<ClosesItsWindows>
 Public Class SetupFilesTests
     Implements IDisposable
 

@@ -2,6 +2,7 @@ Imports DXApplication5
 Imports DevExpress.XtraEditors
 
 ''' <summary>S2: behind the licence the main window builds its datasets and pages.</summary>
+<ClosesItsWindows>
 Public Class StartTests
 
     <Fact>

@@ -4,6 +4,7 @@ Imports DevExpress.XtraCharts
 Imports H = DXApplication5.Tests.MainFormBehindLicence
 
 ''' <summary>T: the tools the setup page and the panels open, as a user runs them.</summary>
+<ClosesItsWindows>
 Public Class ToolsTests
 
     Private Shared Sub Click(form As Object, button As String)

@@ -5,6 +5,7 @@ Imports DevExpress.XtraEditors
 ''' The victim page (issue 12, V1-V10): edits made on MainForm's victim page reach the VTVRLink row when the
 ''' user goes back to the setup page, and come back when the setup is loaded again.
 ''' </summary>
+<ClosesItsWindows>
 Public Class VictimTests
 
     ''' <summary>Clicks a tile of a victim menu the way the mouse does (press and release over it).</summary>
