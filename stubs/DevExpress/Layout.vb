@@ -1,7 +1,7 @@
 ' Stand-in for DevExpress.XtraLayout (LayoutControl, LayoutControlGroup, LayoutControlItem, EmptySpaceItem and their
 ' options) and DevExpress.XtraLayout.Utils (Padding, LayoutVisibility), written from the program's callers.
-' The layout control keeps each control where the designer placed it, closing up a row where the program hides or resizes
-' items; it shows or hides controls as items' and groups' Visibility change, and paints the group frames and each item's
+' The layout control keeps each control where the designer placed it, closing up rows and columns where the program hides
+' or resizes items; it shows or hides controls as items' and groups' Visibility change, and paints the group frames and each item's
 ' caption in the room the designer left beside its control.
 Imports System.ComponentModel
 Imports DevExpress.Utils
@@ -105,7 +105,12 @@ Namespace Global.DevExpress.XtraLayout
     Public Class BaseLayoutItem
         Implements ISupportInitialize
         Friend Parent As LayoutControlGroup
-        Friend OffsetX, Cut As Single
+        ''' <summary>The designer's place and size of the item.</summary>
+        Friend Designed As RectangleF
+        ''' <summary>Where the last arrange put the item in its group, its size and narrowing then.</summary>
+        Friend X, Y, W, H, Narrowed As Single
+        ''' <summary>How far the item's control has been moved from the designer's place, and narrowed.</summary>
+        Friend OffsetX, OffsetY, Cut As Single
         Private _text As String = ""
         Private _textVisible As Boolean = True
         Private _visibility As Utils.LayoutVisibility
@@ -307,7 +312,7 @@ Namespace Global.DevExpress.XtraLayout
     End Class
 
     ''' <summary>
-    ''' A container whose controls stay where the designer put them, each row closed up over hidden items. It paints the
+    ''' A container whose controls stay where the designer put them, rows and columns closed up over hidden items. It paints the
     ''' frames and captions of its groups and each shown item's caption beside its control, and raises an item's Click
     ''' when its caption is clicked.
     ''' </summary>
@@ -340,7 +345,7 @@ Namespace Global.DevExpress.XtraLayout
             End Set
         End Property
 
-        ''' <summary>Lays the items out again, the rows closed up.</summary>
+        ''' <summary>Lays the items out again, closed up.</summary>
         Public Sub BestFit()
             Arrange()
         End Sub
@@ -360,6 +365,9 @@ Namespace Global.DevExpress.XtraLayout
         Private Sub Ready()
             If _ready OrElse _root Is Nothing Then Return
             _ready = True
+            For Each it In AllItems(_root)
+                it.Designed = New RectangleF(it.Location, it.Size)
+            Next
             Dim shift As New System.Drawing.Size()
             If Controls.Cast(Of Control)().Any(Function(c) c.Left < 0) Then shift.Width = Math.Max(0, _root.Size.Width - CInt(Width / _scale.Width) + 17)
             If Controls.Cast(Of Control)().Any(Function(c) c.Top < 0) Then shift.Height = Math.Max(0, _root.Size.Height - CInt(Height / _scale.Height) + 17)
@@ -372,65 +380,151 @@ Namespace Global.DevExpress.XtraLayout
         End Sub
 
         ''' <summary>
-        ''' Closes up the rows of every shown group: an item moves left to the right edge of the shown items beside it on
-        ''' its left, so hidden items leave no gap and widened items push their neighbours. A row wider than the room
-        ''' its group has narrows its widest item that can narrow. Each control follows its item.
+        ''' Lays the items out again, closed up, and moves each control with its item. In each group the items are cut
+        ''' into rows where no item straddles the cut, else into columns, and so on down to single items, as the designer
+        ''' put them; a hidden item, or a row or column whose items are all hidden, gives up its room, so the rows below
+        ''' it move up and the columns on its right move left, and a group shrinks by what its items gave up. Items keep
+        ''' their widths (a widened item pushes its neighbours on); a row wider than its room narrows its widest items
+        ''' that can narrow.
         ''' </summary>
         Friend Sub Arrange()
             If Not _ready OrElse _root Is Nothing OrElse ClientSize.Width <= 0 Then Return
             Dim inset = ItemsOrigin(_root)
-            ArrangeGroup(_root, ClientSize.Width / _scale.Width - 2 * If(inset.HasValue, Math.Max(0, inset.Value.X), 0))
+            LayGroup(_root, ClientSize.Width / _scale.Width - 2 * If(inset.HasValue, Math.Max(0, inset.Value.X), 0))
+            Follow(_root, 0, 0)
             Invalidate()
         End Sub
 
-        Private Sub ArrangeGroup(g As LayoutControlGroup, room As Single)
-            Dim shown = g.Items.List.Where(Function(i) i.Visibility = Utils.LayoutVisibility.Always).ToList()
-            Dim cut = shown.ToDictionary(Function(i) i, Function(i) 0!)
-            Dim x = Place(g, cut)
-            Dim narrowed = True
-            While narrowed
-                narrowed = False
-                For Each over In shown.Where(Function(i) x(i) + i.Size.Width - cut(i) - room >= 1).OrderByDescending(Function(i) x(i) + i.Size.Width - cut(i))
-                    Dim narrow = shown.Where(Function(i) Beside(i, over) AndAlso x(i) <= x(over) AndAlso Spare(i) - cut(i) > 0).
-                                       OrderByDescending(Function(i) i.Size.Width - cut(i)).FirstOrDefault()
-                    If narrow Is Nothing Then Continue For
-                    cut(narrow) += Math.Min(x(over) + over.Size.Width - cut(over) - room, Spare(narrow) - cut(narrow))
-                    x = Place(g, cut)
-                    narrowed = True
-                    Exit For
+        ''' <summary>Lays out a group's items within room, their places kept relative to the group; returns their size.</summary>
+        Private Function LayGroup(g As LayoutControlGroup, room As Single) As SizeF
+            If g.Items.List.Count = 0 Then Return SizeF.Empty
+            Dim s = Lay(g.Items.List, room)
+            Dim o = Corner(g.Items.List)
+            Shift(g.Items.List, o.X, o.Y)
+            Return s
+        End Function
+
+        ''' <summary>
+        ''' Lays out items that fill a rectangle of the designer's, from (0, 0) at its top left; returns the size they
+        ''' take. Items take none when all of them, or all those that are no empty space, are hidden.
+        ''' </summary>
+        Private Function Lay(items As List(Of BaseLayoutItem), room As Single) As SizeF
+            Dim content = items.Where(Function(i) Not TypeOf i Is EmptySpaceItem).ToList()
+            If If(content.Count = 0, items, content).All(Function(i) i.Visibility <> Utils.LayoutVisibility.Always) Then
+                Shift(items, -items.Min(Function(i) i.X), -items.Min(Function(i) i.Y))
+                Return SizeF.Empty
+            End If
+            If items.Count = 1 Then Return Leaf(items(0), room)
+            Dim o = Corner(items)
+            For Each across In {True, False}
+                Dim parts = Slice(items, across)
+                If parts.Count < 2 Then Continue For
+                Dim starts = parts.Select(Function(p) Corner(p)).ToList()
+                Dim gaps As New List(Of Single)
+                Dim last = If(across, o.Y, o.X)
+                For k = 0 To parts.Count - 1
+                    gaps.Add(If(across, starts(k).Y, starts(k).X) - last)
+                    last = parts(k).Max(Function(i) If(across, i.Designed.Bottom, i.Designed.Right))
                 Next
-            End While
-            For Each it In shown
-                Dim offset = g.OffsetX + x(it) - it.Location.X
-                Dim c = TryCast(it, LayoutControlItem)?.Control
-                If c IsNot Nothing Then
-                    c.Left += Px(offset) - Px(it.OffsetX)
-                    c.Width -= Px(cut(it)) - Px(it.Cut)
+                Dim sizes = parts.Select(Function(p, k) Lay(p, If(across, room - (starts(k).X - o.X), Single.PositiveInfinity))).ToList()
+                If Not across Then Narrow(parts, sizes, room - gaps.Sum())
+                Dim pos = 0!, ext = 0!
+                For k = 0 To parts.Count - 1
+                    pos += gaps(k)
+                    Dim cross = If(across, starts(k).X - o.X, starts(k).Y - o.Y)
+                    If across Then Shift(parts(k), cross, pos) Else Shift(parts(k), pos, cross)
+                    pos += If(across, sizes(k).Height, sizes(k).Width)
+                    ext = Math.Max(ext, cross + If(across, sizes(k).Width, sizes(k).Height))
+                Next
+                Return If(across, New SizeF(ext, pos), New SizeF(pos, ext))
+            Next
+            ' No cut goes through: the items keep the designer's places.
+            Dim size As SizeF
+            For Each it In items
+                Dim s = Leaf(it, room - (it.Designed.X - o.X))
+                Shift({it}, it.Designed.X - o.X, it.Designed.Y - o.Y)
+                If it.Visibility = Utils.LayoutVisibility.Always Then size = New SizeF(Math.Max(size.Width, it.X + s.Width), Math.Max(size.Height, it.Y + s.Height))
+            Next
+            Return size
+        End Function
+
+        ''' <summary>Narrows the widest columns of a row that can narrow until the row fits its room.</summary>
+        Private Sub Narrow(parts As List(Of List(Of BaseLayoutItem)), sizes As List(Of SizeF), room As Single)
+            Dim over = sizes.Sum(Function(s) s.Width) - room
+            For Each k In Enumerable.Range(0, parts.Count).OrderByDescending(Function(i) sizes(i).Width).ToList()
+                If over < 1 Then Return
+                Dim s = Lay(parts(k), sizes(k).Width - over)
+                If s.Width < sizes(k).Width Then
+                    over -= sizes(k).Width - s.Width
+                    sizes(k) = s
+                Else
+                    Lay(parts(k), Single.PositiveInfinity)
                 End If
-                it.OffsetX = offset
-                it.Cut = cut(it)
-                Dim sg = TryCast(it, LayoutControlGroup)
-                If sg IsNot Nothing Then ArrangeGroup(sg, sg.Size.Width - sg.Cut - If(sg.GroupBordersVisible, 6, 0))
             Next
         End Sub
 
-        ''' <summary>Where each shown item of a group starts, its row closed up.</summary>
-        Private Shared Function Place(g As LayoutControlGroup, cut As Dictionary(Of BaseLayoutItem, Single)) As Dictionary(Of BaseLayoutItem, Single)
-            Dim x As New Dictionary(Of BaseLayoutItem, Single)
-            For Each it In cut.Keys.OrderBy(Function(i) i.Location.X)
-                Dim left = g.Items.List.Where(Function(j) j.Location.X < it.Location.X AndAlso Beside(j, it)).ToList()
-                Dim v As Single = If(left.Count = 0, it.Location.X, left.Min(Function(j) j.Location.X))
-                For Each j In left.Where(Function(i) x.ContainsKey(i))
-                    v = Math.Max(v, x(j) + j.Size.Width - cut(j))
-                Next
-                x(it) = v
-            Next
-            Return x
+        ''' <summary>Lays out one item at (0, 0): a group around its items, an item narrowed to room where it can.</summary>
+        Private Function Leaf(it As BaseLayoutItem, room As Single) As SizeF
+            it.X = 0 : it.Y = 0
+            Dim g = TryCast(it, LayoutControlGroup)
+            If g Is Nothing OrElse g.Items.List.Count = 0 Then
+                it.Narrowed = If(g Is Nothing, Math.Max(0, Math.Min(Spare(it), it.Size.Width - room)), 0)
+                it.W = it.Size.Width - it.Narrowed
+                it.H = it.Size.Height
+            Else
+                Dim d = Extent(g.Items.List)
+                Dim s = LayGroup(g, Math.Min(room, it.Size.Width) - it.Size.Width + d.Width)
+                it.W = it.Size.Width - d.Width + s.Width
+                it.H = it.Size.Height - d.Height + s.Height
+            End If
+            Return New SizeF(it.W, it.H)
         End Function
 
-        Private Shared Function Beside(a As BaseLayoutItem, b As BaseLayoutItem) As Boolean
-            Return a.Location.Y < b.Location.Y + b.Size.Height AndAlso b.Location.Y < a.Location.Y + a.Size.Height
+        ''' <summary>
+        ''' Moves and narrows each shown item's control by what its item moved and narrowed since last time. A label shorter
+        ''' than a line of its font grows to it, as far as its item's bottom padding allows: mono draws no line it cannot fit.
+        ''' </summary>
+        Private Sub Follow(g As LayoutControlGroup, dx As Single, dy As Single)
+            For Each it In g.Items.List.Where(Function(i) i.Visibility = Utils.LayoutVisibility.Always)
+                Dim ox = dx + it.X - it.Designed.X, oy = dy + it.Y - it.Designed.Y
+                Dim c = TryCast(it, LayoutControlItem)?.Control
+                If c IsNot Nothing Then
+                    Dim h = If(TypeOf c Is Label, Math.Min(TextRenderer.MeasureText("Ag", c.Font).Height, Py(it.Size.Height - it.Padding.Top)), 0)
+                    c.Bounds = New Rectangle(c.Left + Px(ox) - Px(it.OffsetX), c.Top + Py(oy) - Py(it.OffsetY),
+                                             c.Width - Px(it.Narrowed) + Px(it.Cut), Math.Max(c.Height, h))
+                End If
+                it.OffsetX = ox : it.OffsetY = oy : it.Cut = it.Narrowed
+                If TypeOf it Is LayoutControlGroup Then Follow(CType(it, LayoutControlGroup), ox, oy)
+            Next
+        End Sub
+
+        ''' <summary>The items cut into rows (across) or columns where no item straddles the cut, in order.</summary>
+        Private Shared Function Slice(items As List(Of BaseLayoutItem), across As Boolean) As List(Of List(Of BaseLayoutItem))
+            Dim parts As New List(Of List(Of BaseLayoutItem))
+            Dim last = Single.NegativeInfinity
+            For Each it In items.OrderBy(Function(i) If(across, i.Designed.Y, i.Designed.X))
+                Dim r = it.Designed
+                If If(across, r.Y, r.X) >= last Then parts.Add(New List(Of BaseLayoutItem))
+                parts(parts.Count - 1).Add(it)
+                last = Math.Max(last, If(across, r.Bottom, r.Right))
+            Next
+            Return parts
         End Function
+
+        Private Shared Function Corner(items As IEnumerable(Of BaseLayoutItem)) As PointF
+            Return New PointF(items.Min(Function(i) i.Designed.X), items.Min(Function(i) i.Designed.Y))
+        End Function
+
+        Private Shared Function Extent(items As IEnumerable(Of BaseLayoutItem)) As SizeF
+            Dim o = Corner(items)
+            Return New SizeF(items.Max(Function(i) i.Designed.Right) - o.X, items.Max(Function(i) i.Designed.Bottom) - o.Y)
+        End Function
+
+        Private Shared Sub Shift(items As IEnumerable(Of BaseLayoutItem), dx As Single, dy As Single)
+            For Each it In items
+                it.X += dx : it.Y += dy
+            Next
+        End Sub
 
         ''' <summary>How much narrower an item can be: groups and items whose control has no fixed width, down to 30.</summary>
         Private Shared Function Spare(it As BaseLayoutItem) As Single
@@ -442,6 +536,10 @@ Namespace Global.DevExpress.XtraLayout
 
         Private Function Px(v As Single) As Integer
             Return CInt(Math.Round(v * _scale.Width))
+        End Function
+
+        Private Function Py(v As Single) As Integer
+            Return CInt(Math.Round(v * _scale.Height))
         End Function
 
         Protected Overrides Sub OnSizeChanged(e As EventArgs)
@@ -544,14 +642,14 @@ Namespace Global.DevExpress.XtraLayout
                 Dim c = Placed(ci.Control)
                 Dim dx = ci.Padding.Left + If(Not r.IsEmpty AndAlso side = Locations.Left, c.Left - r.Left, 0)
                 Dim dy = ci.Padding.Top + If(Not r.IsEmpty AndAlso side = Locations.Top, c.Top - r.Top, 0)
-                Dim o = Point.Round(New PointF(c.Left - dx - ci.Location.X - ci.OffsetX + g.OffsetX, c.Top - dy - ci.Location.Y))
+                Dim o = Point.Round(New PointF(c.Left - dx - ci.Location.X - ci.OffsetX + g.OffsetX, c.Top - dy - ci.Location.Y - ci.OffsetY + g.OffsetY))
                 votes(o) = If(votes.ContainsKey(o), votes(o), 0) + 1
             Next
             If votes.Count > 0 Then Return votes.OrderByDescending(Function(v) v.Value).First().Key
             For Each sg In g.Items.List.OfType(Of LayoutControlGroup)()
                 If sg.GroupBordersVisible Then Continue For
                 Dim o = ItemsOrigin(sg)
-                If o.HasValue Then Return New PointF(o.Value.X - sg.Location.X - sg.OffsetX + g.OffsetX, o.Value.Y - sg.Location.Y)
+                If o.HasValue Then Return New PointF(o.Value.X - sg.Location.X - sg.OffsetX + g.OffsetX, o.Value.Y - sg.Location.Y - sg.OffsetY + g.OffsetY)
             Next
             Return Nothing
         End Function
@@ -617,8 +715,8 @@ Namespace Global.DevExpress.XtraLayout
                 End If
             End If
             For Each sg In grp.Items.List.OfType(Of LayoutControlGroup)()
-                PaintGroup(g, sg, New RectangleF(origin.Value.X + sg.Location.X + sg.OffsetX - grp.OffsetX, origin.Value.Y + sg.Location.Y,
-                                                 sg.Size.Width - sg.Cut, sg.Size.Height))
+                PaintGroup(g, sg, New RectangleF(origin.Value.X + sg.Location.X + sg.OffsetX - grp.OffsetX,
+                                                 origin.Value.Y + sg.Location.Y + sg.OffsetY - grp.OffsetY, sg.W, sg.H))
             Next
         End Sub
 
