@@ -314,7 +314,7 @@ Module FormatAndConstantModule
     ''' </summary>
     Public ReadOnly Property HomeFolder As String
         Get
-            Return AppDomain.CurrentDomain.BaseDirectory.TrimEnd("\"c, "/"c)
+            Return Path.GetDirectoryName(GetType(FormatAndConstantModule).Assembly.Location)
         End Get
     End Property
 

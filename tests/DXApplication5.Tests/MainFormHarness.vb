@@ -1,7 +1,8 @@
 Imports System.Reflection
 Imports DXApplication5
 
-' The forms are driven from one thread at a time.
+' The forms are driven from one thread at a time, in the test host's own domain (xunit.runner.json): the end of the
+' run unloads no test domain, which under mono may crash while finalizing the fonts left in it.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
@@ -12,27 +13,6 @@ Public Class MainFormBehindLicence
     Inherits MainForm
 
     Protected Overrides Sub OnLoad(e As EventArgs)
-    End Sub
-
-    Shared Sub New()
-        EnsureEntryAssembly()
-    End Sub
-
-    ''' <summary>
-    ''' The map windows resolve their shapefiles against the entry assembly, as the program does when
-    ''' it runs as its own exe; the test domain has none, so a bare exe is run once to be it.
-    ''' </summary>
-    Public Shared Sub EnsureEntryAssembly()
-        If Reflection.Assembly.GetEntryAssembly() IsNot Nothing Then Return
-        Dim folder = AppDomain.CurrentDomain.BaseDirectory
-        Dim entry = AppDomain.CurrentDomain.DefineDynamicAssembly(New Reflection.AssemblyName("TestsEntry"), Reflection.Emit.AssemblyBuilderAccess.Save, folder)
-        Dim program = entry.DefineDynamicModule("TestsEntry", "TestsEntry.exe").DefineType("Program")
-        Dim main = program.DefineMethod("Main", Reflection.MethodAttributes.Public Or Reflection.MethodAttributes.Static, GetType(Void), Type.EmptyTypes)
-        main.GetILGenerator().Emit(Reflection.Emit.OpCodes.Ret)
-        program.CreateType()
-        entry.SetEntryPoint(main)
-        entry.Save("TestsEntry.exe")
-        AppDomain.CurrentDomain.ExecuteAssembly(Path.Combine(folder, "TestsEntry.exe"))
     End Sub
 
     ''' <summary>
@@ -79,7 +59,7 @@ End Class
 
 ''' <summary>
 ''' Disposes every window a test left open (the program shows some on their own), so that none outlives its test,
-''' and finalizes what it dropped while GDI+ still runs (finalized at the end, mono's fonts may crash the test host).
+''' and finalizes what it dropped, so that the run's memory stays low.
 ''' </summary>
 Public Class ClosesItsWindowsAttribute
     Inherits Xunit.Sdk.BeforeAfterTestAttribute

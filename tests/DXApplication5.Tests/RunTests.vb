@@ -11,10 +11,6 @@ Imports DevExpress.XtraEditors
 <ClosesItsWindows>
 Public Class RunTests
 
-    Shared Sub New()
-        MainFormBehindLicence.EnsureEntryAssembly()
-    End Sub
-
     ''' <summary>Sets the victim and the interferers on their pages, then the time frame and run mode.</summary>
     Private Shared Sub BuildSetup(main As MainFormBehindLicence, mode As String)
         Dim vic = main.VictimFormObject
