@@ -12,6 +12,9 @@ Public Class DialogAnswerer
     Public ReadOnly Seen As New List(Of String)
 
     Public Sub New(answer As Action(Of Form))
+        ' Mono's file dialog opens on the desktop folder when the folder it last showed is gone, and where the desktop
+        ' is missing too it warns in a message box of its own, inside the test's answer.
+        Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
         AddHandler Timer.Tick,
             Sub()
                 For Each dialog In Application.OpenForms.Cast(Of Form)().ToList()
