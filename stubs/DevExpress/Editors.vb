@@ -109,6 +109,14 @@ Namespace Global.DevExpress.XtraEditors
             End Get
         End Property
 
+        ' The designer sets ClientSize while ControlBox is False and Text still empty, when the window has no title
+        ' bar; mono keeps the window's size when the title bar comes with the Text, so the client area lost its height.
+        ' Until the window is made, the client area stays the one the designer set.
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            If Not IsHandleCreated Then ClientSize = ClientSize
+            MyBase.OnTextChanged(e)
+        End Sub
+
         ''' <summary>The caption with markup; the title bar shows its text without the tags.</summary>
         Public Property HtmlText As String
             Get
@@ -374,6 +382,8 @@ Namespace Global.DevExpress.XtraEditors
                 Dim iw As Integer = img.Width, ih As Integer = img.Height
                 Dim cx As Integer = r.Left + (r.Width - iw) \ 2, cy As Integer = r.Top + (r.Height - ih) \ 2
                 Dim imgPos As Point
+                ' Below (or above) the image the text keeps at least its own line, over the image if the button is low.
+                Dim room As Integer = Math.Max(textSize.Height, r.Height - ih - indent)
                 If text <> "" AndAlso ImageOptions.ImageToTextAlignment <> 0 Then
                     ' Image and text side by side (or one above the other), centred together.
                     Select Case ImageOptions.ImageToTextAlignment
@@ -405,10 +415,10 @@ Namespace Global.DevExpress.XtraEditors
                             text = ""
                         Case ImageLocation.TopCenter
                             imgPos = New Point(cx, r.Top)
-                            textRect = New Rectangle(r.Left, r.Top + ih + indent, r.Width, r.Height - ih - indent)
+                            textRect = New Rectangle(r.Left, r.Bottom - room, r.Width, room)
                         Case ImageLocation.BottomCenter
                             imgPos = New Point(cx, r.Bottom - ih)
-                            textRect = New Rectangle(r.Left, r.Top, r.Width, r.Height - ih - indent)
+                            textRect = New Rectangle(r.Left, r.Top, r.Width, room)
                         Case ImageLocation.TopRight, ImageLocation.MiddleRight, ImageLocation.Far
                             imgPos = New Point(r.Right - iw, If(ImageOptions.Location = ImageLocation.TopRight, r.Top, cy))
                             textRect = New Rectangle(r.Left, r.Top, r.Width - iw - indent, r.Height)
