@@ -491,7 +491,8 @@ Namespace Global.DevExpress.XtraEditors
     ''' <summary>
     ''' A Label whose Appearance sets its colours (transparent by default), font and text alignment. AllowHtmlString
     ''' draws &lt;color&gt; tags in their colours. The label widens (default) or heightens (Vertical) to fit a longer
-    ''' text, up to MaximumSize.
+    ''' text, up to MaximumSize. It wraps its lines only in Vertical mode or when its text options ask for word wrap;
+    ''' otherwise a line too long for the label is cut at its edge.
     ''' </summary>
     Public Class LabelControl
         Inherits Label
@@ -580,10 +581,11 @@ Namespace Global.DevExpress.XtraEditors
         End Sub
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
-            If Not _allowHtml Then
+            If Not _allowHtml AndAlso (_autoSizeMode = LabelAutoSizeMode.Vertical OrElse (Appearance.Options.UseTextOptions AndAlso Appearance.TextOptions.WordWrap = WordWrap.Wrap)) Then
                 MyBase.OnPaint(e)
                 Return
             End If
+            If Image IsNot Nothing Then DrawImage(e.Graphics, Image, ClientRectangle, ImageAlign)
             Dim lines As String() = Text.Replace(vbCrLf, vbLf).Split(CChar(vbLf))
             Dim lineHeight As Integer = Font.Height
             Dim r As Rectangle = ClientRectangle
@@ -592,10 +594,11 @@ Namespace Global.DevExpress.XtraEditors
                 Case ContentAlignment.MiddleLeft, ContentAlignment.MiddleCenter, ContentAlignment.MiddleRight
                     y = r.Top + (r.Height - lines.Length * lineHeight) \ 2
             End Select
-            Dim current As Color = ForeColor
+            Dim normal As Color = If(Enabled, ForeColor, SystemColors.GrayText)
+            Dim current As Color = normal
             Dim flags As TextFormatFlags = TextFormatFlags.NoPadding Or TextFormatFlags.NoPrefix
             For Each line As String In lines
-                Dim runs As List(Of KeyValuePair(Of String, Color)) = HtmlMarkup.Runs(line, current, ForeColor)
+                Dim runs As List(Of KeyValuePair(Of String, Color)) = If(_allowHtml, HtmlMarkup.Runs(line, current, normal), New List(Of KeyValuePair(Of String, Color)) From {New KeyValuePair(Of String, Color)(line, normal)})
                 Dim widths As New List(Of Integer)
                 Dim total As Integer = 0
                 For Each run As KeyValuePair(Of String, Color) In runs
@@ -611,6 +614,8 @@ Namespace Global.DevExpress.XtraEditors
                     Case ContentAlignment.TopRight, ContentAlignment.MiddleRight, ContentAlignment.BottomRight
                         x = r.Right - total
                 End Select
+                ' A line wider than the label starts at its left edge and is cut at the right one.
+                x = Math.Max(r.Left, x)
                 For i As Integer = 0 To runs.Count - 1
                     TextRenderer.DrawText(e.Graphics, runs(i).Key, Font, New Point(x, y), runs(i).Value, flags)
                     x += widths(i)
