@@ -286,6 +286,20 @@ Public Class LinkSetupMgmForm
         frm.Visible = True
         frm.Size = PC.Size
         PC.Controls.Add(frm)
+        frm.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Under Mono, ShowDialog disables every form in Application.OpenForms until the dialog closes, and that list
+    ''' also holds the forms shown in the panels (TopLevel False), so a form moved into a panel is enabled again in
+    ''' FillPanel and those already in the panels when the manager opens are enabled again here.
+    ''' </summary>
+    Private Sub LinkSetupMgmForm_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        For Each PC In {PC1_RX, PC1_TX, PC2_RX, PC2_TX, PC3_RX, PC3_TX, PC4_RX, PC4_TX}
+            For Each frm As Form In PC.Controls
+                frm.Enabled = True
+            Next
+        Next
     End Sub
 
     Public Sub UpdateIFICPowerDensity()

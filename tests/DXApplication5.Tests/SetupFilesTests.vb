@@ -190,7 +190,8 @@ Public Class SetupFilesTests
 
     ''' <summary>
     ''' M10: the Link Setup Manager opened from the setup page: a satellite receiver and an earth
-    ''' station transmitter with a time frame set, saved as a LinkSetup XML and loaded back.
+    ''' station transmitter in IFIC mode with a time frame set, saved as a LinkSetup XML and loaded back;
+    ''' the forms in its panels take input while it is modal.
     ''' </summary>
     <Fact>
     Public Sub LinkSetupManagerSavesALinkSetupAndLoadsItBack()
@@ -206,7 +207,17 @@ Public Class SetupFilesTests
                                 form.TransmitterTypeCombo.SelectedIndex = 1
                                 form.DynSat_RX.ID.Text = "SATRX"
                                 form.DynES_TX.ID.Text = "ESTX"
-                                form.TXPars.Frequency.Text = "2.2"
+                                ' Typed and pressed as a user does: keys go to the focused field, which takes the focus
+                                ' only when enabled, and the button clicks only when enabled. SendKeys sends to the
+                                ' active window and under Xvfb none is, so its keys are handed to the manager's window.
+                                form.TXPars.Frequency.Focus()
+                                form.TXPars.Frequency.SelectAll()
+                                Dim flags = Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic
+                                GetType(SendKeys).GetMethod("Parse", flags).Invoke(Nothing, {"2.2"})
+                                Dim keys = GetType(SendKeys).GetField("keys", flags).GetValue(Nothing)
+                                GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("SendInput", flags).Invoke(Nothing, {form.Handle, keys})
+                                Application.DoEvents()
+                                form.LoopPars.IficButton.PerformClick()
                                 form.TimeFrameBtn.PerformClick()
                                 form.SaveButton.PerformClick()
                                 form.DynSat_RX.ID.Text = "changed"
@@ -231,13 +242,27 @@ Public Class SetupFilesTests
             saved.ReadXml(linkFile)
             Assert.Equal("LinkSetup", saved.DataSetName)
             Dim link = saved.Tables("Link").Rows(0)
-            Assert.Equal({"ES", "SAT", "ESTX", "SATRX", "2.2"}, {link("TXPlayerType"), link("RXPlayerType"), link("TXPlayerID"), link("RXPlayerID"), link("Frequency")})
+            Assert.Equal({"ES", "SAT", "ESTX", "SATRX", "2.2", "True"}, {link("TXPlayerType"), link("RXPlayerType"), link("TXPlayerID"), link("RXPlayerID"), link("Frequency"), link("TXIFIC")})
             Dim info = saved.Tables("GeneralInfo").Rows(0)
             Assert.Equal({"True", "0.5", "30"}, {info("CompleteLink"), info("SimulationDuration"), info("SimulationStep")})
             Assert.Equal("SATRX", form.DynSat_RX.ID.Text)
             Assert.Equal(30.0, TextBoxToDouble(form.TimeFrameCriteriaObj.TimeStep.Text))
             Assert.Equal("link", form.SetupFile.Text)
             Assert.True(main.Visible)
+            ' Opened again: the earth-station receiver's form, moved out of its panel above, takes the focus once back.
+            Dim focused = False
+            Using answers As New DialogAnswerer(
+                Sub(dlg)
+                    Script(form,
+                        Sub()
+                            form.ReceiverTypeCombo.SelectedIndex = 1
+                            focused = form.DynES_RX.ID.Focus()
+                            form.CloseButton.PerformClick()
+                        End Sub)
+                End Sub)
+                MainFormBehindLicence.Ctl(Of SimpleButton)(main.HomeFormObject, "LinkMgmBtn").PerformClick()
+            End Using
+            Assert.True(focused)
         End Using
     End Sub
 
