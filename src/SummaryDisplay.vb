@@ -267,6 +267,8 @@ Public Class SummaryDisplay
         If Not IsNothing(SubtrackChartObj) Then
             SubtrackChartObj.Dispose()
         End If
+        ' Finalize alone marks the form disposed under Mono but leaves its window on screen.
+        Me.Dispose()
         Me.Finalize()
 
     End Sub

@@ -199,6 +199,7 @@ Public Class ResultsTests
                 Assert.DoesNotContain(answers.Seen, Function(s) s.Contains("FAILED"))
             End Using
             summary.ENDbutton.PerformClick()
+            Assert.False(summary.Visible)
         End Using
     End Sub
 
