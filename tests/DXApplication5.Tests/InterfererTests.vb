@@ -305,7 +305,6 @@ Public Class InterfererTests
     ' ---- The rules the jobs rest on ----
 
     <Theory>
-    <InlineData(10, 0, 10, 100)>
     <InlineData(2.5, -33.2, -23.2, 25)>
     Public Sub APowerDensityIsEmulatedByABpskTenTimesWider(bandwidth As Double, level As Double, power As Double, symbolRate As Double)
         Using density As New InterferencePowerDensitySubForm

@@ -21,30 +21,23 @@ Public Class LicenceTests
     <Fact>
     Public Sub StartShowsActivationAndRefusesTheLicence()
         Using main As New MainForm(), timer As New System.Windows.Forms.Timer With {.Interval = 100}
-            Dim shown As String = Nothing
-            ' The activation dialog is modal: register with the key field as it comes (empty), then close.
+            Dim shown As String = Nothing, canRetry As Boolean
+            ' The activation dialog is modal: type a key, register it, then close.
             AddHandler timer.Tick,
                 Sub()
                     Dim dlg = Application.OpenForms.OfType(Of RFIATnetActivationForm)().FirstOrDefault()
                     If dlg Is Nothing Then Return
                     timer.Stop()
+                    Control_(dlg, "InputKey").Text = "A1B2C-D3E4F-G5H6J-K7L8M"
                     Call_(dlg, "btnActivate_Click", dlg, EventArgs.Empty)
                     shown = Control_(dlg, "TextLabel").Text
+                    canRetry = Control_(dlg, "ButtonRegister").Enabled
                     Call_(dlg, "btnClose_Click", dlg, EventArgs.Empty)
                 End Sub
             timer.Start()
             Assert.False(CBool(Call_(main, "VerifyLicense")))
             Assert.Equal(Refused, shown)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub ActivationRefusesATypedKey()
-        Using dlg As New RFIATnetActivationForm(New QLM.LicenseValidator(), "4C4C4544-0042-3510-8052-B7C04F4B3732")
-            Control_(dlg, "InputKey").Text = "A1B2C-D3E4F-G5H6J-K7L8M"
-            Call_(dlg, "btnActivate_Click", dlg, EventArgs.Empty)
-            Assert.Equal(Refused, Control_(dlg, "TextLabel").Text)
-            Assert.True(Control_(dlg, "ButtonRegister").Enabled)
+            Assert.True(canRetry)
         End Using
     End Sub
 

@@ -191,9 +191,10 @@ Public Class ResultsTests
                 ' The post-run globe and subtrack, drawn and saved as bitmaps.
                 Press(ShowPage(summary, "DisplaySpherical"), "RefreshViewBtn", "Image")
                 Press(ShowPage(summary, "Display2dMap"), "RefreshViewBtn", "Image")
-                For Each map In {"Run_3dMAP.bmp", "Run_2DMAP.bmp"}
-                    Using picture = Image.FromFile(Path.Combine(output, map))
-                        Assert.True(picture.Width > 500)
+                ' The globe is 520 + 26 px square; the subtrack is 840 x 420 px, a 16 px border and the frame line.
+                For Each map In {("Run_3dMAP.bmp", New Size(546, 546)), ("Run_2DMAP.bmp", New Size(873, 453))}
+                    Using picture = Image.FromFile(Path.Combine(output, map.Item1))
+                        Assert.Equal(map.Item2, picture.Size)
                     End Using
                 Next
                 Assert.DoesNotContain(answers.Seen, Function(s) s.Contains("FAILED"))
@@ -336,8 +337,9 @@ Public Class ResultsTests
                 Assert.Matches("Rules_Hand +4\.94 dB", margins.Single())
 
                 page.Image.PerformClick()
+                ' The legend (outside, the default) goes below the chart: one row of 34 px for two files, plus 40 px.
                 Using picture = Image.FromFile(Path.Combine(folder, "compare.png"))
-                    Assert.True(picture.Width > 0)
+                    Assert.Equal(New Size(FormatAndConstantModule.PngWidth, FormatAndConstantModule.PngHeight + 34 + 40), picture.Size)
                 End Using
             End Using
         End Using

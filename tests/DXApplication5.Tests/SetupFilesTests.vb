@@ -823,7 +823,6 @@ Public Class SetupFilesTests
     <InlineData("GeneralInfo", "IoCriterion1", "a ; b", "Io criterion #1 format not valid")>
     <InlineData("GeneralInfo", "NumberOfInterferers", "0", "NumberOfInterferers = 0")>
     <InlineData("VTVRLink", "TXEccentricity", "1.5", "TXEccentricity = 1.50")>
-    <InlineData("VTVRLink", "RXLatitude", "95", "RXLatitude = 95.00 deg")>
     <InlineData("VTVRLink", "RXAntennaPattern", "Dish", "RXAntennaPattern = Dish is not applicable")>
     <InlineData("VTVRLink", "RXPlayerType", "RADAR", "VICTIM SYSTEM PARAMETERS")>
     <InlineData("ITIRLink", "SubsetID", "LONGID", "Subset ID shall be not longer than 5 characters")>

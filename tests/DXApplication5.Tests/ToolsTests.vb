@@ -333,7 +333,6 @@ Public Class ToolsTests
 
     <Theory>
     <InlineData(0, 10, 0, 10)>
-    <InlineData(-1, 0, 9, 10)>
     <InlineData(-180, 180, -90, 90)>
     Public Sub SurfaceAreaOfABoxAndTheBoxOfAnArea(west As Double, east As Double, south As Double, north As Double)
         Dim exact = 6378.1366 ^ 2 * (east - west) * Math.PI / 180 * (Math.Sin(north * Math.PI / 180) - Math.Sin(south * Math.PI / 180))

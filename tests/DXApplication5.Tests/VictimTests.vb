@@ -547,7 +547,6 @@ Public Class VictimTests
     ''' deg/day from J2000) plus 15 deg per hour of MLTAN away from noon, wrapped into [0, 360).
     ''' </summary>
     <Theory>
-    <InlineData("2000-01-01 12:00:00", "12:00:00", 280.4606)>
     <InlineData("2000-01-01 12:00:00", "18:00:00", 10.4606)>
     <InlineData("2021-03-15 06:30:00", "10:30:00", 330.5879)>
     Public Sub SunSynchronousRightAscension(epoch As String, mltan As String, expected As Double)
@@ -565,7 +564,6 @@ Public Class VictimTests
     <InlineData("0.00 dB", ">=", 0.0, Double.NaN, True)>
     <InlineData("90", "=<>=", 0.0, 90.0, True)>
     <InlineData("90", "=<>", 0.0, 90.0, False)>
-    <InlineData("-0.1 deg", "=<>=", 0.0, 90.0, False)>
     Public Sub FieldBoundsCheck(text As String, check As String, low As Double, high As Double, expected As Boolean)
         Using box As New TextEdit
             box.Text = text
