@@ -233,7 +233,7 @@ Public Class ResultsTests
     ''' the given number of interferers (IDs IT1, IT2...) over one day of 600 s steps.
     ''' </summary>
     Friend Shared Function WriteSetup(folder As String, interferers As Integer) As String
-        Dim setup = XDocument.Load(Path.Combine(FormatAndConstantModule.SetupFolder, "NewFile.xml"))
+        Dim setup = XDocument.Parse(SetupFilesTests.NewFileXml.Value)
         Dim general = setup.Root.Element("GeneralInfo")
         general.Element("SimulationDuration").Value = "1"
         general.Element("SimulationStep").Value = "600"

@@ -804,7 +804,7 @@ Public Class SetupFilesTests
     End Sub
 
     ''' <summary>The default new setup that the main window writes (NewFile.xml).</summary>
-    Private Shared ReadOnly NewFileXml As New Lazy(Of String)(
+    Friend Shared ReadOnly NewFileXml As New Lazy(Of String)(
         Function()
             Using main = MainFormBehindLicence.Start()
             End Using
