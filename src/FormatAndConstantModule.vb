@@ -347,7 +347,7 @@ Module FormatAndConstantModule
 
     ''' <summary>
     ''' A folder inside HomeFolder, created when it is missing. The path has no trailing separator,
-    ''' so callers add "\" and the file name.
+    ''' so callers add "\" or "/" and the file name.
     ''' </summary>
     Private Function ProgramFolder(ByVal Name As String) As String
         Dim FolderPath As String = Path.Combine(HomeFolder, Name)
