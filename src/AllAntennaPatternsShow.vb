@@ -204,7 +204,7 @@ Public Class AllAntennaPatternsShow
         ' When efficiency or frequency is zero, the logarithms below are not taken and the
         ' diameter is left unchanged.
         If ((Eff * TextBoxToDouble(Frequency.Text)) > 0) Then
-            Diam = 10.0 ^ ((MaxGain - 20 * Math.Log10(TextBoxToDouble(Frequency.Text)) - 10 * Math.Log10(Eff) - 10 * Math.Log10(ang0)) / 10)
+            Diam = Math.Sqrt(10.0 ^ ((MaxGain - 20 * Math.Log10(TextBoxToDouble(Frequency.Text)) - 10 * Math.Log10(Eff) - 10 * Math.Log10(ang0)) / 10))
             Diameter.Text = Diam.ToString("###0.00 m")
         End If
 

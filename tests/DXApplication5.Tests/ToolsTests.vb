@@ -201,6 +201,13 @@ Public Class ToolsTests
                 antenna.SetFrequency(8.4)
                 Assert.Equal(antenna.getGain(Math.PI / 180), s672.Points(4).Values(0), 6)
                 Assert.NotEqual(0, s672.Points(4).Values(0))
+                ' A gain typed for 65 % at 12 GHz gives the diameter of the antenna panel's formula.
+                all.Frequency.Text = "12"
+                H.CallPrivate(all.Frequency, "OnLeave", EventArgs.Empty)
+                all.Efficiency.Text = "65"
+                all.MaxGain.Text = "45"
+                H.CallPrivate(all.MaxGain, "OnLeave", EventArgs.Empty)
+                Assert.Equal("1.75 m", all.Diameter.Text)
             End Using
         End Using
     End Sub
