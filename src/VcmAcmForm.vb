@@ -5,6 +5,7 @@ Public Class VcmAcmForm
     ''' </summary>
     Public UserAngle(10) As Double, UserGain(10) As Double
     Private NumberOfSetAngles As Integer = 0
+    Private isUpdating As Boolean = False
 
     Public Sub New()
         InitializeComponent()
@@ -161,10 +162,11 @@ Public Class VcmAcmForm
     End Sub
 
     ''' <summary>
-    ''' Only angle edits trigger validation. Gain edits do not re-run checkPars.
+    ''' Only angle edits trigger validation, and not while SetAngleGain fills the boxes. Gain
+    ''' edits do not re-run checkPars.
     ''' </summary>
     Private Sub Angle1_EditValueChanged(sender As Object, e As EventArgs) Handles Angle10.EditValueChanged, Angle9.EditValueChanged, Angle8.EditValueChanged, Angle7.EditValueChanged, Angle6.EditValueChanged, Angle5.EditValueChanged, Angle4.EditValueChanged, Angle3.EditValueChanged, Angle2.EditValueChanged, Angle1.EditValueChanged
-        checkPars()
+        If Not isUpdating Then checkPars()
     End Sub
 
     ''' <summary>
@@ -185,6 +187,7 @@ Public Class VcmAcmForm
             End If
         Next
 
+        isUpdating = True
         Angle1.Text = UserAngle(0).ToString
         Angle2.Text = UserAngle(1).ToString
         Angle3.Text = UserAngle(2).ToString
@@ -205,5 +208,6 @@ Public Class VcmAcmForm
         Gain8.Text = UserGain(7).ToString
         Gain9.Text = UserGain(8).ToString
         Gain10.Text = UserGain(9).ToString
+        isUpdating = False : checkPars()
     End Sub
 End Class

@@ -113,8 +113,9 @@ Public Class InterfererTests
                         CType(dlg, ButterworthFilterForm).Frequency.Text = "0.5"
                     ElseIf TypeOf dlg Is VcmAcmForm Then
                         With CType(dlg, VcmAcmForm)
-                            .Angle1.Text = "10" : .Gain1.Text = "1.5"
-                            .Angle2.Text = "20" : .Gain2.Text = "3"
+                            .Angle1.Text = "5" : .Gain1.Text = "0.5"
+                            .Angle2.Text = "15" : .Gain2.Text = "2"
+                            .Angle3.Text = "30" : .Gain3.Text = "4"
                         End With
                     Else
                         CType(dlg, ExclusionConeForm).ExclusionAngle.Text = "12.5"
@@ -130,7 +131,7 @@ Public Class InterfererTests
             Dim r = Row(main, 0)
             Assert.Equal({"12.5", "2.25", "64000", "40"}, {r("TXPower"), r("Frequency"), r("SymbolRate"), r("DutyCycle")})
             Assert.Equal({"True", "3", "0.5"}, {r("ButterWorth"), r("ButterWorthOrder"), r("ButterWorthFrequency")})
-            Assert.Equal({"True", "10;20", "1.5;3"}, {r("VcmAcmMode"), r("VcmAcmAngle"), r("VcmAcmGain")})
+            Assert.Equal({"True", "5;15;30", "0.5;2;4"}, {r("VcmAcmMode"), r("VcmAcmAngle"), r("VcmAcmGain")})
             Assert.Equal("12.5", r("ExclusionAngle"))
 
             main = SaveAndReload(main, "I3")
@@ -138,8 +139,11 @@ Public Class InterfererTests
             Assert.Equal({12.5, 2.25, 64, 40}, {tx.TXPower, tx.Frequency, tx.SymbolRate, tx.DutyCycleValue}.Select(AddressOf Num))
             Assert.True(tx.ButterworthFilter AndAlso tx.VcmAcm AndAlso tx.ExclusionCone)
             Assert.Equal(3, Num(tx.ButterWorthObj.Order), 6)
-            Assert.Equal(20, Num(tx.VcmAcmObj.Angle2), 6)
+            ' The loaded table is shown whole and written back unchanged when the page is left.
+            Assert.Equal({30.0, 4.0}, {tx.VcmAcmObj.Angle3, tx.VcmAcmObj.Gain3}.Select(AddressOf Num))
             Assert.Equal(12.5, Num(tx.ExclusionConeObj.ExclusionAngle), 6)
+            Click(main, "SetupButton")
+            Assert.Equal({"5;15;30", "0.5;2;4"}, {Row(main, 0)("VcmAcmAngle"), Row(main, 0)("VcmAcmGain")})
         Finally
             main.Dispose()
         End Try
