@@ -425,10 +425,10 @@ Public Class AntennaSubForm
         If AntennaType.SelectedItem = "Parabolic-special" Then
 
             SpecialFormObj.Show()
-            SpecialFormObj.ComputeValues()
             SpecialFormObj.Diam.Text = Diameter.Text
             SpecialFormObj.Eff.Text = Efficiency.Text
             SpecialFormObj.Frequency = frequency
+            SpecialFormObj.ComputeValues()
 
         End If
 

@@ -476,10 +476,13 @@ Public Class VictimTests
                 Assert.Equal(35.0, FormatAndConstantModule.TextBoxToDouble(vt.MaxGain.Text))
                 vt.UDAformObj.SaveButton.PerformClick()
                 Assert.Equal(table, IO.File.ReadAllLines(saved).Skip(1))
-                ' Receiver: the parabolic-special envelope.
+                ' Receiver: the parabolic-special envelope, opened on the panel's 2 m, 60 %, 12 GHz dish.
+                vr.Diameter.Text = "2" : vr.Efficiency.Text = "60" : vr.setFrequency(12)
                 vr.AntennaType.SelectedItem = "Parabolic-special"
                 Dim special = vr.SpecialFormObj
                 Assert.True(special.Visible)
+                ' 10 log10(109.814 * 0.6 * 2^2 * 12^2) = 45.79 dBi; the envelope's 32 - 25 log10(1) and 32 - 25 log10(48).
+                Assert.Equal({45.79, 32.0, -10.03}, {special.MaxGainBox, special.GainFirst, special.GainBack}.Select(Function(b) FormatAndConstantModule.TextBoxToDouble(b.Text)))
                 special.Diam.Text = "3"
                 special.RollOffStart.Text = "2"
                 special.GainConstant.Text = "30"
