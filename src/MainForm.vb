@@ -320,7 +320,7 @@ Public Class MainForm
     ''' <summary>
     ''' Dispatches named actions from the setup page. Each tool window is held in one field: Nothing
     ''' means not open, so a second request while it is open does nothing. CloseWindow resets the
-    ''' field.
+    ''' field (the all-patterns window raises no CloseEvent: its closed, disposed form counts as not open).
     ''' </summary>
     Sub ActionHome(ActionName As String)
         Select Case ActionName
@@ -332,7 +332,7 @@ Public Class MainForm
                     AddHandler AntennaPatternPreviewObj.CloseEvent, AddressOf CloseWindow
                 End If
             Case "ANTENNAMANAGER"
-                If AntennaPatternMgM Is Nothing Then
+                If AntennaPatternMgM Is Nothing OrElse AntennaPatternMgM.IsDisposed Then
                     AntennaPatternMgM = New AllAntennaPatternsShow
                     AntennaPatternMgM.Show()
                 End If
