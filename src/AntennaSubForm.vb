@@ -469,8 +469,8 @@ Public Class AntennaSubForm
 
             SpecialFormObj.Diam.Text = Diameter.Text
             SpecialFormObj.Eff.Text = Efficiency.Text
-            Call SpecialFormObj.ComputeValues
             SpecialFormObj.Frequency = frequency
+            Call SpecialFormObj.ComputeValues
             SpecialFormObj.Show()
 
         End If

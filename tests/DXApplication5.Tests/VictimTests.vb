@@ -506,6 +506,10 @@ Public Class VictimTests
                 Assert.Equal("Parabolic-special", vr.AntennaType.SelectedItem)
                 Assert.Equal(2.0, FormatAndConstantModule.TextBoxToDouble(vr.SpecialFormObj.RollOffStart.Text))
                 Assert.Equal(gain, FormatAndConstantModule.TextBoxToDouble(vr.MaxGain.Text))
+                ' Reopened after a change of frequency, the envelope takes it: 10 log10(109.814 * 0.6 * 4.5^2 * 6^2) = 46.82 dBi.
+                vr.setFrequency(6)
+                vr.OpenUDA.PerformClick()
+                Assert.Equal(46.82, FormatAndConstantModule.TextBoxToDouble(vr.SpecialFormObj.MaxGainBox.Text))
 
                 ' A pattern with a side-lobe level chosen from a list and a pointing.
                 vr.AntennaType.SelectedItem = "Parabolic-S.1528"
