@@ -491,8 +491,8 @@ Public Class AntennaCls
         Dim G2 As Double
         Dim G3 As Double
         'Check lambda / surfaceAccuracy Ratio
-        If SurfaceAccuracy / Lambda / 1000 < 1 / 60 Then SurfaceAccuracy = Lambda / 60
-        If SurfaceAccuracy / Lambda / 1000 > 1 / 15 Then SurfaceAccuracy = Lambda / 15
+        If SurfaceAccuracy / Lambda / 1000 < 1 / 60 Then SurfaceAccuracy = Lambda * 1000 / 60
+        If SurfaceAccuracy / Lambda / 1000 > 1 / 15 Then SurfaceAccuracy = Lambda * 1000 / 15
 
         ' Main-lobe gain is reduced for surface error using the Ruze form 4.343 × (4πσ/λ)²; the
         ' /1000 in the ratio is applied consistently with the clamp above.
@@ -508,7 +508,7 @@ Public Class AntennaCls
         ' and Gmin starts.
         G3 = phi3 * 10 ^ ((G0 - G2 - Gmin) / thr)
 
-        If angle < phi2 Then G = G0 - 3 * (angle / phi1) ^ 2 / 1000
+        If angle < phi2 Then G = G0 - 3 * (angle / phi1) ^ 2
         If angle >= phi2 And angle < phi3 Then G = G0 - G2
         If angle >= phi3 And angle < G3 Then G = G0 - G2 - thr * Math.Log10(angle / phi3)
         If angle >= G3 And angle < 80 Then G = Gmin
@@ -519,8 +519,8 @@ Public Class AntennaCls
     Function ParabolicSA1811a(angle As Double) As Double
         'Ga(φ) = GMAX − 4.343 ×(12.566 371 × surfaceAccuracy /λ / 1000)2 decibels
         'Check lambda / surfaceAccuracy Ratio
-        If SurfaceAccuracy / Lambda / 1000 < 1 / 60 Then SurfaceAccuracy = Lambda / 60
-        If SurfaceAccuracy / Lambda / 1000 > 1 / 15 Then SurfaceAccuracy = Lambda / 15
+        If SurfaceAccuracy / Lambda / 1000 < 1 / 60 Then SurfaceAccuracy = Lambda * 1000 / 60
+        If SurfaceAccuracy / Lambda / 1000 > 1 / 15 Then SurfaceAccuracy = Lambda * 1000 / 15
         Dim G0, Gmin, thr As Double
 
         G0 = GainMaxdB - 4.343 * (4 * Math.PI * SurfaceAccuracy / Lambda / 1000) ^ 2
@@ -540,7 +540,7 @@ Public Class AntennaCls
         phi3 = phi1 * 10 ^ ((G2 - 3) / thr) * Math.Sqrt(thr / 36)
         G3 = phi3 * 10 ^ ((G0 - G2 - Gmin) / thr)
 
-        If angle < phi2 Then G = G0 - 3 * (angle / phi1) ^ 2 / 1000
+        If angle < phi2 Then G = G0 - 3 * (angle / phi1) ^ 2
         If angle >= phi2 And angle < phi3 Then G = G0 - G2
         If angle >= phi3 And angle < G3 Then G = G0 - G2 - thr * Math.Log10(angle / phi3)
         If angle >= G3 And angle < 80 Then G = Gmin
@@ -985,7 +985,7 @@ Public Class AntennaCls
             Next
         End If
         ' At or beyond the last listed angle the last gain is returned.
-        If Not found Then
+        If Not found And UDAlist.Count > 0 Then
             G = UDAlist(UDAlist.Count - 1)(1)
         End If
         Return G
