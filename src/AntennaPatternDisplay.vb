@@ -253,6 +253,11 @@ Public Class AntennaPatternDisplay
                     View.PointMarkerOptions.Size = 8
                     View.Color = ColorModule.getColor(IT_Count)
                 End If
+            Else
+                TableITVRAngle.Add(Nothing)
+                ITVRCrossAngleSeriesList.Add(Nothing)
+                ITVRCrossAnglePointList.Add(Nothing)
+                VRITCrossAnglePointList.Add(Nothing)
             End If
         Next
     End Sub
@@ -447,15 +452,11 @@ Public Class AntennaPatternDisplay
                 Dim MsgExportFile As New MsgPopUp_ExportFile
                 MsgExportFile.addFile(ImageFilePath)
                 MsgExportFile.ShowDialog()
-                If MsgExportFile.DialogResult = Windows.Forms.DialogResult.OK Then
-                    MsgExportFile.Dispose()
-                End If
+                MsgExportFile.Dispose()
             Else
                 Dim MsgPopUpFalseExport As New MsgPopUp("EXPORT FAILED!")
                 MsgPopUpFalseExport.ShowDialog()
-                If MsgPopUpFalseExport.DialogResult = DialogResult.Yes Then
-                    MsgPopUpFalseExport.Dispose()
-                End If
+                MsgPopUpFalseExport.Dispose()
 
             End If
 
