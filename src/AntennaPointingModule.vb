@@ -64,14 +64,14 @@ Module AntennaPointingModule
                 Angle = Math.Acos(DotProduct(VecReverse(ReceiverObj.Position), temp1) / GetNorm(temp1) / GetNorm(ReceiverObj.Position)) * (180 / Math.PI)
                 ' The floor keeps the rescale finite. If the sensor has not moved since the
                 ' previous step, temp0 is zero and the measured angle never approaches TiltAngle,
-                ' so only the 1000-pass cap ends the loop.
+                ' so the loop exits before rescaling and the factor is kept.
                 If Angle < 0.000001 Then
                     Angle = 0.000001
                 End If
                 col = col + 1
                 ' The cap exits before rescaling, so at most 1001 angle evaluations run and the
                 ' last unconverged factor is kept.
-                If col > 1000 Then
+                If col > 1000 Or GetNorm(temp0) = 0 Then
                     Exit Do
                 End If
                 ReceiverObj.ScaleFactor = ReceiverObj.ScaleFactor * ReceiverObj.TiltAngle / Angle
@@ -326,7 +326,7 @@ Module AntennaPointingModule
                     Angle = 0.000001
                 End If
                 col = col + 1
-                If col > 1000 Then
+                If col > 1000 Or GetNorm(temp0) = 0 Then
                     Exit Do
                 End If
                 TransmitterObj.ScaleFactor = TransmitterObj.ScaleFactor * TransmitterObj.TiltAngle / Angle
