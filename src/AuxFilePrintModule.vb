@@ -24,7 +24,7 @@ Module AuxFilePrintModule
                 Dim OpenFileName As String = ResultsStatisticsObj.OutputFolderPath & "\" & ResultsStatisticsObj.SetupName
                 OpenFileName = OpenFileName & ResultsStatisticsObj.OutputFileSuffix & "_EXCESS.txt"
 
-                Dim MyFile2 As New System.IO.StreamWriter(OpenFileName)
+                Using MyFile2 As New System.IO.StreamWriter(OpenFileName)
                 Dim i As Integer
                 Dim IoCrit, NoverIcrit, DoverICrit, EboverNoIoCrit, CoverNICrit As Single
                 Dim NoverIexcess As Single
@@ -178,6 +178,7 @@ Module AuxFilePrintModule
                     End If
                 Next
                 MyFile2.Close()
+                End Using
             End If
         Catch ex As Exception
             '**************************** Declarations ********************************
@@ -185,7 +186,7 @@ Module AuxFilePrintModule
             '**************************************************************************
             Dim MsgPopUpObj As New MsgPopUp("WARNING! Error on writing Excess file")
             ' Any error ends in this modal warning and the method returns normally, so the caller
-            ' goes on with its next report. The pop-up is disposed only when the user answers Yes.
+            ' goes on with its next report. The pop-up is disposed whatever the answer.
             MsgPopUpObj.ShowDialog()
             UserAnswer = MsgPopUpObj.DialogResult
 
@@ -193,6 +194,7 @@ Module AuxFilePrintModule
                 MsgPopUpObj.Dispose()
 
             End If
+            MsgPopUpObj.Dispose()
         End Try
 
     End Sub
@@ -294,6 +296,7 @@ Module AuxFilePrintModule
                 MsgPopUpObj.Dispose()
 
             End If
+            MsgPopUpObj.Dispose()
         End Try
 
     End Sub
@@ -388,10 +391,7 @@ Module AuxFilePrintModule
             ' only a header.
             MsgPopUp_ExportFileObj.ShowDialog()
 
-            If MsgPopUp_ExportFileObj.DialogResult = Windows.Forms.DialogResult.OK Then
-
-                MsgPopUp_ExportFileObj.Dispose()
-            End If
+            MsgPopUp_ExportFileObj.Dispose()
         Catch ex As Exception
             '**************************** Declarations ********************************
             Dim UserAnswer As System.Windows.Forms.DialogResult
@@ -406,6 +406,7 @@ Module AuxFilePrintModule
                 MsgPopUpObj.Dispose()
 
             End If
+            MsgPopUpObj.Dispose()
         End Try
     End Sub
 
@@ -534,6 +535,7 @@ Module AuxFilePrintModule
                 ' TX position storing is on.
                 OpenFileName = SimulationObj.OutputFolderPath & "\" & SimulationObj.SetupName & "_" & LinkName & "_" & ParameterToWrite & "_TimeSeries.txt"
                 TimeSeriesFile = New StreamWriter(OpenFileName)
+                Try
                 ListCounter = 0
 
                 ' When both RX and TX are stored, the TX count wins. The time list length is not
@@ -578,7 +580,9 @@ Module AuxFilePrintModule
 
                     Next
                 End If
+                Finally
                 TimeSeriesFile.Close()
+                End Try
 
             Case "LinkBudget"
                 If LinkObj.StatisticObj.StoreLinkBudget Then
@@ -789,10 +793,7 @@ Module AuxFilePrintModule
             MsgPopUp_ExportFileObj.addFile(OpenFileName)
 
             MsgPopUp_ExportFileObj.ShowDialog()
-            If MsgPopUp_ExportFileObj.DialogResult = Windows.Forms.DialogResult.OK Then
-
-                MsgPopUp_ExportFileObj.Dispose()
-            End If
+            MsgPopUp_ExportFileObj.Dispose()
         Catch ex As Exception
             '**************************** Declarations ********************************
             Dim UserAnswer As System.Windows.Forms.DialogResult
@@ -807,6 +808,7 @@ Module AuxFilePrintModule
                 MsgPopUpObj.Dispose()
 
             End If
+            MsgPopUpObj.Dispose()
         End Try
     End Sub
 
@@ -924,12 +926,7 @@ Module AuxFilePrintModule
                 MsgPopUp_ExportFileObj.addFile(OpenFileName)
 
                 MsgPopUp_ExportFileObj.ShowDialog()
-                If MsgPopUp_ExportFileObj.DialogResult = Windows.Forms.DialogResult.OK Then
-
-                    MsgPopUp_ExportFileObj.Dispose()
-
-
-                End If
+                MsgPopUp_ExportFileObj.Dispose()
 
             End If
         Catch ex As Exception
@@ -946,6 +943,7 @@ Module AuxFilePrintModule
                 MsgPopUpObj.Dispose()
 
             End If
+            MsgPopUpObj.Dispose()
         End Try
     End Sub
 
@@ -972,8 +970,8 @@ Module AuxFilePrintModule
                 ' Skipped entirely when the first link statistics entry has no VTVR contact, and
                 ' then neither file is created.
                 If SimulationObj.SimulationResults.SingleLinkStatisticsList(0).VTVRContact > 0 Then
-                    Dim MyFile2 As New System.IO.StreamWriter(OpenFileName)
-                    Dim MyFile As New System.IO.StreamWriter(EventFileName)
+                    Using MyFile2 As New System.IO.StreamWriter(OpenFileName)
+                    Using MyFile As New System.IO.StreamWriter(EventFileName)
                     Dim time As Single
                     Dim CItimeseries, Esno_ioTimeseries, CaNIimeseries As Double
                     Dim LinkDataRow As String = ""
@@ -1078,6 +1076,8 @@ Module AuxFilePrintModule
 
                     MyFile.Close()
                     MyFile2.Close()
+                    End Using
+                    End Using
                 End If
             End If
         Catch ex As Exception
@@ -1094,6 +1094,7 @@ Module AuxFilePrintModule
                 MsgPopUpObj.Dispose()
 
             End If
+            MsgPopUpObj.Dispose()
         End Try
 
     End Sub
@@ -1180,6 +1181,7 @@ Module AuxFilePrintModule
                 MsgPopUpObj.Dispose()
 
             End If
+            MsgPopUpObj.Dispose()
         End Try
     End Sub
 
@@ -1271,6 +1273,7 @@ Module AuxFilePrintModule
                 MsgPopUpObj.Dispose()
 
             End If
+            MsgPopUpObj.Dispose()
         End Try
 
     End Sub
@@ -1315,6 +1318,7 @@ Module AuxFilePrintModule
                 MsgPopUpObj.Dispose()
 
             End If
+            MsgPopUpObj.Dispose()
         End Try
 
     End Sub
@@ -1374,6 +1378,7 @@ Module AuxFilePrintModule
                 MsgPopUpObj.Dispose()
 
             End If
+            MsgPopUpObj.Dispose()
         End Try
 
     End Sub
@@ -1413,6 +1418,7 @@ Module AuxFilePrintModule
                     MsgPopUpObj.Dispose()
 
                 End If
+                MsgPopUpObj.Dispose()
             End Try
         End If
     End Sub
@@ -1467,6 +1473,7 @@ Module AuxFilePrintModule
                 MsgPopUpObj.Dispose()
 
             End If
+            MsgPopUpObj.Dispose()
         End Try
     End Sub
 
