@@ -43,7 +43,7 @@ Public Class ButterworthFilterForm
         If checkTextEditValue(Me.Order, ">", 0) = False Then
             b = False
         End If
-        If checkTextEditValue(Me.Frequency, "=<>=", 0, 1) = False Then
+        If checkTextEditValue(Me.Frequency, "<>=", 0, 1) = False Then
             b = False
         End If
         Return b
