@@ -332,10 +332,10 @@ Public Class ChartPNG
                         Dim rectDash = New Rectangle(0, 2, 30, 4)
                         Dim rectWhite = New Rectangle(0, 0, 30, 8)
                         Using g As Graphics = Graphics.FromImage(bitmap)
-                            Dim brushDash As Brush = New SolidBrush(e.LegendDrawOptions.Color)
-                            Dim brushWhite As Brush = New SolidBrush(Drawing.Color.White)
-                            g.FillRectangle(brushWhite, rectWhite)
-                            g.FillRectangle(brushDash, rectDash)
+                            Using brushDash As Brush = New SolidBrush(e.LegendDrawOptions.Color), brushWhite As Brush = New SolidBrush(Drawing.Color.White)
+                                g.FillRectangle(brushWhite, rectWhite)
+                                g.FillRectangle(brushDash, rectDash)
+                            End Using
                         End Using
                     End If
                     If DirectCast(e.Series.View, LineSeriesView).LineStyle.DashStyle = DashStyle.Dash Then
@@ -344,25 +344,26 @@ Public Class ChartPNG
                         Dim rect3 = New Rectangle(22, 0, 8, 5)
                         Dim rectWhite = New Rectangle(0, 0, 30, 8)
                         Using g As Graphics = Graphics.FromImage(bitmap)
-                            Dim brushDash As Brush = New SolidBrush(e.LegendDrawOptions.Color)
-                            Dim brushWhite As Brush = New SolidBrush(Drawing.Color.White)
-                            g.FillRectangle(brushWhite, rectWhite)
-                            g.FillRectangle(brushDash, rect1)
-                            g.FillRectangle(brushDash, rect2)
-                            g.FillRectangle(brushDash, rect3)
+                            Using brushDash As Brush = New SolidBrush(e.LegendDrawOptions.Color), brushWhite As Brush = New SolidBrush(Drawing.Color.White)
+                                g.FillRectangle(brushWhite, rectWhite)
+                                g.FillRectangle(brushDash, rect1)
+                                g.FillRectangle(brushDash, rect2)
+                                g.FillRectangle(brushDash, rect3)
+                            End Using
                         End Using
                     End If
                     If DirectCast(e.Series.View, LineSeriesView).LineStyle.DashStyle = DashStyle.Dot Then
                         Using g As Graphics = Graphics.FromImage(bitmap)
-                            Dim brushDot As Brush = New SolidBrush(e.LegendDrawOptions.Color)
-                            Dim rect1 = New Rectangle(0, 0, 5, 5)
-                            Dim rect2 = New Rectangle(7, 0, 5, 5)
-                            Dim rect3 = New Rectangle(15, 0, 5, 5)
-                            Dim rect4 = New Rectangle(23, 0, 5, 5)
-                            g.FillEllipse(brushDot, rect1)
-                            g.FillEllipse(brushDot, rect2)
-                            g.FillEllipse(brushDot, rect3)
-                            g.FillEllipse(brushDot, rect4)
+                            Using brushDot As Brush = New SolidBrush(e.LegendDrawOptions.Color)
+                                Dim rect1 = New Rectangle(0, 0, 5, 5)
+                                Dim rect2 = New Rectangle(7, 0, 5, 5)
+                                Dim rect3 = New Rectangle(15, 0, 5, 5)
+                                Dim rect4 = New Rectangle(23, 0, 5, 5)
+                                g.FillEllipse(brushDot, rect1)
+                                g.FillEllipse(brushDot, rect2)
+                                g.FillEllipse(brushDot, rect3)
+                                g.FillEllipse(brushDot, rect4)
+                            End Using
                         End Using
                     End If
                     e.LegendMarkerImage = bitmap
@@ -378,8 +379,8 @@ Public Class ChartPNG
     ''' <summary>
     ''' Produces a legend-only image: the pane and title are hidden, and the height follows the file
     ''' count. For example, 6 files give 500 * 6 / 12 = 250, and 18 files give 500 * 18 / 24 = 375.
-    ''' From 25 to 47 files, CInt(NumberOfFiles / 500) is 0, so 30 files give 625. A count of 48 or
-    ''' more, or 0 or less, leaves ChartHeight at 0.
+    ''' From 25 to 250 files, CInt(NumberOfFiles / 500) is 0, so 30 files give 625. A count of 0 or
+    ''' less leaves ChartHeight at 0.
     ''' </summary>
     Public Sub SetOnlyLegend(ByVal NumberOfFiles As Integer)
 
@@ -404,7 +405,7 @@ Public Class ChartPNG
         Chart.Legend.AlignmentVertical = DevExpress.XtraCharts.LegendAlignmentVertical.TopOutside
         Chart.Legend.Visibility = DevExpress.Utils.DefaultBoolean.True
 
-        ' This stays in effect only for 25 to 47 files. Up to 24 files it is replaced with
+        ' This stays in effect only for 25 or more files. Up to 24 files it is replaced with
         ' LeftToRight.
         Chart.Legend.Direction = LegendDirection.TopToBottom
 
@@ -417,7 +418,7 @@ Public Class ChartPNG
         ElseIf NumberOfFiles > 12 And NumberOfFiles <= 24 Then
             Chart.Legend.Direction = LegendDirection.LeftToRight
             ChartHeight = 500 * NumberOfFiles / 2 / 12
-        ElseIf NumberOfFiles > 24 And NumberOfFiles < 48 Then
+        ElseIf NumberOfFiles > 24 Then
             'margin between rows
             ChartHeight = CInt(NumberOfFiles / 500) + 500 * NumberOfFiles / 2 / 12
         End If
