@@ -109,10 +109,10 @@ Module ColorModule
 
     Function getColor(ByVal i As Integer) As Color
         Try
-            ' Only indexes 0 to Count - 2 read the palette, so with the 76 entries that is 0 to
-            ' 74. Every other index returns DarkRed, as does every index before initColorList
+            ' Only indexes 0 to Count - 1 read the palette, so with the 76 entries that is 0 to
+            ' 75. Every other index returns DarkRed, as does every index before initColorList
             ' fills the list.
-            If i < ColorList.Count - 1 Then
+            If i < ColorList.Count Then
                 Return ColorList(i)
             End If
         Catch ex As Exception
