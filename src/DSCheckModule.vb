@@ -137,7 +137,7 @@ Module DSCheckModule
         checkGeneralParameters(GeneralRow, GlobalConsistencyErrorList)
 
         Dim VictimRow As DataRow = ds.Tables("VTVRLink").Rows(0)
-        checkVictimPlayerType(VictimRow, ConsistencyErrorList)
+        If Not checkVictimPlayerType(VictimRow, ConsistencyErrorList) Then ConsistencyErrorList = ConsistencyErrorList & vbCrLf & "Victim RXPlayerType / TXPlayerType combination not valid"
 
         ' Only these RX types get location, receiver and antenna checks. Any other RX type adds no
         ' victim message here beyond what the type check reports.
@@ -178,7 +178,7 @@ Module DSCheckModule
                 ' Requires ITIRLink to have at least NumberOfInterferers rows. Otherwise
                 ' Rows(rowIndex) throws.
                 Dim InterfererRow As DataRow = ds.Tables("ITIRLink").Rows(rowIndex)
-                checkInterfererPlayerType(InterfererRow, ConsistencyErrorListList(rowIndex))
+                If Not checkInterfererPlayerType(InterfererRow, ConsistencyErrorListList(rowIndex)) Then ConsistencyErrorListList(rowIndex) = ConsistencyErrorListList(rowIndex) & vbCrLf & "Interferer RXPlayerType / TXPlayerType combination not valid"
                 ' Any SubsetID of 6 or more characters is reported, so the limit is 5.
                 If STRParameterToString(InterfererRow, "SubsetID").Length >= 6 Then
                     ConsistencyErrorListList(rowIndex) = ConsistencyErrorListList(rowIndex) & vbCrLf & "Subset ID shall be not longer than 5 characters"
@@ -228,15 +228,11 @@ Module DSCheckModule
                 ' return False after the dialog closes.
                 Dim popup As New ConsistencyPopUp("WARNING!" & vbCrLf & "One or more unconsistencies found on " & GetFilenameFromFilePath(SetupFilePath) & "  ,  PLEASE CHECK IT!", GlobalConsistencyErrorList, ConsistencyErrorList, ConsistencyErrorListList)
                 popup.ShowDialog()
-                If popup.DialogResult = DialogResult.Yes Then
-                    popup.Dispose()
-                End If
+                popup.Dispose()
             Else
                 Dim popup As New ConsistencyPopUp("WARNING!" & vbCrLf & "One or more unconsistencies found on " & GetFilenameFromFilePath(SetupFilePath) & "  ,  PLEASE CHECK IT!", GlobalConsistencyErrorList, ConsistencyErrorList, ConsistencyErrorListList)
                 popup.ShowDialog()
-                If popup.DialogResult = DialogResult.Yes Then
-                    popup.Dispose()
-                End If
+                popup.Dispose()
             End If
             Return False
         Else
@@ -312,15 +308,11 @@ Module DSCheckModule
             If isMultiRun Then
                 Dim popup As New MsgPopUp("WARNING" & "  | " & GetFilenameFromFilePath(SetupFilePath) & vbCrLf & vbCrLf & ConsistencyErrorList & vbCrLf & vbCrLf & "PLEASE CHECK IT")
                 popup.ShowDialog()
-                If popup.DialogResult = DialogResult.Yes Then
-                    popup.Dispose()
-                End If
+                popup.Dispose()
             Else
                 Dim popup As New MsgPopUp("WARNING!" & vbCrLf & vbCrLf & ConsistencyErrorList & vbCrLf & vbCrLf & "PLEASE CHECK IT")
                 popup.ShowDialog()
-                If popup.DialogResult = DialogResult.Yes Then
-                    popup.Dispose()
-                End If
+                popup.Dispose()
             End If
             Return False
         Else
@@ -401,7 +393,7 @@ Module DSCheckModule
                 If Not checkDSValue(rowObj, RXorTX & "PerigeeArgument", "=<>=", 0, 360, "##0.000 deg", errorMsg) Then checkDSPlayerDynamics = False
                 If Not checkDSValue(rowObj, RXorTX & "MeanAnomaly", "=<>=", -360, 360, "##0.000 deg", errorMsg) Then checkDSPlayerDynamics = False
                 ' The minimum range is checked only for the TX side.
-                If RXorTX = "TX" And Not checkDSValue(rowObj, "TXMinimumRange", ">=", 0, "######0.00 km", errorMsg) Then checkDSPlayerDynamics = False
+                If RXorTX = "TX" AndAlso Not checkDSValue(rowObj, "TXMinimumRange", ">=", 0, "######0.00 km", errorMsg) Then checkDSPlayerDynamics = False
 
                 ' With the SSO flag set, the epoch date and time and the right ascension are not
                 ' checked, and only the MLTAN time is checked. Without it, MLTAN is ignored.
@@ -765,8 +757,8 @@ Module DSCheckModule
         Select Case (temp32)
             Case "BPSK", "8PSK", "16PSK", "QPSK"
                 If Not checkDSValue(rowObj, "ModulationIndex", "=<>=", 0, Math.PI, "###0.000 rad/pk", errorMsg) Then checkModulationPars = False
-                If VictimOrInterferer = "VICTIM" And Not checkDSValue(rowObj, "SquaringLoss", ">=", 0, "####0.00 dB", errorMsg) Then checkModulationPars = False
-                If VictimOrInterferer = "INTERFERER" And Not checkDSValue(rowObj, "Leakage", "<=", 0, "####0.00 dB", errorMsg) Then checkModulationPars = False
+                If VictimOrInterferer = "VICTIM" AndAlso Not checkDSValue(rowObj, "SquaringLoss", ">=", 0, "####0.00 dB", errorMsg) Then checkModulationPars = False
+                If VictimOrInterferer = "INTERFERER" AndAlso Not checkDSValue(rowObj, "Leakage", "<=", 0, "####0.00 dB", errorMsg) Then checkModulationPars = False
             Case "Carrier Only"
                 'nothing to do
             Case "Sinewave Subcarrier"
@@ -982,9 +974,7 @@ Module DSCheckModule
             RES = False
             Dim popup As New MsgPopUp("WARNING! With OEM file time step >= 1s")
             popup.ShowDialog()
-            If popup.DialogResult = DialogResult.Yes Then
-                popup.Dispose()
-            End If
+            popup.Dispose()
         End If
 
         If RES Then
@@ -1014,11 +1004,11 @@ Module DSCheckModule
 
                 If popup.DialogResult = DialogResult.Yes Then
                     ' Both values are written back into GeneralInfo as en-US text with two
-                    ' decimals and then read back. The re-check below therefore compares the
-                    ' rounded figures: a file step of 12.345 s is stored as 12.35, which is larger
-                    ' and makes RES False.
-                    ds.Tables("GeneralInfo").Rows(0).Item("SimulationStep") = (TimeStepTmp.ToString("####0.00", culture_enUS))
-                    ds.Tables("GeneralInfo").Rows(0).Item("SimulationDuration") = (DurationTmp.ToString("#####0.00", culture_enUS))
+                    ' decimals, rounded down, and then read back. The re-check below therefore
+                    ' compares the truncated figures: a file step of 12.345 s is stored as 12.34,
+                    ' which does not exceed it.
+                    ds.Tables("GeneralInfo").Rows(0).Item("SimulationStep") = ((Math.Floor(TimeStepTmp * 100) / 100).ToString("####0.00", culture_enUS))
+                    ds.Tables("GeneralInfo").Rows(0).Item("SimulationDuration") = ((Math.Floor(DurationTmp * 100) / 100).ToString("#####0.00", culture_enUS))
                     popup.Dispose()
                     SimTimeStep = DBLParameterToDBL(ds.Tables("GeneralInfo").Rows(0), "SimulationStep")
                     SimDuration = DBLParameterToDBL(ds.Tables("GeneralInfo").Rows(0), "SimulationDuration")
@@ -1035,9 +1025,7 @@ Module DSCheckModule
                     Next
                     Dim popup1 As New MsgPopUp("Duration and Timestep modified")
                     popup1.ShowDialog()
-                    If popup1.DialogResult = DialogResult.Yes Then
-                        popup1.Dispose()
-                    End If
+                    popup1.Dispose()
                 End If
                 ' Cancel rejects the setup. A dialog result other than Yes or Cancel leaves the
                 ' original step and duration in place, and RES stays True.
@@ -1045,6 +1033,7 @@ Module DSCheckModule
                     popup.Dispose()
                     RES = False
                 End If
+                popup.Dispose()
             End If
             ' The interpolation notice is shown only for single runs. It appears when the
             ' simulation step is smaller than at least one file step, so a multi-run batch is not
@@ -1061,9 +1050,7 @@ Module DSCheckModule
                         Dim popup As New MsgPopUp("One or more external files have a time step larger than the simulation one." & vbCrLf &
                                                   "Linear interpolation will be used at runtime.")
                         popup.ShowDialog()
-                        If popup.DialogResult = DialogResult.Yes Then
-                            popup.Dispose()
-                        End If
+                        popup.Dispose()
                     End If
                 End If
 
@@ -1175,8 +1162,9 @@ Module DSCheckModule
                     checkDSSelection(row, RXorTX & "UDAPointing", PointingList, errorMsg)
                     Dim UDATextAngle As String = STRParameterToString(row, RXorTX & "UserAngle")
                     Dim UDATextGain As String = STRParameterToString(row, RXorTX & "UserGain")
-                    ' Angles must start at 0 and then rise strictly. A pair is compared only when
-                    ' both angles are non-zero. For example, "0;5;10" passes, while "0;10;5"
+                    ' Angles must start at 0 and then rise strictly. A later pair is compared only
+                    ' when both angles are non-zero, and the first pair whenever the second angle
+                    ' is non-zero. For example, "0;5;10" passes, while "0;10;5"
                     ' fails. With a single angle the loop does not run, so the first-angle test is
                     ' skipped.
                     Dim UDAAngle As List(Of Double) = getDoubleList(UDATextAngle, ";"c)
@@ -1186,6 +1174,9 @@ Module DSCheckModule
                         If index = 0 Then
                             If UDAAngle.Item(0) <> 0 Then
                                 errorMsg = errorMsg & vbCrLf & "UDA first angle value N/A"
+                            End If
+                            If (UDAAngle.Item(1) - UDAAngle.Item(0)) <= 0 And UDAAngle.Item(1) <> 0 Then
+                                errorMsg = errorMsg & vbCrLf & "UDA angles arror"
                             End If
                         End If
                         If index > 0 Then
@@ -1398,10 +1389,14 @@ Module DSCheckModule
         Dim date_year As Integer
         Dim listDateString As List(Of String)
 
-        ' Expects "day/month/year" with at least three '/'-separated fields. Fewer fields make the
-        ' list indexing throw. The year is not checked, and February accepts 29 in any year.
+        ' Expects "day/month/year" with at least three '/'-separated fields. Fewer fields are
+        ' reported as not applicable. The year is not checked, and February accepts 29 in any year.
         date_months = STRParameterToString(rowObj, name)
         listDateString = getStringList(date_months, "/"c)
+        If listDateString.Count < 3 Then
+            errorMsg = errorMsg & vbCrLf & name & " = " & date_months & "  not applicable"
+            Return False
+        End If
         date_day = getDBLfromTEXT(listDateString(0))
         date_month = getDBLfromTEXT(listDateString(1))
         date_year = getDBLfromTEXT(listDateString(2))
@@ -1443,6 +1438,10 @@ Module DSCheckModule
         date_time = STRParameterToString(rowObj, name)
 
         listTimeString = getStringList(date_time, ":"c)
+        If listTimeString.Count < 3 Then
+            errorMsg = errorMsg & vbCrLf & name & " = " & date_time & "  not applicable"
+            Return False
+        End If
         hours = getDBLfromTEXT(listTimeString(0))
         mins = getDBLfromTEXT(listTimeString(1))
         secs = getDBLfromTEXT(listTimeString(2))
@@ -1481,6 +1480,7 @@ Module DSCheckModule
             If VcmAcmAngles.Count > 1 Then
                 For index As Integer = 0 To VcmAcmAngles.Count - 2
                     If VcmAcmAngles.Item(index) <= 0 Then
+                        errorMsg = errorMsg & vbCrLf & "VCMACM Angle and Gains not valid"
                         Return False
                     End If
                     If VcmAcmAngles.Item(index + 1) - VcmAcmAngles.Item(index) <= 0 Then
