@@ -113,9 +113,7 @@ Module DSMgmModule
             ' A failed delete only shows a warning; it does not change the function's result.
             Dim EndWork As New MsgPopUp("WARNING  | TEMP FILE HAS NOT BEEN DELETED")
             EndWork.ShowDialog()
-            If EndWork.DialogResult = DialogResult.Yes Then
-                EndWork.Dispose()
-            End If
+            EndWork.Dispose()
         End Try
 
     End Function
@@ -286,7 +284,7 @@ Module DSMgmModule
             ' temperature.
             Case "RADAR"
                 Type = "Radar Station"
-                CarrierLoop = DBLParameterToDBL(dr, "Frequency").ToString("###########0.00 Hz")
+                CarrierLoop = DBLParameterToDBL(dr, "Frequency").ToString("##0.000000 GHz")
                 DataLoop = (DBLParameterToDBL(dr, "BWDataLoop") / 1000).ToString("#######0.00 kHz")
             Case "PS"
                 Type = "Passive Sensor"
@@ -300,7 +298,7 @@ Module DSMgmModule
             Case "AIRBORNE"
                 Type = "Airborne Radar"
                 NoiseTemperature = "Rotating Radar"
-                CarrierLoop = DBLParameterToDBL(dr, "Frequency").ToString("###########0.00 Hz")
+                CarrierLoop = DBLParameterToDBL(dr, "Frequency").ToString("##0.000000 GHz")
                 DataLoop = (DBLParameterToDBL(dr, "BWDataLoop") / 1000).ToString("#######0.00 kHz")
             Case "AIRPLANE"
                 If STRParameterToBOOLEAN(dr, "RXIFIC") Then
@@ -441,7 +439,7 @@ Module DSMgmModule
 
     Public Function DSRemoveInterferer(ByRef ds As DataSet, ByVal index As Integer) As Boolean
         DSRemoveInterferer = False
-        If index <= ds.Tables("ITIRLink").Rows.Count Then
+        If index < ds.Tables("ITIRLink").Rows.Count Then
             ds.Tables("ITIRLink").Rows(index).Delete()
             DSRemoveInterferer = True
         End If
@@ -893,9 +891,7 @@ Module DSMgmModule
             If flagwrite Then
                 Dim fileready As New MsgPopUp(filewritten & " written")
                 fileready.ShowDialog()
-                If fileready.DialogResult = DialogResult.Yes Then
-                    fileready.Dispose()
-                End If
+                fileready.Dispose()
             End If
             ' Reported once: the next update shows only its own errors.
             ErrorDSMgm.Clear()
