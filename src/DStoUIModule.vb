@@ -1421,9 +1421,7 @@ Module DStoUIModule
                     Catch ex As Exception
                         Dim p As New MsgPopUp("WARNING!" & vbCrLf & "Error occured during Old 672 Antenna conversion")
                         p.ShowDialog()
-                        If p.DialogResult = DialogResult.Yes Then
-                            p.Dispose()
-                        End If
+                        p.Dispose()
 
                     End Try
 
@@ -1447,9 +1445,7 @@ Module DStoUIModule
                     Catch ex As Exception
                         Dim p As New MsgPopUp("WARNING!" & vbCrLf & "Error occured during Old 672 Antenna conversion")
                         p.ShowDialog()
-                        If p.DialogResult = DialogResult.Yes Then
-                            p.Dispose()
-                        End If
+                        p.Dispose()
                     End Try
 
                 End If
@@ -1468,9 +1464,7 @@ Module DStoUIModule
                     Catch ex As Exception
                         Dim p As New MsgPopUp("WARNING!" & vbCrLf & "Error occured during Old 672 Antenna conversion")
                         p.ShowDialog()
-                        If p.DialogResult = DialogResult.Yes Then
-                            p.Dispose()
-                        End If
+                        p.Dispose()
                     End Try
                 End If
 
