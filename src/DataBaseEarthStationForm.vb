@@ -31,9 +31,7 @@ Public Class DataBaseEarthStationForm
         Catch ex As Exception
             Dim popup As New MsgPopUp("WARNING!" + vbCrLf + "Default DB not found. Open a new one")
             popup.ShowDialog()
-            If popup.DialogResult = DialogResult.Yes Then
-                popup.Dispose()
-            End If
+            popup.Dispose()
         End Try
 
     End Sub
@@ -43,7 +41,7 @@ Public Class DataBaseEarthStationForm
         ' stored.
         SetFormat(Longitude, "##0.00000 deg")
         SetFormat(Latitude, "##0.00000 deg")
-        SetFormat(Altitude, "##0.00000 deg")
+        SetFormat(Altitude, "##0.00000 km")
         ' Set values so initial check passes: Otherwise WARNING would be triggered
         Longitude.Text = 0.ToString
         Latitude.Text = 0.ToString
@@ -145,9 +143,7 @@ Public Class DataBaseEarthStationForm
         Else
             Dim popup As New MsgPopUp("WARNING!" + vbCrLf + "Please change station ID, it already exists")
             popup.ShowDialog()
-            If popup.DialogResult = DialogResult.Yes Then
-                popup.Dispose()
-            End If
+            popup.Dispose()
             OKflag = False
         End If
 
@@ -278,10 +274,16 @@ Public Class DataBaseEarthStationForm
         End With
 
         If (openFileDialog1.ShowDialog() = DialogResult.OK) Then
-            LoadDB(openFileDialog1.FileName)
-            LabelDBStatus.Text = "Data Base succesfully opened"
-            LabelDBStatus.Appearance.ForeColor = Color.Green
+            Try
+                LoadDB(openFileDialog1.FileName)
+                LabelDBStatus.Text = "Data Base succesfully opened"
+                LabelDBStatus.Appearance.ForeColor = Color.Green
+            Catch ex As Exception
+                LabelDBStatus.Text = "Data Base could not be opened"
+                LabelDBStatus.Appearance.ForeColor = Color.Red
+            End Try
         End If
+        openFileDialog1.Dispose()
     End Sub
     ' -------------------------------------------------------------------------------------------------------------------------------
     Private Sub NewDB_Click(sender As Object, e As EventArgs) Handles NewDB.Click
@@ -384,8 +386,13 @@ Public Class DataBaseEarthStationForm
                 SortIt(DBdataset, openFileDialog1.FileName)
             End If
             ' Update View and give feedback
-            LabelStatusUpdate.Text = "Station Copied"
-            LabelStatusUpdate.Appearance.ForeColor = Color.Green
+            If flag Then
+                LabelStatusUpdate.Text = "Station Copied"
+                LabelStatusUpdate.Appearance.ForeColor = Color.Green
+            Else
+                LabelStatusUpdate.Text = "Station not Copied"
+                LabelStatusUpdate.Appearance.ForeColor = Color.Red
+            End If
         End If
     End Sub
     ' -------------------------------------------------------------------------------------------------------------------------------
@@ -394,6 +401,7 @@ Public Class DataBaseEarthStationForm
         If SelectedStation IsNot Nothing Then
             ' NumberOfStations is recounted again by UpdateView below.
             SelectedStation.Delete()
+            SelectedTable.AcceptChanges()
             NumberOfStations = SelectedTable.Rows.Count
             WriteXML(SelectedDB, DBfilepath)
             SelectedStation = Nothing
@@ -407,6 +415,14 @@ Public Class DataBaseEarthStationForm
         ' Modifies the selected station
         If SelectedStation IsNot Nothing Then
             Dim ESID As String = ID.Text
+            For Each row As DataRow In SelectedTable.Rows
+                If row IsNot SelectedStation AndAlso row.RowState <> DataRowState.Deleted AndAlso row("ID").ToString = ID.Text Then
+                    Dim popup As New MsgPopUp("WARNING!" + vbCrLf + "Please change station ID, it already exists")
+                    popup.ShowDialog()
+                    popup.Dispose()
+                    Exit Sub
+                End If
+            Next
             SelectedStation("ID") = ID.Text
             SelectedStation("Longitude") = TextBoxToString(Longitude.Text)
             SelectedStation("Latitude") = TextBoxToString(Latitude.Text)
@@ -427,9 +443,7 @@ Public Class DataBaseEarthStationForm
         If ID.Text = "" Then
             Dim popup As New MsgPopUp("WARNING!" + vbCrLf + "Please insert a station ID")
             popup.ShowDialog()
-            If popup.DialogResult = DialogResult.Yes Then
-                popup.Dispose()
-            End If
+            popup.Dispose()
         Else
             If SelectedTable IsNot Nothing Then
                 Dim asserted As Boolean
@@ -450,9 +464,7 @@ Public Class DataBaseEarthStationForm
             Else
                 Dim popup As New MsgPopUp("WARNING!" + vbCrLf + "Please select a DB or Initialize a new one")
                 popup.ShowDialog()
-                If popup.DialogResult = DialogResult.Yes Then
-                    popup.Dispose()
-                End If
+                popup.Dispose()
                 LabelStatusUpdate.Text = "Station not Added"
                 LabelStatusUpdate.Appearance.ForeColor = Color.Red
             End If
@@ -544,18 +556,20 @@ Public Class DataBaseEarthStationForm
     ' -------------------------------------------------------------------------------------------------------------------------------
     ' Load function, fills dataset and table
     Public Sub LoadDB(filepath As String)
+        ' The file is read first, so a read error leaves the current DB in place.
+        Dim NewDB As New DataSet
+        ReadXML(NewDB, filepath)
         ' The previous DataSet is disposed before being replaced.
         If SelectedDB IsNot Nothing Then
             SelectedDB.Dispose()
         End If
         DBfilepath = filepath
         getDBName()
-        SelectedDB = New DataSet
-        ReadXML(SelectedDB, filepath)
-        ' A file holding no stations can load with no tables, so the schema is rebuilt here. The
-        ' names "EarthStationDatabase", "ID", "Longitude", "Latitude" and "Altitude" must match
-        ' the other places that build this table.
-        If SelectedDB.Tables.Count = 0 Then
+        SelectedDB = NewDB
+        ' A file holding no stations can load with no tables, and another file may lack this
+        ' table, so the schema is rebuilt here. The names "EarthStationDatabase", "ID",
+        ' "Longitude", "Latitude" and "Altitude" must match the other places that build this table.
+        If SelectedDB.Tables("EarthStationDatabase") Is Nothing Then
             SelectedDB.Tables.Add("EarthStationDatabase")
             SelectedDB.Tables("EarthStationDatabase").Columns.Add("ID")
             SelectedDB.Tables("EarthStationDatabase").Columns.Add("Longitude")
