@@ -24,9 +24,7 @@ Partial Public Class DataBaseSatelliteForm
         Catch ex As Exception
             Dim msg As New MsgPopUp("Warning! Default DB not found. Please open a new one")
             msg.ShowDialog()
-            If msg.DialogResult = DialogResult.Yes Then
-                msg.Dispose()
-            End If
+            msg.Dispose()
         End Try
 
     End Sub
@@ -268,18 +266,27 @@ Partial Public Class DataBaseSatelliteForm
 
     Private Sub OpenDB_Click(sender As Object, e As EventArgs) Handles OpenDB.Click
 
-        Dim OpenIt As New OpenFileDialog
-        OpenIt.Title = "Open File Dialog"
-        OpenIt.InitialDirectory = DBfilepath
-        OpenIt.Filter = FileFilter
-        OpenIt.FilterIndex = 2
-        OpenIt.RestoreDirectory = True
+        Using OpenIt As New OpenFileDialog
+            OpenIt.Title = "Open File Dialog"
+            OpenIt.InitialDirectory = DBfilepath
+            OpenIt.Filter = FileFilter
+            OpenIt.FilterIndex = 2
+            OpenIt.RestoreDirectory = True
 
-        If OpenIt.ShowDialog() = DialogResult.OK Then
-            LoadDB(OpenIt.FileName)
-            LabelDBStatus.Text = "Data Base succesfully opened"
-            LabelDBStatus.Appearance.ForeColor = Color.Green
-        End If
+            If OpenIt.ShowDialog() = DialogResult.OK Then
+                Try
+                    LoadDB(OpenIt.FileName)
+                    LabelDBStatus.Text = "Data Base succesfully opened"
+                    LabelDBStatus.Appearance.ForeColor = Color.Green
+                Catch ex As Exception
+                    LabelDBStatus.Text = "Data Base could not be opened"
+                    LabelDBStatus.Appearance.ForeColor = Color.Red
+                    Using msg As New MsgPopUp("Warning! The selected DB could not be opened")
+                        msg.ShowDialog()
+                    End Using
+                End Try
+            End If
+        End Using
 
     End Sub
 
@@ -350,14 +357,12 @@ Partial Public Class DataBaseSatelliteForm
             ' The date is written with InvariantCulture in dd/MM/yyyy, the same pattern set on the
             ' EpochDate field, so it does not depend on the user's locale.
             TableToFill.Rows(TableToFill.Rows.Count - 1).Item("EpochDate") = EpochDate.DateTime.ToString("dd/MM/yyyy", CultureInfo.InvariantCulture)
-            TableToFill.Rows(TableToFill.Rows.Count - 1).Item("EpochTime") = CDate(EpochTime.Text)
+            TableToFill.Rows(TableToFill.Rows.Count - 1).Item("EpochTime") = CDate(EpochTime.Text).ToString("HH:mm:ss", CultureInfo.InvariantCulture)
             OKflag = True
         Else
             Dim msg As New MsgPopUp("WARNING! The Satellite ID already exists in DB" + vbCrLf + "Please select another ID")
             msg.ShowDialog()
-            If msg.DialogResult = DialogResult.Yes Then
-                msg.Dispose()
-            End If
+            msg.Dispose()
             ' The caller reads OKflag to know whether a row was added. False means the table was
             ' left unchanged.
             OKflag = False
