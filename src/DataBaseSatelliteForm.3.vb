@@ -145,9 +145,9 @@ Partial Public Class DataBaseSatelliteForm
             DBButtonsAvailability()
             SatelliteButtonsAvailability()
             FillFields()
-        Else
+        ElseIf ComboBoxStation.Properties.Items.Count > 0 AndAlso SelectedSatellite IsNot Nothing Then
             ' Setting the index re-enters this handler, so a cleared selection falls back to the
-            ' first entry.
+            ' first entry while a satellite is selected.
             ComboBoxStation.SelectedIndex = 0
         End If
     End Sub
@@ -354,8 +354,7 @@ Partial Public Class DataBaseSatelliteForm
                 Call SortIt(sourceDB, openFileDialog1.FileName)
             End If
 
-            'Writing the XML
-            WriteXML(sourceDB, openFileDialog1.FileName)
+            'The XML was written, sorted, by the sort module
             LabelStatusUpdate.Text = "Satellite Copied"
             LabelStatusUpdate.Appearance.ForeColor = Color.Green
         End If
@@ -368,7 +367,7 @@ Partial Public Class DataBaseSatelliteForm
 
         If SelectedSatellite IsNot Nothing Then
             'Deleting the selected Satellite
-            SelectedSatellite.Delete()
+            SelectedTable.Rows.Remove(SelectedSatellite)
 
             'Updating the Number of satellite
             NumberOfSatellites = SelectedTable.Rows.Count
@@ -416,7 +415,7 @@ Partial Public Class DataBaseSatelliteForm
             SelectedSatellite("EpochDate") = EpochDate.DateTime.ToString("dd/MM/yyyy", CultureInfo.InvariantCulture)
             ' EpochTime must parse as a date or time in the current culture. Otherwise CType
             ' throws and nothing below runs.
-            SelectedSatellite("EpochTime") = CType(EpochTime.Text, Date)
+            SelectedSatellite("EpochTime") = CType(EpochTime.Text, Date).ToString("HH:mm:ss", CultureInfo.InvariantCulture)
 
             'Calling the sort module
             Call SortIt(SelectedDB, DBfilepath)
@@ -452,9 +451,7 @@ Partial Public Class DataBaseSatelliteForm
             Dim msgform As New MsgPopUp("WARNING!" + ControlChars.NewLine +
                                 "Please insert an ID")
             msgform.ShowDialog()
-            If msgform.DialogResult = DialogResult.Yes Then
-                msgform.Dispose()
-            End If
+            msgform.Dispose()
         Else
             'Checking if an active DB is given
             If SelectedTable IsNot Nothing Then
@@ -486,9 +483,7 @@ Partial Public Class DataBaseSatelliteForm
                 Dim msgform As New MsgPopUp("WARNING!" + ControlChars.NewLine +
                                     "Select a DB or Initialize a new one")
                 msgform.ShowDialog()
-                If msgform.DialogResult = DialogResult.Yes Then
-                    msgform.Dispose()
-                End If
+                msgform.Dispose()
 
                 'Setting the LabelStatusUpdate
                 LabelStatusUpdate.Text = "Satellite not Added"
@@ -529,10 +524,18 @@ Partial Public Class DataBaseSatelliteForm
                 oread = New StreamReader(openFileDialog1.FileName)
 
                 'Adding satellites
-                AddTLESatellites(oread)
-
-                'Closing the reader TLE Reader
-                oread.Close()
+                Try
+                    AddTLESatellites(oread)
+                Catch ex As Exception
+                    'Reloading the file drops the rows of the failed import
+                    LoadDB(DBfilepath)
+                    Dim msgform As New MsgPopUp("WARNING!!" + ControlChars.NewLine + "FILE FORMAT ERROR")
+                    msgform.ShowDialog()
+                    msgform.Dispose()
+                Finally
+                    'Closing the reader TLE Reader
+                    oread.Close()
+                End Try
             Else
                 'Closing the reader TLE Reader
                 oread.Close()
@@ -684,9 +687,7 @@ Partial Public Class DataBaseSatelliteForm
             msgform.ShowDialog()
 
             'Setting the Msgform Dialog results
-            If msgform.DialogResult = DialogResult.Yes Then
-                msgform.Dispose()
-            End If
+            msgform.Dispose()
 
             'Exiting the function
             CheckTLEfiles = False
@@ -816,9 +817,7 @@ Partial Public Class DataBaseSatelliteForm
         'Message form showing the end of the adding process
         Dim msgform As New MsgPopUp(Resultweb)
         msgform.ShowDialog()
-        If msgform.DialogResult = DialogResult.Yes Then
-            msgform.Dispose()
-        End If
+        msgform.Dispose()
 
     End Sub
 
@@ -865,14 +864,16 @@ Partial Public Class DataBaseSatelliteForm
         'Settings TABLE2
         table2 = DB2.Tables("SatelliteDatabase")
 
-        ' Each sorted ID is matched to the first table1 row carrying it. The search always ends
-        ' because every ID in str came from table1.
+        ' Each sorted ID is matched to the first table1 row carrying it that is not yet copied.
+        ' The search always ends because every ID in str came from table1.
+        Dim usedRows As New List(Of Integer)
         For i As Integer = 0 To str.Count - 1
             Dim j As Integer = -1
             judge = True
             While judge = True
                 j = j + 1
-                If table1.Rows(j)("ID").ToString() = str(i) Then
+                If table1.Rows(j)("ID").ToString() = str(i) AndAlso Not usedRows.Contains(j) Then
+                    usedRows.Add(j)
                     'Loads row to DB selected table
                     table2.Rows.Add("")
                     table2.Rows(table2.Rows.Count - 1)("ID") = table1.Rows(j)("ID")
@@ -902,6 +903,10 @@ Partial Public Class DataBaseSatelliteForm
     'Sub to Load any DB
     Public Sub LoadDB(filepath As String)
 
+        'Loading the XML File first, so a read error leaves the current DB in place
+        Dim NewDB As New DataSet()
+        ReadXML(NewDB, filepath)
+
         'Removing and recreating data if required
         If SelectedDB IsNot Nothing Then
             ' The old DataSet is disposed. SelectedTable and SelectedSatellite are pointed at the
@@ -910,13 +915,10 @@ Partial Public Class DataBaseSatelliteForm
         End If
         DBfilepath = filepath
         Call getDBName()
-        SelectedDB = New DataSet()
+        SelectedDB = NewDB
 
-        'Loading the XML File
-        ReadXML(SelectedDB, filepath)
-
-        'Checking if the DB is empty
-        If SelectedDB.Tables.Count = 0 Then
+        'Checking if the DB has no satellite table
+        If SelectedDB.Tables("SatelliteDatabase") Is Nothing Then
 
             'Creates the DataTable inside the dataset that will contain the TLE data
             SelectedDB.Tables.Add("SatelliteDatabase")
