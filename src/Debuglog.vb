@@ -42,12 +42,12 @@ Module DebugLog
         For i As Integer = 0 To SystemObj.NumberofInterferer - 1
             file.WriteLine(" ")
             ' Transmitter types outside both lists give no header for this ITIR section.
-            Select Case SystemObj.ITVRLink(i).Transmitter.PlayerType
+            Select Case SystemObj.ITIRLink(i).Transmitter.PlayerType
 
                 Case "SAT", "ES", "EXT"
-                    file.WriteLine("| ITIR Link #" & (i + 1) & " | Transmitter: " & SystemObj.ITVRLink(i).Transmitter.PlayerID + "   Receiver: " + SystemObj.ITVRLink(i).Receiver.PlayerID)
+                    file.WriteLine("| ITIR Link #" & (i + 1) & " | Transmitter: " & SystemObj.ITIRLink(i).Transmitter.PlayerID + "   Receiver: " + SystemObj.ITIRLink(i).Receiver.PlayerID)
                 Case "FS", "HAPS", "MOBILE", "EESS"
-                    file.WriteLine("| ITIR Link #" & (i + 1) & " | Transmitter: " & SystemObj.ITVRLink(i).Transmitter.PlayerID)
+                    file.WriteLine("| ITIR Link #" & (i + 1) & " | Transmitter: " & SystemObj.ITIRLink(i).Transmitter.PlayerID)
             End Select
             ' Each interferer is logged as two links. ITIR gets positions and transmission state;
             ' ITVR gets visibility only and, on its own event flag, a budget.
