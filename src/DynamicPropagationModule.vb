@@ -124,7 +124,7 @@ Module DynamicPropagationModule
     End Sub
 
     Public Function getJ2000Offset(ByVal EpochDateTime As Date) As Double
-        Dim J2000Epoch As Date = Date.ParseExact("01/01/2000 12:00:00", "MM/dd/yyyy HH:mm:ss", Nothing)
+        Dim J2000Epoch As Date = Date.ParseExact("01/01/2000 12:00:00", "MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture)
         ' Splits the offset into whole days (both dates at 12:00) and a time-of-day difference
         ' from noon, which is negative before noon. Example: 2000-01-02 06:00 gives 1 day minus
         ' 21600 s, so 0.75.
@@ -205,7 +205,7 @@ Module DynamicPropagationModule
     ''' negative angle is returned unwrapped.
     ''' </summary>
     Public Function GetStartEarthRotationAngle(ByVal EpochDateTime As Date) As Double
-        Dim J2000Epoch As Date = Date.ParseExact("01/01/2000 00:00:00", "MM/dd/yyyy HH:mm:ss", Nothing)
+        Dim J2000Epoch As Date = Date.ParseExact("01/01/2000 00:00:00", "MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture)
         Dim J2000EpochToday As New Date(J2000Epoch.Year, J2000Epoch.Month, J2000Epoch.Day, EpochDateTime.Hour, EpochDateTime.Minute, EpochDateTime.Second)
         Dim InputDateToday As New Date(EpochDateTime.Year, EpochDateTime.Month, EpochDateTime.Day, J2000Epoch.Hour, J2000Epoch.Minute, J2000Epoch.Second)
         Dim DaysToAdd As Double
