@@ -102,7 +102,11 @@ Public Class ESDynSubForm
     Private Sub ComboBoxStation_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxStation.SelectedIndexChanged
         ' Combo item i is row i of SelectedTable, because FillComboBox adds IDs in row order and
         ' typing in the combo is disabled.
-        SelectedStation = SelectedTable.Rows(ComboBoxStation.SelectedIndex)
+        If ComboBoxStation.SelectedIndex < 0 Then
+            SelectedStation = Nothing
+        Else
+            SelectedStation = SelectedTable.Rows(ComboBoxStation.SelectedIndex)
+        End If
         If SelectedStation IsNot Nothing Then
             ID.Text = SelectedStation.Item("ID").ToString
             Longitude.Text = SelectedStation.Item("Longitude").ToString
@@ -124,16 +128,25 @@ Public Class ESDynSubForm
         LoadDBFile.FilterIndex = 2
         LoadDBFile.RestoreDirectory = True
         If LoadDBFile.ShowDialog() = DialogResult.OK Then 'Try to read the file
+            ' A read error is reported and the current database is kept.
+            Dim NewDB As New DataSet
+            Try
+                ReadXML(NewDB, LoadDBFile.FileName)
+            Catch ex As Exception
+                NewDB.Dispose()
+                LoadDBFile.Dispose()
+                MsgBox(ex.Message)
+                Return
+            End Try
             If SelectedDB IsNot Nothing Then
                 SelectedDB.Dispose()
             End If
-            SelectedDB = New DataSet
+            SelectedDB = NewDB
             DBfilepath = LoadDBFile.FileName
             getDBName()
-            ReadXML(SelectedDB, DBfilepath)
-            ' A file that yields no tables gets an empty table with the four columns read later,
-            ' so SelectedTable is never Nothing here.
-            If (SelectedDB.Tables.Count = 0) Then
+            ' A file that yields no "EarthStationDatabase" table gets an empty one with the four
+            ' columns read later, so SelectedTable is never Nothing here.
+            If (SelectedDB.Tables("EarthStationDatabase") Is Nothing) Then
                 SelectedDB.Tables.Add("EarthStationDatabase")
                 SelectedDB.Tables("EarthStationDatabase").Columns.Add("ID")
                 SelectedDB.Tables("EarthStationDatabase").Columns.Add("Longitude")
@@ -146,6 +159,7 @@ Public Class ESDynSubForm
             FillComboBox()
 
         End If
+        LoadDBFile.Dispose()
     End Sub
 
     Private Sub getDBName()
