@@ -108,6 +108,9 @@ Public Class ESDynSubFormVert
 
         ' Combo items are added in row order by FillComboBox, so the selected index is also the
         ' row index in SelectedTable.
+        If ComboBoxStation.SelectedIndex < 0 Then
+            Return
+        End If
         SelectedStation = SelectedTable.Rows(ComboBoxStation.SelectedIndex)
         FillFields()
     End Sub
@@ -126,18 +129,26 @@ Public Class ESDynSubFormVert
 
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
 
+            ' A read error is reported and the current database is kept.
+            Dim NewDB As New DataSet
+            Try
+                ReadXML(NewDB, OpenFileDialog1.FileName)
+            Catch ex As Exception
+                NewDB.Dispose()
+                OpenFileDialog1.Dispose()
+                MsgBox(ex.Message)
+                Return
+            End Try
             If SelectedDB IsNot Nothing Then
                 SelectedDB.Dispose()
             End If
-            SelectedDB = New DataSet
+            SelectedDB = NewDB
             DBfilepath = OpenFileDialog1.FileName
             getDBName()
 
-            ReadXML(SelectedDB, DBfilepath)
-
-            ' A file with no tables gets an empty table with the four columns read elsewhere, so
-            ' later lookups by table and column name find them.
-            If SelectedDB.Tables.Count = 0 Then
+            ' A file with no EarthStationDatabase table gets an empty one with the four columns
+            ' read elsewhere, so later lookups by table and column name find them.
+            If SelectedDB.Tables("EarthStationDatabase") Is Nothing Then
                 SelectedDB.Tables.Add("EarthStationDatabase")
 
                 SelectedDB.Tables("EarthStationDatabase").Columns.Add("ID")
@@ -155,7 +166,7 @@ Public Class ESDynSubFormVert
             FillComboBox()
 
         End If
-
+        OpenFileDialog1.Dispose()
 
     End Sub
     Private Sub getDBName()
