@@ -536,21 +536,19 @@ Public Class ExcessInterferenceDisplay
                 Dim MsgObject As MsgPopUp_ExportFile = New MsgPopUp_ExportFile()
                 MsgObject.addFile(filepath)
                 MsgObject.ShowDialog()
-                If (MsgObject.DialogResult = DialogResult.OK) Then
-                    MsgObject.Dispose()
-                End If
+                MsgObject.Dispose()
             Else
 
                 Dim MsgObject As MsgPopUp = New MsgPopUp("EXPORT FAILED!")
                 MsgObject.ShowDialog()
-                If (MsgObject.DialogResult = DialogResult.Yes) Then
-                    MsgObject.Dispose()
-                End If
+                MsgObject.Dispose()
 
             End If
 
         Catch ex As Exception
-
+            Dim FailObject As MsgPopUp = New MsgPopUp("EXPORT FAILED!")
+            FailObject.ShowDialog()
+            FailObject.Dispose()
         End Try
 
     End Sub
