@@ -85,7 +85,7 @@ Public Class ExtSatDynSubForm
             ExternalFile.Text = ExtFilename
             SetWarningField(True, ExternalFile)
         Else
-            Dim FileErrorMsgPopUp As New MsgPopUp(StrError) : FileErrorMsgPopUp.ShowDialog() : If FileErrorMsgPopUp.DialogResult = DialogResult.Yes Then FileErrorMsgPopUp.Dispose()
+            Dim FileErrorMsgPopUp As New MsgPopUp(StrError) : FileErrorMsgPopUp.ShowDialog() : FileErrorMsgPopUp.Dispose()
             SetWarningField(False, ExternalFile)
             ExternalFile.Text = "WARNING!  Please load a correct file"
         End If
