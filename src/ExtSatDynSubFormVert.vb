@@ -99,9 +99,7 @@ Public Class ExtSatDynSubFormVert
         Else
             Dim MsgPopUpForm As New MsgPopUp(AbortReason)
             MsgPopUpForm.ShowDialog()
-            If MsgPopUpForm.DialogResult = DialogResult.Yes Then
-                MsgPopUpForm.Dispose()
-            End If
+            MsgPopUpForm.Dispose()
             SetWarningField(False, Me.ExternalFile)
             Me.ExternalFile.Text = "WARNING!  Please load a correct file"
         End If
