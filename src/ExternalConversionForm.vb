@@ -80,6 +80,8 @@ Public Class ExternalConversionForm
 
             Next
         End If
+
+        openFileDialog1.Dispose()
     End Sub
 
     Private Sub ComputeExtInfo()
@@ -96,9 +98,7 @@ Public Class ExternalConversionForm
         Else
             Dim msg As New MsgPopUp(strDummy)
             msg.ShowDialog()
-            If msg.DialogResult = Windows.Forms.DialogResult.Yes Then
-                msg.Dispose()
-            End If
+            msg.Dispose()
             InterpolateButton.Enabled = False
         End If
 
@@ -125,33 +125,25 @@ Public Class ExternalConversionForm
         If Nsteps < 2 Then
             msg = New MsgPopUp("WARNING!" & vbCrLf & "Please choose an interpolation factor > 1")
             msg.ShowDialog()
-            If msg.DialogResult = Windows.Forms.DialogResult.Yes Then
-                msg.Dispose()
-            End If
+            msg.Dispose()
         End If
 
         If maxDur = 0 Then
             msg = New MsgPopUp("WARNING!" & vbCrLf & "Please choose a duration > 0")
             msg.ShowDialog()
-            If msg.DialogResult = Windows.Forms.DialogResult.Yes Then
-                msg.Dispose()
-            End If
+            msg.Dispose()
         End If
 
         If NewFile = "" Then
             msg = New MsgPopUp("WARNING!" & vbCrLf & "Please choose a new filename")
             msg.ShowDialog()
-            If msg.DialogResult = Windows.Forms.DialogResult.Yes Then
-                msg.Dispose()
-            End If
+            msg.Dispose()
         End If
 
         If NewFile = ExternalFile.Text Then
             msg = New MsgPopUp("WARNING!" & vbCrLf & "Please choose a different filename")
             msg.ShowDialog()
-            If msg.DialogResult = Windows.Forms.DialogResult.Yes Then
-                msg.Dispose()
-            End If
+            msg.Dispose()
         End If
 
         ' The extension follows isOEM from the last ComputeExtInfo, so the output keeps the input
@@ -173,9 +165,7 @@ Public Class ExternalConversionForm
             ExternalConversion(StrFileName, FolderPath + NewFile, Nsteps, maxDur)
             msg = New MsgPopUp("External file conversion completed succesfully" & vbCrLf & vbCrLf & "Input: " & ExternalFile.Text & vbCrLf & "Output: " & NewFile)
             msg.ShowDialog()
-            If msg.DialogResult = Windows.Forms.DialogResult.Yes Then
-                msg.Dispose()
-            End If
+            msg.Dispose()
 
             ' The written file becomes the loaded one. StrFileName must be set before
             ' ComputeExtInfo, which reads it.
