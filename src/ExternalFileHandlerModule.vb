@@ -418,10 +418,10 @@ Module ExternalFileHandlerModule
             If Not success Then
                 Dim MsgPop As New MsgPopUp(MsgError)
                 MsgPop.ShowDialog()
-                If MsgPop.DialogResult = DialogResult.Yes Then
-                    MsgPop.Dispose()
-                End If
+                MsgPop.Dispose()
             End If
+        Else
+            success = False
         End If
         Return success
     End Function
@@ -469,9 +469,7 @@ Module ExternalFileHandlerModule
         If Not success Then
             Dim MsgPop As New MsgPopUp(MsgError)
             MsgPop.ShowDialog()
-            If MsgPop.DialogResult = DialogResult.Yes Then
-                MsgPop.Dispose()
-            End If
+            MsgPop.Dispose()
         End If
         Return success
     End Function
@@ -707,8 +705,8 @@ Module ExternalFileHandlerModule
     Public Function getOEMTimeTag([field] As String) As Date
         Dim oemTimeTag As DateTime
         Try
-            ' Expects "YYYY-MM-DDThh:mm:ss.fff". Without a fractional part an exception is
-            ' swallowed and the default DateTime is returned.
+            ' Expects "YYYY-MM-DDThh:mm:ss.fff". Without a fractional part the milliseconds are
+            ' zero; other malformed input is swallowed and the default DateTime is returned.
             Dim partDate As String() = [field].Split("T"c)(0).Split("-"c)
             Dim partTime As String() = [field].Split("T"c)(1).Split(":"c)
             Dim year As Integer = partDate(0)
@@ -719,7 +717,7 @@ Module ExternalFileHandlerModule
             Dim second As Integer = partTime(2).Split("."c)(0)
             ' The fraction digits are read as a whole number of milliseconds, so exactly three
             ' digits are expected. ".5" would add 5 ms.
-            Dim millisecond As Integer = partTime(2).Split("."c)(1)
+            Dim millisecond As Integer = If(partTime(2).Split("."c).Length > 1, CInt(partTime(2).Split("."c)(1)), 0)
 
             oemTimeTag = New DateTime(year, month, day, hour, minute, second)
             oemTimeTag = oemTimeTag.AddMilliseconds(millisecond)
