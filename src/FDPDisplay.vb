@@ -113,10 +113,12 @@ Public Class FDPDisplay
 
         FDPseries.Points.BeginUpdate()
         Dim minvalue As Double
+        Dim maxvalue As Double
         Dim azimuth As Double
         Dim iono As Double
 
         minvalue = 0
+        maxvalue = 0
         Dim StartAzimuth As Double = SimulationObj.SystemObj.VTVRLink.Receiver.FDPAzimuthStart
         Dim AzimuthStep As Double = SimulationObj.SystemObj.VTVRLink.Receiver.FDPStep
         Dim NoiseDensity As Double = SimulationObj.SystemObj.VTVRLink.Receiver.NoiseDensity
@@ -131,7 +133,8 @@ Public Class FDPDisplay
 
             s2Point = New SeriesPoint(azimuth, New Double() {iono})
             FDPseries.Points.Add(s2Point)
-            If iono < minvalue Then minvalue = iono
+            If iono < minvalue AndAlso Not Double.IsInfinity(iono) Then minvalue = iono
+            If iono > maxvalue AndAlso Not Double.IsInfinity(iono) Then maxvalue = iono
         Next
 
         FDPseries.Points.EndUpdate()
@@ -143,12 +146,12 @@ Public Class FDPDisplay
         diagram.AxisX.VisualRange.MaxValue = SimulationObj.SystemObj.VTVRLink.Receiver.FDPAzimuthEnd
 
         ' CInt rounds to the nearest integer, so a lowest point of -23.6 gives an axis minimum of
-        ' -34. Because minvalue starts at 0, the top stays at 0 and the bottom is never above -10.
+        ' -34. Because minvalue and maxvalue start at 0, the top is never below 0 and the bottom is never above -10.
         diagram.AxisY.WholeRange.MinValue = CInt(minvalue) - 10
-        diagram.AxisY.WholeRange.MaxValue = 0
+        diagram.AxisY.WholeRange.MaxValue = System.Math.Ceiling(maxvalue)
 
         diagram.AxisY.VisualRange.MinValue = CInt(minvalue) - 10
-        diagram.AxisY.VisualRange.MaxValue = 0
+        diagram.AxisY.VisualRange.MaxValue = System.Math.Ceiling(maxvalue)
 
         Chart.OptionsPrint.SizeMode = DevExpress.XtraCharts.Printing.PrintSizeMode.Zoom
 
@@ -170,6 +173,7 @@ Public Class FDPDisplay
 
 
         'FILLING CSV FILE
+        Try
         For iaz = 0 To SimulationObj.SystemObj.VTVRLink.Receiver.FDPStepNumber - 1
             azimuth = StartAzimuth + iaz * AzimuthStep
 
@@ -181,7 +185,9 @@ Public Class FDPDisplay
 
         Next
 
-        objWriter.Close()
+        Finally
+            objWriter.Close()
+        End Try
 
     End Sub
 
@@ -236,7 +242,9 @@ Public Class FDPDisplay
             End If
 
         Catch ex As Exception
-
+            Dim frm As New MsgPopUp("WARNING!" & vbCrLf & "Results could not be selected")
+            frm.ShowDialog()
+            frm.Dispose()
         End Try
 
     End Sub
