@@ -94,6 +94,7 @@ Public Class GSOUtilities
 
         'quantità espresse in deg
         Dim lambdastart As Double = LongitudeLocal - LongitudeSat
+        lambdastart = lambdastart - Math.Floor((lambdastart + 180) / 360) * 360
         Dim lambdastartrad As Double = lambdastart / 57.29577951308232
         Dim LatitudeLocalRad As Double = (LatitudeLocal / 57.29577951308232)
 
@@ -129,6 +130,7 @@ Public Class GSOUtilities
             End If
             If (LatitudeLocal < 0) Then
                 az_ = 57.29577951308232 * Math.Atan(Math.Tan(lambdastartrad) / Math.Sin(LatitudeLocalRad))
+                If az_ < 0 Then az_ = az_ + 360
             End If
 
         End If
@@ -190,9 +192,7 @@ Public Class GSOUtilities
         Catch ex As Exception
             Dim popUp As New MsgPopUp("WARNING!" + Chr(13) + Chr(10) + "Check input values")
             popUp.ShowDialog()
-            If popUp.DialogResult = System.Windows.Forms.DialogResult.Yes Then
-                popUp.Dispose()
-            End If
+            popUp.Dispose()
         End Try
 
         Return ssoRaan
@@ -225,9 +225,7 @@ Public Class GSOUtilities
         Catch ex As Exception
             Dim popUp As New MsgPopUp("WARNING!" + Chr(13) + Chr(10) + "Check input values")
             popUp.ShowDialog()
-            If popUp.DialogResult = System.Windows.Forms.DialogResult.Yes Then
-                popUp.Dispose()
-            End If
+            popUp.Dispose()
         End Try
 
         Return theMLTAN
