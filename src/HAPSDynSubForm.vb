@@ -123,7 +123,7 @@ Public Class HAPSDynSubForm
 
         Loop Until Area_temp >= Area Or LatEnd > 90
 
-        LatitudeEnd.Text = LatEnd.ToString
+        LatitudeEnd.Text = Math.Min(LatEnd, 90).ToString
 
     End Sub
 
