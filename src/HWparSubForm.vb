@@ -55,7 +55,7 @@ Public Class HWparSubForm
             a = MaxGain - TextBoxToDouble(FeederLoss.Text) - 10 *
             Math.Log10(TextBoxToDouble(NoiseTemp.Text))
 
-            GT.Text = a.ToString("##0.00 dB")
+            GT.Text = a.ToString("###0.00 dB/K")
         Catch ex As Exception
             ' Any exception while reading or computing leaves GT showing 0.0.
             GT.Text = "0.0"
