@@ -8,7 +8,7 @@ Public Class ITFSSDynSubForm
     Private Sub initFormat()
         SetFormat(Me.LongitudeStart, "##0.00000 deg")
         SetFormat(Me.LatitudeStart, "##0.00000 deg")
-        SetFormat(Me.AzimuthStart, "######0.0000 km")
+        SetFormat(Me.AzimuthStart, "##0.00000 deg")
         SetFormat(Me.LongitudeEnd, "##0.00000 deg")
         SetFormat(Me.LatitudeEnd, "##0.00000 deg")
         SetFormat(Me.AzimuthEnd, "##0.00000 deg")
