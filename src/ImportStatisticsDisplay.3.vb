@@ -416,9 +416,7 @@ Partial Public Class ImportStatisticsDisplay
                                             "The name will be truncated in the legend")
                 MsgForm1.ShowDialog() ' Show window MsgBoxForm1 modally
 
-                If MsgForm1.DialogResult = System.Windows.Forms.DialogResult.Yes Then
-                    MsgForm1.Dispose()
-                End If
+                MsgForm1.Dispose()
 
             End If
 
@@ -517,12 +515,11 @@ Partial Public Class ImportStatisticsDisplay
                 res = True
 
             Catch ex As Exception
+                If sr IsNot Nothing Then sr.Close()
                 Dim MsgForm = New MsgPopUp("WARNING!" & vbCrLf & "File is not valid")
                 MsgForm.ShowDialog() ' Show window MsgBoxForm1 modally
 
-                If MsgForm.DialogResult = System.Windows.Forms.DialogResult.Yes Then
-                    MsgForm.Dispose()
-                End If
+                MsgForm.Dispose()
                 res = False
             End Try
         Else
@@ -530,9 +527,7 @@ Partial Public Class ImportStatisticsDisplay
             Dim MsgForm = New MsgPopUp("WARNING!" & vbCrLf & "File is not valid")
             MsgForm.ShowDialog() ' Show window MsgBoxForm1 modally
 
-            If MsgForm.DialogResult = System.Windows.Forms.DialogResult.Yes Then
-                MsgForm.Dispose()
-            End If
+            MsgForm.Dispose()
             res = False
         End If
 
