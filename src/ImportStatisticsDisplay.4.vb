@@ -27,7 +27,7 @@ Partial Public Class ImportStatisticsDisplay
             NumberOfPoints = DBLParameterToDBL(row, "Points")
             NumberOfPars = DBLParameterToDBL(row, "Pars")
 
-            Dim sr = New StreamReader(STRParameterToString(row, "Filepath"))
+            Using sr As New StreamReader(STRParameterToString(row, "Filepath"))
 
             Dim word() As String
             Dim line As String
@@ -57,6 +57,7 @@ Partial Public Class ImportStatisticsDisplay
                     Next
                 End If
             Next
+            End Using
             LoadCDF = True
 
 
@@ -64,9 +65,7 @@ Partial Public Class ImportStatisticsDisplay
 
             Dim msg As New MsgPopUp("WARNING!" & vbCrLf & "File cannot be read")
             msg.ShowDialog()
-            If msg.DialogResult = DialogResult.Yes Then
-                msg.Dispose()
-            End If
+            msg.Dispose()
             LoadCDF = False
         End Try
 
