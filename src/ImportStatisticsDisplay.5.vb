@@ -135,9 +135,7 @@ Partial Public Class ImportStatisticsDisplay
             Next
             Dim MarginPopUpObj As New MarginPopUp(StrPop)
             MarginPopUpObj.ShowDialog()
-            If MarginPopUpObj.DialogResult = DialogResult.Yes Then
-                MarginPopUpObj.Dispose()
-            End If
+            MarginPopUpObj.Dispose()
         End If
 
     End Sub
@@ -231,9 +229,7 @@ Partial Public Class ImportStatisticsDisplay
             Catch ex As Exception
                 Dim WarningObj As New MsgPopUp("WARNING!" + vbCrLf + "Summary file not found")
                 WarningObj.ShowDialog()
-                If WarningObj.DialogResult = DialogResult.Yes Then
-                    WarningObj.Dispose()
-                End If
+                WarningObj.Dispose()
             End Try
         End If
     End Sub
