@@ -117,9 +117,6 @@ Partial Public Class ImportStatisticsDisplay
             ' series order.
             Dim isSelected As Boolean = e.RowHandle = view.FocusedRowHandle
 
-            Dim DarkBrush As New SolidBrush(Color.White)
-            Dim SerBrush As New SolidBrush(SeriesList(e.RowHandle).View.Color)
-
             If isSelected = False Then
                 ' Unselected cards show the series color as text. The focused card inverts this
                 ' and uses it as the background.
@@ -191,11 +188,7 @@ Partial Public Class ImportStatisticsDisplay
         Dim popupTIFFsaved As New MsgPopUp_ExportFile
         popupTIFFsaved.addFile(filepath)
         popupTIFFsaved.ShowDialog()
-        If popupTIFFsaved.DialogResult = DialogResult.OK Then
-
-            popupTIFFsaved.Dispose()
-
-        End If
+        popupTIFFsaved.Dispose()
 
 
     End Sub
@@ -301,17 +294,13 @@ Partial Public Class ImportStatisticsDisplay
                     Dim PopUpError As New MsgPopUp("WARNING!" & vbCrLf &
                                            "Summary file not found")
                     PopUpError.ShowDialog()
-                    If PopUpError.DialogResult = DialogResult.Yes Then
-                        PopUpError.Dispose()
-                    End If
+                    PopUpError.Dispose()
                 End If
             Catch ex As Exception
                 Dim PopUpError As New MsgPopUp("WARNING!" & vbCrLf &
                                            "IMPORT OF IO CRITERIA FAILED")
                 PopUpError.ShowDialog()
-                If PopUpError.DialogResult = DialogResult.Yes Then
-                    PopUpError.Dispose()
-                End If
+                PopUpError.Dispose()
             End Try
 
 
