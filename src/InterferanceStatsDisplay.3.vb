@@ -101,6 +101,7 @@ Partial Public Class InterferanceStatsDisplay
                     EndDay = TextBoxToDouble(PopUpAggregationObj.EndDay.Text)
                     PopUpAggregationObj.Dispose()
                 End If
+                PopUpAggregationObj.Dispose()
             End If
 
             If isAggregated = True Then
