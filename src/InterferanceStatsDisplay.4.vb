@@ -191,6 +191,7 @@ Partial Public Class InterferanceStatsDisplay
                 ' redraws. ChartType is already "CDF" by then, so that handler keeps index 0.
                 If BOXReferenceTime.SelectedIndex = 2 Then
                     BOXReferenceTime.SelectedIndex = 0
+                    AdjustChartScaleALL()
                 Else
                     DrawSeries()
                     AdjustChartScaleALL()
@@ -291,8 +292,9 @@ Partial Public Class InterferanceStatsDisplay
     End Sub
 
     Private Sub document_PrintPage(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles printDoc.PrintPage
-        Dim image As Image = getImageFromChart(Chart)
-        e.Graphics.DrawImage(image, 0, 0)
+        Using image As Image = getImageFromChart(Chart)
+            e.Graphics.DrawImage(image, 0, 0)
+        End Using
     End Sub
 
     Private Function getImageFromChart(chartObj As DevExpress.XtraCharts.ChartControl) As Image
@@ -308,7 +310,9 @@ Partial Public Class InterferanceStatsDisplay
             Chart.ExportToImage(ms, System.Drawing.Imaging.ImageFormat.Png)
 
             ' Load the image from MemoryStream.
-            image1 = Image.FromStream(ms)
+            Using tmp As Image = Image.FromStream(ms)
+                image1 = New Bitmap(tmp)
+            End Using
         Finally
             ms.Dispose()
         End Try
@@ -543,9 +547,7 @@ Partial Public Class InterferanceStatsDisplay
 
         Dim myPopup As MarginPopUp = New MarginPopUp(Body)
         myPopup.ShowDialog()
-        If myPopup.DialogResult = DialogResult.Yes Then
-            myPopup.Dispose()
-        End If
+        myPopup.Dispose()
 
     End Sub
 
