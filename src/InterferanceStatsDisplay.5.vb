@@ -119,7 +119,7 @@ Partial Public Class InterferanceStatsDisplay
 
     Private Function getFilename() As String
 
-        ' If no chart and probability combination below matches, such as a CDF with "Absolute",
+        ' If no chart and probability combination below matches,
         ' the name stays a single space.
         Dim FILENAME As String = " "
 
@@ -146,6 +146,10 @@ Partial Public Class InterferanceStatsDisplay
 
             If ProbabilityType = "Total" Then
                 FILENAME = SimulationObj.SetupName + "_" + ParameterText + "_CDF_ST"
+            End If
+
+            If ProbabilityType = "Absolute" Then
+                FILENAME = SimulationObj.SetupName + "_" + ParameterText + "_CDF"
             End If
         End If
 
@@ -206,9 +210,7 @@ Partial Public Class InterferanceStatsDisplay
                 Dim PopupObj As New MsgPopUp_ExportFile        'Variable che punta alla finestra "Popup.vb"
                 PopupObj.addFile(FILENAMEtxt)
                 PopupObj.ShowDialog()    'Apre la finestra PopUp e sospende l'esecuzione del Main
-                If PopupObj.DialogResult = System.Windows.Forms.DialogResult.OK Then
-                    PopupObj.Dispose()            'Disattiva il Popup.vb
-                End If
+                PopupObj.Dispose()            'Disattiva il Popup.vb
 
             Case "ImageButton"
                 'export image
@@ -216,7 +218,7 @@ Partial Public Class InterferanceStatsDisplay
                 Try
                     ' The setup name is prefixed to the title of the object returned by
                     ' Chart.Clone; with no title, Titles(0) throws and the Catch ends the export
-                    ' without a message.
+                    ' with a failure message.
                     ChartPNGobj.Chart = CType(Chart.Clone, ChartControl)
                     ChartPNGobj.Chart.Titles(0).Text = SimulationObj.SetupName & "   |   " & ChartPNGobj.Chart.Titles(0).Text
 
@@ -225,17 +227,16 @@ Partial Public Class InterferanceStatsDisplay
                         Dim PopupObj As New MsgPopUp_ExportFile        'Variable che punta alla finestra "Popup.vb"
                         PopupObj.addFile(FILENAMEpng)
                         PopupObj.ShowDialog()    'Apre la finestra PopUp e sospende l'esecuzione del Main
-                        If PopupObj.DialogResult = System.Windows.Forms.DialogResult.OK Then
-                            PopupObj.Dispose()            'Disattiva il Popup.vb
-                        End If
+                        PopupObj.Dispose()            'Disattiva il Popup.vb
                     Else
                         Dim ExportFailedObj As New MsgPopUp("EXPORT FAILED!")
                         ExportFailedObj.ShowDialog()    'Apre la finestra PopUp e sospende l'esecuzione del Main
-                        If ExportFailedObj.DialogResult = Windows.Forms.DialogResult.Yes Then
-                            ExportFailedObj.Dispose()
-                        End If
+                        ExportFailedObj.Dispose()
                     End If
                 Catch ex As Exception
+                    Dim ExportFailedObj As New MsgPopUp("EXPORT FAILED!")
+                    ExportFailedObj.ShowDialog()    'Apre la finestra PopUp e sospende l'esecuzione del Main
+                    ExportFailedObj.Dispose()
                 Finally
                 End Try
 
