@@ -124,6 +124,7 @@ Public Class InterferenceCriteriaForm
         ' Io is per reference bandwidth, so changing the bandwidth shifts it by the difference of
         ' the two dB values. If those values are 30 and 60, −180 becomes −150.
         Io = Io - referenceBW + BW
+        HomeIo1.Text = CDbl(TextBoxToDouble(HomeIo1.Text) - referenceBW + BW).ToString("#####0.00")
         ' referenceBW must follow the combo after each rescale, or the next change subtracts the
         ' wrong value.
         referenceBW = BW
