@@ -266,8 +266,10 @@ Public Class InterfererForm
             ' The message shows the 1-based card number: index 2 is shown as 3.
             Dim Message As New MsgPopUp("Deleting interferer number " + CStr(SelectedInterferer + 1).ToString)
             Message.ShowDialog()
-            If Message.DialogResult = DialogResult.Yes Then
-                Message.Dispose()
+            Dim Answer As DialogResult = Message.DialogResult
+            Message.Dispose()
+            If Answer <> DialogResult.Yes Then
+                Exit Sub
             End If
 
             DSMgmModule.DSRemoveInterferer(DSworking, SelectedInterferer)
@@ -697,6 +699,7 @@ Public Class InterfererForm
         ' side keeps its menu.
         If isRXShowMenu = True Then
             RefreshUIView()
+            Exit Sub
         End If
         ' When the sub-form is shown, the click opens the type menu instead.
         If isRXShowMenu = False Then
@@ -707,6 +710,7 @@ Public Class InterfererForm
     Private Sub ButtonTX_Click(sender As Object, e As EventArgs) Handles ButtonTX.Click
         If isTXShowMenu = True Then
             RefreshUIView()
+            Exit Sub
         End If
         If isTXShowMenu = False Then
             MenuShow("TX")
@@ -823,9 +827,7 @@ Public Class InterfererForm
         ' afterwards whatever the dialog returns.
         UItoDSModule.UpdateDS_Interferer(DSworking, DSclean, Me)
         MultiEdit01.ShowDialog()
-        If MultiEdit01.DialogResult = DialogResult.Cancel Then
-            MultiEdit01.Dispose()
-        End If
+        MultiEdit01.Dispose()
 
         AllignTabletoDS(DSworking, DSclean)
     End Sub
