@@ -692,8 +692,8 @@ Public Class LinkCls
             ' Free-space loss 20·log10(4π·f·10^9·d/c), with d in km and c = 299792.458 km/s. For f
             ' = 2 and d = 1000 this is about 158.5 dB.
             SpaceLoss = 20.0 * Math.Log10(4.0 * TransmittedFrequency * 10 ^ 9 * Math.PI / 299792.458 * RangeTXRX)
-            Doppler = RangeRateTXRX * TransmittedFrequency * 10 ^ 6 / 299792.458   ' Hz
-            ' Doppler is RangeRateTXRX/c times TransmittedFrequency·10^6. Dividing by 10^6 brings
+            Doppler = -RangeRateTXRX * TransmittedFrequency * 10 ^ 6 / 299792.458   ' Hz
+            ' Doppler is −RangeRateTXRX/c times TransmittedFrequency·10^6. Dividing by 10^6 brings
             ' it back to the unit of TransmittedFrequency before it is added.
             ReceivedFrequency = TransmittedFrequency + Doppler / (10 ^ 6)
             DopplerRate = (ReceivedFrequency - ReceivedFrequencyPrev) / SimulationStep * 10.0 ^ 6
@@ -838,8 +838,8 @@ Public Class LinkCls
                 ' negative infinity.
                 sumPowerToCarrierDelta = sumPowerToCarrierDelta + 10 ^ (MultipleLink(istat).CarrierLoopIdB / 10)
                 sumPowerToDataDelta = sumPowerToDataDelta + 10 ^ (MultipleLink(istat).DataLoopIdB / 10)
-                ' Counts every sub-link, whether or not it has an interference event.
-                InterferenceEvents = InterferenceEvents + 1
+                ' Counts only sub-links that have an interference event.
+                If MultipleLink(istat).InterferenceEventFlag = True Then InterferenceEvents = InterferenceEvents + 1
 
                 ' Only sub-links with an event add to the epfd. The sum starts at 10^-99 so it is
                 ' never zero.
@@ -1119,8 +1119,12 @@ Public Class LinkCls
 
     Public Sub ComputeVictimPower363()
         For i As Integer = 0 To SignalFraction363.Count - 1
-            ' A zero fraction here gives negative infinity, because this path has no guard.
-            Power363(i) = ReceivedPower + 10 * Math.Log10(SignalFraction363(i))
+            ' Zero-fraction slices get −999 instead of Log10(0).
+            If SignalFraction363(i) > 0.0 Then
+                Power363(i) = ReceivedPower + 10 * Math.Log10(SignalFraction363(i))
+            Else
+                Power363(i) = -999
+            End If
         Next
     End Sub
 
@@ -1165,9 +1169,9 @@ Public Class LinkCls
                 For i As Integer = 0 To SystemObj.VTVRLink.SignalFraction363.Count - 1
                     DoverI363List(i) = {SystemObj.VTVRLink.Frequency363(i), SystemObj.VTVRLink.Power363(i) - Power363(i)}
 
-                    ' Keeps the worst slice. If no slice falls below 999, Freq363 and Slice363
-                    ' keep their previous values.
-                    If DoverI363List(i)(1) < DoverI363 Then
+                    ' Keeps the worst slice that carries victim signal. If no slice falls below
+                    ' 999, Freq363 and Slice363 keep their previous values.
+                    If DoverI363List(i)(1) < DoverI363 And SystemObj.VTVRLink.SignalFraction363(i) > 0.0 Then
                         DoverI363 = DoverI363List(i)(1)
                         Freq363 = DoverI363List(i)(0)
                         Slice363 = i
@@ -1188,9 +1192,7 @@ Public Class LinkCls
                     If Transmitter.DynamicsObj.ExternalReadingError = True Then
                         Dim f As MsgPopUp = New MsgPopUp("WARNING! " & Transmitter.PlayerID & vbNewLine & vbNewLine & "SOME INCONSISTENCIES OCCURED DURING EXTERNAL FILE READING")
                         f.ShowDialog()
-                        If f.DialogResult = DialogResult.Yes Then
-                            f.Dispose()
-                        End If
+                        f.Dispose()
                     End If
                 End If
             End If
@@ -1199,9 +1201,7 @@ Public Class LinkCls
                     If Receiver.DynamicsObj.ExternalReadingError = True Then
                         Dim f As MsgPopUp = New MsgPopUp("WARNING! " & Receiver.PlayerID & vbNewLine & vbNewLine & "SOME INCONSISTENCIES OCCURED DURING EXTERNAL FILE READING")
                         f.ShowDialog()
-                        If f.DialogResult = DialogResult.Yes Then
-                            f.Dispose()
-                        End If
+                        f.Dispose()
                     End If
                 End If
             End If
