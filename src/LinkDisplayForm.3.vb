@@ -260,7 +260,7 @@ Partial Public Class LinkDisplayForm
                     ' level to another row.
                     InterfererLinkBudget.Text = vbNewLine + vbNewLine + vbNewLine + vbNewLine + vbNewLine +
                              "FOR MORE DETAILS" + vbNewLine + "OPEN STATIONS DISPLAY" + vbNewLine + vbNewLine + vbNewLine +
-                             vbNewLine + vbNewLine + vbNewLine +
+                             vbNewLine +
                              RxSignalInterfe
                     ' Removes the "Interference Link" header that an earlier single-station call
                     ' may have left.
