@@ -142,7 +142,7 @@ Partial Class LinkDisplayForm
 					' as 3.00.
 					CrthPwr12 = (-VTVRLinkObj.Transmitter.ModulationObj.CarrierLeveldB).ToString("####0.00", FormatAndConstantModule.culture_enUS).PadLeft(8) & "  " & (-VTVRLinkObj.Transmitter.ModulationObj.DataLeveldB).ToString("####0.00", FormatAndConstantModule.culture_enUS).PadLeft(8)
 					SNR1 = VTVRLinkObj.ReceivedCarrierPower.ToString("####0.00", FormatAndConstantModule.culture_enUS).PadLeft(8) & "  " & VTVRLinkObj.ReceivedDataPower.ToString("####0.00", FormatAndConstantModule.culture_enUS).PadLeft(8)
-					SNR2 = VTVRLinkObj.CarrierSNR.ToString("####0.00").PadLeft(8) & "  " & VTVRLinkObj.DataSNR.ToString("####0.00", FormatAndConstantModule.culture_enUS).PadLeft(8)
+					SNR2 = VTVRLinkObj.CarrierSNR.ToString("####0.00", FormatAndConstantModule.culture_enUS).PadLeft(8) & "  " & VTVRLinkObj.DataSNR.ToString("####0.00", FormatAndConstantModule.culture_enUS).PadLeft(8)
 					' Signal-to-interference ratio in dB is the received power minus the
 					' interference power. For example, -120 dBW against -135 dBW gives 15.00 dB.
 					' The value depends on interferer m, so it is rebuilt on every pass.
@@ -152,7 +152,7 @@ Partial Class LinkDisplayForm
 					strlosspol = VTVRLinkObj.Receiver.TechDegCarrierLoop.ToString("####0.00", FormatAndConstantModule.culture_enUS).PadLeft(8) & "     N/A  "
 					CrthPwr12 = (-VTVRLinkObj.Transmitter.ModulationObj.CarrierLeveldB).ToString("####0.00", FormatAndConstantModule.culture_enUS).PadLeft(8) & "     N/A  "
 					SNR1 = VTVRLinkObj.ReceivedCarrierPower.ToString("####0.00", FormatAndConstantModule.culture_enUS).PadLeft(8) & "     N/A  "
-					SNR2 = VTVRLinkObj.CarrierSNR.ToString("####0.00").PadLeft(8) & "     N/A  "
+					SNR2 = VTVRLinkObj.CarrierSNR.ToString("####0.00", FormatAndConstantModule.culture_enUS).PadLeft(8) & "     N/A  "
 					I0 = (VTVRLinkObj.ReceivedCarrierPower - ITIRLinkObj.CarrierLoopIdB).ToString("####0.00", FormatAndConstantModule.culture_enUS).PadLeft(8) & "     N/A   "
 					strcoord = VTVRLinkObj.Receiver.CarrierNoiseLevel.ToString("####0.00", FormatAndConstantModule.culture_enUS).PadLeft(8) & "     N/A  "
 				End If
@@ -220,13 +220,13 @@ Partial Class LinkDisplayForm
 					strlosspol = VTVRLinkObj.Receiver.TechDegCarrierLoop.ToString("####0.00", FormatAndConstantModule.culture_enUS).PadLeft(8) & "  " & VTVRLinkObj.Receiver.TechDegDataLoop.ToString("####0.00", FormatAndConstantModule.culture_enUS).PadLeft(8)
 					CrthPwr12 = (-VTVRLinkObj.Transmitter.ModulationObj.CarrierLeveldB).ToString("####0.00", FormatAndConstantModule.culture_enUS).PadLeft(8) & "  " & (-VTVRLinkObj.Transmitter.ModulationObj.DataLeveldB).ToString("####0.00", FormatAndConstantModule.culture_enUS).PadLeft(8)
 					SNR1 = VTVRLinkObj.ReceivedCarrierPower.ToString("####0.00", FormatAndConstantModule.culture_enUS).PadLeft(8) & "  " & VTVRLinkObj.ReceivedDataPower.ToString("####0.00", FormatAndConstantModule.culture_enUS).PadLeft(8)
-					SNR2 = VTVRLinkObj.CarrierSNR.ToString("####0.00").PadLeft(8) & "  " & VTVRLinkObj.DataSNR.ToString("####0.00", FormatAndConstantModule.culture_enUS).PadLeft(8)
+					SNR2 = VTVRLinkObj.CarrierSNR.ToString("####0.00", FormatAndConstantModule.culture_enUS).PadLeft(8) & "  " & VTVRLinkObj.DataSNR.ToString("####0.00", FormatAndConstantModule.culture_enUS).PadLeft(8)
 					strcoord = VTVRLinkObj.Receiver.CarrierNoiseLevel.ToString("####0.00", FormatAndConstantModule.culture_enUS).PadLeft(8) & "  " & VTVRLinkObj.Receiver.DataNoiseLevel.ToString("####0.00", FormatAndConstantModule.culture_enUS).PadLeft(8)
 				ElseIf isCarrierOnly = True Then
 					strlosspol = VTVRLinkObj.Receiver.TechDegCarrierLoop.ToString("####0.00", FormatAndConstantModule.culture_enUS).PadLeft(8) & "    N/A   "
 					CrthPwr12 = (-VTVRLinkObj.Transmitter.ModulationObj.CarrierLeveldB).ToString("####0.00", FormatAndConstantModule.culture_enUS).PadLeft(8) & "    N/A   "
 					SNR1 = VTVRLinkObj.ReceivedCarrierPower.ToString("####0.00", FormatAndConstantModule.culture_enUS).PadLeft(8) & "    N/A   "
-					SNR2 = VTVRLinkObj.CarrierSNR.ToString("####0.00").PadLeft(8) & "    N/A   "
+					SNR2 = VTVRLinkObj.CarrierSNR.ToString("####0.00", FormatAndConstantModule.culture_enUS).PadLeft(8) & "    N/A   "
 					strcoord = VTVRLinkObj.Receiver.CarrierNoiseLevel.ToString("####0.00", FormatAndConstantModule.culture_enUS).PadLeft(8) & "    N/A   "
 				End If
 
