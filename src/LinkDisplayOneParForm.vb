@@ -176,10 +176,10 @@ Public Class LinkDisplayOneParForm
             If Not SystemObj.ITVRLink(index).isMultipleLink Then
 
 
-                ' Captions are rebuilt only while the label holds the single-space placeholder
-                ' that the no-interference branch below writes. Any other text in the label is
-                ' left as it is.
-                If LinkBudgetLabel.Text = " " Then
+                ' Captions are rebuilt while the label holds the single-space placeholder that
+                ' the no-interference branch below writes, or the single caption that the
+                ' multiple-link branch writes. Any other text in the label is left as it is.
+                If LinkBudgetLabel.Text = " " Or LinkBudgetLabel.Text = "Received Interference density" Then
                     LinkBudgetLabel.Text = "Interferer transmitter power:" & vbCrLf & "Antenna gain towards Victim:" & vbCrLf & "Space loss towards victim:" & vbCrLf & "Antenna gain towards transmitter:" & vbCrLf & "Degradation in victim receiver:" & vbCrLf & "Polaris. and propag. losses:" & vbCrLf & "Fractional interference:" & vbCrLf & "Received power level" & vbCrLf & "Received Interference density"
                     If SystemObj.VTVRLink.Receiver.IFICflag Then
                         LinkBudgetLabel.Text = LinkBudgetLabel.Text & vbCrLf & "Noise power in receiver:"
@@ -309,7 +309,7 @@ Public Class LinkDisplayOneParForm
                     RLCECTXVR5 = (LinkVTVR.AngleECTXRX * 57.29577951308232).ToString(LCNAngle, culture_enUS) 'Angle EC-VT-VR [deg]
 
                     InfoLabel.Text = InfoLabel.Text & "Angle  EC-VT-VR | EC-VR-VT" & vbCrLf
-                    InfoValue.Text = InfoValue.Text & RLCECVRTX5 & "  |  " & RLCECTXVR5 & vbCrLf
+                    InfoValue.Text = InfoValue.Text & RLCECTXVR5 & "  |  " & RLCECVRTX5 & vbCrLf
 
                     ' ES, FSS and RADAR are all tested on the same receiver's PlayerType, so at
                     ' most one of the two elevation rows is added.
@@ -350,6 +350,7 @@ Public Class LinkDisplayOneParForm
                     RLCITDRR5 = LinkVTVR.DopplerRate.ToString("#######0.00 kHz/s", culture_enUS) 'Victim Link Doppler Rate [kHz/s]
 
                     RLCITFR = Link.TransmittedFrequency.ToString("##0.000000 GHz", culture_enUS) 'IT Link Nominal Frequency [GHz]
+                    RLCITRSFR = Link.ReceivedFrequency.ToString("##0.000000 GHz", culture_enUS) 'IT Link Received Frequency [GHz]
 
                     InfoLabel.Text = "Victim Link  -  Range | Range Rate" & vbCrLf
                     InfoValue.Text = RLCVTRR5 & "  |  " & RLCVTDRR5 & vbCrLf
@@ -362,7 +363,7 @@ Public Class LinkDisplayOneParForm
                     RLCECTXVR5 = (LinkVTVR.AngleECTXRX * 57.29577951308232).ToString(LCNAngle, culture_enUS) 'Angle EC-VT-VR [deg]
 
                     InfoLabel.Text = InfoLabel.Text & "Angle  EC-VT-VR | EC-VR-VT" & vbCrLf
-                    InfoValue.Text = InfoValue.Text & RLCECVRTX5 & "  |  " & RLCECTXVR5 & vbCrLf
+                    InfoValue.Text = InfoValue.Text & RLCECTXVR5 & "  |  " & RLCECVRTX5 & vbCrLf
 
                     If LinkVTVR.Receiver.PlayerType = "ES" Then
                         LCNRLCELV5 = LinkVTVR.TXElevationRX.ToString(LCNAngle, culture_enUS) 'Victim Transmitter Elevation Angle [deg]
@@ -385,8 +386,8 @@ Public Class LinkDisplayOneParForm
 
             End If
             ' This is not an Else of the IFICflag test, so both blocks can run in one call. The
-            ' single-link branch appends to the current label text instead of replacing it, so its
-            ' rows follow anything already written.
+            ' single-link branch appends to the label text written above when IFICflag is set, so
+            ' its rows follow those rows; otherwise it starts from empty labels.
             If (SystemObj.VTVRLink.isOneWay) Then
                 If Not SystemObj.ITVRLink(index).isMultipleLink Then
                     ' For a one-way victim, the victim link's transmitted frequency is shown as
@@ -402,6 +403,10 @@ Public Class LinkDisplayOneParForm
                     RLCITDSFR = Link.Doppler.ToString("#######0.00 kHz", culture_enUS) 'IT Link Doppler [kHz]
                     RLCITDRR = Link.DopplerRate.ToString("#######0.00 kHz/s", culture_enUS) 'IT Link Doppler Rate [kHz/s]
 
+                    If Not SystemObj.VTVRLink.Receiver.IFICflag Then
+                        InfoLabel.Text = ""
+                        InfoValue.Text = ""
+                    End If
                     InfoLabel.Text = InfoLabel.Text & "Interference Link Range" & vbCrLf & "Interference Link Range Rate" & vbCrLf & vbCrLf
                     InfoValue.Text = InfoValue.Text & RLCVRRXRX & vbCrLf & RLCVRRR & vbCrLf & vbCrLf
 
