@@ -65,10 +65,8 @@ Partial Module LinkSetupMgmModule
             Dim PopUpObj = New MsgPopUp("WARNING!" & vbNewLine & "AN ERROR OCCURRED DURING LINK SETUP LOADING")
             PopUpObj.ShowDialog()
 
-            ' The popup is disposed only when it is closed with Yes.
-            If PopUpObj.DialogResult = DialogResult.Yes Then
-                PopUpObj.Dispose()
-            End If
+            ' The popup is disposed once it is closed.
+            PopUpObj.Dispose()
             Exit Sub
         End Try
 
@@ -276,8 +274,8 @@ Partial Module LinkSetupMgmModule
 
                     LinkSetupObj.DynSat_TX.ID.Text = STRParameterToString(row, "TXPlayerID")
 
-                    'min IA, if the TX player is ES
-                    If STRParameterToString(row, "TXPlayerType") = "SAT" And STRParameterToString(row, "TXPlayerType") = "ES" Then
+                    'min IA, if the RX player is ES
+                    If STRParameterToString(row, "TXPlayerType") = "SAT" And STRParameterToString(row, "RXPlayerType") = "ES" Then
                         LinkSetupObj.DynSat_TX.MinimumRange.Text = DBLParameterToString(row, "TXMinimumRange")
                     End If
                 Catch
@@ -316,8 +314,8 @@ Partial Module LinkSetupMgmModule
                     LinkSetupObj.DynExt_TX.EpochDate.DateTime = STRParameterToEpochDate(row, "TXEpochDate")
                     LinkSetupObj.DynExt_TX.EpochTime.Text = DBLParameterToString(row, "TXEpochTime")
 
-                    'min IA, if the TX player is ES
-                    If STRParameterToString(row, "TXPlayerType") = "EXT" And STRParameterToString(row, "TXPlayerType") = "ES" Then
+                    'min IA, if the RX player is ES
+                    If STRParameterToString(row, "TXPlayerType") = "EXT" And STRParameterToString(row, "RXPlayerType") = "ES" Then
                         LinkSetupObj.DynExt_TX.MinimumRange.Text = DBLParameterToString(row, "TXMinimumRange")
                     End If
 
