@@ -216,9 +216,7 @@ Partial Module LinkSetupMgmModule
         Catch ex As Exception
             Dim newpopUp As New MsgPopUp("WARNING!" & vbCrLf & "AN ERROR OCCURRED DURING SETFILE LOADING")
             newpopUp.ShowDialog()
-            If newpopUp.DialogResult = Windows.Forms.DialogResult.Yes Then
-                newpopUp.Dispose()
-            End If
+            newpopUp.Dispose()
         End Try
     End Sub
 End Module
