@@ -133,21 +133,21 @@ Partial Module LinkSetupMgmModule
             LinkSetupObj.setPlayers(STRParameterToString(row, "RXPlayerType"), STRParameterToString(row, "TXPlayerType"))
 
             'UI
-            DStoUILink_RXDynamic(LinkSetupObj, row)
-            DStoUILink_TXDynamic(LinkSetupObj, row)
-            DStoUILink_InterfererPars(LinkSetupObj, row)
+            Dim LoadErrors As String = ""
+            LoadErrors &= DStoUILink_RXDynamic(LinkSetupObj, row)
+            LoadErrors &= DStoUILink_TXDynamic(LinkSetupObj, row)
+            LoadErrors &= DStoUILink_InterfererPars(LinkSetupObj, row)
             ' Only the TX antenna is loaded for an interferer.
             DStoUILink_Antenna(LinkSetupObj.AntennaPars_TX, "TX", row)
 
             'PLAYER SET
             LinkSetupObj.UpdatePlayerType()
             LinkSetupObj.UpdateStructureMode()
+            If LoadErrors <> "" Then ShowSetfileLoadWarning()
         Catch ex As Exception
             Dim MSG As New MsgPopUp("WARNING!" + Chr(13) + Chr(10) + "AN ERROR OCCURRED DURING SETFILE LOADING")
             MSG.ShowDialog()
-            If MSG.DialogResult = vbYes Then
-                MSG.Dispose()
-            End If
+            MSG.Dispose()
 
         End Try
     End Sub
@@ -347,6 +347,7 @@ Partial Module LinkSetupMgmModule
 
 
         Catch ex As Exception
+            ShowSetfileLoadWarning()
         End Try
     End Sub
     '=======================================================================================================================================================================================================
@@ -407,8 +408,14 @@ Partial Module LinkSetupMgmModule
             DSnew.Tables("GeneralInfo").Rows(0).Item("NumberOfInterferers") = nrow.ToString
 
         Catch ex As Exception
+            ShowSetfileLoadWarning()
         End Try
     End Sub
 
+    Private Sub ShowSetfileLoadWarning()
+        Dim MSG As New MsgPopUp("WARNING!" + Chr(13) + Chr(10) + "AN ERROR OCCURRED DURING SETFILE LOADING")
+        MSG.ShowDialog()
+        MSG.Dispose()
+    End Sub
 
 End Module
