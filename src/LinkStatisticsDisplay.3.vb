@@ -259,10 +259,10 @@ Partial Public Class LinkStatisticsDisplay
             Series1.CheckableInLegend = True
             Series2.CheckableInLegend = True
 
-            If Series3Active = True Then Series3.CheckableInLegend = True
-            If Series4Active = True Then Series4.CheckableInLegend = True
-            If Series5Active = True Then Series5.CheckableInLegend = True
-            If Series6Active = True Then Series6.CheckableInLegend = True
+            Series3.CheckableInLegend = Series3Active
+            Series4.CheckableInLegend = Series4Active
+            Series5.CheckableInLegend = Series5Active
+            Series6.CheckableInLegend = Series6Active
 
             Chart.Legend.MarkerMode = LegendMarkerMode.CheckBox
         Else
