@@ -104,7 +104,7 @@ Partial Public Class LinkStatisticsDisplay
                         AxisTitle = "Interference PFD [dbW/m2/MHz]"
                     End If
                 End If
-                PointFormat = "Position {A:  #####0.00 km}"
+                PointFormat = If(LinkObj.TransmittedFrequency < 10, "PFD {A:  ####0.00 dBW/m2/4kHz}", "PFD {A:  ####0.00 dBW/m2/MHz}")
                 Title = "PFD"
                 Label1 = "PFD"
                 Label2 = "PFD Excess"
@@ -139,7 +139,7 @@ Partial Public Class LinkStatisticsDisplay
                 Case "Range"
                     Label1 = "Range: {V: ######0.00 km}"
                 Case "Doppler"
-                    Label1 = "Doppler: {V: ###0.00 kHz/s}"
+                    Label1 = "Doppler: {V: ###0.00 kHz}"
                 Case "Spectrum Fraction"
                     Label1 = "Data Fraction: {V: ###0.00 dB}"
                     Label2 = "Carrier Fraction: {V: ###0.00 dB}"
