@@ -69,6 +69,7 @@ Partial Public Class LinkStatisticsDisplay
                     EndDay = CInt(TextBoxToDouble(PopUpAggregation_dialog.EndDay.Text))
                     PopUpAggregation_dialog.Dispose()
                 End If
+                PopUpAggregation_dialog.Dispose()
 
             End If
 
@@ -266,9 +267,7 @@ Partial Public Class LinkStatisticsDisplay
                         Dim myPopUp_diag As New MsgPopUp("WARNING!" + vbCrLf + "Resolution automatically adjusted because too high")
                         myPopUp_diag.ShowDialog()
 
-                        If myPopUp_diag.DialogResult = Windows.Forms.DialogResult.Yes Then
-                            myPopUp_diag.Dispose()
-                        End If
+                        myPopUp_diag.Dispose()
 
 
                         ' This adjustment runs whatever button closes the warning. Scaling RES by
@@ -308,9 +307,7 @@ Partial Public Class LinkStatisticsDisplay
                         Dim myPopUp_diag As New MsgPopUp("WARNING!" + vbCrLf + "Resolution automatically adjusted because too high")
                         myPopUp_diag.ShowDialog()
 
-                        If myPopUp_diag.DialogResult = Windows.Forms.DialogResult.Yes Then
-                            myPopUp_diag.Dispose()
-                        End If
+                        myPopUp_diag.Dispose()
 
                         ResolutionBox.Text = (CDbl(RES) * Nres / 1000).ToString(FormatAndConstantModule.culture_enUS) 'round(Num / Denum, digs)
                         RES = RES * Nres / 1000
@@ -344,9 +341,7 @@ Partial Public Class LinkStatisticsDisplay
                         Dim myPopUp_diag As New MsgPopUp("WARNING!" + vbCrLf + "Resolution automatically adjusted because too high")
                         myPopUp_diag.ShowDialog()
 
-                        If myPopUp_diag.DialogResult = Windows.Forms.DialogResult.Yes Then
-                            myPopUp_diag.Dispose()
-                        End If
+                        myPopUp_diag.Dispose()
 
                         ResolutionBox.Text = (CDbl(RES) * Nres / 1000).ToString(FormatAndConstantModule.culture_enUS) 'round(Num / Denum, digs)
                         RES = RES * Nres / 1000
@@ -379,9 +374,7 @@ Partial Public Class LinkStatisticsDisplay
                         Dim myPopUp_diag As New MsgPopUp("WARNING!" + vbCrLf + "Resolution automatically adjusted because too high")
                         myPopUp_diag.ShowDialog()
 
-                        If myPopUp_diag.DialogResult = Windows.Forms.DialogResult.Yes Then
-                            myPopUp_diag.Dispose()
-                        End If
+                        myPopUp_diag.Dispose()
 
                         ResolutionBox.Text = (CDbl(RES) * Nres / 1000).ToString(FormatAndConstantModule.culture_enUS) 'round(Num / Denum, digs)
                         RES = RES * Nres / 1000
@@ -405,9 +398,7 @@ Partial Public Class LinkStatisticsDisplay
                         Dim myPopUp_diag As New MsgPopUp("WARNING!" + vbCrLf + "Resolution automatically adjusted because too high")
                         myPopUp_diag.ShowDialog()
 
-                        If myPopUp_diag.DialogResult = Windows.Forms.DialogResult.Yes Then
-                            myPopUp_diag.Dispose()
-                        End If
+                        myPopUp_diag.Dispose()
 
                         ResolutionBox.Text = (CDbl(RES) * Nres / 1000).ToString(FormatAndConstantModule.culture_enUS) 'round(Num / Denum, digs)
                         RES = RES * Nres / 1000
@@ -451,9 +442,7 @@ Partial Public Class LinkStatisticsDisplay
                         Dim myPopUp_diag As New MsgPopUp("WARNING!" + vbCrLf + "Resolution automatically adjusted because too high")
                         myPopUp_diag.ShowDialog()
 
-                        If myPopUp_diag.DialogResult = Windows.Forms.DialogResult.Yes Then
-                            myPopUp_diag.Dispose()
-                        End If
+                        myPopUp_diag.Dispose()
 
                         ResolutionBox.Text = (CDbl(RES) * Nres / 1000).ToString(FormatAndConstantModule.culture_enUS) 'round(Num / Denum, digs)
                         RES = RES * Nres / 1000
@@ -479,9 +468,7 @@ Partial Public Class LinkStatisticsDisplay
                         Dim myPopUp_diag As New MsgPopUp("WARNING!" + vbCrLf + "Resolution automatically adjusted because too high")
                         myPopUp_diag.ShowDialog()
 
-                        If myPopUp_diag.DialogResult = Windows.Forms.DialogResult.Yes Then
-                            myPopUp_diag.Dispose()
-                        End If
+                        myPopUp_diag.Dispose()
 
 
                         ResolutionBox.Text = (CDbl(RES) * Nres / 1000).ToString(FormatAndConstantModule.culture_enUS) 'round(Num / Denum, digs)
@@ -510,9 +497,7 @@ Partial Public Class LinkStatisticsDisplay
                         Dim myPopUp_diag As New MsgPopUp("WARNING!" + vbCrLf + "Resolution automatically adjusted because too high")
                         myPopUp_diag.ShowDialog()
 
-                        If myPopUp_diag.DialogResult = Windows.Forms.DialogResult.Yes Then
-                            myPopUp_diag.Dispose()
-                        End If
+                        myPopUp_diag.Dispose()
 
                         ResolutionBox.Text = (CDbl(RES) * Nres / 1000).ToString(FormatAndConstantModule.culture_enUS) 'round(Num / Denum, digs)
                         RES = RES * Nres / 1000
@@ -549,9 +534,7 @@ Partial Public Class LinkStatisticsDisplay
                         Dim myPopUp_diag As New MsgPopUp("WARNING!" + vbCrLf + "Resolution automatically adjusted because too high")
                         myPopUp_diag.ShowDialog()
 
-                        If myPopUp_diag.DialogResult = Windows.Forms.DialogResult.Yes Then
-                            myPopUp_diag.Dispose()
-                        End If
+                        myPopUp_diag.Dispose()
 
                         ResolutionBox.Text = (CDbl(RES) * Nres / 1000).ToString(FormatAndConstantModule.culture_enUS) 'round(Num / Denum, digs)
                         RES = RES * Nres / 1000
@@ -604,9 +587,7 @@ Partial Public Class LinkStatisticsDisplay
                         Dim myPopUp_diag As New MsgPopUp("WARNING!" + vbCrLf + "Resolution automatically adjusted because too high")
                         myPopUp_diag.ShowDialog()
 
-                        If myPopUp_diag.DialogResult = Windows.Forms.DialogResult.Yes Then
-                            myPopUp_diag.Dispose()
-                        End If
+                        myPopUp_diag.Dispose()
 
 
                         ResolutionBox.Text = (CDbl(RES) * Nres / 1000).ToString(FormatAndConstantModule.culture_enUS) 'round(Num / Denum, digs)
@@ -633,9 +614,7 @@ Partial Public Class LinkStatisticsDisplay
                         Dim myPopUp_diag As New MsgPopUp("WARNING!" + vbCrLf + "Resolution automatically adjusted because too high")
                         myPopUp_diag.ShowDialog()
 
-                        If myPopUp_diag.DialogResult = Windows.Forms.DialogResult.Yes Then
-                            myPopUp_diag.Dispose()
-                        End If
+                        myPopUp_diag.Dispose()
 
                         ResolutionBox.Text = (CDbl(RES) * Nres / 1000).ToString(FormatAndConstantModule.culture_enUS) 'round(Num / Denum, digs)
                         RES = RES * Nres / 1000
@@ -667,9 +646,7 @@ Partial Public Class LinkStatisticsDisplay
                         Dim myPopUp_diag As New MsgPopUp("WARNING!" + vbCrLf + "Resolution automatically adjusted because too high")
                         myPopUp_diag.ShowDialog()
 
-                        If myPopUp_diag.DialogResult = Windows.Forms.DialogResult.Yes Then
-                            myPopUp_diag.Dispose()
-                        End If
+                        myPopUp_diag.Dispose()
 
                         ResolutionBox.Text = (CDbl(RES) * Nres / 1000).ToString(FormatAndConstantModule.culture_enUS) 'round(Num / Denum, digs)
                         RES = RES * Nres / 1000
@@ -702,9 +679,7 @@ Partial Public Class LinkStatisticsDisplay
                         Dim myPopUp_diag As New MsgPopUp("WARNING!" + vbCrLf + "Resolution automatically adjusted because too high")
                         myPopUp_diag.ShowDialog()
 
-                        If myPopUp_diag.DialogResult = Windows.Forms.DialogResult.Yes Then
-                            myPopUp_diag.Dispose()
-                        End If
+                        myPopUp_diag.Dispose()
 
                         ResolutionBox.Text = (CDbl(RES) * Nres / 1000).ToString(FormatAndConstantModule.culture_enUS) 'round(Num / Denum, digs)
                         RES = RES * Nres / 1000
@@ -730,9 +705,7 @@ Partial Public Class LinkStatisticsDisplay
                         Dim myPopUp_diag As New MsgPopUp("WARNING!" + vbCrLf + "Resolution automatically adjusted because too high")
                         myPopUp_diag.ShowDialog()
 
-                        If myPopUp_diag.DialogResult = Windows.Forms.DialogResult.Yes Then
-                            myPopUp_diag.Dispose()
-                        End If
+                        myPopUp_diag.Dispose()
 
                         ResolutionBox.Text = (CDbl(RES) * Nres / 1000).ToString(FormatAndConstantModule.culture_enUS) 'round(Num / Denum, digs)
                         RES = RES * Nres / 1000
@@ -775,9 +748,7 @@ Partial Public Class LinkStatisticsDisplay
                         Dim myPopUp_diag As New MsgPopUp("WARNING!" + vbCrLf + "Resolution automatically adjusted because too high")
                         myPopUp_diag.ShowDialog()
 
-                        If myPopUp_diag.DialogResult = Windows.Forms.DialogResult.Yes Then
-                            myPopUp_diag.Dispose()
-                        End If
+                        myPopUp_diag.Dispose()
 
                         ResolutionBox.Text = (CDbl(RES) * Nres / 1000).ToString(FormatAndConstantModule.culture_enUS) 'round(Num / Denum, digs)
                         RES = RES * Nres / 1000
@@ -790,9 +761,8 @@ Partial Public Class LinkStatisticsDisplay
 
                     'si calcola il numero di punti a seconda della risoluzione
                     Nres = CInt((LinkObj.StatisticObj.Range.Max() - LinkObj.StatisticObj.Range.Min()) / RES) + 10
-                    ' In the histogram, Range starts 100 units below the floored minimum rather
-                    ' than one RES below, whatever RES is.
-                    Xstart = Int(LinkObj.StatisticObj.Range.Min()) - 100
+                    ' As in the CDF view, Range starts one RES below the floored minimum.
+                    Xstart = Int(LinkObj.StatisticObj.Range.Min()) - RES
                     'Prima si aggiorna la serie con quella dello stato visibile
                     UpdateHISTSeriesValues(LinkObj.StatisticObj.Range, Series1, RES, Nres, Xstart)
 
@@ -805,9 +775,7 @@ Partial Public Class LinkStatisticsDisplay
                         Dim myPopUp_diag As New MsgPopUp("WARNING!" + vbCrLf + "Resolution automatically adjusted because too high")
                         myPopUp_diag.ShowDialog()
 
-                        If myPopUp_diag.DialogResult = Windows.Forms.DialogResult.Yes Then
-                            myPopUp_diag.Dispose()
-                        End If
+                        myPopUp_diag.Dispose()
 
                         ResolutionBox.Text = (CDbl(RES) * Nres / 1000).ToString(FormatAndConstantModule.culture_enUS) 'round(Num / Denum, digs)
                         RES = RES * Nres / 1000
@@ -835,9 +803,7 @@ Partial Public Class LinkStatisticsDisplay
                         Dim myPopUp_diag As New MsgPopUp("WARNING!" + vbCrLf + "Resolution automatically adjusted because too high")
                         myPopUp_diag.ShowDialog()
 
-                        If myPopUp_diag.DialogResult = Windows.Forms.DialogResult.Yes Then
-                            myPopUp_diag.Dispose()
-                        End If
+                        myPopUp_diag.Dispose()
 
                         ResolutionBox.Text = (CDbl(RES) * Nres / 1000).ToString(FormatAndConstantModule.culture_enUS) 'round(Num / Denum, digs)
                         RES = RES * Nres / 1000
@@ -872,9 +838,7 @@ Partial Public Class LinkStatisticsDisplay
                         Dim myPopUp_diag As New MsgPopUp("WARNING!" + vbCrLf + "Resolution automatically adjusted because too high")
                         myPopUp_diag.ShowDialog()
 
-                        If myPopUp_diag.DialogResult = Windows.Forms.DialogResult.Yes Then
-                            myPopUp_diag.Dispose()
-                        End If
+                        myPopUp_diag.Dispose()
 
                         ResolutionBox.Text = (CDbl(RES) * Nres / 1000).ToString(FormatAndConstantModule.culture_enUS) 'round(Num / Denum, digs)
                         RES = RES * Nres / 1000
