@@ -203,7 +203,7 @@ Partial Public Class LinkStatisticsDisplay
                 Dim i As Integer
 
                 ResultFilename = SimulationObj.OutputFolderPath + "\" + SimulationObj.SetupName + "_" + LinkChar + "_" + ParameterToShow + "_" + ParChar + ".txt"
-                Dim sw As New StreamWriter(SimulationObj.OutputFolderPath + "\" + ResultFilename)
+                Dim sw As New StreamWriter(ResultFilename)
                 For i = 0 To Series1.Points.Count - 1 Step 1
                     Dim chartPointObj As SeriesPoint
                     Dim Value As Double
@@ -216,23 +216,23 @@ Partial Public Class LinkStatisticsDisplay
                         NumChar = NumChar + " , " + chartPointObj.Values(0).ToString(culture_enUS)
                     End If
                     If Series2Active Then
-                        chartPointObj = Series1.Points(i)
+                        chartPointObj = Series2.Points(i)
                         NumChar = NumChar + " , " + chartPointObj.Values(0).ToString(culture_enUS)
                     End If
                     If Series3Active Then
-                        chartPointObj = Series1.Points(i)
+                        chartPointObj = Series3.Points(i)
                         NumChar = NumChar + " , " + chartPointObj.Values(0).ToString(culture_enUS)
                     End If
                     If Series4Active Then
-                        chartPointObj = Series1.Points(i)
+                        chartPointObj = Series4.Points(i)
                         NumChar = NumChar + " , " + chartPointObj.Values(0).ToString(culture_enUS)
                     End If
                     If Series5Active Then
-                        chartPointObj = Series1.Points(i)
+                        chartPointObj = Series5.Points(i)
                         NumChar = NumChar + " , " + chartPointObj.Values(0).ToString(culture_enUS)
                     End If
                     If Series6Active Then
-                        chartPointObj = Series1.Points(i)
+                        chartPointObj = Series6.Points(i)
                         NumChar = NumChar + " , " + chartPointObj.Values(0).ToString(culture_enUS)
                     End If
                     sw.WriteLine(NumChar)
@@ -242,9 +242,7 @@ Partial Public Class LinkStatisticsDisplay
                 Dim MsgObj As New MsgPopUp_ExportFile()
                 MsgObj.addFile(ResultFilename)
                 MsgObj.ShowDialog()
-                If MsgObj.DialogResult = Windows.Forms.DialogResult.OK Then
-                    MsgObj.Dispose()
-                End If
+                MsgObj.Dispose()
 
             Else
 
@@ -291,9 +289,7 @@ Partial Public Class LinkStatisticsDisplay
 
 
                 MsgObj.ShowDialog()
-                If MsgObj.DialogResult = Windows.Forms.DialogResult.OK Then
-                    MsgObj.Dispose()
-                End If
+                MsgObj.Dispose()
 
             End If
 
@@ -314,18 +310,16 @@ Partial Public Class LinkStatisticsDisplay
                     Dim MsgObj As New MsgPopUp_ExportFile()
                     MsgObj.addFile(filename)
                     MsgObj.ShowDialog()
-                    If MsgObj.DialogResult = Windows.Forms.DialogResult.OK Then
-                        MsgObj.Dispose()
-                    End If
+                    MsgObj.Dispose()
                 Else
                     Dim MsgObj As New MsgPopUp("EXPORT FAILED!")
                     MsgObj.ShowDialog()
-                    If MsgObj.DialogResult = Windows.Forms.DialogResult.Yes Then
-                        MsgObj.Dispose()
-                    End If
+                    MsgObj.Dispose()
                 End If
             Catch ex As Exception
-
+                Dim MsgObj As New MsgPopUp("EXPORT FAILED!")
+                MsgObj.ShowDialog()
+                MsgObj.Dispose()
             End Try
         ElseIf ButtonName = "PrintButton" Then
             ' Print preview opens only when the chart reports that printing is available.
