@@ -993,7 +993,7 @@ Partial Class LinkStatisticsDisplay
         Me.TXTButton.Size = New System.Drawing.Size(26, 26)
         Me.TXTButton.StyleController = Me.LayoutControl1
         Me.TXTButton.TabIndex = 12
-        Me.TXTButton.Text = "Click it to export the timeseries in a .txt file"
+        Me.TXTButton.ToolTip = "Click it to export the timeseries in a .txt file"
         '
         'LabelControl11
         '
