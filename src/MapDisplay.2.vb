@@ -218,7 +218,7 @@ Partial Public Class MapDisplay
         For i = 0 To SimulationObj.SystemObj.NumberofInterferer - 1
             If ITIRLink(i).Transmitter.PlayerType = "EESS" Then 'To do the Footprint visible
                 LCGAntennaAngle.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Always
-                AntennaAngle.Text = ITIRLink(i).Transmitter.AntennaObj.HalfPowerBW.ToString
+                AntennaAngle.Text = If(ITIRLink(i).Transmitter.AntennaObj.HalfPowerBW > 0, ITIRLink(i).Transmitter.AntennaObj.HalfPowerBW.ToString, 1.ToString())
                 ShowAFootprint.Text = "Sensor Footprint"
             End If
         Next
