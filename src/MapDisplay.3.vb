@@ -191,7 +191,7 @@ Partial Public Class MapDisplay
                         MapCustomElement1.Location = New GeoPoint(LinkObj.Transmitter.Latitude, LinkObj.Transmitter.Longitude)
                         MapCustomElement1.Text = PlayerName
 
-                        MapCustomElement1.ImageIndex = getIconIndex(LinkObj.Transmitter.PlayerType, LinkObj.Transmitter.PlayerType)
+                        MapCustomElement1.ImageIndex = getIconIndex(LinkObj.Transmitter.PlayerType, LinkObj.LinkType)
                         PositionStorage.Items.Add(MapCustomElement1)
 
                     Case "ES", "GSO"
@@ -206,7 +206,7 @@ Partial Public Class MapDisplay
                             MapCustomElement1.Location = New GeoPoint(LinkObj.Transmitter.Latitude, LinkObj.Transmitter.Longitude)
                             MapCustomElement1.Text = PlayerName
 
-                            MapCustomElement1.ImageIndex = getIconIndex(LinkObj.Transmitter.PlayerType, LinkObj.Transmitter.PlayerType)
+                            MapCustomElement1.ImageIndex = getIconIndex(LinkObj.Transmitter.PlayerType, LinkObj.LinkType)
                             ESPositionStorage.Items.Add(MapCustomElement1)
                         End If
 
