@@ -426,17 +426,13 @@ Partial Public Class MapDisplay
                 Dim Popup_Message As New MsgPopUp_ExportFile
                 Popup_Message.addFile(Path)
                 Popup_Message.ShowDialog()
-                If Popup_Message.DialogResult = DialogResult.OK Then
-                    Popup_Message.Dispose()
-                End If
+                Popup_Message.Dispose()
             Catch ex As Exception
                 ' Any failure in the export or the popup lands here, and only a generic message is
                 ' shown.
                 Dim Popup_Message_Error As New MsgPopUp("EXPORT FAILED!")
                 Popup_Message_Error.ShowDialog()
-                If Popup_Message_Error.DialogResult = DialogResult.Yes Then
-                    Popup_Message_Error.Dispose()
-                End If
+                Popup_Message_Error.Dispose()
             End Try
         End If
     End Sub
