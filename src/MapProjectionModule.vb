@@ -462,7 +462,7 @@ Module MapProjectionModule
             ' Only "SOUTH" and "EAST" move the point. Any other Direction leaves it fixed, so
             ' the loop ends only at the 360000-step cap, which equals 360° of travel.
             If Direction = "SOUTH" Then Latitude2 = Latitude2 - d0
-            If Direction = "EAST" Then Longitude2 = Longitude2 - d0
+            If Direction = "EAST" Then Longitude2 = Longitude2 + d0
 
             DeltaLat = Latitude2 - Latitude1
             DeltaLong = Longitude2 - Longitude1
