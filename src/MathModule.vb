@@ -190,18 +190,20 @@ Module MathModule
         Dim Margin As Single
         Dim slope As Single
         Dim XcoordRefDif As Single
+        Dim upperFound As Boolean
 
         lowerValue = Yvalue(Yvalue.Count - 1)
         upperValue = 1
-        For ii As Integer = 0 To Yvalue.Count - 2
-            If Yvalue(ii + 1) = lowerValue And Yvalue(ii) < lowerValue Then
+        For ii As Integer = 0 To Yvalue.Count - 1
+            If ii < Yvalue.Count - 1 AndAlso Yvalue(ii + 1) = lowerValue And Yvalue(ii) < lowerValue Then
                 lowerValueX = Xvalue(ii + 1)
             End If
             ' The strict < keeps the first X at the smallest nonzero Y; the other overload uses <=
             ' and keeps the last.
-            If Yvalue(ii) <> 0 And Yvalue(ii) < upperValue Then
+            If Yvalue(ii) <> 0 And (Yvalue(ii) < upperValue Or (Not upperFound And Yvalue(ii) = upperValue)) Then
                 upperValue = Yvalue(ii)
                 upperValueX = Xvalue(ii)
+                upperFound = True
             End If
         Next
         If Yref > lowerValue Then
