@@ -49,7 +49,7 @@ Public Class ModulationCls
                     Dim Jn, Jn1, Jn2 As Double
                     BesselValue(ModulationIndex, Jn, Jn1, Jn2)
 
-                    CarrierLeveldB = 20 * Math.Log10(Jn)
+                    CarrierLeveldB = 20 * Math.Log10(Math.Abs(Jn))
 
 
                     If ModulationIndex = 0 Then
@@ -64,8 +64,8 @@ Public Class ModulationCls
                     SubcarrierFrequency = DBLParameterToDBL(row, "SubcarrierFrequency")
                     ' The index is in radians, and carrier and data take cos² and sin² of the
                     ' power, summing to 0 dB. An index of 1 rad gives carrier -5.35 dB and
-                    ' data -1.50 dB. Above π/2 the cosine is negative and Log10 returns NaN.
-                    CarrierLeveldB = 20 * Math.Log10(Math.Cos(ModulationIndex))
+                    ' data -1.50 dB. Above π/2 the level is taken from the cosine's magnitude.
+                    CarrierLeveldB = 20 * Math.Log10(Math.Abs(Math.Cos(ModulationIndex)))
 
                     ' A zero index would give Log10(0) = -Infinity, so the -99 dB floor is
                     ' used instead.
@@ -77,7 +77,7 @@ Public Class ModulationCls
                 Case "BI-PHASE"
                     SubcarrierFrequency = 0
                     ModulationIndex = DBLParameterToDBL(row, "ModulationIndex")
-                    CarrierLeveldB = 20 * Math.Log10(Math.Cos(ModulationIndex))
+                    CarrierLeveldB = 20 * Math.Log10(Math.Abs(Math.Cos(ModulationIndex)))
 
                     If ModulationIndex = 0 Then
                         DataLeveldB = -99
@@ -92,7 +92,7 @@ Public Class ModulationCls
                     Dim Jn, Jn1, Jn2 As Double
                     BesselValue(ModulationIndex, Jn, Jn1, Jn2)
 
-                    CarrierLeveldB = 20 * Math.Log10(Jn)
+                    CarrierLeveldB = 20 * Math.Log10(Math.Abs(Jn))
 
                     If ModulationIndex = 0 Then
                         DataLeveldB = -99
@@ -104,7 +104,7 @@ Public Class ModulationCls
                     SpreadSpectrumChipRate = DBLParameterToDBL(row, "SpreadSpectrumChipRate")
                     DespreadingLoss = DBLParameterToDBL(row, "DespreadingLoss")
                     SpreadSpectrumInfoRate = DBLParameterToDBL(row, "SymbolRate")
-                    ProcessingGain = Math.Log10((10 * SpreadSpectrumChipRate) / SpreadSpectrumInfoRate) - DespreadingLoss
+                    ProcessingGain = 10 * Math.Log10(SpreadSpectrumChipRate / SpreadSpectrumInfoRate) - DespreadingLoss
                     CarrierLeveldB = -6
                     DataLeveldB = 0
                     SubcarrierFrequency = 0
@@ -118,7 +118,7 @@ Public Class ModulationCls
                     Dim Jn, Jn1, Jn2 As Double
                     BesselValue(ModulationIndex, Jn, Jn1, Jn2)
 
-                    CarrierLeveldB = 20 * Math.Log10(Jn)
+                    CarrierLeveldB = 20 * Math.Log10(Math.Abs(Jn))
 
                     If ModulationIndex = 0 Then
                         DataLeveldB = -99
