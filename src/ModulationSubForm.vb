@@ -92,7 +92,7 @@ Public Class ModulationSubForm
             Case "Sinewave Subcarrier"
 
                 BesselValue(MI, J0, J1, J2) 'Compute scaling
-                AC_carrier = 20 * Math.Log10(J0)
+                AC_carrier = 20 * Math.Log10(Math.Abs(J0))
                 ' J1(0) is 0, and its Log10 would be minus infinity, so -99 dB is used instead.
                 ' This shows as a 99.00 dB loss.
                 If MI = 0 Then
@@ -108,7 +108,7 @@ Public Class ModulationSubForm
                 If MI = 0 Then
                     MI = 0.001
                 End If
-                AC_carrier = 20 * Math.Log10(Math.Cos(MI)) '20*Log10(Cos(MI))
+                AC_carrier = 20 * Math.Log10(Math.Abs(Math.Cos(MI))) '20*Log10(|Cos(MI)|)
                 If MI = 0 Then
                     AC_subcarrier = -99
                 Else
@@ -118,7 +118,7 @@ Public Class ModulationSubForm
             Case "Ranging Signal"
 
                 BesselValue(MI, J0, J1, J2) 'Compute scaling
-                AC_carrier = 20 * Math.Log10(J0)
+                AC_carrier = 20 * Math.Log10(Math.Abs(J0))
                 If MI = 0 Then
                     AC_subcarrier = -99
                 Else
@@ -129,7 +129,7 @@ Public Class ModulationSubForm
                 If MI = 0 Then
                     MI = 0.001
                 End If
-                AC_carrier = 20 * Math.Log10(Math.Cos(MI)) '20*Log10(Cos(MI))
+                AC_carrier = 20 * Math.Log10(Math.Abs(Math.Cos(MI))) '20*Log10(|Cos(MI)|)
                 If MI = 0 Then
                     AC_subcarrier = -99
                 Else
