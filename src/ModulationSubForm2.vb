@@ -191,7 +191,7 @@ Public Class ModulationSubForm2
 
                 SpectrumComputationModule.BesselValue(ModIndex, Bessel0, Bessel1, Bessel2)
 
-                CarrierLevel = 20 * Math.Log10(Bessel0)
+                CarrierLevel = 20 * Math.Log10(Math.Abs(Bessel0))
                 If ModIndex = 0 Then
                     DataLevel = -99
                 Else
@@ -202,7 +202,7 @@ Public Class ModulationSubForm2
 
                 ' Worked example: with m = 1.47 rad, cos is 0.1006, which gives -19.95 dB, so
                 ' CarrierSupp shows 19.95 dB. Sin is 0.9949, which gives -0.04 dB.
-                CarrierLevel = 20 * Math.Log10(Math.Cos(ModIndex))
+                CarrierLevel = 20 * Math.Log10(Math.Abs(Math.Cos(ModIndex)))
                 If ModIndex = 0 Then
                     DataLevel = -99
                 Else
@@ -213,7 +213,7 @@ Public Class ModulationSubForm2
 
                 SpectrumComputationModule.BesselValue(ModIndex, Bessel0, Bessel1, Bessel2)
 
-                CarrierLevel = 20 * Math.Log10(Bessel0)
+                CarrierLevel = 20 * Math.Log10(Math.Abs(Bessel0))
                 If ModIndex = 0 Then
                     DataLevel = -99
                 Else
@@ -228,7 +228,7 @@ Public Class ModulationSubForm2
                     ModIndex = 0.001
                 End If
 
-                CarrierLevel = 20 * Math.Log10(Math.Cos(ModIndex))
+                CarrierLevel = 20 * Math.Log10(Math.Abs(Math.Cos(ModIndex)))
                 If ModIndex = 0 Then
                     DataLevel = -99
                 Else
@@ -252,7 +252,7 @@ Public Class ModulationSubForm2
 
                 SpectrumComputationModule.BesselValue(ModIndex, Bessel0, Bessel1, Bessel2)
 
-                CarrierLevel = 20 * Math.Log10(Bessel0)
+                CarrierLevel = 20 * Math.Log10(Math.Abs(Bessel0))
                 If ModIndex = 0 Then
                     DataLevel = -99
                 Else
