@@ -87,6 +87,7 @@ Partial Public Class MultiRunManagerForm
 
                 If (getExtension(fd.FileNames(i)) = ".xml") And isSetFile(fd.FileNames(i)) Then
                     strFileName = fd.FileNames(i)
+                    isTimeValid = True
                     dataset = New DataSet
                     dataset.ReadXml(strFileName)
                     duration_string = STRParameterToString(dataset.Tables("GeneralInfo").Rows(0), "SimulationDuration")
@@ -110,6 +111,7 @@ Partial Public Class MultiRunManagerForm
                             If msgpp.DialogResult = DialogResult.Cancel Then
                                 isTimeValid = False
                             End If
+                            msgpp.Dispose()
                         End If
 
 
@@ -132,13 +134,12 @@ Partial Public Class MultiRunManagerForm
                     msgpp = New MsgPopUp("WARNING  | " & GetFilenameFromFilePath(fd.FileNames(i)) & vbNewLine &
                                          "FILE NOT VALID")
                     msgpp.ShowDialog()
-                    If msgpp.DialogResult = DialogResult.Yes Then
-                        msgpp.Dispose()
-                    End If
+                    msgpp.Dispose()
                 End If
 
             Next
         End If
+        fd.Dispose()
     End Sub
 
 
