@@ -503,7 +503,7 @@ Public Class MultipleEdit
         Dim param As String
         param = ParametersCombo.SelectedItem.ToString
 
-        ' Numbers are 1-based and comma separated. Every piece must convert with CInt. Pieces that
+        ' Numbers are 1-based and comma separated. Pieces that do not convert with CInt are skipped. Pieces that
         ' are zero or negative are dropped, and numbers beyond the row count match no row. For
         ' example, "1,3" updates rows 0 and 2. A number repeated in the list is applied only once,
         ' because each row is checked with Contains.
@@ -512,9 +512,12 @@ Public Class MultipleEdit
             Dim intList As New List(Of Integer)
 
             For i = 0 To strText.Count - 1
-                If CInt(strText(i)) > 0 Then
-                    intList.Add(CInt(strText(i)))
-                End If
+                Try
+                    If CInt(strText(i)) > 0 Then
+                        intList.Add(CInt(strText(i)))
+                    End If
+                Catch ex As Exception
+                End Try
             Next
 
             ' Walks the rows of dsworking and uses the same index in dsclean. The clean table must
