@@ -79,8 +79,6 @@ Public Class PSparametersSubForm
         If PushBroomPS.Checked Then
 
             If Not checkTextEditValue(ConeAngle, "=<>=", -90, 90) Then CheckPars = False
-            If Not checkTextEditValue(ScanStart, "=<>=", -90, 90) Then CheckPars = False
-            If Not checkTextEditValue(ConeAngle, "=<>=", -90, 90) Then CheckPars = False
 
         End If
 
