@@ -67,7 +67,7 @@ Public Class RadarBWSubForm
         ' just the first.
         If checkTextEditValue(CenterFrequency, ">", 0) = False Then : bCorrectSettings = False : End If
         If checkTextEditValue(BW, ">", 0) = False Then : bCorrectSettings = False : End If
-        If checkTextEditValue(DataLoopDeg, ">", 0) = False Then : bCorrectSettings = False : End If
+        If checkTextEditValue(DataLoopDeg, ">=", 0) = False Then : bCorrectSettings = False : End If
         If checkTextEditValue(Elevation, "=<>=", 0, 90) = False Then : bCorrectSettings = False : End If
 
 
