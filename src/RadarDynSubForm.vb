@@ -39,7 +39,7 @@ Public Class RadarDynSubForm
         ' Now check all parameters
         If Not checkTextEditValue(Longitude, "=<>=", -180, 180) Then CheckPars = False
         If Not checkTextEditValue(Latitude, "=<>=", -90, 90) Then CheckPars = False
-        If Not checkTextEditValue(Altitude, ">", 0) Then CheckPars = False
+        If Not checkTextEditValue(Altitude, ">=", 0) Then CheckPars = False
         If Not checkLengthID(ID) Then CheckPars = False
     End Function
 
