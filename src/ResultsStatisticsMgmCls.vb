@@ -166,6 +166,7 @@ Public Class ResultsStatisticsMgmCls
 
                 ' Only IoCriterion2 sets AdditionalIoCrit, from its second field, which must
                 ' exist. A value of -150 with ReferenceBW = 60 gives -180.
+                If stringList.Count >= 2 Then
                 Dim crit As Double = getDBLfromTEXT(stringList(1)) - ReferenceBW + 30
                 For i = 0 To SingleLinkStatisticsList.Count - 1
                     SingleLinkStatisticsList(i).AdditionalIoCrit = crit
@@ -177,6 +178,7 @@ Public Class ResultsStatisticsMgmCls
 
                 If AggregatedStatisticsObj IsNot Nothing Then
                     AggregatedStatisticsObj.AdditionalIoCrit = crit
+                End If
                 End If
 
             End If
