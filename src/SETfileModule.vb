@@ -41,6 +41,7 @@ Module SETfileModule
         ' every later field onto the wrong line.
         If OKflag Then
             StreamReader = New StreamReader(SETFilePath)
+            Try
             CurrentStringArray = ReadOneLineSETfile(StreamReader)
             CurrentStringArray = ReadOneLineSETfile(StreamReader)
             CurrentStringArray = ReadOneLineSETfile(StreamReader)
@@ -229,7 +230,7 @@ Module SETfileModule
             If DRVTVR("ModulationScheme").ToString() = "Spread Spectrum" Then
                 ' When the chip rate does not parse, dbl is 0 and 0 is stored. Otherwise 1.5
                 ' becomes 1500000.
-                Double.TryParse(CurrentStringArray(4), dbl)
+                Double.TryParse(CurrentStringArray(4), Globalization.NumberStyles.Float, culture_enUS, dbl)
                 DRVTVR("SpreadSpectrumChipRate") = (dbl * 1000000).ToString(culture_enUS)
             End If
             If DRVTVR("ModulationScheme").ToString() = "Spread Spectrum" Then DRVTVR("DespreadingLoss") = CurrentStringArray(6)
@@ -311,7 +312,7 @@ Module SETfileModule
                 DRVTVR("BWDataLoop") = (DSMgmModule.DBLParameterToDBL(DRVTVR, "BWDataLoop") * 2).ToString(culture_enUS)
             End If
             CurrentStringArray = ReadOneLineSETfile(StreamReader) 'cThreshold and UDA pointing points
-            Double.TryParse(CurrentStringArray(1), CThresholdSingle)
+            Double.TryParse(CurrentStringArray(1), Globalization.NumberStyles.Float, culture_enUS, CThresholdSingle)
             ' The C threshold becomes the default leakage given to PSK interferers in the loop. A
             ' value that does not parse counts as 0. Anything at or above -0.001 is replaced by
             ' -30, so -25 stays "-25" and 0 becomes "-30". This always overwrites the initial
@@ -496,7 +497,7 @@ Module SETfileModule
                     InterferingLInkRow("AzimuthStart") = CurrentStringArray(7)
                     InterferingLInkRow("AzimuthEnd") = CurrentStringArray(8)
                 End If
-                If RxPlayerType = "PS" Then
+                If DRVTVR("RXPlayerType").ToString() = "PS" Then
                     ' With RS2017 on, the first interferer block supplies the victim's scanning
                     ' area. That block is removed again after the loop when more than one
                     ' interferer was read.
@@ -656,7 +657,7 @@ Module SETfileModule
             If DRVTVR("TXEnvAttenuation").ToString() = "" Then
                 DRVTVR("TXEnvAttenuation") = "0"
             End If
-            If RxPlayerType = "PS" Then
+            If DRVTVR("RXPlayerType").ToString() = "PS" Then
                 If DSMgmModule.STRParameterToBOOLEAN(DRVTVR, "RS2017") And CurrentITI > 1 Then
                     ' Removes the first interferer, whose block carried the area copied into the
                     ' victim link, then recounts so NumberOfInterferers matches the remaining
@@ -670,7 +671,9 @@ Module SETfileModule
             XMLFilePath = SETFilePath.Substring(0, SETFilePath.Count - 4) & ".xml"
             ' WriteXml replaces any existing file of that name.
             ds.WriteXml(XMLFilePath)
-            StreamReader.Close()
+            Finally
+                StreamReader.Close()
+            End Try
         End If
     End Sub
 
@@ -831,6 +834,7 @@ Module SETfileModule
             If CDbl(ConvertEccentricity) <= 0 Then ConvertEccentricity = "0.0"
         Catch ex As Exception
             MsgBox("Error occurred on Eccentricity value reading. Set to 0")
+            ConvertEccentricity = "0"
         End Try
         dbl = Double.Parse(ConvertEccentricity, culture_enUS)
         ConvertEccentricity = dbl.ToString("0.0000000", culture_enUS)
