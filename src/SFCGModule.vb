@@ -22,12 +22,14 @@ Module SFCGModule
 
         'open the excel workbook
         Dim ExcelObj As New Microsoft.Office.Interop.Excel.Application
-        Dim WorkBook As Microsoft.Office.Interop.Excel.Workbook = ExcelObj.Workbooks.Open(filepath)
+        Dim WorkBook As Microsoft.Office.Interop.Excel.Workbook = Nothing
 
         'create the list for possible errors
         Dim errorlist As New List(Of String())
 
         Try
+            WorkBook = ExcelObj.Workbooks.Open(filepath)
+
             'populate dataset table
             Select Case path
                 ' The spacecraft table uses its RX columns when it receives (UPLINK, FORWARD) and
@@ -101,14 +103,12 @@ Module SFCGModule
         Catch ex As Exception
             ' The workbook and Excel are closed on this path too, so a failed read leaves no Excel
             ' instance open from this call.
-            WorkBook.Close()
+            If WorkBook IsNot Nothing Then WorkBook.Close()
             ExcelObj.Quit()
 
             Dim a As New MsgPopUp("WARNING  |  ERROR IN LOADING THE EXCEL FILE" & vbCrLf & ex.ToString)
             a.ShowDialog()
-            If a.DialogResult = DialogResult.Yes Then
-                a.Dispose()
-            End If
+            a.Dispose()
 
             'return
             Return False
@@ -124,9 +124,7 @@ Module SFCGModule
             ' from validation.
             Dim a As New ConsistencyPopUp("ERRORS in SFCG file - The conversion cannot be continued", errorlist)
             a.ShowDialog()
-            If a.DialogResult = DialogResult.Yes Then
-                a.Dispose()
-            End If
+            a.Dispose()
 
             'return
             Return False
@@ -574,8 +572,8 @@ Module SFCGModule
                     If temp_CenterFrequencyList.Count > 1 Then
                         ' The ID is built from the 1-based spacecraft position and 1-based
                         ' destination position. For example, spacecraft 1 with destination 2 gives
-                        ' "SUB12".
-                        temp_IDName = "SUB" + (i + 1).ToString + (j + 1).ToString
+                        ' "SUB12"; a position above 9 adds a separator, e.g. "SUB1_12" and "SUB11_2".
+                        temp_IDName = "SUB" + (i + 1).ToString + If(i < 9 And j < 9, "", "_") + (j + 1).ToString
 
                         'add string to the ID of the table
                         For k = 0 To linkTable.Rows.Count - 1
@@ -794,8 +792,8 @@ Module SFCGModule
                         AntennaRow("GainMaxdB") = FormatAndConstantModule.TextBoxToString(temp_form.MaxGain.Text)
                         AntennaRow("UDAPointing") = temp_form.UDAformObj.GetPointing
                 End Select
-                temp_form.Dispose()
             End If
+            temp_form.Dispose()
         End If
 
     End Sub
@@ -1092,9 +1090,9 @@ Module SFCGModule
 
                 'check mean altitude
                 Dim alt As Double = DBLParameterToDBL(SATrow, "MeanAltitude")
-                ' Mean altitude must equal the apogee and perigee average exactly. For example,
+                ' Mean altitude must match the apogee and perigee average within 0.0001. For example,
                 ' 800 and 600 require 700.
-                If (rp + ra) / 2 <> alt Then
+                If Abs((rp + ra) / 2 - alt) > 0.0001 Then
                     errorList.Add(({"204", "ERROR: " & temp_MissionSpacecraftName + ":" + temp_RFCarrierName + ":NonGeo:Apogee, Perigee and Mean Altitude=" + "N/A"}))
                 End If
             End If
@@ -1135,7 +1133,7 @@ Module SFCGModule
             Dim freqMin As Double = DBLParameterToDBL(SATrow, "FrequencyMin")
             Dim freqMax As Double = DBLParameterToDBL(SATrow, "FrequencyMax")
 
-            If (cf + bw / 2 <> freqMax) And (cf - bw / 2 <> freqMin) Then
+            If Abs(cf + bw / 2 - freqMax) > 0.0001 Or Abs(cf - bw / 2 - freqMin) > 0.0001 Then
                 errorList.Add(({"207", "ERROR: " & temp_MissionSpacecraftName + ":" + temp_RFCarrierName + ":BW, Center Freq, Freq Min and Freq Max=" + "N/A"}))
             End If
         End If
@@ -1443,9 +1441,7 @@ Module SFCGModule
         Catch ex As Exception
             Dim a As New MsgPopUp("WARNING  |  SFCG SATELLITE DYNAMICS CONVERSION" & vbCrLf & ex.ToString)
             a.ShowDialog()
-            If a.DialogResult = DialogResult.Yes Then
-                a.Dispose()
-            End If
+            a.Dispose()
         End Try
     End Sub
 
@@ -1473,9 +1469,7 @@ Module SFCGModule
         Catch ex As Exception
             Dim a As New MsgPopUp("WARNING  |  SFCG SPACE NETWORK DYNAMICS CONVERSION" & vbCrLf & ex.ToString)
             a.ShowDialog()
-            If a.DialogResult = DialogResult.Yes Then
-                a.Dispose()
-            End If
+            a.Dispose()
         End Try
     End Sub
 
@@ -1520,9 +1514,7 @@ Module SFCGModule
         Catch ex As Exception
             Dim a As New MsgPopUp("WARNING  |  SFCG EARTH STATION DYNAMICS CONVERSION" & vbCrLf & ex.ToString)
             a.ShowDialog()
-            If a.DialogResult = DialogResult.Yes Then
-                a.Dispose()
-            End If
+            a.Dispose()
         End Try
     End Sub
 
@@ -1567,9 +1559,7 @@ Module SFCGModule
         Catch ex As Exception
             Dim a As New MsgPopUp("WARNING  |  SFCG EARTH STATION ANTENNA CONVERSION" & vbCrLf & ex.ToString)
             a.ShowDialog()
-            If a.DialogResult = DialogResult.Yes Then
-                a.Dispose()
-            End If
+            a.Dispose()
         End Try
     End Sub
 
@@ -1672,9 +1662,7 @@ Module SFCGModule
         Catch ex As Exception
             Dim a As New MsgPopUp("WARNING  |  SFCG SATELLITE ANTENNA CONVERSION" & vbCrLf & ex.ToString)
             a.ShowDialog()
-            If a.DialogResult = DialogResult.Yes Then
-                a.Dispose()
-            End If
+            a.Dispose()
         End Try
 
     End Sub
@@ -1695,7 +1683,7 @@ Module SFCGModule
             'Assign frequency value to derermine the source of antenna parameters
             Dim fr As Double = DBLParameterToDBL(newLinkRow, "Frequency")
 
-            If getAntennaRow(antennaRow, AntennaTable, temp_MissionSpacecraftName, temp_RFCarrierName, temp_Player2ID) Then
+            If getAntennaRow(antennaRow, AntennaTable, temp_MissionSpacecraftName, temp_RFCarrierName, STRParameterToString(SFCGLinkRow, "Player 2 Name")) Then
                 ' fill antenna table with found data
                 newLinkRow(Type + "AntennaPattern") = STRParameterToString(antennaRow, "AntennaPattern")
 
@@ -1763,9 +1751,7 @@ Module SFCGModule
         Catch ex As Exception
             Dim a As New MsgPopUp("WARNING  |  SFCG SPACE NETWORK ANTENNA CONVERSION" & vbCrLf & ex.ToString)
             a.ShowDialog()
-            If a.DialogResult = DialogResult.Yes Then
-                a.Dispose()
-            End If
+            a.Dispose()
         End Try
 
     End Sub
@@ -1934,9 +1920,7 @@ Module SFCGModule
         Catch ex As Exception
             Dim a As New MsgPopUp("WARNING  |  SFCG SAT-ES COMMUNICATION CONVERSION" & vbCrLf & ex.ToString)
             a.ShowDialog()
-            If a.DialogResult = DialogResult.Yes Then
-                a.Dispose()
-            End If
+            a.Dispose()
         End Try
     End Sub
 
@@ -2013,9 +1997,7 @@ Module SFCGModule
         Catch ex As Exception
             Dim a As New MsgPopUp("WARNING  |  SFCG SAT-SN COMMUNICATION CONVERSION" & vbCrLf & ex.ToString)
             a.ShowDialog()
-            If a.DialogResult = DialogResult.Yes Then
-                a.Dispose()
-            End If
+            a.Dispose()
         End Try
     End Sub
 
