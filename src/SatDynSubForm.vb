@@ -88,40 +88,40 @@ Partial Public Class SatDynSubForm
             CheckPars = False
         End If
 
-        If checkTextEditValue(Perigee, ">", 0.0) = True Then
+        If checkTextEditValue(Perigee, ">", 0.0) = False Then
             CheckPars = False
         End If
 
         ' 6378.1366 km is Earth's equatorial radius, which matches the "Earth radius" tooltip.
-        If checkTextEditValue(SemiMajorAxis, ">", 6378.1366) = True Then
+        If checkTextEditValue(SemiMajorAxis, ">", 6378.1366) = False Then
             CheckPars = False
         End If
 
-        If checkTextEditValue(Eccentricity, "=<>=", 0.0, 1.0) = True Then
+        If checkTextEditValue(Eccentricity, "=<>=", 0.0, 1.0) = False Then
             CheckPars = False
         End If
 
-        If checkTextEditValue(MinimumRange, ">=", 0.0) = True Then
+        If checkTextEditValue(MinimumRange, ">=", 0.0) = False Then
             CheckPars = False
         End If
 
-        If checkTextEditValue(RightAscension, "=<>=", 0.0, 360.0) = True Then
+        If checkTextEditValue(RightAscension, "=<>=", 0.0, 360.0) = False Then
             CheckPars = False
         End If
 
-        If checkTextEditValue(Inclination, "=<>=", 0.0, 180.0) = True Then
+        If checkTextEditValue(Inclination, "=<>=", 0.0, 180.0) = False Then
             CheckPars = False
         End If
 
-        If checkTextEditValue(PerigeeArgument, "=<>=", 0.0, 360.0) = True Then
+        If checkTextEditValue(PerigeeArgument, "=<>=", 0.0, 360.0) = False Then
             CheckPars = False
         End If
 
-        If checkTextEditValue(TrueAnomaly, "=<>=", -360.0, 360.0) = True Then
+        If checkTextEditValue(TrueAnomaly, "=<>=", -360.0, 360.0) = False Then
             CheckPars = False
         End If
 
-        If checkTextEditValue(MeanAnomaly, "=<>=", -360.0, 360.0) = True Then
+        If checkTextEditValue(MeanAnomaly, "=<>=", -360.0, 360.0) = False Then
             CheckPars = False
         End If
 
@@ -225,6 +225,9 @@ Partial Public Class SatDynSubForm
 #End Region
 #Region "ComboBoxStation"
     Private Sub ComboBoxStation_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxStation.SelectedIndexChanged
+        If ComboBoxStation.SelectedIndex < 0 Then
+            Return
+        End If
         SelectedSatellite = SelectedTable.Rows.Item(ComboBoxStation.SelectedIndex)
 
         If SelectedSatellite IsNot Nothing Then
@@ -270,16 +273,25 @@ Partial Public Class SatDynSubForm
         dialog.FilterIndex = 2
         dialog.RestoreDirectory = True
         If dialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            ' A read error is reported and the current database is kept.
+            Dim NewDB As New DataSet
+            Try
+                ReadXML(NewDB, dialog.FileName)
+            Catch ex As Exception
+                NewDB.Dispose()
+                dialog.Dispose()
+                MsgBox(ex.Message)
+                Return
+            End Try
             If SelectedDB IsNot Nothing Then
                 SelectedDB.Dispose()
             End If
-            SelectedDB = New DataSet
+            SelectedDB = NewDB
             DBfilepath = dialog.FileName
             getDBName()
-            ReadXML(SelectedDB, DBfilepath)
-            ' When the file yields no tables, an empty SatelliteDatabase table is created so
+            ' When the file yields no SatelliteDatabase table, an empty one is created so
             ' SelectedTable is set and the combo is simply left empty.
-            If SelectedDB.Tables.Count = 0 Then
+            If SelectedDB.Tables.Item("SatelliteDatabase") Is Nothing Then
                 SelectedDB.Tables.Add("SatelliteDatabase")
                 SelectedDB.Tables("SatelliteDatabase").Columns.Add("ID")
                 SelectedDB.Tables("SatelliteDatabase").Columns.Add("SemiMajorAxis")
@@ -296,6 +308,7 @@ Partial Public Class SatDynSubForm
             SelectedSatellite = Nothing
             FillComboBox()
         End If
+        dialog.Dispose()
     End Sub
 
     Private Sub getDBName()
