@@ -172,33 +172,33 @@ Public Class SatDynSubFormVert
         If Not FormatAndConstantModule.checkTextEditValue(Apogee, ">", 0) Then
             CheckPars = False
         End If
-        If FormatAndConstantModule.checkTextEditValue(Perigee, ">", 0) Then
+        If Not FormatAndConstantModule.checkTextEditValue(Perigee, ">", 0) Then
             CheckPars = False
         End If
         ' 6378.1366 km matches the "greater than Earth radius" tooltip on the semi-major axis
         ' field.
-        If FormatAndConstantModule.checkTextEditValue(SemiMajorAxis, ">", 6378.1366) Then
+        If Not FormatAndConstantModule.checkTextEditValue(SemiMajorAxis, ">", 6378.1366) Then
             CheckPars = False
         End If
-        If FormatAndConstantModule.checkTextEditValue(Eccentricity, "=<>=", 0, 1) Then
+        If Not FormatAndConstantModule.checkTextEditValue(Eccentricity, "=<>=", 0, 1) Then
             CheckPars = False
         End If
-        If FormatAndConstantModule.checkTextEditValue(MinimumRange, ">=", 0) Then
+        If Not FormatAndConstantModule.checkTextEditValue(MinimumRange, ">=", 0) Then
             CheckPars = False
         End If
-        If FormatAndConstantModule.checkTextEditValue(RightAscension, "=<>=", 0, 360) Then
+        If Not FormatAndConstantModule.checkTextEditValue(RightAscension, "=<>=", 0, 360) Then
             CheckPars = False
         End If
-        If FormatAndConstantModule.checkTextEditValue(Inclination, "=<>=", 0, 180) Then
+        If Not FormatAndConstantModule.checkTextEditValue(Inclination, "=<>=", 0, 180) Then
             CheckPars = False
         End If
-        If FormatAndConstantModule.checkTextEditValue(PerigeeArgument, "=<>=", 0, 360) Then
+        If Not FormatAndConstantModule.checkTextEditValue(PerigeeArgument, "=<>=", 0, 360) Then
             CheckPars = False
         End If
-        If FormatAndConstantModule.checkTextEditValue(TrueAnomaly, "=<>=", -360, 360) Then
+        If Not FormatAndConstantModule.checkTextEditValue(TrueAnomaly, "=<>=", -360, 360) Then
             CheckPars = False
         End If
-        If FormatAndConstantModule.checkTextEditValue(MeanAnomaly, "=<>=", -360, 360) Then
+        If Not FormatAndConstantModule.checkTextEditValue(MeanAnomaly, "=<>=", -360, 360) Then
             CheckPars = False
         End If
     End Function
@@ -238,18 +238,25 @@ Public Class SatDynSubFormVert
 
         If openFileDialog.ShowDialog() = DialogResult.OK Then
 
+            Dim NewDB As DataSet = New DataSet()
+            ' A read error is reported and the current database is kept.
+            Try
+                Call DSMgmModule.ReadXML(NewDB, openFileDialog.FileName)
+            Catch ex As Exception
+                NewDB.Dispose()
+                openFileDialog.Dispose()
+                MsgBox(ex.Message)
+                Return
+            End Try
             If SelectedDB IsNot Nothing Then
                 SelectedDB.Dispose()
             End If
-            SelectedDB = New DataSet()
+            SelectedDB = NewDB
             DBfilepath = openFileDialog.FileName
             getDBName()
-            ' There is no Try here, unlike OpenDefaultDB and RefreshDB, so a read error propagates
-            ' out of the click handler.
-            Call DSMgmModule.ReadXML(SelectedDB, DBfilepath)
-            ' A file with no tables gets an empty SatelliteDatabase schema, so SelectedTable is
+            ' A file with no SatelliteDatabase table gets an empty one, so SelectedTable is
             ' never Nothing after this point.
-            If SelectedDB.Tables.Count = 0 Then
+            If SelectedDB.Tables("SatelliteDatabase") Is Nothing Then
                 SelectedDB.Tables.Add("SatelliteDatabase")
                 SelectedDB.Tables("SatelliteDatabase").Columns.Add("ID")
                 SelectedDB.Tables("SatelliteDatabase").Columns.Add("SemiMajorAxis")
@@ -265,6 +272,7 @@ Public Class SatDynSubFormVert
             SelectedSatellite = Nothing
             FillComboBox()
         End If
+        openFileDialog.Dispose()
     End Sub
 
     ''' <summary>
@@ -290,6 +298,9 @@ Public Class SatDynSubFormVert
     Private Sub ComboBoxStation_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxStation.SelectedIndexChanged
         ' Item i of the combo box is row i of the table, because FillComboBox adds the IDs in row
         ' order.
+        If ComboBoxStation.SelectedIndex < 0 Then
+            Return
+        End If
         SelectedSatellite = SelectedTable.Rows.Item(ComboBoxStation.SelectedIndex)
         If SelectedSatellite IsNot Nothing Then
             ID.Text = SelectedSatellite.Item("ID").ToString()
