@@ -9,12 +9,14 @@ Partial Public Class SetupForm
 
     ''' <summary>
     ''' Criterion names the field that changed. Only the fields that depend on it are rewritten. An
-    ''' unknown name only re-enables HomeIo and HomeNoIo.
+    ''' unknown name only re-enables HomeIo and HomeNoIo, unless Delta T holds them locked.
     ''' </summary>
     Public Sub UpdateCriterion(ByVal Criterion As String)
-        ' Re-enabled on every call. The Delta T paths disable them again further down.
-        HomeIo.Enabled = True
-        HomeNoIo.Enabled = True
+        ' Re-enabled on every call unless the Delta T criterion holds them locked.
+        If Not (VictimIFIC And IFICProtectionObj.DTTBtn.Checked) Then
+            HomeIo.Enabled = True
+            HomeNoIo.Enabled = True
+        End If
         Select Case Criterion
             Case "ALL"
 
