@@ -135,6 +135,7 @@ Module SimFilePrintModule
                 MsgPopUpWin.Dispose()
 
             End If
+            MsgPopUpWin.Dispose()
 
         End Try
 
@@ -910,7 +911,7 @@ Module SimFilePrintModule
             T_ActExcessInterf = (VictimStats.ITVRExcessInterference * SimulationObj.SimulationStep / 60).ToString("######0.00 min", culture_enUS)
             ' This percentage is taken against victim contact steps. The next one is taken against
             ' all simulation steps.
-            PER_ActExcessInterfCT = (VictimStats.ITVRExcessInterference / VictimStats.VTVRContact).ToString("##0.0000 %", culture_enUS)
+            If VictimStats.VTVRContact <> 0 Then PER_ActExcessInterfCT = (VictimStats.ITVRExcessInterference / VictimStats.VTVRContact).ToString("##0.0000 %", culture_enUS) Else PER_ActExcessInterfCT = (0.0).ToString("##0.0000 %", culture_enUS)
             PER_ActExcessInterfST = (VictimStats.ITVRExcessInterference / SimulationObj.NumberOfStep).ToString("##0.0000 %", culture_enUS)
 
 
@@ -1058,7 +1059,7 @@ Module SimFilePrintModule
 
 
 
-            Case "BPSK", "8-PSK", "QPSK", "16-PSK"
+            Case "BPSK", "8PSK", "QPSK", "16PSK"
 
                 ' Symbol rate is stored per second. It prints in ks/s, or in Ms/s once above 1000
                 ' ks/s. Example: 2500000 prints as 2.500 Ms/s.
