@@ -114,7 +114,7 @@ Public Class SimulationCls
 
         ' SimulationDuration is in days and SimulationStep in seconds, so 1 day at 100 s gives 864
         ' steps. Assigning to Integer rounds to nearest, so 1 day at 7 s gives 12343. The run ends
-        ' when iStep equals this count.
+        ' when iStep reaches this count.
         NumberOfStep = SimulationDuration * 86400 / SimulationStep
 
         SetupName = MainFormObject.HomeFormObject.SetupFile.Text
@@ -140,9 +140,7 @@ Public Class SimulationCls
             If (CDbl(NumberOfStep) * (1 + CInt(ds.Tables("GeneralInfo").Rows(0).DBLParameterToDBL("NumberOfInterferers"))) * 3 * 4) > 1000000000 Then
                 Dim terminationDlg = New MsgPopUp("WARNING!" & vbNewLine & "2D and 3D Display in Post Processing are not available" & vbNewLine & "because of the huge memory required")
                 terminationDlg.ShowDialog()
-                If terminationDlg.DialogResult = DialogResult.Yes Then
-                    terminationDlg.Dispose()
-                End If
+                terminationDlg.Dispose()
             Else
                 PostProcessingMap = True
                 SystemObj.SetMapPostProcessing()
@@ -310,6 +308,14 @@ Public Class SimulationCls
                 End If
             End If
         Loop
+        If BGSpectrumChart IsNot Nothing Then
+            BGSpectrumChart.Dispose()
+            BGSpectrumChart = Nothing
+        End If
+        If BGMapChart IsNot Nothing Then
+            BGMapChart.Dispose()
+            BGMapChart = Nothing
+        End If
     End Sub
 
     Sub OneStepSimulation()
@@ -365,7 +371,7 @@ Public Class SimulationCls
             ActivateOperationalMode("SINGLE")
         End If
 
-        If iStep = NumberOfStep Then
+        If iStep >= NumberOfStep Then
             GoFlag = False
             SimulationCompleteFlag = True
             EndingSimulation()
