@@ -279,8 +279,8 @@ Partial Public Class SimulationFileGeneratorForm
             ' This runs after all the branches above and sets interferer columns 3 to 5 again, so
             ' it decides their final visibility. Column 5 is shown only when the interferer source
             ' is SFCG.
-            CardViewINterferer.Columns(3).Visible = True
-            CardViewINterferer.Columns(4).Visible = False
+            CardViewINterferer.Columns(3).Visible = Not (MultiInterfererButton.Checked And InterfererFilesTable.Rows.Count > 1)
+            CardViewINterferer.Columns(4).Visible = MultiInterfererButton.Checked And InterfererFilesTable.Rows.Count > 1
             CardViewINterferer.Columns(5).Visible = False
         Else
             CardViewINterferer.Columns(3).Visible = False
@@ -421,11 +421,10 @@ Partial Public Class SimulationFileGeneratorForm
                         Next
                         ConfirmForm.addFiles(Files)
                         ConfirmForm.ShowDialog()
-                        If ConfirmForm.DialogResult = DialogResult.OK Then
-                            ConfirmForm.Dispose()
-                        End If
+                        ConfirmForm.Dispose()
                     End If
                 End If
+                sfd.Dispose()
             End If
 
             Me.Show()
@@ -434,9 +433,7 @@ Partial Public Class SimulationFileGeneratorForm
             ' Shown when CheckGoAhead rejects the current entries.
             Dim m As MsgPopUp = New MsgPopUp("WARNING  | " + vbCrLf + vbCrLf + "PLEASE SETS NAME ID")
             m.ShowDialog()
-            If m.DialogResult = DialogResult.Yes Then
-                m.Dispose()
-            End If
+            m.Dispose()
         End If
 
     End Sub
