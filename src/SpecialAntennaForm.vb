@@ -85,9 +85,9 @@ Public Class SpecialAntennaForm
         ' Dish diameter over wavelength. Example: Diam 1 and Frequency 10 give about 33.36.
         Dim pklamIm = (dI / 299792.458 * Frequency * 10 ^ 6)
 
-        ' A zero efficiency or frequency would make the logarithm below negative infinity, so the
+        ' A zero efficiency, diameter or frequency would make the logarithms below infinite, so the
         ' boxes keep their previous values.
-        If (eI * Frequency) = 0 Then
+        If (eI * Frequency * dI) = 0 Then
             Exit Sub
         End If
 
