@@ -115,7 +115,7 @@ Module SpectrumComputationModule
             Finf = VictimFrequency + VictimSubCarrier - VictimRcvBW
             Fsup = VictimFrequency + VictimSubCarrier + VictimRcvBW
             If Modulation = "Noise-Density" Then
-                DataLoopPowerFractionPlusSubCarrier = NoiseIntegral(Finf, Fsup, InterferenceFrequency, InterferenceTotalBW, VictimLowFrequency, VictimRcvBW, VictimButterWorth, VictimButterWorthOrder, VictimButterWorthFrequency, VictimMatchedFilter, VictimMatchedFilterType)
+                DataLoopPowerFractionPlusSubCarrier = NoiseIntegral(Finf, Fsup, InterferenceFrequency, InterferenceTotalBW, VictimHighFrequency, VictimRcvBW, VictimButterWorth, VictimButterWorthOrder, VictimButterWorthFrequency, VictimMatchedFilter, VictimMatchedFilterType)
                 ToneDataLoopPowerFractionPlusSubCarrier = 0.0
                 CarrierLoopPowerFractionPlusSubCarrier = 0.0
             ElseIf Modulation = "Hybrid Ranging Signal" Then
@@ -138,7 +138,7 @@ Module SpectrumComputationModule
         Finf = VictimFrequency - VictimRcvBWCarrier / 2.0
         Fsup = VictimFrequency + VictimRcvBWCarrier / 2.0
         If Modulation = "Noise-Density" Then
-            CarrierLoopPowerFractionCarrier = NoiseIntegral(Finf, Fsup, InterferenceFrequency, InterferenceTotalBW, VictimLowFrequency, VictimRcvBW, VictimButterWorth, VictimButterWorthOrder, VictimButterWorthFrequency, VictimMatchedFilter, VictimMatchedFilterType)
+            CarrierLoopPowerFractionCarrier = NoiseIntegral(Finf, Fsup, InterferenceFrequency, InterferenceTotalBW, VictimFrequency, VictimRcvBW, VictimButterWorth, VictimButterWorthOrder, VictimButterWorthFrequency, VictimMatchedFilter, VictimMatchedFilterType)
             ToneDataLoopPowerFractionCarrier = 0.0
             CarrierLoopIntMidFraction = 0.0
         ElseIf Modulation = "Hybrid Ranging Signal" Then
@@ -417,9 +417,9 @@ Module SpectrumComputationModule
                 ModIndex = 1.57
             Case "Sinewave Subcarrier"
                 DataBandwidth = SymbolRate
-                ' 20·log10(J0) needs J0 > 0, that is, ModIndex below the first zero of J0 at about
-                ' 2.405 rad. Beyond it, log10 of a negative number gives NaN.
-                CarrierLevel = 20.0 * Math.Log10(CarMult)
+                ' Beyond the first zero of J0, at about 2.405 rad, the level is taken from the
+                ' magnitude of J0.
+                CarrierLevel = 20.0 * Math.Log10(Math.Abs(CarMult))
                 If ModIndex = 0.0 Then
                     DataLevel = -99.0
                 Else
@@ -429,17 +429,17 @@ Module SpectrumComputationModule
                 End If
             Case "Squarewave Subcarrier"
                 DataBandwidth = SymbolRate
-                ' ModIndex must stay below π/2 (1.5708) so the cosine stays positive; the PSK
-                ' cases pin ModIndex to 1.57, just under it. Example: ModIndex 1.2 gives a carrier
-                ' of −8.8 dB and data of −0.6 dB.
-                CarrierLevel = 20.0 * Math.Log10(Math.Cos(ModIndex))
+                ' Above π/2 (1.5708) the level is taken from the cosine's magnitude; the PSK cases
+                ' pin ModIndex to 1.57, just under it. Example: ModIndex 1.2 gives a carrier of
+                ' −8.8 dB and data of −0.6 dB.
+                CarrierLevel = 20.0 * Math.Log10(Math.Abs(Math.Cos(ModIndex)))
                 If ModIndex = 0.0 Then
                     DataLevel = -99.0
                 Else
                     DataLevel = 20.0 * Math.Log10(Math.Sin(ModIndex))
                 End If
             Case "Hybrid Ranging Signal"
-                CarrierLevel = 20.0 * Math.Log10(CarMult)
+                CarrierLevel = 20.0 * Math.Log10(Math.Abs(CarMult))
                 If ModIndex = 0.0 Then
                     DataLevel = -99.0
                 Else
@@ -459,7 +459,7 @@ Module SpectrumComputationModule
                 CodeLevel = 10.0 * Math.Log10((Math.Sin(IFMStoneMod)) ^ 2) + DataLevel
             Case "Ranging Signal"
                 DataBandwidth = SymbolRate
-                CarrierLevel = 20.0 * Math.Log10(CarMult)
+                CarrierLevel = 20.0 * Math.Log10(Math.Abs(CarMult))
                 If ModIndex = 0.0 Then
                     DataLevel = -99.0
                 Else
@@ -470,7 +470,7 @@ Module SpectrumComputationModule
                 ' Raising a zero index to 0.001 keeps the carrier and data logarithms finite.
                 If ModIndex = 0.0 Then ModIndex = 0.001
                 DataBandwidth = 2 * SymbolRate
-                CarrierLevel = 20.0 * Math.Log10(Math.Cos(ModIndex))
+                CarrierLevel = 20.0 * Math.Log10(Math.Abs(Math.Cos(ModIndex)))
                 If ModIndex = 0.0 Then
                     DataLevel = -99.0
                 Else
