@@ -496,7 +496,7 @@ Partial Class SpectrumDisplay
         Me.Image.Size = New System.Drawing.Size(30, 44)
         Me.Image.StyleController = Me.LayoutControl1
         Me.Image.TabIndex = 12
-        Me.Image.Text = "Click it to export the chart in a .png file"
+        Me.Image.ToolTip = "Click it to export the chart in a .png file"
         '
         'Print
         '
