@@ -495,7 +495,7 @@ Public Class SpectrumDisplay
 
                 For i = SignalLowerBoundary To SignalUpperBoundary Step ITBW / NPoints
 
-                    Arg1 = (Math.PI / ITBW) * (i - ITCarrierFrequency) + 1
+                    Arg1 = (Math.PI / ITBW) * (i - ITCarrierFrequency) + 0.000000001
 
                     DataLeveldB = 10 * Math.Log10((Math.Sin(Arg1) / Arg1) * (Math.Sin(Arg1) / Arg1))
                     ITSpectrum.Item(index).Points.Add(New SeriesPoint(i, New Double() {DataLeveldB + ModulationDataPowerdBW}))
@@ -671,7 +671,7 @@ Public Class SpectrumDisplay
         ' This reuses the span and step left by the modulation case above. It centres the sinc on
         ' the victim's received frequency, with the victim chip rate as its width, and draws into
         ' ITSSSpectrum.
-        If ITVRLinkObj.Transmitter.isVictimSpreadSpectrum Then
+        If ITVRLinkObj.Transmitter.isVictimSpreadSpectrum AndAlso ITBW > 0 Then
             For i = SignalLowerBoundary To SignalUpperBoundary Step ITBW / NPoints
 
                 Arg1 = (Math.PI / (ITVRLinkObj.Transmitter.VictimSSChipRate / FrequencyScaleFromHz)) * (i - SimulationObj.SystemObj.VTVRLink.ReceivedFrequency) + 0.000000001
@@ -738,7 +738,7 @@ Public Class SpectrumDisplay
             Dim frm As MsgPopUp
             frm = New MsgPopUp("WARNING!" & vbCrLf & "Admissible value: -50<Ymin<-10")
             frm.ShowDialog()
-            If frm.DialogResult = Windows.Forms.DialogResult.Yes Then frm.Dispose()
+            frm.Dispose()
             Ydisplay = -50
             Y.Text = "-50"
             YminCW = Ydisplay + 2
@@ -864,12 +864,12 @@ Public Class SpectrumDisplay
                 frm = New MsgPopUp_ExportFile
                 frm.addFile(Filename)
                 frm.ShowDialog()
-                If frm.DialogResult = Windows.Forms.DialogResult.OK Then frm.Dispose()
+                frm.Dispose()
             Else
                 Dim frm2 As MsgPopUp
                 frm2 = New MsgPopUp("EXPORT FAILED!")
                 frm2.ShowDialog()
-                If frm2.DialogResult = Windows.Forms.DialogResult.Yes Then frm2.Dispose()
+                frm2.Dispose()
             End If
         End If
 
