@@ -70,6 +70,8 @@ Partial Public Class SphericalDisplay
             Next
         Catch
             MsgBox("Earth Drawing failed.")
+        Finally
+            If SR IsNot Nothing Then SR.Close()
         End Try
 
         'Draw Earth
@@ -196,32 +198,32 @@ Partial Public Class SphericalDisplay
         Xoff = XYOffset / 2
         If VictimTX.Checked = True Or VictimRX.Checked = True Then
 
-            Brush = New SolidBrush(Color.Black)
+            Brush.Color = Color.Black
             graphicsBmp.DrawString("VICTIM:", Font, Brush, Xoff, PointDownRight(1) + 2)
             Xoff = Xoff + 90
             If ColorVTVRNo.Color <> Color.Transparent Then
-                Brush = New SolidBrush(ColorVTVRNo.Color)
+                Brush.Color = ColorVTVRNo.Color
                 graphicsBmp.DrawString("No Visibility", Font, Brush, Xoff, PointDownRight(1) + 2)
                 Xoff = Xoff + 90
             End If
             If ColorVTVRVisible.Color <> Color.Transparent Then
-                Brush = New SolidBrush(ColorVTVRVisible.Color)
+                Brush.Color = ColorVTVRVisible.Color
                 graphicsBmp.DrawString("Visibility", Font, Brush, Xoff, PointDownRight(1) + 2)
                 Xoff = Xoff + 70
             End If
             If ColorVTVRLink.Color <> Color.Transparent Then
-                Brush = New SolidBrush(ColorVTVRLink.Color)
+                Brush.Color = ColorVTVRLink.Color
                 graphicsBmp.DrawString("Link", Font, Brush, Xoff, PointDownRight(1) + 2)
                 Xoff = Xoff + 40
 
             End If
             If ColorVTVRINTERF.Color <> Color.Transparent Then
-                Brush = New SolidBrush(ColorVTVRINTERF.Color)
+                Brush.Color = ColorVTVRINTERF.Color
                 graphicsBmp.DrawString("Interference", Font, Brush, Xoff, PointDownRight(1) + 2)
                 Xoff = Xoff + 100
             End If
             If ColorVTVRExcess.Color <> Color.Transparent Then
-                Brush = New SolidBrush(ColorVTVRExcess.Color)
+                Brush.Color = ColorVTVRExcess.Color
                 graphicsBmp.DrawString("Excess", Font, Brush, Xoff, PointDownRight(1) + 2)
                 Xoff = Xoff + 50
             End If
@@ -230,30 +232,30 @@ Partial Public Class SphericalDisplay
         If InterfTX.Checked = True Or InterfRX.Checked = True Then
             Dim Yoff_adapt As Integer
             Yoff_adapt = 0
-            ' The interferer row is half an XYOffset below the frame. The quarter offset applies
-            ' only when no victim row was drawn and XYOffset / 2 rounds to 0.
-            If Xoff = 0 Then
+            ' The interferer row is half an XYOffset below the frame, or a quarter when no
+            ' victim row was drawn (Xoff still at its start of XYOffset / 2).
+            If Xoff = CInt(XYOffset / 2) Then
                 Yoff_adapt = PointDownRight(1) + CInt(XYOffset / 4)
             End If
-            If Xoff <> 0 Then
+            If Xoff <> CInt(XYOffset / 2) Then
                 Yoff_adapt = PointDownRight(1) + CInt(XYOffset / 2)
             End If
             Xoff = XYOffset / 2
-            Brush = New SolidBrush(Color.Black)
+            Brush.Color = Color.Black
             graphicsBmp.DrawString("INTERFERER:", Font, Brush, Xoff, Yoff_adapt)
             Xoff = Xoff + 90
             If ColorITIRNO.Color <> Color.Transparent Then
-                Brush = New SolidBrush(ColorITIRNO.Color)
+                Brush.Color = ColorITIRNO.Color
                 graphicsBmp.DrawString("No Visibility", Font, Brush, Xoff, Yoff_adapt)
                 Xoff = Xoff + 90
             End If
             If ColorITIRNoTX.Color <> Color.Transparent Then
-                Brush = New SolidBrush(ColorITIRNoTX.Color)
+                Brush.Color = ColorITIRNoTX.Color
                 graphicsBmp.DrawString("Visibility", Font, Brush, Xoff, Yoff_adapt)
                 Xoff = Xoff + 70
             End If
             If ColorITIRTX.Color <> Color.Transparent Then
-                Brush = New SolidBrush(ColorITIRTX.Color)
+                Brush.Color = ColorITIRTX.Color
                 graphicsBmp.DrawString("Link", Font, Brush, Xoff, Yoff_adapt)
             End If
 
@@ -267,6 +269,8 @@ Partial Public Class SphericalDisplay
             .DrawLine(Pens.DarkGray, PointDownLeft(0), PointDownLeft(1) + XYOffset - 1, PointDownLeft(0), PointDownLeft(1) + 2)
             .DrawLine(Pens.DarkGray, PointDownRight(0), PointDownRight(1) + XYOffset - 1, PointDownRight(0), PointDownRight(1) + 2)
         End With
+        Brush.Dispose()
+        Font.Dispose()
     End Sub
 
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles RefreshViewBtn.Click
@@ -490,6 +494,7 @@ Partial Public Class SphericalDisplay
         Next
         'Refresh the Picture to be drawed
         PictureBox1.Refresh()
+        PenToBeDraw.Dispose()
     End Sub
 
     ''' <summary>
@@ -592,13 +597,11 @@ Partial Public Class SphericalDisplay
             ImageSave = SimulationObj.SetupName & "_Spherical_" & iString & ".bmp"
             If IO.Directory.Exists(SimulationObj.OutputFolderPath) = True Then
 
-                BGbmp.Save(SimulationObj.OutputFolderPath & "/" & ImageSave)
+                BGbmp.Save(SimulationObj.OutputFolderPath & "/" & ImageSave, System.Drawing.Imaging.ImageFormat.Bmp)
 
                 Dim Dialog1 As New MsgPopUp(ImageSave & vbCrLf & "succesfully created")
                 Dialog1.ShowDialog()
-                If Dialog1.DialogResult = DialogResult.Yes Then
-                    Dialog1.Dispose()
-                End If
+                Dialog1.Dispose()
             End If
 
         End If
