@@ -1020,7 +1020,7 @@ Partial Class SphericalDisplay
         Me.Print.Size = New System.Drawing.Size(71, 26)
         Me.Print.StyleController = Me.LayoutControl1
         Me.Print.TabIndex = 12
-        Me.Print.Text = "Click it to print the map"
+        Me.Print.ToolTip = "Click it to print the map"
         '
         'Image
         '
