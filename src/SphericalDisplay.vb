@@ -348,6 +348,8 @@ Partial Public Class SphericalDisplay
         Dim i As Integer
         Dim j As Integer
 
+        graphicsBmp.Dispose()
+        Dim OldBmp As Bitmap = BGbmp
         BGbmp = Nothing
         BGbmp = New Bitmap(ImgDimension, ImgDimension)
 
@@ -366,6 +368,10 @@ Partial Public Class SphericalDisplay
         graphicsBmp = Graphics.FromImage(BGbmp)
 
         PictureBox1.BackgroundImage = BGbmp
+
+        If OldBmp IsNot Nothing Then
+            OldBmp.Dispose()
+        End If
 
         ' Must come before DrawEarth and InitFixedPlayers, since both use the observer angles and
         ' scales.
