@@ -164,6 +164,7 @@ Partial Public Class SphericalDisplayPost
 
 
                 stringToWrite = stringToWrite + "," + ITIRLink.Transmitter.PlayerID
+                If positionToWrite <> "" Then positionToWrite = positionToWrite + ","
                 positionToWrite = positionToWrite + Position(0).ToString("######0.00", culture_enUS) + "," +
                                                 Position(1).ToString("######0.00", culture_enUS) + "," +
                                                 Position(2).ToString("######0.00", culture_enUS)
