@@ -43,8 +43,8 @@ Partial Public Class SphericalDisplayPost
     Private PositionObs(2) As Double
 
     ''' <summary>
-    ''' Each refresh replaces this with a new Bitmap, so anyone holding the old reference keeps the
-    ''' stale picture.
+    ''' Each refresh replaces this with a new Bitmap and disposes the old one, so the old reference
+    ''' must not be used after a refresh.
     ''' </summary>
     Public bmp As New Bitmap(ImgDimension, ImgDimension)
     Private GraphicsBmp As Graphics = Graphics.FromImage(bmp)
@@ -308,6 +308,8 @@ Partial Public Class SphericalDisplayPost
 
     Public Sub RefreshChart()
 
+        GraphicsBmp.Dispose()
+        Dim oldBmp As Bitmap = bmp
         bmp = Nothing
         bmp = New Bitmap(ImgDimension, ImgDimension)
         GraphicsBmp = Graphics.FromImage(bmp)
@@ -331,6 +333,7 @@ Partial Public Class SphericalDisplayPost
         DrawLegend()
 
         PictureBox1.BackgroundImage = bmp
+        oldBmp.Dispose()
 
     End Sub
 
