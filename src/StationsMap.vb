@@ -98,7 +98,9 @@ Public Class StationsMap
             Dim element As MapCustomElement = New MapCustomElement()
             element.Location = New GeoPoint(StationList(i).Latitude, StationList(i).Longitude)
             ' A relative path resolves against the working directory, not MapsFolder.
-            element.Image = New Bitmap(New Bitmap("AntennaIcon2.png"), New Size(30, 30))
+            Using sourceIcon As New Bitmap("AntennaIcon2.png")
+                element.Image = New Bitmap(sourceIcon, New Size(30, 30))
+            End Using
             StationsStorage.Items.Add(element)
         Next
         StationsStorage.Items.EndUpdate()
