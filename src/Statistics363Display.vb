@@ -163,6 +163,8 @@ Public Class Statistics363Display
         Next
         Series363PercentageCT.Points.EndUpdate()
         Series363PercentageST.Points.EndUpdate()
+        Series363PercentageCT.Points.EndUpdate()
+        Series363PercentageST.Points.EndUpdate()
 
         Diagram1.AxisX.Title.Visibility = DevExpress.Utils.DefaultBoolean.True
         Diagram1.AxisX.Title.Text = "Simulation Day"
@@ -384,18 +386,14 @@ Public Class Statistics363Display
             Dim MsgPopUpObj As New MsgPopUp_ExportFile
             MsgPopUpObj.addFile(FilePath)
             MsgPopUpObj.ShowDialog()
-            If MsgPopUpObj.DialogResult = DialogResult.OK Then
-                MsgPopUpObj.Dispose()
-            End If
+            MsgPopUpObj.Dispose()
 
         Else
 
             Dim MsgPopUpObj As New MsgPopUp("EXPORT FAILED!")
             MsgPopUpObj.ShowDialog()
 
-            If MsgPopUpObj.DialogResult = DialogResult.Yes Then
-                MsgPopUpObj.Dispose()
-            End If
+            MsgPopUpObj.Dispose()
 
 
         End If
@@ -413,18 +411,14 @@ Public Class Statistics363Display
             Dim MsgPopUpObj As New MsgPopUp_ExportFile
             MsgPopUpObj.addFile(FilePath)
             MsgPopUpObj.ShowDialog()
-            If MsgPopUpObj.DialogResult = DialogResult.OK Then
-                MsgPopUpObj.Dispose()
-            End If
+            MsgPopUpObj.Dispose()
 
         Else
 
             Dim MsgPopUpObj As New MsgPopUp("EXPORT FAILED!")
             MsgPopUpObj.ShowDialog()
 
-            If MsgPopUpObj.DialogResult = DialogResult.Yes Then
-                MsgPopUpObj.Dispose()
-            End If
+            MsgPopUpObj.Dispose()
 
 
         End If
