@@ -71,7 +71,9 @@ Partial Public Class SubtrackDisplay
         PictureBox1.Image = Bmp
         ' New Graphics objects are created on the same bitmaps, and later drawing goes through
         ' these.
+        GraphicsBGBmp.Dispose()
         GraphicsBGBmp = Graphics.FromImage(BGBmp)
+        GraphicsBmp.Dispose()
         GraphicsBmp = Graphics.FromImage(Bmp)
 
         ' DrawLegend leaves out every state whose colour is Transparent, so by default neither "No
@@ -118,8 +120,7 @@ Partial Public Class SubtrackDisplay
         Dim newline As Boolean = True
 
         Try
-            Dim fileReader As IO.StreamReader
-            fileReader = IO.File.OpenText(MapsFolder & "\SHORES3.dat")
+            Using fileReader As IO.StreamReader = IO.File.OpenText(MapsFolder & "\SHORES3.dat")
             ' Exactly 8363 lines are read, so the map file must hold at least that many. Any read,
             ' parse-index or pixel error jumps to the catch, and the coastline drawn so far stays
             ' on the bitmap.
@@ -150,6 +151,7 @@ Partial Public Class SubtrackDisplay
 
                 End If
             Next
+            End Using
         Catch ex As Exception
             MsgBox("Earth Drawing failed.")
         End Try
@@ -237,66 +239,66 @@ Partial Public Class SubtrackDisplay
         Dim offsetX As Integer = Xoffset - 1
 
         If VictimTX.Checked Or VictimRX.Checked Then
-            statusbrush = New SolidBrush(Color.Black)
+            statusbrush.Color = Color.Black
             GraphicsBGBmp.DrawString("VICTIM:", infofont, statusbrush, offsetX, PointDownRight(1) + 2)
             offsetX += 70
 
             If ColorVTVRNo.Color <> Color.Transparent Then
-                statusbrush = New SolidBrush(ColorVTVRNo.Color)
+                statusbrush.Color = ColorVTVRNo.Color
                 GraphicsBGBmp.DrawString("No Visibility", infofont, statusbrush, offsetX, PointDownRight(1) + 2)
                 offsetX += 90
             End If
 
             If ColorVTVRVisible.Color <> Color.Transparent Then
-                statusbrush = New SolidBrush(ColorVTVRVisible.Color)
+                statusbrush.Color = ColorVTVRVisible.Color
                 GraphicsBGBmp.DrawString("Visibility", infofont, statusbrush, offsetX, PointDownRight(1) + 2)
                 offsetX += 70
             End If
 
             If ColorVTVRLink.Color <> Color.Transparent Then
-                statusbrush = New SolidBrush(ColorVTVRLink.Color)
+                statusbrush.Color = ColorVTVRLink.Color
                 GraphicsBGBmp.DrawString("Link", infofont, statusbrush, offsetX, PointDownRight(1) + 2)
                 offsetX += 40
             End If
 
             If ColorVTVRINTERF.Color <> Color.Transparent Then
-                statusbrush = New SolidBrush(ColorVTVRINTERF.Color)
+                statusbrush.Color = ColorVTVRINTERF.Color
                 GraphicsBGBmp.DrawString("Interference", infofont, statusbrush, offsetX, PointDownRight(1) + 2)
                 offsetX += 100
             End If
 
             If ColorVTVRExcess.Color <> Color.Transparent Then
-                statusbrush = New SolidBrush(ColorVTVRExcess.Color)
+                statusbrush.Color = ColorVTVRExcess.Color
                 GraphicsBGBmp.DrawString("Excess", infofont, statusbrush, offsetX, PointDownRight(1) + 2)
                 offsetX += 50
             End If
         End If
 
         If InterfTX.Checked Or InterfRX.Checked Then
-            If offsetX <> 0 Then
+            If offsetX <> Xoffset - 1 Then
                 offsetX += 80
             Else
                 offsetX = 15
             End If
 
-            statusbrush = New SolidBrush(Color.Black)
+            statusbrush.Color = Color.Black
             GraphicsBGBmp.DrawString("INTERFERER:", infofont, statusbrush, offsetX, PointDownRight(1) + 2)
             offsetX += 90
 
             If ColorITIRNO.Color <> Color.Transparent Then
-                statusbrush = New SolidBrush(ColorITIRNO.Color)
+                statusbrush.Color = ColorITIRNO.Color
                 GraphicsBGBmp.DrawString("No Visibility", infofont, statusbrush, offsetX, PointDownRight(1) + 2)
                 offsetX += 90
             End If
 
             If ColorITIRNoTX.Color <> Color.Transparent Then
-                statusbrush = New SolidBrush(ColorITIRNoTX.Color)
+                statusbrush.Color = ColorITIRNoTX.Color
                 GraphicsBGBmp.DrawString("Visibility", infofont, statusbrush, offsetX, PointDownRight(1) + 2)
                 offsetX += 70
             End If
 
             If ColorITIRTX.Color <> Color.Transparent Then
-                statusbrush = New SolidBrush(ColorITIRTX.Color)
+                statusbrush.Color = ColorITIRTX.Color
                 GraphicsBGBmp.DrawString("Link", infofont, statusbrush, offsetX, PointDownRight(1) + 2)
             End If
         End If
@@ -308,6 +310,8 @@ Partial Public Class SubtrackDisplay
         GraphicsBGBmp.DrawLine(Pens.DarkGray, PointDownLeft(0), PointDownLeft(1) + Yoffset, PointDownLeft(0), PointDownLeft(1) + 2)
         ' The right edge runs up to the plot frame so the legend box joins it.
         GraphicsBGBmp.DrawLine(Pens.DarkGray, PointDownRight(0), PointDownRight(1) + Yoffset, PointDownRight(0), PointDownRight(1))
+        statusbrush.Dispose()
+        infofont.Dispose()
 
     End Sub
 
