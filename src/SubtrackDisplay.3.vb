@@ -178,6 +178,8 @@ Partial Public Class SubtrackDisplay
     End Function
     Private Sub UpdateContour()
 
+        Dim OldBmp As System.Drawing.Image = Bmp
+        Dim OldGraphicsBmp As Graphics = GraphicsBmp
         Bmp = Nothing
         ' The contour layer is rebuilt from scratch on every call, so contours show only the
         ' current step. The track pixels on BGBmp accumulate until RefreshChart replaces BGBmp.
@@ -272,6 +274,8 @@ Partial Public Class SubtrackDisplay
 
         'ASSIGN TO PICTUREBOX
         PictureBox1.Image = Bmp
+        If OldGraphicsBmp IsNot Nothing Then OldGraphicsBmp.Dispose()
+        If OldBmp IsNot Nothing Then OldBmp.Dispose()
 
     End Sub
     Private Sub UpdateObjContour(ByVal PlayerObj As PlayerCls, ByVal ColorObj As Color, ByVal Elevation As Double)
@@ -371,6 +375,8 @@ Partial Public Class SubtrackDisplay
     Public Sub RefreshChart()
 
         'REFRESH - INIT BACKGROUND AND BMP
+        Dim OldBGBmp As System.Drawing.Image = BGBmp
+        Dim OldGraphicsBGBmp As Graphics = GraphicsBGBmp
         BGBmp = Nothing
         BGBmp = New System.Drawing.Bitmap(ImgWidth, ImgHeight, System.Drawing.Imaging.PixelFormat.Format32bppArgb)
 
@@ -384,6 +390,8 @@ Partial Public Class SubtrackDisplay
 
         GraphicsBGBmp = Graphics.FromImage(BGBmp)
         PictureBox1.BackgroundImage = BGBmp
+        If OldGraphicsBGBmp IsNot Nothing Then OldGraphicsBGBmp.Dispose()
+        If OldBGBmp IsNot Nothing Then OldBGBmp.Dispose()
 
         ' DRAW BACKGROUND ELEMENT (GRID, COAST, EARTH, FIXEDPLAYERS AND LEGEND'
         DrawEarth()
@@ -409,22 +417,18 @@ Partial Public Class SubtrackDisplay
 
                 ' Only the background image is saved. Contours drawn on Bmp are not part of the
                 ' file.
-                PictureBox1.BackgroundImage.Save(ImageFileName)
+                PictureBox1.BackgroundImage.Save(ImageFileName, System.Drawing.Imaging.ImageFormat.Bmp)
 
                 Dim MsgPopUpObj As MsgPopUp_ExportFile = New MsgPopUp_ExportFile
                 MsgPopUpObj.addFile(ImageFileName)
 
                 MsgPopUpObj.ShowDialog()
-                If MsgPopUpObj.DialogResult = Windows.Forms.DialogResult.OK Then
-                    MsgPopUpObj.Dispose()
-                End If
+                MsgPopUpObj.Dispose()
 
             Catch ex As Exception
                 Dim MsgPopUpObj As MsgPopUp = New MsgPopUp("EXPORT FAILED!")
                 MsgPopUpObj.ShowDialog()
-                If MsgPopUpObj.DialogResult = Windows.Forms.DialogResult.Yes Then
-                    MsgPopUpObj.Dispose()
-                End If
+                MsgPopUpObj.Dispose()
 
             End Try
 
@@ -433,8 +437,8 @@ Partial Public Class SubtrackDisplay
 
     Private Sub Print_Click(sender As Object, e As EventArgs) Handles Print.Click
 
+        PrintDialog1.Document = Me.printDoc
         If PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            PrintDialog1.Document = Me.printDoc
             Me.printDoc.Print()
         End If
 
