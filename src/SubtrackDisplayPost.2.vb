@@ -98,7 +98,7 @@ Partial Public Class SubtrackDisplayPost
         Dim NewRegion As Boolean = True
 
         Try
-            Dim fs As New System.IO.StreamReader(MapsFolder & "\SHORES3.dat")
+            Using fs As New System.IO.StreamReader(MapsFolder & "\SHORES3.dat")
             ' Exactly 8363 lines are read. A shorter file ends in an exception caught below, and
             ' the shores drawn so far stay on the bitmap.
             For ir As Integer = 1 To 8363 'Data Points
@@ -125,6 +125,7 @@ Partial Public Class SubtrackDisplayPost
                     XYprec = XY
                 End If
             Next
+            End Using
         Catch ex As Exception
             MsgBox("Earth Drawing failed.")
         End Try
@@ -213,37 +214,37 @@ Partial Public Class SubtrackDisplayPost
 
         If VictimTX.Checked Or VictimRX.Checked Then
 
-            LegendBrush = New SolidBrush(Color.Black)
+            LegendBrush.Color = Color.Black
             GraphicsBmp.DrawString("VICTIM:", LegendFont, LegendBrush, RN, PointDownRight(1) + 2)
             RN += 70
 
             ' A state coloured Transparent is left out of the legend.
             If ColorVTVRNo.Color <> Color.Transparent Then
-                LegendBrush = New SolidBrush(ColorVTVRNo.Color)
+                LegendBrush.Color = ColorVTVRNo.Color
                 GraphicsBmp.DrawString("No Visibility", LegendFont, LegendBrush, RN, PointDownRight(1) + 2)
                 RN += 90
             End If
 
             If ColorVTVRVisible.Color <> Color.Transparent Then
-                LegendBrush = New SolidBrush(ColorVTVRVisible.Color)
+                LegendBrush.Color = ColorVTVRVisible.Color
                 GraphicsBmp.DrawString("Visibility", LegendFont, LegendBrush, RN, PointDownRight(1) + 2)
                 RN += 70
             End If
 
             If ColorVTVRLink.Color <> Color.Transparent Then
-                LegendBrush = New SolidBrush(ColorVTVRLink.Color)
+                LegendBrush.Color = ColorVTVRLink.Color
                 GraphicsBmp.DrawString("Link", LegendFont, LegendBrush, RN, PointDownRight(1) + 2)
                 RN += 40
             End If
 
             If ColorVTVRINTERF.Color <> Color.Transparent Then
-                LegendBrush = New SolidBrush(ColorVTVRINTERF.Color)
+                LegendBrush.Color = ColorVTVRINTERF.Color
                 GraphicsBmp.DrawString("Interference", LegendFont, LegendBrush, RN, PointDownRight(1) + 2)
                 RN += 100
             End If
 
             If ColorVTVRExcess.Color <> Color.Transparent Then
-                LegendBrush = New SolidBrush(ColorVTVRExcess.Color)
+                LegendBrush.Color = ColorVTVRExcess.Color
                 GraphicsBmp.DrawString("Excess", LegendFont, LegendBrush, RN, PointDownRight(1) + 2)
                 RN += 50
             End If
@@ -251,31 +252,31 @@ Partial Public Class SubtrackDisplayPost
         End If
 
         If InterfTX.Checked Or InterfRX.Checked Then
-            If RN <> 0 Then
+            If RN <> Xoffset - 1 Then
                 ' Leaves an 80-pixel gap between the victim and interferer groups.
                 RN += 80
             Else
                 RN = 15
             End If
 
-            LegendBrush = New SolidBrush(Color.Black)
+            LegendBrush.Color = Color.Black
             GraphicsBmp.DrawString("INTERFERER:", LegendFont, LegendBrush, RN, PointDownRight(1) + 2)
             RN += 90
 
             If ColorITIRNO.Color <> Color.Transparent Then
-                LegendBrush = New SolidBrush(ColorITIRNO.Color)
+                LegendBrush.Color = ColorITIRNO.Color
                 GraphicsBmp.DrawString("No Visibility", LegendFont, LegendBrush, RN, PointDownRight(1) + 2)
                 RN += 90
             End If
 
             If ColorITIRNoTX.Color <> Color.Transparent Then
-                LegendBrush = New SolidBrush(ColorITIRNoTX.Color)
+                LegendBrush.Color = ColorITIRNoTX.Color
                 GraphicsBmp.DrawString("Visibility", LegendFont, LegendBrush, RN, PointDownRight(1) + 2)
                 RN += 70
             End If
 
             If ColorITIRTX.Color <> Color.Transparent Then
-                LegendBrush = New SolidBrush(ColorITIRTX.Color)
+                LegendBrush.Color = ColorITIRTX.Color
                 GraphicsBmp.DrawString("Link", LegendFont, LegendBrush, RN, PointDownRight(1) + 2)
             End If
 
@@ -288,6 +289,8 @@ Partial Public Class SubtrackDisplayPost
         GraphicsBmp.DrawLine(myPen, PointDownLeft(0), PointDownLeft(1) + Yoffset, PointDownRight(0), PointDownRight(1) + Yoffset)
         GraphicsBmp.DrawLine(myPen, PointDownLeft(0), PointDownLeft(1) + Yoffset, PointDownLeft(0), PointDownLeft(1) + 2)
         GraphicsBmp.DrawLine(myPen, PointDownRight(0), PointDownRight(1) + Yoffset, PointDownRight(0), PointDownRight(1))
+        LegendBrush.Dispose()
+        LegendFont.Dispose()
 
     End Sub
 
