@@ -234,13 +234,13 @@ Public Class SummaryDisplay
             Else
                 Dim Msgbx = New MsgPopUp("WARNING!" + ControlChars.CrLf + "Summary file not found")
                 Msgbx.ShowDialog()
-                If Msgbx.DialogResult = DialogResult.Yes Then
-                    Msgbx.Dispose()
-                End If
+                Msgbx.Dispose()
             End If
 
         Catch ex As Exception
-
+            Dim ErrMsgbx = New MsgPopUp("WARNING!" + ControlChars.CrLf + "Summary file could not be opened" + ControlChars.CrLf + ex.Message)
+            ErrMsgbx.ShowDialog()
+            ErrMsgbx.Dispose()
         End Try
     End Sub
 
@@ -256,6 +256,12 @@ Public Class SummaryDisplay
         End If
         If Not IsNothing(InterferenceChartObj) Then
             InterferenceChartObj.Dispose()
+        End If
+        If Not IsNothing(LinkChartObj) Then
+            LinkChartObj.Dispose()
+        End If
+        If Not IsNothing(REC363Display) Then
+            REC363Display.Dispose()
         End If
 
         If Not IsNothing(FDPChart) Then
