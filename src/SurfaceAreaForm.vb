@@ -143,10 +143,10 @@ Public Class SurfaceAreaForm
         Me.LatitudeEnd.Text = LatitudeStart.ToString
 
         CalculateCoordinatesMovingAway(LongStart, LatitudeStart, ShiftAngle, "EAST", ShiftLong, ShiftLat)
-        ' The eastward shift result goes into the start field and the entered longitude into the
+        ' The entered longitude goes into the start field and the eastward shift result into the
         ' end field.
-        LongitudeStart.Text = ShiftLong.ToString
-        LongitudeEnd.Text = LongStart.ToString
+        LongitudeStart.Text = LongStart.ToString
+        LongitudeEnd.Text = ShiftLong.ToString
 
         ' Fixed-area mode is off at this point, so this recomputes the surface area from the new
         ' range.
