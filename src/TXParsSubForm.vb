@@ -126,6 +126,7 @@ Public Class TXParsSubForm
             TXPower.Enabled = True
             TXButterworth.Enabled = True
             VcmAcmButton.Enabled = True
+            RefreshVcmAcmButton()
         Else
             'Parametri vanno bene non devo fare nulla
             'Però il simbol rate diventa non modificabile
