@@ -103,10 +103,12 @@ Public Class TimeFrameAndCriteriaForm
         ' isInitialized is set only by SetLinkSetupMgm. Until then every call does nothing, so the
         ' constructor's text and index assignments cannot reach LinkSetupMgm while it is Nothing.
         If isInitialized Then
-            ' Both fields are re-enabled on every call. Only the ΔT/T paths disable them again, so
-            ' any later edit re-enables them.
-            Io1.Enabled = True
-            NoIo.Enabled = True
+            ' Both fields are re-enabled on every call unless the IFIC ΔT/T criterion is selected,
+            ' which keeps them fixed.
+            If Not (LinkSetupMgm.TXRXIFIC And IFICProtectionObj.DTTBtn.Checked) Then
+                Io1.Enabled = True
+                NoIo.Enabled = True
+            End If
 
             Select Case Criterion
 
