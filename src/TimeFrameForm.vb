@@ -88,10 +88,10 @@ Public Class TimeFrameForm
         GridView1.PopulateColumns()
 
         GridControl2.DataSource = VictimEpochTable
-        GridView1.PopulateColumns()
+        GridView2.PopulateColumns()
 
         GridControl3.DataSource = InterfererEpochTable
-        GridView1.PopulateColumns()
+        GridView3.PopulateColumns()
 
         SetFormat(SimDuration, "######0.0000 days")
         SetFormat(TimeStep, "######0.0000 s")
@@ -256,9 +256,7 @@ Public Class TimeFrameForm
                     Dim MsgPopUpinst As New MsgPopUp("WARNING  |  SIMULATION TIME FRAME PARAMETERS CANNOT BE RETRIEVED FROM INPUT FILES" + vbNewLine + vbNewLine +
                               "PLEASE, DEFINE THEM")
                     MsgPopUpinst.ShowDialog()
-                    If MsgPopUpinst.DialogResult = DialogResult.Yes Then
-                        MsgPopUpinst.Dispose()
-                    End If
+                    MsgPopUpinst.Dispose()
                     ' Fallback values used when the file has no GeneralInfo. They differ from the
                     ' constructor defaults of 1 day and 60 s.
                     SimDuration.Text = "10"
