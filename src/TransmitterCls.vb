@@ -905,7 +905,7 @@ Public Class TransmitterCls
             VcmAcmAngleList = getDoubleList(VcmAcmAngleStr, ";"c)
             VcmAcmGainList = getDoubleList(VcmAcmGainStr, ";"c)
             For i = 0 To 9
-                If i < VcmAcmAngleList.Count - 1 Then
+                If i < VcmAcmAngleList.Count Then
                     VcmAcmAngle(i) = VcmAcmAngleList(i)
                     VcmAcmGain(i) = VcmAcmGainList(i)
                 Else
