@@ -241,9 +241,7 @@ Public Class UDAntennaForm
         Catch ex As Exception
             Dim MSR As New MsgPopUp("WARNING!" + vbNewLine + "ERROR DURING RETRIEVAL OF UDA VALUES")
             MSR.ShowDialog()
-            If MSR.DialogResult = System.Windows.Forms.DialogResult.Yes Then
-                MSR.Dispose()
-            End If
+            MSR.Dispose()
         End Try
 
     End Sub
@@ -268,9 +266,7 @@ Public Class UDAntennaForm
         Catch ex As Exception
             Dim MSR As New MsgPopUp("WARNING!" + vbNewLine + "ERROR DURING SETTING OF UDA VALUES")
             MSR.ShowDialog()
-            If MSR.DialogResult = System.Windows.Forms.DialogResult.Yes Then
-                MSR.Dispose()
-            End If
+            MSR.Dispose()
         End Try
 
     End Sub
@@ -291,9 +287,7 @@ Public Class UDAntennaForm
                 If Ext <> "txt" And Ext <> "csv" Then
                     Dim MSR2 As New MsgPopUp("WARNING!" + vbNewLine + "FILE NOT VALID")
                     MSR2.ShowDialog()
-                    If MSR2.DialogResult = System.Windows.Forms.DialogResult.Yes Then
-                        MSR2.Dispose()
-                    End If
+                    MSR2.Dispose()
                     Exit Sub
                 End If
                 Dim isNEW As Boolean = False
@@ -301,25 +295,25 @@ Public Class UDAntennaForm
                     ' checkUDAfile has already closed its own reader, so the file is opened again
                     ' here. The Fill methods close this reader.
                     Dim oread As StreamReader = New StreamReader(openFileDialog1.FileName)
-                    If isNEW Then
-                        FillTableNEWfile(oread)
-                    End If
-                    If Not isNEW Then
-                        FillTableOLDfile(oread)
-                    End If
+                    Try
+                        If isNEW Then
+                            FillTableNEWfile(oread)
+                        End If
+                        If Not isNEW Then
+                            FillTableOLDfile(oread)
+                        End If
+                    Finally
+                        oread.Close()
+                    End Try
                 Else
                     Dim MSR2 As New MsgPopUp("WARNING!" + vbNewLine + "FILE NOT VALID")
                     MSR2.ShowDialog()
-                    If MSR2.DialogResult = System.Windows.Forms.DialogResult.Yes Then
-                        MSR2.Dispose()
-                    End If
+                    MSR2.Dispose()
                 End If
             Catch ex As Exception
                 Dim MSR As New MsgPopUp("WARNING!" + vbNewLine + "FILE FORMAT NOT VALID")
                 MSR.ShowDialog()
-                If MSR.DialogResult = System.Windows.Forms.DialogResult.Yes Then
-                    MSR.Dispose()
-                End If
+                MSR.Dispose()
             End Try
         End If
     End Sub
@@ -336,9 +330,9 @@ Public Class UDAntennaForm
         Try
             readList = readStringList(oread, " "c)
             ' The first whitespace token of the first line decides the format. A 4-character
-            ' token, such as "USER" from the header SaveUDA writes, means the new keyword format.
+            ' non-numeric token, such as "USER" from the header SaveUDA writes, means the new keyword format.
             ' Anything else is read as the old two-line format.
-            If readList(0).Count = 4 Then 'new file
+            If readList(0).Count = 4 And Not Double.TryParse(readList(0), Globalization.NumberStyles.Float, culture_enUS, 0) Then 'new file
                 isNEW = True
                 While findWord
                     readList = readStringList(oread, " "c)
@@ -471,8 +465,8 @@ Public Class UDAntennaForm
             saveFileDialog1.RestoreDirectory = True
 
             If saveFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-                oWrite = New System.IO.StreamWriter(saveFileDialog1.FileName)
                 Try
+                    oWrite = New System.IO.StreamWriter(saveFileDialog1.FileName)
                     oWrite.WriteLine("USER DESIGN ANTENNA FILE - RFIATnet")
                     ' Only one of the two buttons is ever checked, so exactly one POINTING line is
                     ' written.
@@ -501,9 +495,7 @@ Public Class UDAntennaForm
                     End If
                     Dim MSR As New MsgPopUp("WARNING!" + vbNewLine + "ERROR ON SAVING UDA FILE")
                     MSR.ShowDialog()
-                    If MSR.DialogResult = System.Windows.Forms.DialogResult.Yes Then
-                        MSR.Dispose()
-                    End If
+                    MSR.Dispose()
                 End Try
             End If
         End If
@@ -536,7 +528,7 @@ Public Class UDAntennaForm
                     If UDAtable.Rows(l)(0) - UDAtable.Rows(l - 1)(0) <= 0 Then
                         check = False
                     End If
-                    If Not check Then
+                    If UDAtable.Rows(l)(0) - UDAtable.Rows(l - 1)(0) <= 0 Then
                         messWarning = "ANGLE i > ANGLE i-1"
                     End If
                     ' This check sits inside the loop, so it runs only when there are two or more
@@ -610,9 +602,7 @@ Public Class UDAntennaForm
 
                 End Try
             End If
-            If MDI.DialogResult = Windows.Forms.DialogResult.Cancel Then
-                MDI.Dispose()
-            End If
+            MDI.Dispose()
         End If
     End Sub
 
