@@ -400,7 +400,7 @@ Module UItoDSModule
                         End If
 
                         row("TXEpochdate") = "01/01/2000" 'MJD zero like default
-                        If IForm.ITMainFormObject.DynSat.EpochDate.DateTime.ToString() <> "" Then
+                        If IForm.ITMainFormObject.DynSat.EpochDate.DateTime <> Date.MinValue Then
                             row("TXEpochDate") = IForm.ITMainFormObject.DynSat.EpochDate.DateTime.ToString("dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture)
                         End If
 
@@ -590,7 +590,7 @@ Module UItoDSModule
                         End If
 
                         row("RXEpochdate") = "01/01/2000" 'MJD zero like default
-                        If IForm.IRMainFormObject.DynSat.EpochDate.DateTime.ToString() <> "" Then
+                        If IForm.IRMainFormObject.DynSat.EpochDate.DateTime <> Date.MinValue Then
                             row("RXEpochDate") = IForm.IRMainFormObject.DynSat.EpochDate.DateTime.ToString("dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture)
                         End If
 
