@@ -351,13 +351,12 @@ Public Class VictimForm
     End Sub
 
     Private Sub ButtonRX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRX.Click
-        If isRXShowMenu = True Then FormShow("RX")
-        If isRXShowMenu = False Then MenuShow("RX")
+        ' UpdateTopButton puts back the caption MenuShow replaced; a NONE side gets its menu again.
+        If isRXShowMenu = True Then FormShow("RX") : UpdateTopButton() Else MenuShow("RX")
     End Sub
 
     Private Sub ButtonTX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonTX.Click
-        If isTXShowMenu = True Then FormShow("TX")
-        If isTXShowMenu = False Then MenuShow("TX")
+        If isTXShowMenu = True Then FormShow("TX") : UpdateTopButton() Else MenuShow("TX")
     End Sub
 
 
