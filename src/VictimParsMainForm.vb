@@ -136,12 +136,14 @@ Public Class VictimParsMainForm
 
             Case "AIRPLANE"
                 FillPanel(PC1, DynAirplane)
-                ' Must run before PC2 and PC4 are filled, since for a transmitter SwitchIfic
-                ' clears PC2, PC3 and PC4. For a receiver it supplies the PC3 sub-form.
+                ' For a transmitter SwitchIfic fills PC2, PC3 and PC4 itself. For a receiver it
+                ' supplies the PC3 sub-form, and PC2 and PC4 are filled below.
                 SwitchIfic()
-                FillPanel(PC2, HWPars)
-                FillPanel(PC4, AntennaPars)
-                AntennaPars.RefreshView()
+                If isTransmitter = False Then
+                    FillPanel(PC2, HWPars)
+                    FillPanel(PC4, AntennaPars)
+                    AntennaPars.RefreshView()
+                End If
 
             Case "AIRBORNE"
                 FillPanel(PC1, DynAirplane)
