@@ -188,7 +188,7 @@ Public Class WarningTimeFrameForm
                     "WARNING  |  SIMULATION TIME FRAME PARAMETERS CANNOT BE RETRIEVED FROM INPUT FILES" & vbCrLf & vbCrLf &
                     "PLEASE, DEFINE THEM")
                     MsgPopUp.ShowDialog()
-                    If MsgPopUp.DialogResult = DialogResult.Yes Then MsgPopUp.Dispose()
+                    MsgPopUp.Dispose()
                     ' These fallback values differ from the constructor defaults: 10 days and 10 s
                     ' instead of 1 day and 60 s.
                     SimDuration.Text = "10"
