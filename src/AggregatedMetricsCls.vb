@@ -290,8 +290,9 @@ Public Class AggregatedMetricsCls
 
                 For jj = 0 To SystemObj.VTVRLink.SignalFraction363.Count - 1
                     DoverI363List.Add({SystemObj.VTVRLink.Frequency363(jj), SystemObj.VTVRLink.Power363(jj) - 10 * Math.Log10(SumInterference363(jj))})
-                    ' The strict comparison keeps the first slice when two slices tie.
-                    If DoverI363List(jj)(1) < DoverI363 Then
+                    ' The strict comparison keeps the first slice when two slices tie. Slices
+                    ' without victim signal are never the worst.
+                    If DoverI363List(jj)(1) < DoverI363 And SystemObj.VTVRLink.SignalFraction363(jj) > 0.0 Then
                         DoverI363 = DoverI363List(jj)(1)
                         Freq363 = DoverI363List(jj)(0)
                         Slice363 = jj
