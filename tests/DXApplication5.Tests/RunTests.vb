@@ -221,7 +221,9 @@ Public Class RunTests
 
     ''' <summary>
     ''' A 1 m dish at 8 GHz (D/λ = 26.685) with 38.01 dBi: in the main lobe
-    ''' (G - 2.5e-3·(D/λ·φ)²), on the first side-lobe plateau and on the side-lobe envelopes.
+    ''' (G - 2.5e-3·(D/λ·φ)²), on the first side-lobe plateau and on the side-lobe envelopes. SA.1811p:
+    ''' the row's unset surface accuracy is raised to λ/60, so G0 = 38.01 - 4.343·(4π/60)² = 37.8195, and
+    ''' the main lobe is G0 - 3·(φ/φ1)² with φ1 = 34.5/(D/λ).
     ''' </summary>
     <Theory>
     <InlineData("Parabolic-APP 8 / Annex 3", 1.0, 36.2298)>
@@ -234,6 +236,7 @@ Public Class RunTests
     <InlineData("Parabolic-32-25log(phi)", 3.5, 17.6567)>
     <InlineData("Parabolic-32-25log(phi)", 20.0, -0.5257)>
     <InlineData("Parabolic-32-25log(phi)", 100.0, -10.0)>
+    <InlineData("Parabolic-SA.1811p", 1.0, 36.0247)>
     Public Sub TheAntennaGainFollowsItsPatternMask(pattern As String, angle As Double, gain As Double)
         Dim row = Setup.Value.Copy().Tables("ITIRLink").Rows(0)
         row("TXAntennaPattern") = pattern
