@@ -328,6 +328,8 @@ Public Class ToolsTests
     <InlineData(0, 10, 0, 78.23304, 270, 35881.9599)>
     <InlineData(0, -10, 0, 78.23304, 90, 35881.9599)>
     <InlineData(-45, -10, 0, 37.22071, 14.00194, 37980.9344)>
+    <InlineData(-45, 10, 0, 37.22071, 345.99806, 37980.9344)>
+    <InlineData(0, 175, -175, 78.23304, 90, 35881.9599)>
     Public Sub GsoLookAnglesFromTheSubSatellitePointToTheSouth(latitude As Double, longitude As Double, satellite As Double, elevation As Double, azimuth As Double, range As Double)
         Using tool As New GSOUtilities
             tool.LatitudeLocation.Text = latitude.ToString()
