@@ -283,7 +283,7 @@ Public Class ToolsTests
         Using main = H.Start()
             Click(main.HomeFormObject, "AreaTool")
             Dim tool = CType(H.Field(main, "EarthArea"), SurfaceAreaForm)
-            ' One degree of latitude south and about one of longitude from 10 N 0 E.
+            ' One degree of latitude south and about one of longitude east from 10 N 0 E.
             tool.Latitude1.Text = "10"
             tool.Longitude1.Text = "0"
             tool.South.Text = "111.3195"
@@ -291,8 +291,8 @@ Public Class ToolsTests
             Click(tool, "Compute")
             Assert.Equal(9, Num(tool.LatitudeStart), 2)
             Assert.Equal(10, Num(tool.LatitudeEnd), 6)
-            Assert.Equal(-1, Num(tool.LongitudeStart), 2)
-            Assert.Equal(0, Num(tool.LongitudeEnd), 6)
+            Assert.Equal(0, Num(tool.LongitudeStart), 6)
+            Assert.Equal(1, Num(tool.LongitudeEnd), 2)
             ' R² Δλ (sin 10° - sin 9°) for the box the tool built.
             Dim expected = 6378.1366 ^ 2 * (Num(tool.LongitudeEnd) - Num(tool.LongitudeStart)) * Math.PI / 180 * (Math.Sin(Num(tool.LatitudeEnd) * Math.PI / 180) - Math.Sin(Num(tool.LatitudeStart) * Math.PI / 180))
             Assert.Equal(expected, Num(tool.SurfaceArea), expected * 0.001)
