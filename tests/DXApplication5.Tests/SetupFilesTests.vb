@@ -845,6 +845,7 @@ Public Class SetupFilesTests
     <Theory>
     <InlineData("", "", "", "")>
     <InlineData("GeneralInfo", "EpochDate", "31/02/2024", "EpochDate = 31/02/2024  not applicable")>
+    <InlineData("GeneralInfo", "EpochTime", "", "EpochTime =   not applicable")>
     <InlineData("GeneralInfo", "IoCriterion1", "a ; b", "Io criterion #1 format not valid")>
     <InlineData("GeneralInfo", "NumberOfInterferers", "0", "NumberOfInterferers = 0")>
     <InlineData("VTVRLink", "TXEccentricity", "1.5", "TXEccentricity = 1.50")>
