@@ -852,6 +852,7 @@ Public Class SetupFilesTests
     <InlineData("VTVRLink", "RXAntennaPattern", "Dish", "RXAntennaPattern = Dish is not applicable")>
     <InlineData("VTVRLink", "RXPlayerType", "RADAR", "VICTIM SYSTEM PARAMETERS")>
     <InlineData("ITIRLink", "SubsetID", "LONGID", "Subset ID shall be not longer than 5 characters")>
+    <InlineData("ITIRLink", "RXPlayerType", "NONE", "Interferer RXPlayerType / TXPlayerType combination not valid")>
     <InlineData("ITIRLink", "TXPolarisationLoss", "-1", "INTERFERING SYSTEM PARAMETERS  #1")>
     Public Sub TheCheckBeforeARunReportsEachValueOutOfRange(table As String, column As String, value As String, message As String)
         Dim ds = NewSetup()
