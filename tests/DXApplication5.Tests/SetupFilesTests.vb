@@ -164,6 +164,28 @@ Public Class SetupFilesTests
         Assert.False(IO.File.Exists(Path.Combine(Folder, "missing.xml")))
     End Sub
 
+    ''' <summary>.SET conversion of an RS2017 passive sensor: the first interferer block gives its area and is then dropped.</summary>
+    <Fact>
+    Public Sub SetConversionOfAnRS2017SensorTakesItsAreaFromTheFirstBlock()
+        Dim victim As New Dictionary(Of Integer, String) From {
+            {3, SetLine("""Passive Sensor""", """Passive Sensor""", """QPSK""", """PS1""", """PS1""")},
+            {20, SetLine("#2021-06-01#", "#1899-12-30#")},
+            {36, SetLine("0", """ON""")}}
+        Dim area As New Dictionary(Of Integer, String) From {
+            {1, SetLine("""AREA""", """Fixed Stations""", "0", """ON""", "1", "0", """X""", """Fixed Stations""")},
+            {6, SetLine("-10", "10", "40", "50")}}
+        Dim fixedService As New Dictionary(Of Integer, String) From {
+            {1, SetLine("""FS1""", """Fixed Stations""", "0", """ON""", "20", "0", """X""", """Fixed Stations""")}}
+        Dim ds As New DataSet
+        DSMgmModule.initDS(ds)
+        Dim xml As String = "", ok As Boolean
+        SETfileModule.ReadSETFile(ds, WriteSetFile("rs2017.set", victim, area, fixedService), xml, ok)
+        Dim vic = ds.Tables("VTVRLink").Rows(0)
+        Assert.Equal({"-10", "10", "40", "50"}, {vic("LongitudeLeft"), vic("LongitudeRight"), vic("LatitudeLower"), vic("LatitudeUpper")})
+        Assert.Equal("1", ds.Tables("GeneralInfo").Rows(0)("NumberOfInterferers"))
+        Assert.Equal("FS1", ds.Tables("ITIRLink").Rows(0)("TXPlayerID"))
+    End Sub
+
     ''' <summary>M14: Start with a zero time step on the setup page: the consistency pop-up lists it and no run starts.</summary>
     <Fact>
     Public Sub StartWithAnInconsistentSetupShowsTheConsistencyPopUpAndDoesNotRun()
