@@ -392,6 +392,19 @@ Public Class ToolsTests
         Assert.Equal(13, data.Count)
     End Sub
 
+    ''' <summary>OEM time tags may leave out the fraction of a second: the resampled copy keeps their dates.</summary>
+    <Fact>
+    Public Sub ResamplingReadsOemTimeTagsWithoutAFraction()
+        Dim folder = NewFolder("WholeSeconds")
+        Dim input = Path.Combine(folder, "orbit"), output = Path.Combine(folder, "resampled")
+        IO.File.WriteAllLines(input, {"CCSDS_OEM_VERS = 2.0", "", "META_START", "OBJECT_NAME = TESTSAT", "OBJECT_ID = 2020-001A",
+            "CENTER_NAME = EARTH", "REF_FRAME = EME2000", "TIME_SYSTEM = UTC", "START_TIME = 2020-01-01T00:00:00",
+            "STOP_TIME = 2020-01-01T00:20:00", "META_STOP", "", "2020-01-01T00:00:00 7000 0 100 1 0 0",
+            "2020-01-01T00:10:00 7600 0 100 1 0 0", "2020-01-01T00:20:00 8200 0 100 1 0 0"})
+        ExternalFileHandlerModule.ExternalConversion(input, output, 2, 1)
+        Assert.Contains("2020-01-01T00:05:00.000 7300.0000000 ", File.ReadAllText(output))
+    End Sub
+
     <Fact>
     Public Sub AUserDesignedPatternsDeepNullsSetTheDisplayRange()
         Dim table As New DataTable
