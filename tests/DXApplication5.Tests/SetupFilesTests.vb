@@ -390,6 +390,24 @@ Public Class SetupFilesTests
         End Using
     End Sub
 
+    ''' <summary>M10 rules: a satellite transmitter's minimum range towards an earth-station receiver comes back on loading.</summary>
+    <Fact>
+    Public Sub LinkSetupKeepsTheTransmitterMinimumRange()
+        Dim linkFile = Path.Combine(Folder, "range.xml")
+        Using form As New LinkSetupMgmForm()
+            form.Show()
+            form.ReceiverTypeCombo.SelectedIndex = 1
+            form.TransmitterTypeCombo.SelectedIndex = 0
+            form.DynSat_TX.MinimumRange.Text = "500"
+            LinkSetupMgmModule.StoreLinkSetup(form, linkFile)
+        End Using
+        Using form As New LinkSetupMgmForm()
+            form.Show()
+            LinkSetupMgmModule.LoadLinkSetup(form, linkFile)
+            Assert.Equal(500.0, TextBoxToDouble(form.DynSat_TX.MinimumRange.Text))
+        End Using
+    End Sub
+
     ''' <summary>M10 rules: external spacecraft on both ends keep their identifiers and trajectory files through save and load.</summary>
     <Fact>
     Public Sub ExternalSpacecraftLinkKeepsItsIdentifiersThroughSaveAndLoad()
