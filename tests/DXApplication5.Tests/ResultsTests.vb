@@ -205,6 +205,29 @@ Public Class ResultsTests
     End Sub
 
     <Fact>
+    Public Sub LinkRangeHistogramCountsEverySample()
+        Using main = MainFormBehindLicence.Start()
+            RunFromSetupPage(main, folder,
+                Sub()
+                    main.HomeFormObject.DataStorage.PerformClick()
+                    MainFormBehindLicence.Ctl(Of CheckButton)(main.DataStorageObj, "RangeVTVR").Checked = True
+                End Sub)
+            Dim summary = main.SimulationSummaryObj
+            Dim range = summary.SimulationObj.SystemObj.VTVRLink.StatisticObj.Range
+            Assert.True(range.Count > 0)
+            Using answers As New DialogAnswerer(Sub(dlg) DialogAnswerer.Press(dlg, "OK"))
+                ' Victim link range histogram in occurrences: every stored sample lies in a bin.
+                Dim link = CType(ShowPage(summary, "LinkParsButton"), LinkStatisticsDisplay)
+                Press(link, "Range", "Histogram")
+                MainFormBehindLicence.Ctl(Of ComboBoxEdit)(link, "BOXReferenceTime").SelectedIndex = 2
+                Dim bins = link.Chart.Series(0)
+                Assert.Equal(CDbl(range.Count), Enumerable.Range(0, bins.Points.Count).Sum(Function(i) bins.Points(i).Values(0)))
+            End Using
+            summary.ENDbutton.PerformClick()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub FssVictimPageShowsAndExportsTheDegradationAgainstAzimuth()
         Using main = MainFormBehindLicence.Start()
             ' An FSS victim receiver with the FDP mode on over 0-10 deg azimuth in 1 deg steps.
