@@ -350,6 +350,9 @@ Public Class ResultsTests
                 Assert.Equal(1000, curve.Points.Count)
                 Assert.Equal(75.0, Enumerable.Range(0, curve.Points.Count).Select(Function(i) curve.Points(i)).Single(Function(p) Math.Abs(p.NumericalArgument + 190) < 0.01).Values(0), 3)
                 Assert.Equal("-180.00", page.IoCrit.Text)
+                ' The loaded .CDF file is closed again, so a later run can write it.
+                Using writer As New FileStream(Path.Combine(folder, "Rules", "Rules_Hand.CDF"), FileMode.Open, FileAccess.Write)
+                End Using
 
                 ' A 60 % marker at -185: the curve falls from 75 % to 50 % at -190, 0.06 dB past
                 ' the 60 % point, so the margin is 4.94 dB.
