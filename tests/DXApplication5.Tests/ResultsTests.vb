@@ -247,6 +247,17 @@ Public Class ResultsTests
             Dim table = File.ReadAllLines(Path.Combine(folder, "Run", "Run_FDP.csv"))
             Assert.Equal(Enumerable.Range(0, 11).Select(Function(a) a & ".0"), table.Select(Function(l) l.Split(","c)(0).Trim()))
             Assert.True(File.Exists(Path.Combine(folder, "Run", "Run_FDP.png")))
+
+            ' A bin that no interference reached and a bin 5.5 dB above the noise: the page still
+            ' opens and its Y axis reaches the higher point.
+            Dim sim = summary.SimulationObj
+            Dim fdpSums = sim.SimulationResults.AggregatedStatisticsObj.IoFDP
+            fdpSums(2) = 0
+            fdpSums(3) = sim.NumberOfStep * 10 ^ ((sim.SystemObj.VTVRLink.Receiver.NoiseDensity + 35.5) / 10)
+            Using again As New FDPDisplay
+                again.InitChart(sim)
+                Assert.Equal(6.0, CDbl(CType(again.Chart.Diagram, XYDiagram).AxisY.WholeRange.MaxValue))
+            End Using
             summary.ENDbutton.PerformClick()
         End Using
     End Sub
