@@ -286,6 +286,29 @@ Public Class LiveWindowsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AntennaDisplayMarksASingleInterfererListedAfterAMultipleOne()
+        ' The fixed-service interferer (several stations) moves to the head of the list.
+        Dim setup = RunSetup()
+        Dim xml = System.Xml.Linq.XDocument.Load(setup)
+        Dim fs = xml.Root.Elements("ITIRLink").Last()
+        fs.Remove()
+        xml.Root.Element("ITIRLink").AddBeforeSelf(fs)
+        xml.Save(setup)
+        Using main = MainFormBehindLicence.Start(setup)
+            Dim sim = StartSingleStep(main)
+            Try
+                Dim results = sim.ResultsObj
+                results.ShowObj.ShowAntennaChart.Checked = True
+                results.InteractionObj.NextStep.PerformClick()
+                Dim interferer = Named(results.AntennaDisplayObj.AntennaPattern, "IT2VR CrossAngle")
+                Assert.Equal(CSng(sim.SystemObj.ITVRLink(1).RXGain), CSng(interferer.Points(1).Values(0)))
+            Finally
+                StopRun(sim)
+            End Try
+        End Using
+    End Sub
+
     ''' <summary>The great-circle angle in degrees between two points given in degrees.</summary>
     Private Shared Function CentralAngle(lat1 As Double, lon1 As Double, lat2 As Double, lon2 As Double) As Double
         Dim r = Math.PI / 180
