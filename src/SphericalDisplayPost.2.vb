@@ -24,7 +24,7 @@ Partial Public Class SphericalDisplayPost
         Try
             ' The coastline file is read for a fixed 8363 lines. A line whose first field is "200"
             ' ends one shoreline and starts the next.
-            Dim monCoursDeau As StreamReader = New StreamReader(MapsFolder & "\SHORES3.dat")
+            Using monCoursDeau As StreamReader = New StreamReader(MapsFolder & "\SHORES3.dat")
             For k = 1 To 8363
                 ValueLine = Split(monCoursDeau.ReadLine(), ",")
                 If ValueLine(0) = "200" Then
@@ -53,6 +53,7 @@ Partial Public Class SphericalDisplayPost
                     vis1 = bvis
                 End If
             Next
+            End Using
         Catch ex As Exception
             MsgBox("Earth Drawing failed.")
         End Try
@@ -178,58 +179,58 @@ Partial Public Class SphericalDisplayPost
         Dim Ypos2 As Integer = 0
 
         If VictimTX.Checked Or VictimRX.Checked Then
-            FillBrush = New SolidBrush(Color.Black)
+            FillBrush.Color = Color.Black
             GraphicsBmp.DrawString("VICTIM:", LegendFont, FillBrush, CSng(Xpos), CSng(PointDownRight(1) + 2))
             Xpos += 90
             If ColorVTVRNo.Color <> Color.Transparent Then
-                FillBrush = New SolidBrush(ColorVTVRNo.Color)
+                FillBrush.Color = ColorVTVRNo.Color
                 GraphicsBmp.DrawString("No Visibility", LegendFont, FillBrush, CSng(Xpos), CSng(PointDownRight(1) + 2))
                 Xpos += 90
             End If
             If ColorVTVRVisible.Color <> Color.Transparent Then
-                FillBrush = New SolidBrush(ColorVTVRVisible.Color)
+                FillBrush.Color = ColorVTVRVisible.Color
                 GraphicsBmp.DrawString("Visibility", LegendFont, FillBrush, CSng(Xpos), CSng(PointDownRight(1) + 2))
                 Xpos += 70
             End If
             If ColorVTVRLink.Color <> Color.Transparent Then
-                FillBrush = New SolidBrush(ColorVTVRLink.Color)
+                FillBrush.Color = ColorVTVRLink.Color
                 GraphicsBmp.DrawString("Link", LegendFont, FillBrush, CSng(Xpos), CSng(PointDownRight(1) + 2))
                 Xpos += 40
             End If
             If ColorVTVRINTERF.Color <> Color.Transparent Then
-                FillBrush = New SolidBrush(ColorVTVRINTERF.Color)
+                FillBrush.Color = ColorVTVRINTERF.Color
                 GraphicsBmp.DrawString("Interference", LegendFont, FillBrush, CSng(Xpos), CSng(PointDownRight(1) + 2))
                 Xpos += 100
             End If
             If ColorVTVRExcess.Color <> Color.Transparent Then
-                FillBrush = New SolidBrush(ColorVTVRExcess.Color)
+                FillBrush.Color = ColorVTVRExcess.Color
                 GraphicsBmp.DrawString("Excess", LegendFont, FillBrush, CSng(Xpos), CSng(PointDownRight(1) + 2))
                 Xpos += 50
             End If
         End If
         If InterfTX.Checked Or InterfRX.Checked Then
-            If Xpos = 0 Then
+            If Xpos = CInt(XYOffset / 2) Then
                 Ypos2 = PointDownRight(1) + CInt(XYOffset / 4)
             End If
-            If Xpos <> 0 Then
+            If Xpos <> CInt(XYOffset / 2) Then
                 Ypos2 = PointDownRight(1) + CInt(XYOffset / 2)
             End If
             Xpos = CInt(XYOffset / 2)
-            FillBrush = New SolidBrush(Color.Black)
+            FillBrush.Color = Color.Black
             GraphicsBmp.DrawString("INTERFERER:", LegendFont, FillBrush, CSng(Xpos), CSng(Ypos2))
             Xpos += 90
             If ColorITIRNO.Color <> Color.Transparent Then
-                FillBrush = New SolidBrush(ColorITIRNO.Color)
+                FillBrush.Color = ColorITIRNO.Color
                 GraphicsBmp.DrawString("No Visibility", LegendFont, FillBrush, CSng(Xpos), CSng(Ypos2))
                 Xpos += 90
             End If
             If ColorITIRNoTX.Color <> Color.Transparent Then
-                FillBrush = New SolidBrush(ColorITIRNoTX.Color)
+                FillBrush.Color = ColorITIRNoTX.Color
                 GraphicsBmp.DrawString("Visibility", LegendFont, FillBrush, CSng(Xpos), CSng(Ypos2))
                 Xpos += 70
             End If
             If ColorITIRTX.Color <> Color.Transparent Then
-                FillBrush = New SolidBrush(ColorITIRTX.Color)
+                FillBrush.Color = ColorITIRTX.Color
                 GraphicsBmp.DrawString("Link", LegendFont, FillBrush, CSng(Xpos), CSng(Ypos2))
             End If
         End If
@@ -240,6 +241,8 @@ Partial Public Class SphericalDisplayPost
         GraphicsBmp.DrawLine(Pens.DarkGray, PointDownLeft(0), PointDownLeft(1) + XYOffset - 1, PointDownRight(0), PointDownRight(1) + XYOffset - 1)
         GraphicsBmp.DrawLine(Pens.DarkGray, PointDownLeft(0), PointDownLeft(1) + XYOffset - 1, PointDownLeft(0), PointDownLeft(1) + 2)
         GraphicsBmp.DrawLine(Pens.DarkGray, PointDownRight(0), PointDownRight(1) + XYOffset - 1, PointDownRight(0), PointDownRight(1) + 2)
+        FillBrush.Dispose()
+        LegendFont.Dispose()
     End Sub
     Private Sub SimpleButton1_Click(sender As System.Object, e As System.EventArgs) Handles RefreshViewBtn.Click
         RefreshChart()
@@ -528,19 +531,17 @@ Partial Public Class SphericalDisplayPost
         Dim sImageName As String
         sImageName = SimulationObj.SetupName & "_3dMAP.bmp"
         If Directory.Exists(SimulationObj.OutputFolderPath) Then
-            bmp.Save(SimulationObj.OutputFolderPath & "/" & sImageName)
+            bmp.Save(SimulationObj.OutputFolderPath & "/" & sImageName, System.Drawing.Imaging.ImageFormat.Bmp)
             Dim MyPopup As MsgPopUp
             MyPopup = New MsgPopUp(sImageName & vbCrLf & "succesfully created")
             MyPopup.ShowDialog()
-            If MyPopup.DialogResult = Windows.Forms.DialogResult.Yes Then
-                MyPopup.Dispose()
-            End If
+            MyPopup.Dispose()
         End If
     End Sub
     Private Sub Print_Click(sender As Object, e As EventArgs) Handles Print.Click
 
+        PrintDialog1.Document = printDoc
         If PrintDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            PrintDialog1.Document = printDoc
             printDoc.Print()
         End If
     End Sub
@@ -574,9 +575,7 @@ Partial Public Class SphericalDisplayPost
                 MyPopup = New MsgPopUp_ExportFile()
                 MyPopup.addFile(sFileName)
                 MyPopup.ShowDialog()
-                If MyPopup.DialogResult = Windows.Forms.DialogResult.Yes Then
-                    MyPopup.Dispose()
-                End If
+                MyPopup.Dispose()
             End If
         Catch ex As Exception
 
