@@ -231,6 +231,8 @@ Partial Public Class SubtrackDisplayPost
     ''' </summary>
     Public Sub RefreshChart()
 
+        GraphicsBmp.Dispose()
+        Dim OldBmp As Bitmap = Bmp
         Bmp = Nothing
         Bmp = New Bitmap(ImgWidth, ImgHeight, Imaging.PixelFormat.Format32bppArgb)
         GraphicsBmp = Graphics.FromImage(Bmp)
@@ -250,6 +252,7 @@ Partial Public Class SubtrackDisplayPost
         UpdatePlayersPosition()
         ' The image is assigned only after all drawing is done.
         PictureBox1.Image = Bmp
+        OldBmp.Dispose()
 
     End Sub
 
@@ -264,21 +267,22 @@ Partial Public Class SubtrackDisplayPost
 
         ' When the output folder does not exist, nothing is saved and no message appears.
         If IO.Directory.Exists(SimulationObj.OutputFolderPath) = True Then
-            Bmp.Save(SimulationObj.OutputFolderPath & "/" & img_name)
+            Bmp.Save(SimulationObj.OutputFolderPath & "/" & img_name, Imaging.ImageFormat.Bmp)
             Dim MsgPopup As New MsgPopUp(img_name & vbNewLine & "succesfully created")
             MsgPopup.ShowDialog()
             If MsgPopup.DialogResult = DialogResult.Yes Then
                 MsgPopup.Dispose()
                 MsgPopup = Nothing
             End If
+            If MsgPopup IsNot Nothing Then MsgPopup.Dispose()
         end if
 
     End Sub
 
     Private Sub Print_Click(sender As Object, e As EventArgs) Handles Print.Click
 
+        PrintDialog1.Document = printDoc
         If PrintDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
-            PrintDialog1.Document = printDoc
             printDoc.Print()
         End If
 
