@@ -247,6 +247,7 @@ Public Class LiveWindowsTests
                 Assert.Contains("LiveRun_Subtrack_2.bmp", seen)
                 Using img As New Bitmap(Path.Combine(Path.GetDirectoryName(main.SetupFilePath), "LiveRun", "LiveRun_Subtrack_2.bmp"))
                     Assert.Equal(Color.Red.ToArgb(), img.GetPixel(dot(0), dot(1)).ToArgb())
+                    Assert.Equal(Imaging.ImageFormat.Bmp, img.RawFormat)
                 End Using
             Finally
                 StopRun(sim)
