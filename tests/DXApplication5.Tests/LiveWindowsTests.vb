@@ -84,6 +84,13 @@ Public Class LiveWindowsTests
                 For Each row In rows
                     Assert.All(ends, Sub(c) Assert.True(Char.IsDigit(row(c)) AndAlso (c + 1 = row.Length OrElse row(c + 1) = " "c), row))
                 Next
+
+                ' The fixed-service stations interfere at this step: their received level sits beside the
+                ' "Received power levels" label.
+                results.LinkTopObj.ChooseInterferer.SelectedIndex = 2
+                Dim labels = link.LinkBudgetLabelV.Text.Split(ChrW(10)).Select(Function(l) l.Trim()).ToList()
+                Dim values = link.InterfererLinkBudget.Text.Split(ChrW(10)).Select(Function(l) l.Trim()).ToList()
+                Assert.StartsWith(sim.SystemObj.ITVRLink(2).CarrierLoopIdB.ToString("##0.000 dBW", FormatAndConstantModule.culture_enUS), values(labels.IndexOf("Received power levels")))
             Finally
                 StopRun(sim)
             End Try
