@@ -323,6 +323,25 @@ Public Class ToolsTests
         Assert.Single(Rows(sats))
     End Sub
 
+    <Fact>
+    Public Sub RenamingASatelliteToAnIdInUseKeepsBothInTheFile()
+        Dim sats = Path.Combine(NewFolder("SameId"), "Sats.SCdb")
+        Using editor As New DataBaseSatelliteForm
+            Using Answering(sats)
+                Click(editor, "NewDB")
+            End Using
+            editor.ID.Text = "Alpha"
+            editor.SemiMajorAxis.Text = "7000"
+            Click(editor, "AddItem")
+            editor.ID.Text = "Beta"
+            editor.SemiMajorAxis.Text = "8000"
+            Click(editor, "AddItem")
+            editor.ID.Text = "Alpha"
+            Click(editor, "ModifyItem")
+        End Using
+        Assert.Equal({"7000", "8000"}, Rows(sats).Select(Function(r) r("SemiMajorAxis").ToString()).OrderBy(Function(a) a))
+    End Sub
+
     <Theory>
     <InlineData(0, 0, 0, 90, 0, 35768)>
     <InlineData(0, 10, 0, 78.23304, 270, 35881.9599)>
