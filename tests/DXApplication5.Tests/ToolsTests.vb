@@ -342,6 +342,28 @@ Public Class ToolsTests
         Assert.Equal({"7000", "8000"}, Rows(sats).Select(Function(r) r("SemiMajorAxis").ToString()).OrderBy(Function(a) a))
     End Sub
 
+    <Fact>
+    Public Sub SatellitePanelKeepsItsDatabaseWhenAFileCannotBeRead()
+        Dim folder = NewFolder("BadDb")
+        Dim sats = Path.Combine(folder, "Sats.SCdb"), broken = Path.Combine(folder, "Broken.SCdb")
+        File.WriteAllText(broken, "not a database")
+        Using editor As New DataBaseSatelliteForm
+            Using Answering(sats)
+                Click(editor, "NewDB")
+            End Using
+            editor.ID.Text = "Relay"
+            Click(editor, "AddItem")
+        End Using
+        Using panel As New SatDynSubForm
+            Using Answering(sats, broken)
+                Click(panel, "LoadDB")
+                Click(panel, "LoadDB")
+            End Using
+            Assert.Equal(sats, panel.DBfilepath)
+            Assert.Equal({"Relay"}, CType(panel.ComboBoxStation, ComboBox).Items.Cast(Of String)())
+        End Using
+    End Sub
+
     <Theory>
     <InlineData(0, 0, 0, 90, 0, 35768)>
     <InlineData(0, 10, 0, 78.23304, 270, 35881.9599)>
