@@ -75,8 +75,12 @@ Public Class InterfererTests
             Assert.Equal("SAT", page.ITPlayerType)
             page.CardView1.FocusedRowHandle = 2
             Assert.Equal("Third ES", page.ITMainFormObject.DynES.ID.Text)
-            ' The second card is removed after the confirmation.
+            ' The second card is removed after the confirmation, and kept when it is closed unanswered.
             page.CardView1.FocusedRowHandle = 1
+            Using answers As New DialogAnswerer(Sub(dlg) dlg.Close())
+                Click(page, "RemoveButton")
+            End Using
+            Assert.Equal(3, page.CardView1.RowCount)
             Using answers As New DialogAnswerer(Sub(dlg) DialogAnswerer.Press(dlg, "OK"))
                 Click(page, "RemoveButton")
                 Assert.Contains(answers.Seen, Function(s) s.Contains("Deleting interferer number 2"))
