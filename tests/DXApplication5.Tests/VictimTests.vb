@@ -395,6 +395,10 @@ Public Class VictimTests
                 Dim vt = main.VictimFormObject.VTMainFormObject, vr = main.VictimFormObject.VRMainFormObject
                 vt.TXPars.Frequency.Text = "2.2"
                 vt.TXPars.TXPower.Text = "13"
+                ' A square-wave index of 2 rad leaves a carrier of |cos 2| = 0.416, 7.62 dB down.
+                vt.ModulationPars.ModulationType.SelectedItem = "Squarewave Subcarrier"
+                vt.ModulationPars.ModulationIndex.Text = "2"
+                Assert.Equal(7.62, FormatAndConstantModule.TextBoxToDouble(vt.ModulationPars.CarrierSupp.Text), 2)
                 vt.ModulationPars.ModulationType.SelectedItem = "QPSK"
                 vt.TXPars.SymbolRate.Text = "64"
                 Assert.Equal(32.0, FormatAndConstantModule.TextBoxToDouble(vr.LoopPars.DataLoopBW.Text))
