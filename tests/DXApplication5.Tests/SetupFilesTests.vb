@@ -754,7 +754,18 @@ Public Class SetupFilesTests
         Assert.Equal("Satellite", generated.Tables("ITIRLink").Rows(0)("TXPlayerID"))
     End Sub
 
-    ''' <summary>The default setup as a tiny run (0.05 days at 360 s, 12 steps) from geostationary transmitters.</summary>
+    ''' <summary>M11: a new reference bandwidth in the criteria window shifts the second criterion's Io too.</summary>
+    <Fact>
+    Public Sub CriteriaWindowRescalesTheSecondCriterionWithTheReferenceBandwidth()
+        Dim empty As New DataTable
+        Using form As New InterferenceCriteriaForm(empty, empty, empty, True)
+            form.AdditionalCriterion.Checked = True
+            ' 1 kHz to 1 MHz adds 30 dB: -180 becomes -150.
+            form.RefBW.SelectedIndex = 3
+            Assert.StartsWith("Criterion #2 ; -150.00 ;", form.getCrit2())
+        End Using
+    End Sub
+
     Private Function SaveTinyRun(name As String) As String
         Dim ds = NewSetup()
         ds.Tables("GeneralInfo").Rows(0)("SimulationDuration") = "0.05"
