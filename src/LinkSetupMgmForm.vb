@@ -488,9 +488,7 @@ Public Class LinkSetupMgmForm
             Else
                 Dim PopUpMsg As New MsgPopUp("WARNING!" + vbCrLf + "LINK SETUP FILE NOT VALID")
                 PopUpMsg.ShowDialog()
-                If PopUpMsg.DialogResult = DialogResult.Yes Then
-                    PopUpMsg.Dispose()
-                End If
+                PopUpMsg.Dispose()
             End If
         End If
 
@@ -502,9 +500,7 @@ Public Class LinkSetupMgmForm
             ' Only a reminder: saving continues whatever the answer.
             Dim PopUpMsg As New MsgPopUp("PLEASE REMEMBER TO PROPERLY SET TIME FRAME AND CRITERIA")
             PopUpMsg.ShowDialog()
-            If PopUpMsg.DialogResult = DialogResult.Yes Then
-                PopUpMsg.Dispose()
-            End If
+            PopUpMsg.Dispose()
         End If
 
 
@@ -524,9 +520,7 @@ Public Class LinkSetupMgmForm
             Else
                 Dim PopUpMsg As New MsgPopUp("WARNING!" + vbCrLf + "FILE NOT VALID")
                 PopUpMsg.ShowDialog()
-                If PopUpMsg.DialogResult = DialogResult.Yes Then
-                    PopUpMsg.Dispose()
-                End If
+                PopUpMsg.Dispose()
             End If
         End If
     End Sub
@@ -545,9 +539,7 @@ Public Class LinkSetupMgmForm
             Else
                 Dim PopUpMsg As New MsgPopUp("WARNING!" + vbCrLf + "SETFILE NOT VALID")
                 PopUpMsg.ShowDialog()
-                If PopUpMsg.DialogResult = DialogResult.Yes Then
-                    PopUpMsg.Dispose()
-                End If
+                PopUpMsg.Dispose()
             End If
         End If
     End Sub
@@ -587,9 +579,7 @@ Public Class LinkSetupMgmForm
             Else
                 Dim PopUpMsg As New MsgPopUp("WARNING!" + vbCrLf + "SETFILE NOT VALID")
                 PopUpMsg.ShowDialog()
-                If PopUpMsg.DialogResult = DialogResult.Yes Then
-                    PopUpMsg.Dispose()
-                End If
+                PopUpMsg.Dispose()
             End If
         End If
     End Sub
