@@ -508,9 +508,7 @@ Public Class MainForm
                         Dim simDateMessage As MsgPopUp
                         simDateMessage = New MsgPopUp("Simulation starting Epoch and Victim Epoch are different.")
                         simDateMessage.ShowDialog()
-                        If simDateMessage.DialogResult = DialogResult.Yes Then
-                            simDateMessage.Dispose()
-                        End If
+                        simDateMessage.Dispose()
 
                     End If
                     ' Above the memory limit the user must answer Yes to continue. No returns, and
@@ -676,9 +674,7 @@ Public Class MainForm
                 Dim msgs As MsgPopUp
                 msgs = New MsgPopUp("WARNING!" & vbCrLf & "FILE NOT VALID")
                 msgs.ShowDialog()
-                If msgs.DialogResult = DialogResult.Yes Then
-                    msgs.Dispose()
-                End If
+                msgs.Dispose()
                 Return
             End If
         End If
