@@ -60,9 +60,7 @@ Partial Public Class SimulationFileGeneratorForm
                                 Dim UpdateParamPopUp As New MsgPopUp("WARNING  | " & GetFilenameFromFilePath(file) & vbCrLf &
                                                                      vbCrLf & "ONLY INTERFERER LINK FILE CANNOT BE USED AS VICTIM")
                                 UpdateParamPopUp.ShowDialog()
-                                If UpdateParamPopUp.DialogResult = DialogResult.Yes Then
-                                    UpdateParamPopUp.Dispose()
-                                End If
+                                UpdateParamPopUp.Dispose()
                             Else
                                 If isVictim Then
                                     ' Rows.Add() appends an empty row, and the last index then
@@ -125,27 +123,21 @@ Partial Public Class SimulationFileGeneratorForm
                             Dim UpdateParamPopUp As New MsgPopUp("WARNING  | " & GetFilenameFromFilePath(file) & vbCrLf &
                                                                  vbCrLf & "FILE NOT VALID")
                             UpdateParamPopUp.ShowDialog()
-                            If UpdateParamPopUp.DialogResult = DialogResult.Yes Then
-                                UpdateParamPopUp.Dispose()
-                            End If
+                            UpdateParamPopUp.Dispose()
                         End If
                     Else
                         'warning message that the link is a duplicate, and not added to the list
                         Dim UpdateParamPopUp As New MsgPopUp("WARNING  | " & GetFilenameFromFilePath(file) & vbCrLf &
                                                              vbCrLf & "FILE NOT LOADED.  IT IS A DUPLICATE!")
                         UpdateParamPopUp.ShowDialog()
-                        If UpdateParamPopUp.DialogResult = DialogResult.Yes Then
-                            UpdateParamPopUp.Dispose()
-                        End If
+                        UpdateParamPopUp.Dispose()
                     End If
                 Else
                     'wrong format of file
                     Dim UpdateParamPopUp As New MsgPopUp("WARNING  | " & GetFilenameFromFilePath(FileBrowserDialogue.FileNames(i)) & vbCrLf &
                                                          vbCrLf & " IS NOT AN XML FILE")
                     UpdateParamPopUp.ShowDialog()
-                    If UpdateParamPopUp.DialogResult = DialogResult.Yes Then
-                        UpdateParamPopUp.Dispose()
-                    End If
+                    UpdateParamPopUp.Dispose()
                 End If
             Next
         End If
@@ -262,9 +254,7 @@ Partial Public Class SimulationFileGeneratorForm
                             popup2.subsetSummary(strlist)
                             popup2.ShowDialog()
 
-                            If popup2.DialogResult = DialogResult.Yes Then
-                                popup2.Dispose()
-                            End If
+                            popup2.Dispose()
                         End If
                     End If
                 Else                    'file not compatible 
@@ -277,9 +267,7 @@ Partial Public Class SimulationFileGeneratorForm
                 Dim UpdateParamPopUp As New MsgPopUp("WARNING  | " & GetFilenameFromFilePath(FileBrowserDialogue.FileName) & vbCrLf &
                                                      vbCrLf & " IS NOT A .xlsx FILE")
                 UpdateParamPopUp.ShowDialog()
-                If UpdateParamPopUp.DialogResult = DialogResult.Yes Then
-                    UpdateParamPopUp.Dispose()
-                End If
+                UpdateParamPopUp.Dispose()
             End If
         End If
     End Sub
