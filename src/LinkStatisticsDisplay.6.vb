@@ -393,9 +393,10 @@ Partial Public Class LinkStatisticsDisplay
                 LCIBoxTimeSeriesKind.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
                 ' Index 2 is not offered for CDF. Resetting it to 0 raises SelectedIndexChanged,
                 ' which redraws, so DrawSeries is called here only when no reset happens. That
-                ' handler returns before rescaling in CDF mode.
+                ' handler returns before rescaling in CDF mode, so the scale is adjusted here.
                 If BOXReferenceTime.SelectedIndex = 2 Then
                     BOXReferenceTime.SelectedIndex = 0
+                    AdjustChartScaleALL()
                 Else
                     DrawSeries()
                     AdjustChartScaleALL()
