@@ -84,6 +84,13 @@ Public Class LiveWindowsTests
                 For Each row In rows
                     Assert.All(ends, Sub(c) Assert.True(Char.IsDigit(row(c)) AndAlso (c + 1 = row.Length OrElse row(c + 1) = " "c), row))
                 Next
+
+                ' The fixed-service stations interfere at this step: their received level sits beside the
+                ' "Received power levels" label.
+                results.LinkTopObj.ChooseInterferer.SelectedIndex = 2
+                Dim labels = link.LinkBudgetLabelV.Text.Split(ChrW(10)).Select(Function(l) l.Trim()).ToList()
+                Dim values = link.InterfererLinkBudget.Text.Split(ChrW(10)).Select(Function(l) l.Trim()).ToList()
+                Assert.StartsWith(sim.SystemObj.ITVRLink(2).CarrierLoopIdB.ToString("##0.000 dBW", FormatAndConstantModule.culture_enUS), values(labels.IndexOf("Received power levels")))
             Finally
                 StopRun(sim)
             End Try
@@ -247,6 +254,7 @@ Public Class LiveWindowsTests
                 Assert.Contains("LiveRun_Subtrack_2.bmp", seen)
                 Using img As New Bitmap(Path.Combine(Path.GetDirectoryName(main.SetupFilePath), "LiveRun", "LiveRun_Subtrack_2.bmp"))
                     Assert.Equal(Color.Red.ToArgb(), img.GetPixel(dot(0), dot(1)).ToArgb())
+                    Assert.Equal(Imaging.ImageFormat.Bmp, img.RawFormat)
                 End Using
             Finally
                 StopRun(sim)
@@ -280,6 +288,29 @@ Public Class LiveWindowsTests
                 Using img As New Bitmap(Path.Combine(Path.GetDirectoryName(main.SetupFilePath), "LiveRun", "LiveRun_AntennaPattern_2.png"))
                     Assert.Equal(FormatAndConstantModule.PngWidth, img.Width)
                 End Using
+            Finally
+                StopRun(sim)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AntennaDisplayMarksASingleInterfererListedAfterAMultipleOne()
+        ' The fixed-service interferer (several stations) moves to the head of the list.
+        Dim setup = RunSetup()
+        Dim xml = System.Xml.Linq.XDocument.Load(setup)
+        Dim fs = xml.Root.Elements("ITIRLink").Last()
+        fs.Remove()
+        xml.Root.Element("ITIRLink").AddBeforeSelf(fs)
+        xml.Save(setup)
+        Using main = MainFormBehindLicence.Start(setup)
+            Dim sim = StartSingleStep(main)
+            Try
+                Dim results = sim.ResultsObj
+                results.ShowObj.ShowAntennaChart.Checked = True
+                results.InteractionObj.NextStep.PerformClick()
+                Dim interferer = Named(results.AntennaDisplayObj.AntennaPattern, "IT2VR CrossAngle")
+                Assert.Equal(CSng(sim.SystemObj.ITVRLink(1).RXGain), CSng(interferer.Points(1).Values(0)))
             Finally
                 StopRun(sim)
             End Try

@@ -205,6 +205,29 @@ Public Class ResultsTests
     End Sub
 
     <Fact>
+    Public Sub LinkRangeHistogramCountsEverySample()
+        Using main = MainFormBehindLicence.Start()
+            RunFromSetupPage(main, folder,
+                Sub()
+                    main.HomeFormObject.DataStorage.PerformClick()
+                    MainFormBehindLicence.Ctl(Of CheckButton)(main.DataStorageObj, "RangeVTVR").Checked = True
+                End Sub)
+            Dim summary = main.SimulationSummaryObj
+            Dim range = summary.SimulationObj.SystemObj.VTVRLink.StatisticObj.Range
+            Assert.True(range.Count > 0)
+            Using answers As New DialogAnswerer(Sub(dlg) DialogAnswerer.Press(dlg, "OK"))
+                ' Victim link range histogram in occurrences: every stored sample lies in a bin.
+                Dim link = CType(ShowPage(summary, "LinkParsButton"), LinkStatisticsDisplay)
+                Press(link, "Range", "Histogram")
+                MainFormBehindLicence.Ctl(Of ComboBoxEdit)(link, "BOXReferenceTime").SelectedIndex = 2
+                Dim bins = link.Chart.Series(0)
+                Assert.Equal(CDbl(range.Count), Enumerable.Range(0, bins.Points.Count).Sum(Function(i) bins.Points(i).Values(0)))
+            End Using
+            summary.ENDbutton.PerformClick()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub FssVictimPageShowsAndExportsTheDegradationAgainstAzimuth()
         Using main = MainFormBehindLicence.Start()
             ' An FSS victim receiver with the FDP mode on over 0-10 deg azimuth in 1 deg steps.
@@ -224,6 +247,17 @@ Public Class ResultsTests
             Dim table = File.ReadAllLines(Path.Combine(folder, "Run", "Run_FDP.csv"))
             Assert.Equal(Enumerable.Range(0, 11).Select(Function(a) a & ".0"), table.Select(Function(l) l.Split(","c)(0).Trim()))
             Assert.True(File.Exists(Path.Combine(folder, "Run", "Run_FDP.png")))
+
+            ' A bin that no interference reached and a bin 5.5 dB above the noise: the page still
+            ' opens and its Y axis reaches the higher point.
+            Dim sim = summary.SimulationObj
+            Dim fdpSums = sim.SimulationResults.AggregatedStatisticsObj.IoFDP
+            fdpSums(2) = 0
+            fdpSums(3) = sim.NumberOfStep * 10 ^ ((sim.SystemObj.VTVRLink.Receiver.NoiseDensity + 35.5) / 10)
+            Using again As New FDPDisplay
+                again.InitChart(sim)
+                Assert.Equal(6.0, CDbl(CType(again.Chart.Diagram, XYDiagram).AxisY.WholeRange.MaxValue))
+            End Using
             summary.ENDbutton.PerformClick()
         End Using
     End Sub
@@ -327,6 +361,9 @@ Public Class ResultsTests
                 Assert.Equal(1000, curve.Points.Count)
                 Assert.Equal(75.0, Enumerable.Range(0, curve.Points.Count).Select(Function(i) curve.Points(i)).Single(Function(p) Math.Abs(p.NumericalArgument + 190) < 0.01).Values(0), 3)
                 Assert.Equal("-180.00", page.IoCrit.Text)
+                ' The loaded .CDF file is closed again, so a later run can write it.
+                Using writer As New FileStream(Path.Combine(folder, "Rules", "Rules_Hand.CDF"), FileMode.Open, FileAccess.Write)
+                End Using
 
                 ' A 60 % marker at -185: the curve falls from 75 % to 50 % at -190, 0.06 dB past
                 ' the 60 % point, so the margin is 4.94 dB.

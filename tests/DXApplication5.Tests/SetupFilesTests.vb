@@ -164,6 +164,28 @@ Public Class SetupFilesTests
         Assert.False(IO.File.Exists(Path.Combine(Folder, "missing.xml")))
     End Sub
 
+    ''' <summary>.SET conversion of an RS2017 passive sensor: the first interferer block gives its area and is then dropped.</summary>
+    <Fact>
+    Public Sub SetConversionOfAnRS2017SensorTakesItsAreaFromTheFirstBlock()
+        Dim victim As New Dictionary(Of Integer, String) From {
+            {3, SetLine("""Passive Sensor""", """Passive Sensor""", """QPSK""", """PS1""", """PS1""")},
+            {20, SetLine("#2021-06-01#", "#1899-12-30#")},
+            {36, SetLine("0", """ON""")}}
+        Dim area As New Dictionary(Of Integer, String) From {
+            {1, SetLine("""AREA""", """Fixed Stations""", "0", """ON""", "1", "0", """X""", """Fixed Stations""")},
+            {6, SetLine("-10", "10", "40", "50")}}
+        Dim fixedService As New Dictionary(Of Integer, String) From {
+            {1, SetLine("""FS1""", """Fixed Stations""", "0", """ON""", "20", "0", """X""", """Fixed Stations""")}}
+        Dim ds As New DataSet
+        DSMgmModule.initDS(ds)
+        Dim xml As String = "", ok As Boolean
+        SETfileModule.ReadSETFile(ds, WriteSetFile("rs2017.set", victim, area, fixedService), xml, ok)
+        Dim vic = ds.Tables("VTVRLink").Rows(0)
+        Assert.Equal({"-10", "10", "40", "50"}, {vic("LongitudeLeft"), vic("LongitudeRight"), vic("LatitudeLower"), vic("LatitudeUpper")})
+        Assert.Equal("1", ds.Tables("GeneralInfo").Rows(0)("NumberOfInterferers"))
+        Assert.Equal("FS1", ds.Tables("ITIRLink").Rows(0)("TXPlayerID"))
+    End Sub
+
     ''' <summary>M14: Start with a zero time step on the setup page: the consistency pop-up lists it and no run starts.</summary>
     <Fact>
     Public Sub StartWithAnInconsistentSetupShowsTheConsistencyPopUpAndDoesNotRun()
@@ -365,6 +387,24 @@ Public Class SetupFilesTests
             LinkSetupMgmModule.LoadLinkSetup(form, linkFile)
             Assert.Equal("QPSK", form.ModulationPars.ModulationType.SelectedItem)
             Assert.Equal({20.0, 5.0, 2.0, 3.0}, {TextBoxToDouble(form.TXPars.SymbolRate.Text), TextBoxToDouble(form.LoopPars.DataLoopBW.Text), TextBoxToDouble(form.LoopPars.CarrierLoopBW.Text), TextBoxToDouble(form.LoopPars.SquaringLoss.Text)})
+        End Using
+    End Sub
+
+    ''' <summary>M10 rules: a satellite transmitter's minimum range towards an earth-station receiver comes back on loading.</summary>
+    <Fact>
+    Public Sub LinkSetupKeepsTheTransmitterMinimumRange()
+        Dim linkFile = Path.Combine(Folder, "range.xml")
+        Using form As New LinkSetupMgmForm()
+            form.Show()
+            form.ReceiverTypeCombo.SelectedIndex = 1
+            form.TransmitterTypeCombo.SelectedIndex = 0
+            form.DynSat_TX.MinimumRange.Text = "500"
+            LinkSetupMgmModule.StoreLinkSetup(form, linkFile)
+        End Using
+        Using form As New LinkSetupMgmForm()
+            form.Show()
+            LinkSetupMgmModule.LoadLinkSetup(form, linkFile)
+            Assert.Equal(500.0, TextBoxToDouble(form.DynSat_TX.MinimumRange.Text))
         End Using
     End Sub
 
@@ -714,7 +754,18 @@ Public Class SetupFilesTests
         Assert.Equal("Satellite", generated.Tables("ITIRLink").Rows(0)("TXPlayerID"))
     End Sub
 
-    ''' <summary>The default setup as a tiny run (0.05 days at 360 s, 12 steps) from geostationary transmitters.</summary>
+    ''' <summary>M11: a new reference bandwidth in the criteria window shifts the second criterion's Io too.</summary>
+    <Fact>
+    Public Sub CriteriaWindowRescalesTheSecondCriterionWithTheReferenceBandwidth()
+        Dim empty As New DataTable
+        Using form As New InterferenceCriteriaForm(empty, empty, empty, True)
+            form.AdditionalCriterion.Checked = True
+            ' 1 kHz to 1 MHz adds 30 dB: -180 becomes -150.
+            form.RefBW.SelectedIndex = 3
+            Assert.StartsWith("Criterion #2 ; -150.00 ;", form.getCrit2())
+        End Using
+    End Sub
+
     Private Function SaveTinyRun(name As String) As String
         Dim ds = NewSetup()
         ds.Tables("GeneralInfo").Rows(0)("SimulationDuration") = "0.05"
@@ -845,12 +896,14 @@ Public Class SetupFilesTests
     <Theory>
     <InlineData("", "", "", "")>
     <InlineData("GeneralInfo", "EpochDate", "31/02/2024", "EpochDate = 31/02/2024  not applicable")>
+    <InlineData("GeneralInfo", "EpochTime", "", "EpochTime =   not applicable")>
     <InlineData("GeneralInfo", "IoCriterion1", "a ; b", "Io criterion #1 format not valid")>
     <InlineData("GeneralInfo", "NumberOfInterferers", "0", "NumberOfInterferers = 0")>
     <InlineData("VTVRLink", "TXEccentricity", "1.5", "TXEccentricity = 1.50")>
     <InlineData("VTVRLink", "RXAntennaPattern", "Dish", "RXAntennaPattern = Dish is not applicable")>
     <InlineData("VTVRLink", "RXPlayerType", "RADAR", "VICTIM SYSTEM PARAMETERS")>
     <InlineData("ITIRLink", "SubsetID", "LONGID", "Subset ID shall be not longer than 5 characters")>
+    <InlineData("ITIRLink", "RXPlayerType", "NONE", "Interferer RXPlayerType / TXPlayerType combination not valid")>
     <InlineData("ITIRLink", "TXPolarisationLoss", "-1", "INTERFERING SYSTEM PARAMETERS  #1")>
     Public Sub TheCheckBeforeARunReportsEachValueOutOfRange(table As String, column As String, value As String, message As String)
         Dim ds = NewSetup()

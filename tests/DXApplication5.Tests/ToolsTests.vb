@@ -283,7 +283,7 @@ Public Class ToolsTests
         Using main = H.Start()
             Click(main.HomeFormObject, "AreaTool")
             Dim tool = CType(H.Field(main, "EarthArea"), SurfaceAreaForm)
-            ' One degree of latitude south and about one of longitude from 10 N 0 E.
+            ' One degree of latitude south and about one of longitude east from 10 N 0 E.
             tool.Latitude1.Text = "10"
             tool.Longitude1.Text = "0"
             tool.South.Text = "111.3195"
@@ -291,8 +291,8 @@ Public Class ToolsTests
             Click(tool, "Compute")
             Assert.Equal(9, Num(tool.LatitudeStart), 2)
             Assert.Equal(10, Num(tool.LatitudeEnd), 6)
-            Assert.Equal(-1, Num(tool.LongitudeStart), 2)
-            Assert.Equal(0, Num(tool.LongitudeEnd), 6)
+            Assert.Equal(0, Num(tool.LongitudeStart), 6)
+            Assert.Equal(1, Num(tool.LongitudeEnd), 2)
             ' R² Δλ (sin 10° - sin 9°) for the box the tool built.
             Dim expected = 6378.1366 ^ 2 * (Num(tool.LongitudeEnd) - Num(tool.LongitudeStart)) * Math.PI / 180 * (Math.Sin(Num(tool.LatitudeEnd) * Math.PI / 180) - Math.Sin(Num(tool.LatitudeStart) * Math.PI / 180))
             Assert.Equal(expected, Num(tool.SurfaceArea), expected * 0.001)
@@ -323,11 +323,54 @@ Public Class ToolsTests
         Assert.Single(Rows(sats))
     End Sub
 
+    <Fact>
+    Public Sub RenamingASatelliteToAnIdInUseKeepsBothInTheFile()
+        Dim sats = Path.Combine(NewFolder("SameId"), "Sats.SCdb")
+        Using editor As New DataBaseSatelliteForm
+            Using Answering(sats)
+                Click(editor, "NewDB")
+            End Using
+            editor.ID.Text = "Alpha"
+            editor.SemiMajorAxis.Text = "7000"
+            Click(editor, "AddItem")
+            editor.ID.Text = "Beta"
+            editor.SemiMajorAxis.Text = "8000"
+            Click(editor, "AddItem")
+            editor.ID.Text = "Alpha"
+            Click(editor, "ModifyItem")
+        End Using
+        Assert.Equal({"7000", "8000"}, Rows(sats).Select(Function(r) r("SemiMajorAxis").ToString()).OrderBy(Function(a) a))
+    End Sub
+
+    <Fact>
+    Public Sub SatellitePanelKeepsItsDatabaseWhenAFileCannotBeRead()
+        Dim folder = NewFolder("BadDb")
+        Dim sats = Path.Combine(folder, "Sats.SCdb"), broken = Path.Combine(folder, "Broken.SCdb")
+        File.WriteAllText(broken, "not a database")
+        Using editor As New DataBaseSatelliteForm
+            Using Answering(sats)
+                Click(editor, "NewDB")
+            End Using
+            editor.ID.Text = "Relay"
+            Click(editor, "AddItem")
+        End Using
+        Using panel As New SatDynSubForm
+            Using Answering(sats, broken)
+                Click(panel, "LoadDB")
+                Click(panel, "LoadDB")
+            End Using
+            Assert.Equal(sats, panel.DBfilepath)
+            Assert.Equal({"Relay"}, CType(panel.ComboBoxStation, ComboBox).Items.Cast(Of String)())
+        End Using
+    End Sub
+
     <Theory>
     <InlineData(0, 0, 0, 90, 0, 35768)>
     <InlineData(0, 10, 0, 78.23304, 270, 35881.9599)>
     <InlineData(0, -10, 0, 78.23304, 90, 35881.9599)>
     <InlineData(-45, -10, 0, 37.22071, 14.00194, 37980.9344)>
+    <InlineData(-45, 10, 0, 37.22071, 345.99806, 37980.9344)>
+    <InlineData(0, 175, -175, 78.23304, 90, 35881.9599)>
     Public Sub GsoLookAnglesFromTheSubSatellitePointToTheSouth(latitude As Double, longitude As Double, satellite As Double, elevation As Double, azimuth As Double, range As Double)
         Using tool As New GSOUtilities
             tool.LatitudeLocation.Text = latitude.ToString()
@@ -388,6 +431,19 @@ Public Class ToolsTests
             Assert.StartsWith("3600 10600.0000000 ", data.Last())
         End If
         Assert.Equal(13, data.Count)
+    End Sub
+
+    ''' <summary>OEM time tags may leave out the fraction of a second: the resampled copy keeps their dates.</summary>
+    <Fact>
+    Public Sub ResamplingReadsOemTimeTagsWithoutAFraction()
+        Dim folder = NewFolder("WholeSeconds")
+        Dim input = Path.Combine(folder, "orbit"), output = Path.Combine(folder, "resampled")
+        IO.File.WriteAllLines(input, {"CCSDS_OEM_VERS = 2.0", "", "META_START", "OBJECT_NAME = TESTSAT", "OBJECT_ID = 2020-001A",
+            "CENTER_NAME = EARTH", "REF_FRAME = EME2000", "TIME_SYSTEM = UTC", "START_TIME = 2020-01-01T00:00:00",
+            "STOP_TIME = 2020-01-01T00:20:00", "META_STOP", "", "2020-01-01T00:00:00 7000 0 100 1 0 0",
+            "2020-01-01T00:10:00 7600 0 100 1 0 0", "2020-01-01T00:20:00 8200 0 100 1 0 0"})
+        ExternalFileHandlerModule.ExternalConversion(input, output, 2, 1)
+        Assert.Contains("2020-01-01T00:05:00.000 7300.0000000 ", File.ReadAllText(output))
     End Sub
 
     <Fact>
