@@ -4,7 +4,7 @@ Imports DevExpress.XtraLayout.Utils
 Imports H = DXApplication5.Tests.MainFormBehindLicence
 
 ''' <summary>
-''' I: the interferer page of the main window, its cards and sub-forms, as a user runs them: each
+''' The interferer page of the main window, its cards and sub-forms, as a user runs them: each
 ''' edit reaches the ITIRLink row when the page is left, and comes back when the setup is loaded.
 ''' </summary>
 <ClosesItsWindows>
@@ -57,7 +57,7 @@ Public Class InterfererTests
     End Function
 
     <Fact>
-    Public Sub I1_CardsAreAddedBrowsedGivenASubsetAndRemoved()
+    Public Sub CardsAreAddedBrowsedGivenASubsetAndRemoved()
         Dim main = OpenPage()
         Try
             Dim page = main.InterfererFormObject
@@ -91,7 +91,7 @@ Public Class InterfererTests
             Assert.Equal("Third ES", Row(main, 1)("TXPlayerID"))
             Assert.Equal("B", Row(main, 1)("SubsetID"))
 
-            main = SaveAndReload(main, "I1")
+            main = SaveAndReload(main, "Cards")
             page = main.InterfererFormObject
             Assert.Equal(2, page.CardView1.RowCount)
             Assert.Equal("Third ES", page.CardView1.GetDataRow(1)("TRANSMITTER"))
@@ -102,7 +102,7 @@ Public Class InterfererTests
     End Sub
 
     <Fact>
-    Public Sub I3_TransmitterRFWithMaskTableAndConeIsStoredAndLoaded()
+    Public Sub TransmitterRFWithMaskTableAndConeIsStoredAndLoaded()
         Dim main = OpenPage()
         Try
             Dim tx = main.InterfererFormObject.ITMainFormObject.TXPars
@@ -138,7 +138,7 @@ Public Class InterfererTests
             Assert.Equal({"True", "5;15;30", "0.5;2;4"}, {r("VcmAcmMode"), r("VcmAcmAngle"), r("VcmAcmGain")})
             Assert.Equal("12.5", r("ExclusionAngle"))
 
-            main = SaveAndReload(main, "I3")
+            main = SaveAndReload(main, "TransmitterRF")
             tx = main.InterfererFormObject.ITMainFormObject.TXPars
             Assert.Equal({12.5, 2.25, 64, 40}, {tx.TXPower, tx.Frequency, tx.SymbolRate, tx.DutyCycleValue}.Select(AddressOf Num))
             Assert.True(tx.ButterworthFilter AndAlso tx.VcmAcm AndAlso tx.ExclusionCone)
@@ -154,7 +154,7 @@ Public Class InterfererTests
     End Sub
 
     <Fact>
-    Public Sub I4_PowerDensityIficAndHybridRangingAreStoredAndLoaded()
+    Public Sub PowerDensityIficAndHybridRangingAreStoredAndLoaded()
         Dim main = OpenPage()
         Try
             Dim page = main.InterfererFormObject
@@ -191,7 +191,7 @@ Public Class InterfererTests
             Assert.Equal({"Hybrid Ranging Signal", "1.2", "500000", "22.5"}, {Row(main, 0)("ModulationScheme"), Row(main, 0)("ModulationIndex"), Row(main, 0)("ToneFrequency"), Row(main, 0)("ToneModulationIndex")})
             Assert.Equal({"True", "-60", "1000000"}, {Row(main, 1)("TXIFIC"), Row(main, 1)("IFICPowerDensity"), Row(main, 1)("TXIFICBandwidth")})
 
-            main = SaveAndReload(main, "I4")
+            main = SaveAndReload(main, "PowerDensity")
             page = main.InterfererFormObject
             it = page.ITMainFormObject
             Assert.Equal("Hybrid Ranging Signal", it.ModulationPars.ModulationType.SelectedItem)
@@ -206,7 +206,7 @@ Public Class InterfererTests
     End Sub
 
     <Fact>
-    Public Sub I5_StationPopulationsAreStoredAndLoaded()
+    Public Sub StationPopulationsAreStoredAndLoaded()
         Dim main = OpenPage()
         Try
             Dim page = main.InterfererFormObject
@@ -251,7 +251,7 @@ Public Class InterfererTests
             Assert.Equal({"Radar sat", "LINEAR", "30"}, {"TXPlayerID", "SensorMode", "TiltAngle"}.Select(Function(c) Row(main, 3)(c)))
             Assert.Equal(-10, Row(main, 3).DBLParameterToDBL("ScanStartAngle"), 6)
 
-            main = SaveAndReload(main, "I5")
+            main = SaveAndReload(main, "Populations")
             page = main.InterfererFormObject
             it = page.ITMainFormObject
             ir = page.IRMainFormObject
@@ -273,7 +273,7 @@ Public Class InterfererTests
     End Sub
 
     <Fact>
-    Public Sub I6_OneParameterIsEditedOnTheChosenInterferers()
+    Public Sub OneParameterIsEditedOnTheChosenInterferers()
         Dim main = OpenPage()
         Try
             Dim page = main.InterfererFormObject
@@ -302,7 +302,7 @@ Public Class InterfererTests
             page.CardView1.FocusedRowHandle = 2
             Assert.Equal(250, Num(page.ITMainFormObject.TXPars.SymbolRate), 6)
 
-            main = SaveAndReload(main, "I6")
+            main = SaveAndReload(main, "OneParameter")
             main.InterfererFormObject.CardView1.FocusedRowHandle = 1
             Assert.Equal(250, Num(main.InterfererFormObject.ITMainFormObject.TXPars.SymbolRate), 6)
         Finally
@@ -345,7 +345,7 @@ Public Class InterfererTests
     End Sub
 
     <Fact>
-    Public Sub I2_EachTransmitterTypeWithItsReceiverIsStoredAndLoaded()
+    Public Sub EachTransmitterTypeWithItsReceiverIsStoredAndLoaded()
         ' Transmitter tile, receiver tile (none for the single-sided systems) and the receiver type.
         Dim cards = {({"SAT", "GSO", "GSO"}), ({"ES", "SAT", "SAT"}), ({"EXT", "ES", "ES"}), ({"GSO", "ES", "ES"}),
                      ({"FS", Nothing, "NONE (FS)"}), ({"MOBILE", Nothing, "NONE (Mobile)"}), ({"HAPS", Nothing, "HAPS AIRSHIP"}), ({"EESS", Nothing, "NONE (EESS)"})}
@@ -361,7 +361,7 @@ Public Class InterfererTests
             Click(main, "SetupButton")
             Assert.Equal(cards.Select(Function(c) c(0) & "/" & c(2)), main.DSworking.Tables("ITIRLink").Rows.Cast(Of DataRow).Select(Function(r) r("TXPlayerType").ToString() & "/" & r("RXPlayerType").ToString()))
 
-            main = SaveAndReload(main, "I2")
+            main = SaveAndReload(main, "Transmitters")
             page = main.InterfererFormObject
             ' An external trajectory not given is reported when its card is shown.
             Using New DialogAnswerer(Sub(dlg) DialogAnswerer.Press(dlg, "OK"))

@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports DXApplication5
 
 ''' <summary>
-''' S1: the licence check at the start. The licence library accepts no key, so the start ends at the
+''' The licence check at the start. The licence library accepts no key, so the start ends at the
 ''' activation dialog and is refused.
 ''' </summary>
 <ClosesItsWindows>

@@ -4,7 +4,7 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraCharts
 
 ''' <summary>
-''' R4-R6: the end of a run (its output folder and the summary window), the summary pages and the
+''' The end of a run (its output folder and the summary window), the summary pages and the
 ''' import of .CDF files on the main window's statistics page.
 ''' </summary>
 <ClosesItsWindows>

@@ -2,7 +2,7 @@ Imports DXApplication5
 Imports DevExpress.XtraEditors
 
 ''' <summary>
-''' R1 and R2: a run started with the setup page's Start button, its run control, and the rules the
+''' A run started with the setup page's Start button, its run control, and the rules the
 ''' run rests on (link budget, spectral overlap, antenna masks, orbit propagation, the station land
 ''' test). The setup is built on the pages: a GSO victim transmitter over the default earth station
 ''' at 0°E, and four interferers: the default satellite, two GSO satellites at 0°E and a fixed-service

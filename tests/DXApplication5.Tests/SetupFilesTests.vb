@@ -2,7 +2,7 @@ Imports DXApplication5
 Imports DevExpress.XtraEditors
 
 ''' <summary>
-''' M3, M10-M14: legacy .SET import, Link Setup Manager, setup-file generator, SFCG workbook,
+''' Legacy .SET import, Link Setup Manager, setup-file generator, SFCG workbook,
 ''' multi-run batch and the consistency check before a run.
 ''' </summary>
 <ClosesItsWindows>
@@ -78,7 +78,7 @@ Public Class SetupFilesTests
         Return WriteSetFile("legacy.SET", victim, mobile, satellite)
     End Function
 
-    ''' <summary>M3: loading a legacy .SET through the setup page converts it and writes an .xml beside it.</summary>
+    ''' <summary>Loading a legacy .SET through the setup page converts it and writes an .xml beside it.</summary>
     <Fact>
     Public Sub LoadingALegacySetFileFillsTheSetupAndWritesItsXml()
         Dim setFile = LegacySetFile()
@@ -186,7 +186,7 @@ Public Class SetupFilesTests
         Assert.Equal("FS1", ds.Tables("ITIRLink").Rows(0)("TXPlayerID"))
     End Sub
 
-    ''' <summary>M14: Start with a zero time step on the setup page: the consistency pop-up lists it and no run starts.</summary>
+    ''' <summary>Start with a zero time step on the setup page: the consistency pop-up lists it and no run starts.</summary>
     <Fact>
     Public Sub StartWithAnInconsistentSetupShowsTheConsistencyPopUpAndDoesNotRun()
         Using main = MainFormBehindLicence.Start()
@@ -211,7 +211,7 @@ Public Class SetupFilesTests
     End Sub
 
     ''' <summary>
-    ''' M10: the Link Setup Manager opened from the setup page: a satellite receiver and an earth
+    ''' The Link Setup Manager opened from the setup page: a satellite receiver and an earth
     ''' station transmitter in IFIC mode with a time frame set, saved as a LinkSetup XML and loaded back;
     ''' the forms in its panels take input while it is modal.
     ''' </summary>
@@ -289,7 +289,7 @@ Public Class SetupFilesTests
     End Sub
 
     ''' <summary>
-    ''' M10 rules: an interferer-only IFIC link keeps no receiver and no time frame, and its power
+    ''' Rules: an interferer-only IFIC link keeps no receiver and no time frame, and its power
     ''' density, bandwidth and power come back on loading.
     ''' </summary>
     <Fact>
@@ -327,7 +327,7 @@ Public Class SetupFilesTests
     End Sub
 
     ''' <summary>
-    ''' M10 rules: a full IFIC link takes its protection criterion from the time frame and criteria
+    ''' Rules: a full IFIC link takes its protection criterion from the time frame and criteria
     ''' window (link degradation of 2 dB gives No/Io 2.33 dB) and keeps it through save and load.
     ''' </summary>
     <Fact>
@@ -369,7 +369,7 @@ Public Class SetupFilesTests
         End Using
     End Sub
 
-    ''' <summary>M10 rules: the receiver's loop bandwidths and squaring loss set by hand come back on loading, not the ones the modulation and symbol rate suggest.</summary>
+    ''' <summary>Rules: the receiver's loop bandwidths and squaring loss set by hand come back on loading, not the ones the modulation and symbol rate suggest.</summary>
     <Fact>
     Public Sub LinkSetupKeepsTheLoopSettingsSetByHand()
         Dim linkFile = Path.Combine(Folder, "loops.xml")
@@ -390,7 +390,7 @@ Public Class SetupFilesTests
         End Using
     End Sub
 
-    ''' <summary>M10 rules: a satellite transmitter's minimum range towards an earth-station receiver comes back on loading.</summary>
+    ''' <summary>Rules: a satellite transmitter's minimum range towards an earth-station receiver comes back on loading.</summary>
     <Fact>
     Public Sub LinkSetupKeepsTheTransmitterMinimumRange()
         Dim linkFile = Path.Combine(Folder, "range.xml")
@@ -408,7 +408,7 @@ Public Class SetupFilesTests
         End Using
     End Sub
 
-    ''' <summary>M10 rules: external spacecraft on both ends keep their identifiers and trajectory files through save and load.</summary>
+    ''' <summary>Rules: external spacecraft on both ends keep their identifiers and trajectory files through save and load.</summary>
     <Fact>
     Public Sub ExternalSpacecraftLinkKeepsItsIdentifiersThroughSaveAndLoad()
         Dim linkFile = Path.Combine(Folder, "ext.xml")
@@ -436,7 +436,7 @@ Public Class SetupFilesTests
     End Sub
 
     ''' <summary>
-    ''' M10 imports: the victim (with its own loop settings), and the interferer picked in the list,
+    ''' Imports: the victim (with its own loop settings), and the interferer picked in the list,
     ''' from a setup file; a setup file is refused as a link setup.
     ''' </summary>
     <Fact>
@@ -511,7 +511,7 @@ Public Class SetupFilesTests
     End Function
 
     ''' <summary>
-    ''' M11: the setup-file generator opened from the setup page, one victim link and two
+    ''' The setup-file generator opened from the setup page, one victim link and two
     ''' interferer files (a link and a setup), not merged: one I_itf-V_vic.xml per interferer and
     ''' the logfile.
     ''' </summary>
@@ -562,7 +562,7 @@ Public Class SetupFilesTests
     End Sub
 
     ''' <summary>
-    ''' M11 rules: an interferer-only link is refused as victim and a file given twice is refused;
+    ''' Rules: an interferer-only link is refused as victim and a file given twice is refused;
     ''' a multi-interferer setup needs merging; merged, all interferers go into one file named after
     ''' the typed name (a dot in it kept), with the time frame set in the dialog and the victim link's
     ''' matched filter, and the logfile.
@@ -662,7 +662,7 @@ Public Class SetupFilesTests
     End Function
 
     ''' <summary>
-    ''' M12: an SFCG workbook added as the interferer of the generator (downlink); its Ka-band
+    ''' An SFCG workbook added as the interferer of the generator (downlink); its Ka-band
     ''' spacecraft antenna is chosen in the SFCG antenna window; one setup per constellation member.
     ''' </summary>
     <Fact>
@@ -709,7 +709,7 @@ Public Class SetupFilesTests
     End Sub
 
     ''' <summary>
-    ''' M12 rules: a workbook with a missing centre frequency is refused with its errors listed; an
+    ''' Rules: a workbook with a missing centre frequency is refused with its errors listed; an
     ''' SFCG victim (downlink) takes its criteria from the interference criteria window and its
     ''' earth-station receiver from the ground-station sheet.
     ''' </summary>
@@ -754,7 +754,7 @@ Public Class SetupFilesTests
         Assert.Equal("Satellite", generated.Tables("ITIRLink").Rows(0)("TXPlayerID"))
     End Sub
 
-    ''' <summary>M11: a new reference bandwidth in the criteria window shifts the second criterion's Io too.</summary>
+    ''' <summary>A new reference bandwidth in the criteria window shifts the second criterion's Io too.</summary>
     <Fact>
     Public Sub CriteriaWindowRescalesTheSecondCriterionWithTheReferenceBandwidth()
         Dim empty As New DataTable
@@ -778,7 +778,7 @@ Public Class SetupFilesTests
     End Function
 
     ''' <summary>
-    ''' M13: the multi-run manager opened from the setup page runs a setup file in the background
+    ''' The multi-run manager opened from the setup page runs a setup file in the background
     ''' with the interference and spectrum charts and writes its outputs beside it.
     ''' </summary>
     <Fact>
@@ -812,7 +812,7 @@ Public Class SetupFilesTests
     End Sub
 
     ''' <summary>
-    ''' M13 rules: a file that is no setup or fails the consistency check is not added; ABORT during
+    ''' Rules: a file that is no setup or fails the consistency check is not added; ABORT during
     ''' the first run stops the batch before the second file.
     ''' </summary>
     <Fact>
@@ -892,7 +892,7 @@ Public Class SetupFilesTests
         Return result
     End Function
 
-    ''' <summary>M14 rules: the default setup passes; each value out of range is reported in the pop-up.</summary>
+    ''' <summary>Rules: the default setup passes; each value out of range is reported in the pop-up.</summary>
     <Theory>
     <InlineData("", "", "", "")>
     <InlineData("GeneralInfo", "EpochDate", "31/02/2024", "EpochDate = 31/02/2024  not applicable")>
@@ -915,7 +915,7 @@ Public Class SetupFilesTests
     End Sub
 
     ''' <summary>
-    ''' M14 aircraft track: the steps along the track are worked out by the run from the time frame, so a
+    ''' Aircraft track: the steps along the track are worked out by the run from the time frame, so a
     ''' track given by its start and end passes the check.
     ''' </summary>
     <Fact>
@@ -932,7 +932,7 @@ Public Class SetupFilesTests
     End Sub
 
     ''' <summary>
-    ''' M14 external trajectories: a missing file stops the run; a file shorter than the run, once
+    ''' External trajectories: a missing file stops the run; a file shorter than the run, once
     ''' the proposed step and duration are accepted, sets them into the setup.
     ''' </summary>
     <Fact>
@@ -958,7 +958,7 @@ Public Class SetupFilesTests
         Assert.Equal({"60.00", "0.50"}, {gen("SimulationStep"), gen("SimulationDuration")})
     End Sub
 
-    ''' <summary>M14 memory estimate: a consistent but huge run (10000 days at 1 s) asks first; No starts nothing.</summary>
+    ''' <summary>Memory estimate: a consistent but huge run (10000 days at 1 s) asks first; No starts nothing.</summary>
     <Fact>
     Public Sub StartOfARunBeyondTheMemoryEstimateAsksAndNoStartsNothing()
         Dim ds = NewSetup()

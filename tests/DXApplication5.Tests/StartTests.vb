@@ -1,7 +1,7 @@
 Imports DXApplication5
 Imports DevExpress.XtraEditors
 
-''' <summary>S2: behind the licence the main window builds its datasets and shows the setup page.</summary>
+''' <summary>Behind the licence the main window builds its datasets and shows the setup page.</summary>
 <ClosesItsWindows>
 Public Class StartTests
 

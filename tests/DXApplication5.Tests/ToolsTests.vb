@@ -3,7 +3,7 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraCharts
 Imports H = DXApplication5.Tests.MainFormBehindLicence
 
-''' <summary>T: the tools the setup page and the panels open, as a user runs them.</summary>
+''' <summary>The tools the setup page and the panels open, as a user runs them.</summary>
 <ClosesItsWindows>
 Public Class ToolsTests
 
@@ -54,8 +54,8 @@ Public Class ToolsTests
     End Sub
 
     <Fact>
-    Public Sub T1_EarthStationsAreAddedModifiedDeletedCopiedAndSaved()
-        Dim folder = NewFolder("T1")
+    Public Sub EarthStationsAreAddedModifiedDeletedCopiedAndSaved()
+        Dim folder = NewFolder("EarthStations")
         Dim sites = Path.Combine(folder, "Sites.ESdb"), other = Path.Combine(folder, "Other.ESdb"), copy = Path.Combine(folder, "SitesCopy.ESdb")
         Using main = H.Start()
             Click(main.HomeFormObject, "ESDB")
@@ -102,8 +102,8 @@ Public Class ToolsTests
         "2 25544  51.6416 247.4627 0006703 130.5360 325.0288 15.72125391563537"
 
     <Fact>
-    Public Sub T2_SatellitesAreEditedAndATleCatalogueIsImported()
-        Dim folder = NewFolder("T2")
+    Public Sub SatellitesAreEditedAndATleCatalogueIsImported()
+        Dim folder = NewFolder("Satellites")
         Dim sats = Path.Combine(folder, "Sats.SCdb"), catalogue = Path.Combine(folder, "Catalogue.tle"), copy = Path.Combine(folder, "SatsCopy.SCdb")
         File.WriteAllText(catalogue, IssTle & vbLf &
             "TESTSAT" & vbLf &
@@ -155,7 +155,7 @@ Public Class ToolsTests
     End Sub
 
     <Fact>
-    Public Sub T3_PreviewDrawsTheSetupAntennasAtTheVictimFrequency()
+    Public Sub PreviewDrawsTheSetupAntennasAtTheVictimFrequency()
         Using main = H.Start()
             Click(main, "VictimButton")
             main.VictimFormObject.VTMainFormObject.TXPars.Frequency.Text = "2"
@@ -178,7 +178,7 @@ Public Class ToolsTests
     End Sub
 
     <Fact>
-    Public Sub T3_ComparisonWritesEveryPatternAndTakesTheS672Levels()
+    Public Sub ComparisonWritesEveryPatternAndTakesTheS672Levels()
         Using main = H.Start()
             H.CallPrivate(main.HomeFormObject, "AntennaPatterns_Click", Nothing, EventArgs.Empty)
             Using all = CType(H.Field(main, "AntennaPatternMgM"), AllAntennaPatternsShow)
@@ -213,7 +213,7 @@ Public Class ToolsTests
     End Sub
 
     <Fact>
-    Public Sub T4_GsoUtilitiesGiveLookAnglesRaanAndMltan()
+    Public Sub GsoUtilitiesGiveLookAnglesRaanAndMltan()
         Using main = H.Start()
             Click(main.HomeFormObject, "GSOUtilities")
             Dim tool = CType(H.Field(main, "GSOUtilitiesObj"), GSOUtilities)
@@ -248,7 +248,7 @@ Public Class ToolsTests
     End Sub
 
     <Fact>
-    Public Sub T5_AnExternalOrbitIsResampledBesideIt()
+    Public Sub AnExternalOrbitIsResampledBesideIt()
         ' The tool writes beside the input: in the working folder for a path it cannot split.
         Dim input = Path.GetFullPath("ToolsTestsOrbit.txt"), output = Path.GetFullPath("Resampled.OUT")
         WritePlainOrbit(input, 7, 600)
@@ -279,7 +279,7 @@ Public Class ToolsTests
     End Sub
 
     <Fact>
-    Public Sub T6_AreaToolBuildsABoxFromAPointAndGivesItsArea()
+    Public Sub AreaToolBuildsABoxFromAPointAndGivesItsArea()
         Using main = H.Start()
             Click(main.HomeFormObject, "AreaTool")
             Dim tool = CType(H.Field(main, "EarthArea"), SurfaceAreaForm)

@@ -2,7 +2,7 @@ Imports DXApplication5
 Imports DevExpress.XtraEditors
 
 ''' <summary>
-''' The victim page (issue 12, V1-V10): edits made on MainForm's victim page reach the VTVRLink row when the
+''' The victim page: edits made on MainForm's victim page reach the VTVRLink row when the
 ''' user goes back to the setup page, and come back when the setup is loaded again.
 ''' </summary>
 <ClosesItsWindows>
@@ -65,7 +65,7 @@ Public Class VictimTests
     End Function
 
     <Fact>
-    Public Sub V1_ReceiverTypeIsChosenStoredAndLoaded()
+    Public Sub ReceiverTypeIsChosenStoredAndLoaded()
         Using answers = Answer()
             Dim main = MainFormBehindLicence.Start()
             Try
@@ -94,7 +94,7 @@ Public Class VictimTests
     End Sub
 
     <Fact>
-    Public Sub V2_TransmitterTypeIsChosenStoredAndLoaded()
+    Public Sub TransmitterTypeIsChosenStoredAndLoaded()
         Using answers = Answer()
             Dim main = MainFormBehindLicence.Start()
             Try
@@ -121,7 +121,7 @@ Public Class VictimTests
     End Sub
 
     <Fact>
-    Public Sub V3_OrbitEntryDerivesApogeePerigeePeriodAndAnomalies()
+    Public Sub OrbitEntryDerivesApogeePerigeePeriodAndAnomalies()
         Using answers = Answer()
             Dim main = MainFormBehindLicence.Start()
             Try
@@ -150,7 +150,7 @@ Public Class VictimTests
     End Sub
 
     <Fact>
-    Public Sub V4_SunSynchronousRightAscensionFollowsMltanAndTheEpoch()
+    Public Sub SunSynchronousRightAscensionFollowsMltanAndTheEpoch()
         Using answers = Answer()
             Dim main = MainFormBehindLicence.Start()
             Try
@@ -179,7 +179,7 @@ Public Class VictimTests
     End Sub
 
     <Fact>
-    Public Sub V5_SatelliteIsPickedFromTheSatelliteDatabase()
+    Public Sub SatelliteIsPickedFromTheSatelliteDatabase()
         Dim db = WriteDB("VictimV5.SCdb", "SatelliteDatabase", "ID", "SAT-DB", "SemiMajorAxis", "7078.1366", "Eccentricity", "0.001",
                          "PerigeeArgument", "45", "RightAscension", "120", "Inclination", "98.2", "MeanAnomaly", "10",
                          "EpochDate", "15/03/2021", "EpochTime", "06:30:00")
@@ -210,7 +210,7 @@ Public Class VictimTests
     End Sub
 
     <Fact>
-    Public Sub V6_EarthStationIsPickedFromTheEarthStationDatabase()
+    Public Sub EarthStationIsPickedFromTheEarthStationDatabase()
         Dim db = WriteDB("VictimV6.ESdb", "EarthStationDatabase", "ID", "Kiruna", "Longitude", "20.96", "Latitude", "67.86", "Altitude", "0.4")
         Using answers = Answer(db)
             Dim main = MainFormBehindLicence.Start()
@@ -256,7 +256,7 @@ Public Class VictimTests
     End Function
 
     <Fact>
-    Public Sub V7_ExternalTrajectoryFilesOfBothKindsAreLoadedStoredAndReloaded()
+    Public Sub ExternalTrajectoryFilesOfBothKindsAreLoadedStoredAndReloaded()
         Dim oem = WriteOEM("VictimV7.oem"), txyz = WriteTXYZ("VictimV7.txt")
         Using answers = Answer(oem, txyz)
             Dim main = MainFormBehindLicence.Start()
@@ -304,7 +304,7 @@ Public Class VictimTests
     <InlineData("FSS")>
     <InlineData("AIRBORNE")>
     <InlineData("PS")>
-    Public Sub V8_ReceiverPositionAndSensorFormsAreStoredAndLoaded(receiver As String)
+    Public Sub ReceiverPositionAndSensorFormsAreStoredAndLoaded(receiver As String)
         Using answers = Answer()
             Dim main = MainFormBehindLicence.Start()
             Try
@@ -387,7 +387,7 @@ Public Class VictimTests
     End Sub
 
     <Fact>
-    Public Sub V9_ReceiverHardwareLoopsIficTransmitterAndModulationAreStoredAndLoaded()
+    Public Sub ReceiverHardwareLoopsIficTransmitterAndModulationAreStoredAndLoaded()
         Using answers = Answer()
             Dim main = MainFormBehindLicence.Start()
             Try
@@ -461,7 +461,7 @@ Public Class VictimTests
     End Sub
 
     <Fact>
-    Public Sub V10_AntennaPatternsUserDesignTableAndSpecialEnvelopeAreStoredAndLoaded()
+    Public Sub AntennaPatternsUserDesignTableAndSpecialEnvelopeAreStoredAndLoaded()
         Dim uda = Path.Combine(Path.GetTempPath(), "VictimV10.csv"), saved = Path.Combine(Path.GetTempPath(), "VictimV10saved.csv")
         Dim table = {"POINTING = EARTH-CENTER", "ANGLE [deg]; GAIN [dBi]", "0.00,35.00", "10.00,20.00", "90.00,-5.00"}
         IO.File.WriteAllLines(uda, {"USER DESIGN ANTENNA FILE"}.Concat(table))
