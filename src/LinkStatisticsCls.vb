@@ -110,7 +110,7 @@ Public Class LinkStatisticsCls
 
         End Select
 
-        'to overcome that the Mir player not initialised issue when VTHandsetReceiver is true (IMT-586)
+        'to overcome that the Mir player not initialised issue when VTHandsetReceiver is true
         If LinkObj.Receiver.PlayerType <> "SAT" And LinkObj.Receiver.PlayerType <> "EXT" _
             And LinkObj.Receiver.PlayerType <> "PS" And LinkObj.Receiver.PlayerType <> "AIRPLANE" _
             And LinkObj.Receiver.PlayerType <> "PS" Then StorePositionRX = False
@@ -130,14 +130,14 @@ Public Class LinkStatisticsCls
 
         ' Both flags are enabled first and then cleared by player type. The receiver is kept for
         ' SAT, EXT, PS and AIRPLANE, the transmitter for SAT, EXT and EESS.
-        Me.StoreAllPositionRX = True ' IMT-583 2023-03-21
-        Me.StoreAllPositionTX = True ' IMT-583 2023-03-21
+        Me.StoreAllPositionRX = True
+        Me.StoreAllPositionTX = True
 
         If LinkObj.Receiver.PlayerType <> "SAT" And LinkObj.Receiver.PlayerType <> "EXT" _
             And LinkObj.Receiver.PlayerType <> "PS" And LinkObj.Receiver.PlayerType <> "AIRPLANE" _
             Then Me.StoreAllPositionRX = False
         If LinkObj.Transmitter.PlayerType <> "SAT" And LinkObj.Transmitter.PlayerType <> "EXT" And LinkObj.Transmitter.PlayerType <> "EESS" _
-            Then Me.StoreAllPositionTX = False ' IMT-643
+            Then Me.StoreAllPositionTX = False
 
     End Sub
 
