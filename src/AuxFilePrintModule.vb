@@ -181,19 +181,10 @@ Module AuxFilePrintModule
                 End Using
             End If
         Catch ex As Exception
-            '**************************** Declarations ********************************
-            Dim UserAnswer As System.Windows.Forms.DialogResult
-            '**************************************************************************
             Dim MsgPopUpObj As New MsgPopUp("WARNING! Error on writing Excess file")
             ' Any error ends in this modal warning and the method returns normally, so the caller
             ' goes on with its next report. The pop-up is disposed whatever the answer.
             MsgPopUpObj.ShowDialog()
-            UserAnswer = MsgPopUpObj.DialogResult
-
-            If (UserAnswer = Windows.Forms.DialogResult.Yes) Then
-                MsgPopUpObj.Dispose()
-
-            End If
             MsgPopUpObj.Dispose()
         End Try
 
@@ -285,17 +276,8 @@ Module AuxFilePrintModule
             Next
 
         Catch ex As Exception
-            '**************************** Declarations ********************************
-            Dim UserAnswer As System.Windows.Forms.DialogResult
-            '**************************************************************************
             Dim MsgPopUpObj As New MsgPopUp("WARNING! Error on writing time series")
             MsgPopUpObj.ShowDialog()
-            UserAnswer = MsgPopUpObj.DialogResult
-
-            If (UserAnswer = Windows.Forms.DialogResult.Yes) Then
-                MsgPopUpObj.Dispose()
-
-            End If
             MsgPopUpObj.Dispose()
         End Try
 
@@ -393,19 +375,8 @@ Module AuxFilePrintModule
 
             MsgPopUp_ExportFileObj.Dispose()
         Catch ex As Exception
-            '**************************** Declarations ********************************
-            Dim UserAnswer As System.Windows.Forms.DialogResult
-            '**************************************************************************
             Dim MsgPopUpObj As New MsgPopUp("WARNING! Error on writing time series")
             MsgPopUpObj.ShowDialog()
-            UserAnswer = MsgPopUpObj.DialogResult
-
-            If (UserAnswer = Windows.Forms.DialogResult.Yes) Then
-
-
-                MsgPopUpObj.Dispose()
-
-            End If
             MsgPopUpObj.Dispose()
         End Try
     End Sub
@@ -795,19 +766,8 @@ Module AuxFilePrintModule
             MsgPopUp_ExportFileObj.ShowDialog()
             MsgPopUp_ExportFileObj.Dispose()
         Catch ex As Exception
-            '**************************** Declarations ********************************
-            Dim UserAnswer As System.Windows.Forms.DialogResult
-            '**************************************************************************
             Dim MsgPopUpObj As New MsgPopUp("WARNING! Error on writing interference Pars time series")
             MsgPopUpObj.ShowDialog()
-            UserAnswer = MsgPopUpObj.DialogResult
-
-            If (UserAnswer = Windows.Forms.DialogResult.Yes) Then
-
-
-                MsgPopUpObj.Dispose()
-
-            End If
             MsgPopUpObj.Dispose()
         End Try
     End Sub
@@ -930,19 +890,8 @@ Module AuxFilePrintModule
 
             End If
         Catch ex As Exception
-            '**************************** Declarations ********************************
-            Dim UserAnswer As System.Windows.Forms.DialogResult
-            '**************************************************************************
             Dim MsgPopUpObj As New MsgPopUp("WARNING! Error on writing CDF file")
             MsgPopUpObj.ShowDialog()
-            UserAnswer = MsgPopUpObj.DialogResult
-
-            If (UserAnswer = Windows.Forms.DialogResult.Yes) Then
-
-
-                MsgPopUpObj.Dispose()
-
-            End If
             MsgPopUpObj.Dispose()
         End Try
     End Sub
@@ -1081,19 +1030,8 @@ Module AuxFilePrintModule
                 End If
             End If
         Catch ex As Exception
-            '**************************** Declarations ********************************
-            Dim UserAnswer As System.Windows.Forms.DialogResult
-            '**************************************************************************
             Dim MsgPopUpObj As New MsgPopUp("WARNING! Error on writing 363 files")
             MsgPopUpObj.ShowDialog()
-            UserAnswer = MsgPopUpObj.DialogResult
-
-            If (UserAnswer = Windows.Forms.DialogResult.Yes) Then
-
-
-                MsgPopUpObj.Dispose()
-
-            End If
             MsgPopUpObj.Dispose()
         End Try
 
@@ -1168,19 +1106,8 @@ Module AuxFilePrintModule
 
             MyFile.Close()
         Catch ex As Exception
-            '**************************** Declarations ********************************
-            Dim UserAnswer As System.Windows.Forms.DialogResult
-            '**************************************************************************
             Dim MsgPopUpObj As New MsgPopUp("WARNING! Error on writing .CDF files")
             MsgPopUpObj.ShowDialog()
-            UserAnswer = MsgPopUpObj.DialogResult
-
-            If (UserAnswer = Windows.Forms.DialogResult.Yes) Then
-
-
-                MsgPopUpObj.Dispose()
-
-            End If
             MsgPopUpObj.Dispose()
         End Try
     End Sub
@@ -1260,19 +1187,8 @@ Module AuxFilePrintModule
 
             ExportFile.Close()
         Catch ex As Exception
-            '**************************** Declarations ********************************
-            Dim UserAnswer As System.Windows.Forms.DialogResult
-            '**************************************************************************
             Dim MsgPopUpObj As New MsgPopUp("WARNING! Error on writing ITGain Histogram")
             MsgPopUpObj.ShowDialog()
-            UserAnswer = MsgPopUpObj.DialogResult
-
-            If (UserAnswer = Windows.Forms.DialogResult.Yes) Then
-
-
-                MsgPopUpObj.Dispose()
-
-            End If
             MsgPopUpObj.Dispose()
         End Try
 
@@ -1305,19 +1221,8 @@ Module AuxFilePrintModule
             End With
             ExportFile.Close()
         Catch ex As Exception
-            '**************************** Declarations ********************************
-            Dim UserAnswer As System.Windows.Forms.DialogResult
-            '**************************************************************************
             Dim MsgPopUpObj As New MsgPopUp("WARNING! Error on writing Elevation Histogram")
             MsgPopUpObj.ShowDialog()
-            UserAnswer = MsgPopUpObj.DialogResult
-
-            If (UserAnswer = Windows.Forms.DialogResult.Yes) Then
-
-
-                MsgPopUpObj.Dispose()
-
-            End If
             MsgPopUpObj.Dispose()
         End Try
 
@@ -1365,19 +1270,8 @@ Module AuxFilePrintModule
             End If
 
         Catch ex As Exception
-            '**************************** Declarations ********************************
-            Dim UserAnswer As System.Windows.Forms.DialogResult
-            '**************************************************************************
             Dim MsgPopUpObj As New MsgPopUp("WARNING! Error on writing PFDvsElevation")
             MsgPopUpObj.ShowDialog()
-            UserAnswer = MsgPopUpObj.DialogResult
-
-            If (UserAnswer = Windows.Forms.DialogResult.Yes) Then
-
-
-                MsgPopUpObj.Dispose()
-
-            End If
             MsgPopUpObj.Dispose()
         End Try
 
@@ -1405,19 +1299,8 @@ Module AuxFilePrintModule
                 End If
 
             Catch ex As Exception
-                '**************************** Declarations ********************************
-                Dim UserAnswer As System.Windows.Forms.DialogResult
-                '**************************************************************************
                 Dim MsgPopUpObj As New MsgPopUp("WARNING! Error on writing EPFD")
                 MsgPopUpObj.ShowDialog()
-                UserAnswer = MsgPopUpObj.DialogResult
-
-                If (UserAnswer = Windows.Forms.DialogResult.Yes) Then
-
-
-                    MsgPopUpObj.Dispose()
-
-                End If
                 MsgPopUpObj.Dispose()
             End Try
         End If
@@ -1460,19 +1343,8 @@ Module AuxFilePrintModule
             ChartPNGExportObj.Dispose()
 
         Catch ex As Exception
-            '**************************** Declarations ********************************
-            Dim UserAnswer As System.Windows.Forms.DialogResult
-            '**************************************************************************
             Dim MsgPopUpObj As New MsgPopUp("WARNING! Error on writing CDF file")
             MsgPopUpObj.ShowDialog()
-            UserAnswer = MsgPopUpObj.DialogResult
-
-            If (UserAnswer = Windows.Forms.DialogResult.Yes) Then
-
-
-                MsgPopUpObj.Dispose()
-
-            End If
             MsgPopUpObj.Dispose()
         End Try
     End Sub

@@ -1030,7 +1030,6 @@ Module DSCheckModule
                 ' Cancel rejects the setup. A dialog result other than Yes or Cancel leaves the
                 ' original step and duration in place, and RES stays True.
                 If popup.DialogResult = DialogResult.Cancel Then
-                    popup.Dispose()
                     RES = False
                 End If
                 popup.Dispose()

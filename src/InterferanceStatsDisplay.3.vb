@@ -86,12 +86,8 @@ Partial Public Class InterferanceStatsDisplay
                 ' The end day is prefilled with the full simulation duration.
                 PopUpAggregationObj.EndDay.Text = SimulationObj.SimulationDuration.ToString
                 PopUpAggregationObj.ShowDialog()
-                If PopUpAggregationObj.DialogResult = DialogResult.Ignore Then
-                    PopUpAggregationObj.Dispose()
-                End If
                 If PopUpAggregationObj.DialogResult = DialogResult.Yes Then
                     isAggregated = True
-                    PopUpAggregationObj.Dispose()
                 End If
                 If PopUpAggregationObj.DialogResult = DialogResult.OK Then
                     isSubset = True
@@ -99,7 +95,6 @@ Partial Public Class InterferanceStatsDisplay
                     ' whole days.
                     StartDay = TextBoxToDouble(PopUpAggregationObj.StartDay.Text)
                     EndDay = TextBoxToDouble(PopUpAggregationObj.EndDay.Text)
-                    PopUpAggregationObj.Dispose()
                 End If
                 PopUpAggregationObj.Dispose()
             End If

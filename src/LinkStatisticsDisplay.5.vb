@@ -51,13 +51,8 @@ Partial Public Class LinkStatisticsDisplay
 
                 PopUpAggregation_dialog.ShowDialog()
 
-                If PopUpAggregation_dialog.DialogResult = Windows.Forms.DialogResult.Ignore Then
-                    PopUpAggregation_dialog.Dispose()
-                End If
-
                 If PopUpAggregation_dialog.DialogResult = Windows.Forms.DialogResult.Yes Then
                     isAggregated = True
-                    PopUpAggregation_dialog.Dispose()
                 End If
 
                 If PopUpAggregation_dialog.DialogResult = Windows.Forms.DialogResult.OK Then
@@ -67,7 +62,6 @@ Partial Public Class LinkStatisticsDisplay
                     ' 2.5 becomes 2.
                     StartDay = CInt(TextBoxToDouble(PopUpAggregation_dialog.StartDay.Text))
                     EndDay = CInt(TextBoxToDouble(PopUpAggregation_dialog.EndDay.Text))
-                    PopUpAggregation_dialog.Dispose()
                 End If
                 PopUpAggregation_dialog.Dispose()
 

@@ -131,10 +131,6 @@ Module SimFilePrintModule
 
             Dim MsgPopUpWin As New MsgPopUp("ERROR ON WRITING SIM FILE" & vbCrLf & vbCrLf & ex.ToString)
             MsgPopUpWin.ShowDialog()
-            If MsgPopUpWin.DialogResult = DialogResult.Yes Then
-                MsgPopUpWin.Dispose()
-
-            End If
             MsgPopUpWin.Dispose()
 
         End Try
