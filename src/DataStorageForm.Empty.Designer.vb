@@ -1,4 +1,0 @@
-Partial Class DataStorageForm
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

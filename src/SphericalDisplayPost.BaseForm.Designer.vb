@@ -1,4 +1,0 @@
-Partial Class SphericalDisplayPost
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class
