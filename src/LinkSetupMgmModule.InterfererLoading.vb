@@ -145,9 +145,7 @@ Partial Module LinkSetupMgmModule
             LinkSetupObj.UpdateStructureMode()
             If LoadErrors <> "" Then ShowSetfileLoadWarning()
         Catch ex As Exception
-            Dim MSG As New MsgPopUp("WARNING!" + Chr(13) + Chr(10) + "AN ERROR OCCURRED DURING SETFILE LOADING")
-            MSG.ShowDialog()
-            MSG.Dispose()
+            ShowSetfileLoadWarning()
 
         End Try
     End Sub

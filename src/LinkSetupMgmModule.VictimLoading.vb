@@ -214,9 +214,7 @@ Partial Module LinkSetupMgmModule
             ' The time-frame criteria update runs last, once the whole link has been filled.
             LinkSetupObj.TimeFrameCriteriaObj.UpdateCriterion("ALL")
         Catch ex As Exception
-            Dim newpopUp As New MsgPopUp("WARNING!" & vbCrLf & "AN ERROR OCCURRED DURING SETFILE LOADING")
-            newpopUp.ShowDialog()
-            newpopUp.Dispose()
+            ShowSetfileLoadWarning()
         End Try
     End Sub
 End Module
