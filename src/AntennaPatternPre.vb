@@ -82,7 +82,7 @@ Public Class AntennaPatternPre
                 End If
 
             Case "PS", "RADAR", "FSS"
-
+                Frequency = TextBoxToDouble(MainFormObj.VictimFormObject.VRMainFormObject.PSfrequency.Frequency.Text)
                 If STRParameterToString(MainFormObj.DSclean.Tables.Item("VTVRLink").Rows(0), "RXAntennaPattern") <> "" Then
                     Dim SeriesTitle As String
 
@@ -93,7 +93,6 @@ Public Class AntennaPatternPre
                     AntennaChart.Series.Add(VRSeries)
                     VRSeries.View.Color = ColorVR
 
-                    Frequency = TextBoxToDouble(MainFormObj.VictimFormObject.VRMainFormObject.PSfrequency.Frequency.Text)
                     'Make VR Antenna Pattern
                     VRAntenna = New AntennaCls(MainFormObj.DSclean.Tables.Item("VTVRLink").Rows(0), "RX")
                     VRAntenna.SetFrequency(Frequency)
