@@ -645,6 +645,7 @@ Public Class ResultsStatisticsCls
             Dim NumArr As Integer
             ' A zero bin size is replaced by 1 so the division below cannot fail.
             If binSize = 0 Then binSize = 1
+            setXrange()
             ' The Single quotient is rounded to Integer, so xRange 100 with binSize 0.1 gives 1000
             ' bins.
             NumArr = xRange / binSize
@@ -659,7 +660,6 @@ Public Class ResultsStatisticsCls
 
             'here the CDF are not scaled according to the VTVR track duration
 
-            setXrange()
             startx = getStartX("Io", False)
             MathModule.GenerateCDF(IoList, cume1, cume2, binSize, NumArr, startx, 1.0, False)
             ' Rows are copied out before the next GenerateCDF call reuses cume1 and cume2. Row
@@ -719,6 +719,7 @@ Public Class ResultsStatisticsCls
         Try
             If isCompleteTS Then
                 Dim binsize As Single = 0.1
+                setXrange()
                 Dim ArrSize As Integer = xRange / binsize
                 Dim cume1(1) As Single
                 Dim cume2(1) As Single
@@ -726,7 +727,6 @@ Public Class ResultsStatisticsCls
 
                 cume1 = New Single(ArrSize - 1) {}
                 cume2 = New Single(ArrSize - 1) {}
-                setXrange()
                 startx = getStartX("Io", False)
                 ' computation Io margin over continuous time series taking into account the time-availability
                 MathModule.GenerateCDF(IoList, cume1, cume2, binsize, ArrSize, startx, VTVRContact, False)  'here IoList is converted to a CDF

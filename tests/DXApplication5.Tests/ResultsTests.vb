@@ -473,6 +473,27 @@ Public Class ResultsRulesTests
     End Sub
 
     <Fact>
+    Public Sub CdfTableAndDensityMarginsCoverIoSpreadWiderThan100dB()
+        Dim sim = Context.Value
+        Dim table As New ResultsStatisticsCls(sim, False, False, 0, True, "_W")
+        Dim margins As New ResultsStatisticsCls(sim, False, False, 0, True, "_W2")
+        For Each level In {-259.95, -199.95, -139.95}
+            Advance(sim, table, 0.5, level)
+            Advance(sim, margins, 0.5, level)
+        Next
+
+        ' The 120 dB spread widens the window to 200 dB, from -280 to -80. At -150 (-140 shown
+        ' per 40 dB reference bandwidth) one of the three contact steps is at or above the level.
+        table.ComputeInterferenceCDFAndPrint(1.0F, 40, False)
+        Dim rows = Lines(sim, "_W_CDF_1.txt").Skip(3).Select(Function(l) l.Split(","c).Select(Function(c) c.Trim()).ToArray()).ToList()
+        Assert.Equal("33.333333", rows.Single(Function(r) r(0) = "-140.00")(1))
+
+        ' The curve's last non-zero level (1 in 3) ends at -140 + 10, 5 dB above -135 dBW/kHz.
+        margins.ComputeInterferenceDensityMargin(New List(Of String()) From {New String() {"A", "-135", "10"}}, 40, 8)
+        Assert.Equal(-5.0, margins.MarginIoCriteriaCT(0), 2)
+    End Sub
+
+    <Fact>
     Public Sub Rec363DaysCountTheStepsBelow20dB()
         Dim sim = Context.Value
         Dim results As New ResultsStatisticsCls(sim, False, False, 0, True, "_D")
