@@ -29,9 +29,10 @@ Public Class FDPDisplay
     End Sub
 
     ''' <summary>
-    ''' The series is filled only here, from the entry selected at index 0. Later combo selections
-    ''' change what the CSV export writes, not the plotted points. Calling this again appends combo
-    ''' entries and chart points a second time.
+    ''' The series points are added only here, from the entry selected at index 0. Later combo
+    ''' selections give these points the selected entry's values and change what the CSV export
+    ''' writes; the axis ranges stay as set here. Calling this again appends combo entries and chart
+    ''' points a second time.
     ''' </summary>
     Public Sub InitChart(ByRef SimulationObj_ As SimulationCls)
 
@@ -240,6 +241,14 @@ Public Class FDPDisplay
                     SelectedResults = SimulationObj.SimulationResults.SubsetAggregatedStatisticsList(ChooseLink.SelectedIndex - NumberOfLinks - 1)
                 End If
             End If
+
+            ' Only the point values are refilled, with the formula InitChart uses; the axis ranges stay
+            ' as InitChart set them. On the first call from InitChart there are no points yet.
+            FDPseries.Points.BeginUpdate()
+            For iaz = 0 To FDPseries.Points.Count - 1
+                FDPseries.Points(iaz).Values = New Double() {10 * System.Math.Log10(SelectedResults.IoFDP(iaz) / SimulationObj.NumberOfStep) - SimulationObj.SystemObj.VTVRLink.Receiver.NoiseDensity - 30}
+            Next
+            FDPseries.Points.EndUpdate()
 
         Catch ex As Exception
             Dim frm As New MsgPopUp("WARNING!" & vbCrLf & "Results could not be selected")

@@ -262,6 +262,32 @@ Public Class ResultsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub FdpChartShowsTheInterfererChosenInTheComboBox()
+        Using main = MainFormBehindLicence.Start()
+            main.VictimButton.PerformClick()
+            Dim victim = main.VictimFormObject
+            victim.VRPlayerChanged(Nothing, New TileItemEventArgs(victim.VRMenuObject.FSS))
+            victim.VRMainFormObject.FSSPars.FDP.Checked = True
+            victim.VRMainFormObject.DynVRFSS.ID.Text = "FSS"
+            RunFromSetupPage(main, folder, Sub() Return)
+
+            Dim summary = main.SimulationSummaryObj
+            Dim sim = summary.SimulationObj
+            Using answers As New DialogAnswerer(Sub(dlg) DialogAnswerer.Press(dlg, "OK"))
+                Dim fdp = CType(ShowPage(summary, "FDPButton"), FDPDisplay)
+                ' Entry 0 is AGGREGATED; entry 1 is IT1 alone, whose points differ from the sum of three.
+                MainFormBehindLicence.Ctl(Of ComboBoxEdit)(fdp, "ChooseLink").SelectedIndex = 1
+                Dim alone = sim.SimulationResults.SingleLinkStatisticsList(0).IoFDP
+                Dim noise = sim.SystemObj.VTVRLink.Receiver.NoiseDensity
+                Dim points = fdp.Chart.Series(0).Points
+                Assert.Equal(Enumerable.Range(0, 11).Select(Function(i) 10 * Math.Log10(alone(i) / sim.NumberOfStep) - noise - 30),
+                             Enumerable.Range(0, points.Count).Select(Function(i) points(i).Values(0)))
+            End Using
+            summary.ENDbutton.PerformClick()
+        End Using
+    End Sub
+
     ''' <summary>
     ''' Writes Rules.xml in the folder: the default setup the main window wrote (NewFile.xml) with
     ''' the given number of interferers (IDs IT1, IT2...) over one day of 600 s steps.
