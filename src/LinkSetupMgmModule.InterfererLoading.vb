@@ -258,8 +258,8 @@ Partial Module LinkSetupMgmModule
     'CREATE VTVR LINK SECTION STARTS HERE
     '=======================================================================================================================================================================================================
     Public Sub addGeneralInfo(ByRef DSnew As DataSet, ByVal VictimFilepath As String, ByVal TimeFrameOverride As DataTable)
-        ' DSnew must already hold a GeneralInfo row 0. Errors are swallowed, so a failure can
-        ' leave that row partly filled.
+        ' DSnew must already hold a GeneralInfo row 0. A failure shows the setfile loading
+        ' warning and can leave that row partly filled.
         Try
             Dim DSold_General As New DataSet
             ReadXML(DSold_General, VictimFilepath)
@@ -312,6 +312,7 @@ Partial Module LinkSetupMgmModule
             ' REC363 is always written as False, whatever the victim file holds.
             row_newGen("REC363") = "False"
         Catch ex As Exception
+            ShowSetfileLoadWarning()
         End Try
     End Sub
     Public Sub addVTVRLink(ByRef DSnew As DataSet, ByVal VictimFilepath As String)

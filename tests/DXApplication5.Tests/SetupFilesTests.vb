@@ -628,6 +628,40 @@ Public Class SetupFilesTests
         Assert.Equal("I_ALL.v2-V_vic.xml", log(log.IndexOf("1 OUTPUT FILE GENERATED:") + 2))
     End Sub
 
+    ''' <summary>
+    ''' The generator reads the victim file again when it writes the setups: a victim file that has
+    ''' lost its GeneralInfo table since it was listed shows the setfile loading warning.
+    ''' </summary>
+    <Fact>
+    Public Sub SetupFileGeneratorWarnsWhenTheVictimFileHasNoGeneralInfo()
+        Dim victim = SaveLinkSetup("vic.xml", True, "SATV", "ESV")
+        Dim files As New Queue(Of String)({victim, SaveLinkSetup("itf1.xml", False, "SATI", "ESI")})
+        Dim output = Directory.CreateDirectory(Path.Combine(Folder, "out")).FullName
+        Using form As New SimulationFileGeneratorForm()
+            form.Show()
+            Using answers As New DialogAnswerer(
+                Sub(dlg)
+                    If TypeOf dlg Is TimeFrameForm OrElse TypeOf dlg Is MsgPopUp OrElse TypeOf dlg Is MsgPopUp_SetFileGenerated Then
+                        DialogAnswerer.Press(dlg, "OK")
+                    ElseIf FolderBrowser(dlg) IsNot Nothing Then
+                        ChooseFolder(dlg, output)
+                    Else
+                        DialogAnswerer.ChooseFile(dlg, files.Dequeue())
+                    End If
+                End Sub)
+                form.AddVictimButton.PerformClick()
+                form.AddInterfererButton.PerformClick()
+                Dim link As New DataSet
+                link.ReadXml(victim)
+                link.Tables.Remove("GeneralInfo")
+                link.WriteXml(victim)
+                form.GenerateSimulationFilesButton.PerformClick()
+                Assert.Contains("1 SETFILE GENERATED:", answers.Seen.Last())
+                Assert.Contains(answers.Seen, Function(s) s.Contains("AN ERROR OCCURRED DURING SETFILE LOADING"))
+            End Using
+        End Using
+    End Sub
+
     ''' <summary>Column order of the SFCG sheets, as SFCGModule's tables read them (transmitting spacecraft, receiving stations and networks).</summary>
     Private Const SpacecraftColumns = "MissionSpacecraft,Name,RFCarrierName,Agency,SufficientInfoForCoordination,SFCGMembersNotified,AvailableForPublicRelease,FileWithITU,ITUName,APIIFICNumber,AgencyAdmin,ReferenceBody,OrbitType,Apogee,Perigee,MeanAltitude,Eccentricity,Inclination,SunAngle,SunSync,OrbitLongitude,CenterFrequency,Bandwidth,FrequencyMin,FrequencyMax,AntennaGain,TXPower,SPD,SatUnderDevelopment,SatInOrbit,TotalSats,LaunchDate,Lifetime,AntennaType,Polarisation,Broadcast,EmissionDesignator,ModulationType,Subcarrier,Coding,DataRate,SymbolRate,OtherRFCarrierInfo,InfoSource,Comments,RFCarrierLastModifiedDate,PointOfContact,Email,PhoneNumber,Address,POCComments"
     Private Const GroundStationColumns = "MissionSpacecraft,RFCarrierName,Abbreviation,Name,Latitude,Longitude,AntennaGain,NoiseTemperature,EarthStationDesig,AgencyStationAdmin,InfoSource,Comments"
