@@ -1017,7 +1017,7 @@ Public Class MainForm
         If SetupFilePath <> "" Then
             ' A path with another extension is neither loaded nor reset; the datasets keep the
             ' state from initDS.
-            If checkExtension(SetupFilePath, "xml") Or checkExtension(SetupFilePath, "SET") Then
+            If checkExtension(SetupFilePath, "xml") Or checkExtension(SetupFilePath, "SET") Or checkExtension(SetupFilePath, "set") Then
                 DStoUIModule.LoadSetup(DSworking, DSclean, Me, SetupFilePath, result)
                 If result Then
                     FillHomeVictimSummary()
