@@ -432,7 +432,7 @@ Public Class MainForm
                 Dim result As Boolean = True
                 Try
                     ' Overwrites the current SetupFilePath. A failure sets result to False and
-                    ' shows no message.
+                    ' shows a warning.
                     UItoDSModule.StoreSetup(DSworking, DSclean, Me, SetupFilePath)
                 Catch ex As Exception
                     result = False
@@ -445,6 +445,11 @@ Public Class MainForm
                         msgs.Dispose()
                         Return
                     End If
+                Else
+                    Dim msgs As MsgPopUp
+                    msgs = New MsgPopUp("WARNING!" & vbCrLf & "SETUP NOT SAVED")
+                    msgs.ShowDialog()
+                    msgs.Dispose()
                 End If
             Case "SAVEASSETUP"
                 SaveSetupDialog()
