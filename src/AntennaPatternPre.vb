@@ -82,7 +82,8 @@ Public Class AntennaPatternPre
                 End If
 
             Case "PS", "RADAR", "FSS"
-                Frequency = TextBoxToDouble(MainFormObj.VictimFormObject.VRMainFormObject.PSfrequency.Frequency.Text)
+                ' The victim row holds the frequency of the sensor, the radar or the FSS receiver alike.
+                Frequency = DBLParameterToDBL(MainFormObj.DSclean.Tables.Item("VTVRLink").Rows(0), "Frequency")
                 If STRParameterToString(MainFormObj.DSclean.Tables.Item("VTVRLink").Rows(0), "RXAntennaPattern") <> "" Then
                     Dim SeriesTitle As String
 

@@ -178,13 +178,13 @@ Public Class ToolsTests
     End Sub
 
     <Fact>
-    Public Sub PreviewDrawsTheInterferersAtTheSensorFrequencyWhenTheSensorHasNoPattern()
+    Public Sub PreviewDrawsTheInterferersAtTheRadarFrequencyWhenTheRadarHasNoPattern()
         Using main = H.Start()
             Click(main, "VictimButton")
             Dim victim = main.VictimFormObject
             victim.ButtonRX.PerformClick()
-            victim.VRPlayerChanged(victim.VRPlayerMenu, New TileItemEventArgs(H.Ctl(Of TileItem)(victim.VRMenuObject, "PS")))
-            victim.VRMainFormObject.PSfrequency.Frequency.Text = "10.65"
+            victim.VRPlayerChanged(victim.VRPlayerMenu, New TileItemEventArgs(H.Ctl(Of TileItem)(victim.VRMenuObject, "RADAR")))
+            victim.VRMainFormObject.RadarBW.CenterFrequency.Text = "10.65"
             victim.VRMainFormObject.AntennaPars.AntennaType.SelectedItem = Nothing
             Using New DialogAnswerer(Sub(dlg) DialogAnswerer.Press(dlg, "NO"))
                 Click(main, "SetupButton")
@@ -195,7 +195,7 @@ Public Class ToolsTests
             Dim chart = H.Ctl(Of ChartControl)(preview, "AntennaChart")
             Assert.Equal(1, chart.Series.Count)
             Assert.StartsWith("Interferer 001", chart.Series(0).Name)
-            ' The interferer pattern at 2 deg off axis, as the antenna model gives it at the sensor's 10.65 GHz.
+            ' The interferer pattern at 2 deg off axis, as the antenna model gives it at the radar's 10.65 GHz.
             Dim antenna As New AntennaCls(main.DSclean.Tables("ITIRLink").Rows(0), "TX")
             antenna.SetFrequency(10.65)
             Assert.Equal(antenna.getGain(2 * Math.PI / 180), chart.Series(0).Points(10).Values(0), 6)
