@@ -243,6 +243,12 @@ Public Class ResultsTests
                 Dim fdp = CType(ShowPage(summary, "FDPButton"), FDPDisplay)
                 Assert.Equal(11, fdp.Chart.Series(0).Points.Count)
                 Press(fdp, "Excel", "Image")
+                ' Entry 1 is IT1 alone, whose points differ from the sum of three.
+                MainFormBehindLicence.Ctl(Of ComboBoxEdit)(fdp, "ChooseLink").SelectedIndex = 1
+                Dim alone = summary.SimulationObj.SimulationResults.SingleLinkStatisticsList(0).IoFDP
+                Dim points = fdp.Chart.Series(0).Points
+                Assert.Equal(Enumerable.Range(0, 11).Select(Function(i) 10 * Math.Log10(alone(i) / summary.SimulationObj.NumberOfStep) - summary.SimulationObj.SystemObj.VTVRLink.Receiver.NoiseDensity - 30),
+                             Enumerable.Range(0, points.Count).Select(Function(i) points(i).Values(0)))
             End Using
             Dim table = File.ReadAllLines(Path.Combine(folder, "Run", "Run_FDP.csv"))
             Assert.Equal(Enumerable.Range(0, 11).Select(Function(a) a & ".0"), table.Select(Function(l) l.Split(","c)(0).Trim()))
@@ -257,32 +263,6 @@ Public Class ResultsTests
             Using again As New FDPDisplay
                 again.InitChart(sim)
                 Assert.Equal(6.0, CDbl(CType(again.Chart.Diagram, XYDiagram).AxisY.WholeRange.MaxValue))
-            End Using
-            summary.ENDbutton.PerformClick()
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub FdpChartShowsTheInterfererChosenInTheComboBox()
-        Using main = MainFormBehindLicence.Start()
-            main.VictimButton.PerformClick()
-            Dim victim = main.VictimFormObject
-            victim.VRPlayerChanged(Nothing, New TileItemEventArgs(victim.VRMenuObject.FSS))
-            victim.VRMainFormObject.FSSPars.FDP.Checked = True
-            victim.VRMainFormObject.DynVRFSS.ID.Text = "FSS"
-            RunFromSetupPage(main, folder, Sub() Return)
-
-            Dim summary = main.SimulationSummaryObj
-            Dim sim = summary.SimulationObj
-            Using answers As New DialogAnswerer(Sub(dlg) DialogAnswerer.Press(dlg, "OK"))
-                Dim fdp = CType(ShowPage(summary, "FDPButton"), FDPDisplay)
-                ' Entry 0 is AGGREGATED; entry 1 is IT1 alone, whose points differ from the sum of three.
-                MainFormBehindLicence.Ctl(Of ComboBoxEdit)(fdp, "ChooseLink").SelectedIndex = 1
-                Dim alone = sim.SimulationResults.SingleLinkStatisticsList(0).IoFDP
-                Dim noise = sim.SystemObj.VTVRLink.Receiver.NoiseDensity
-                Dim points = fdp.Chart.Series(0).Points
-                Assert.Equal(Enumerable.Range(0, 11).Select(Function(i) 10 * Math.Log10(alone(i) / sim.NumberOfStep) - noise - 30),
-                             Enumerable.Range(0, points.Count).Select(Function(i) points(i).Values(0)))
             End Using
             summary.ENDbutton.PerformClick()
         End Using
